@@ -1,0 +1,4 @@
+Namespace Restaurant
+Partial Class VoidReportDataset
+End Class
+End Namespace

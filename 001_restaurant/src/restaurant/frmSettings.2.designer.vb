@@ -1,0 +1,77 @@
+Namespace Restaurant
+Partial Class frmSettings
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents txtTextfilePath As System.Windows.Forms.TextBox
+    Friend WithEvents txtCardReference As System.Windows.Forms.TextBox
+    Friend WithEvents txtAccountId As System.Windows.Forms.TextBox
+    Private WithEvents btnBrowseTextfile As System.Windows.Forms.Button
+    Private WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtcashothers As System.Windows.Forms.TextBox
+    Friend WithEvents lblothers1 As System.Windows.Forms.Label
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents lblothers As System.Windows.Forms.Label
+    Private WithEvents cmbCashDrawer As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtSupportEmail As System.Windows.Forms.TextBox
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents rdbtnmanualmail As System.Windows.Forms.RadioButton
+    Friend WithEvents rdbtautomail As System.Windows.Forms.RadioButton
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents txtMailTo As System.Windows.Forms.TextBox
+    Friend WithEvents txtMailPassword As System.Windows.Forms.TextBox
+    Friend WithEvents txtMailServerName As System.Windows.Forms.TextBox
+    Friend WithEvents txtGmailId As System.Windows.Forms.TextBox
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents btnSave As System.Windows.Forms.Button
+    Friend WithEvents txtPostCode As System.Windows.Forms.TextBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents btnReset As System.Windows.Forms.Button
+    Friend WithEvents needbar As System.Windows.Forms.CheckBox
+    Friend WithEvents Needtable As System.Windows.Forms.CheckBox
+    Friend WithEvents chkKitchenReceipt As System.Windows.Forms.CheckBox
+    Friend WithEvents btnAbort As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents txtHappyHrDiscPrcnt As System.Windows.Forms.TextBox
+    Friend WithEvents cmbxlogtimeout As System.Windows.Forms.ComboBox
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents FlowLayoutPanel1 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents GroupBox16 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Private WithEvents nuLoyalty As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GbDeliveryTerms As System.Windows.Forms.GroupBox
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents txtDeliveryOrdMinAmt As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox17 As System.Windows.Forms.GroupBox
+    Friend WithEvents chkNeedTable As System.Windows.Forms.CheckBox
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents chkScreen As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPrinter As System.Windows.Forms.CheckBox
+    Friend WithEvents txtBackupLoc As System.Windows.Forms.TextBox
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox15 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents ChkNeedDelivery As System.Windows.Forms.CheckBox
+    Friend WithEvents reportdate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents dtpStartTime As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents dtpEndTime As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+End Class
+End Namespace
