@@ -532,6 +532,7 @@ Partial Public Class Address
 
         Dim locpath As String = "SOFTWARE\EvneFen"
 
+        Try
         lngResult = RegOpenKeyEx(HKEY_LOCAL_MACHINE, locpath, 0, KEY_READ, lngKeyVal)
 
         ' If the first open fails, it is retried with KEY_READ against the 64-bit registry view.
@@ -541,6 +542,10 @@ Partial Public Class Address
 
         'Get the size of the registry value
         lngResult = RegQueryValueEx(objKeyPtr, value, 0, 0, Nothing, lngSize)
+        Catch ex As DllNotFoundException
+            ' No advapi32 (Mono off Windows): the value is read through Microsoft.Win32.Registry below.
+            lngResult = -1
+        End Try
 
         If (lngResult = 0) Then
 
