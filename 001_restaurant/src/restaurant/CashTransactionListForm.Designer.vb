@@ -1,6 +1,6 @@
 Namespace restaurant
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class CashTransactionListForm
+Partial Class frmlstkasaliste
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -23,7 +23,7 @@ Partial Class CashTransactionListForm
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(CashTransactionListForm))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmlstkasaliste))
         Me.EndDateMask = New System.Windows.Forms.MaskedTextBox()
         Me.cari_id = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ReceiptDateColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()

@@ -2,7 +2,7 @@ Imports restaurant.veritabani
 Imports System.Data.SqlClient
 
 Namespace restaurant
-Public Class CashTransactionListForm
+Public Class frmlstkasaliste
     Inherits System.Windows.Forms.Form
     ''' <summary>
     ''' dt, dr and sql are shared by every handler and overwritten on each query.
@@ -12,7 +12,7 @@ Public Class CashTransactionListForm
     Private ddl_deg As Integer
     Private id As Integer
     Private dr As DataRow
-    Dim vtb As New restaurant.veritabani
+    Dim vtb As New veritabani
     Dim dt As DataTable
     Dim uyari, sql As String
     Private sr As String
@@ -427,7 +427,7 @@ Public Class CashTransactionListForm
 
         If txt_nva_cariadi.Text <> "" Then sql = sql & " and cariadi like @cariadi"
         If ddl_int_kasaislemturu_id.Text <> "" Then sql = sql & " and kasaislemturu=@kasaislemturu"
-        If ddl_int_kasa_id.SelectedText <> "" Then
+        If ddl_int_kasa_id.Text <> "" Then
             prm.Add("@kasa_id", ddl_int_kasa_id.SelectedValue.ToString)
             sql = sql & " and kasa_id= @kasa_id"
         End If
@@ -452,7 +452,7 @@ Public Class CashTransactionListForm
         adp.Fill(ds)
         Dim rpr As New FastReport.Report
         rpr.RegisterData(ds)
-        rpr.Load("c:\data\restaurantrapor\yemeksipariskasaislem.frx")
+        rpr.Load(My.Settings.ReportFolder & "yemeksipariskasaislem.frx")
         rpr.AutoFillDataSet = True
         rpr.Show()
     End Sub

@@ -1,6 +1,6 @@
 Namespace restaurant
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class CourierOrderCountForm
+Partial Class rpkuryedurumkurye
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -23,7 +23,7 @@ Partial Class CourierOrderCountForm
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(CourierOrderCountForm))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(rpkuryedurumkurye))
         Me.dgv_siparisliste = New System.Windows.Forms.DataGridView()
         Me.siparisbaslik_id = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.kuryeadi = New System.Windows.Forms.DataGridViewTextBoxColumn()

@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 Namespace restaurant
-Public Class CourierOrderCountForm
+Public Class rpkuryedurumkurye
 
     ''' <summary>
     ''' sql is shared by every handler, and each one resets it before building its query.
@@ -109,7 +109,7 @@ Public Class CourierOrderCountForm
             Dim rprr As New FastReport.Report
             rprr.RegisterData(DS)
             ' The report layout is loaded from this fixed path and must exist there.
-            rprr.Load("c:\data\restaurantrapor\kuryesiparissayisi.frx")
+            rprr.Load(My.Settings.ReportFolder & "kuryesiparissayisi.frx")
             rprr.AutoFillDataSet = True
             rprr.Show()
         Catch ex As Exception

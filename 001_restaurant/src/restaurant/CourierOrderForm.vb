@@ -52,7 +52,7 @@ Public Class CourierOrderForm
                 da.Fill(ds)
                 Dim rpr As New Report
                 rpr.RegisterData(ds)
-                rpr.Load("c:\data\restaurantrapor\yemeksipariskucukkurye.frx")
+                rpr.Load(My.Settings.ReportFolder & "yemeksipariskucukkurye.frx")
                 rpr.AutoFillDataSet = True
                 rpr.Show()
             Catch ex As Exception
@@ -485,7 +485,7 @@ select SCOPE_IDENTITY()"
             da.Fill(ds)
             Dim rpr As New Report
             rpr.RegisterData(ds)
-            rpr.Load("c:\data\restaurantrapor\yemeksipariskucukkurye.frx")
+            rpr.Load(My.Settings.ReportFolder & "yemeksipariskucukkurye.frx")
             rpr.AutoFillDataSet = True
             rpr.Show()
         Catch ex As Exception
@@ -581,7 +581,7 @@ select SCOPE_IDENTITY()"
 
             commandobag.Connection = vtb.CreateConnection()
 
-            Dim bf As Integer
+            Dim bf As Decimal
 
             Dim sqlsorgu As String = "select * from hrk_siparisdetaykurye  where siparisdetay_id=" & txt_int_stokhareket_id.Text & " "
 
@@ -596,7 +596,7 @@ select SCOPE_IDENTITY()"
 
             commandobag.Parameters.Add("@miktar", SqlDbType.Int).Value = txt_int_miktar.Text
             commandobag.Parameters.Add("@birimfiyat", SqlDbType.Money).Value = bf
-            Dim td As Integer = CInt(bf * CDbl(txt_int_miktar.Text))
+            Dim td As Decimal = bf * CDec(txt_int_miktar.Text)
             commandobag.Parameters.Add("@tutar", SqlDbType.Money).Value = td
             commandobag.Parameters.Add("@aciklama", SqlDbType.NVarChar).Value = txt_nva_aciklama.Text
             commandobag.Parameters.Add("@siparisdetay_id", SqlDbType.Int).Value = txt_int_stokhareket_id.Text
@@ -728,7 +728,7 @@ select SCOPE_IDENTITY()"
                 da.Fill(ds)
                 Dim rpr As New Report
                 rpr.RegisterData(ds)
-                rpr.Load("c:\data\restaurantrapor\yemeksipariskucukkurye.frx")
+                rpr.Load(My.Settings.ReportFolder & "yemeksipariskucukkurye.frx")
                 rpr.AutoFillDataSet = True
                 rpr.Show()
             Catch ex As Exception
@@ -767,7 +767,7 @@ select SCOPE_IDENTITY()"
             Dim btn As Button = DirectCast(sender, Button)
 
             Dim yemekId As Integer = CInt(btn.Tag)
-            Dim bf As Integer
+            Dim bf As Decimal
 
             Try
 
@@ -793,7 +793,7 @@ select SCOPE_IDENTITY()"
 
             Try
 
-                Dim ts As Integer
+                Dim ts As Decimal
 
                 If txt_int_stokhareket_id.Text = -1 Then    ' stok hareket ID -1 eşit ise yeni bir kayıt, sıfırdan fazla ise güncelleme
 

@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports System.Management
 
 Namespace restaurant
-Public Class CourierOrderListForm
+Public Class frmlstkuryeislemliste
     Dim opr1 As New operator1
     Dim ddl_deg As Integer
     Dim id As Integer
@@ -63,7 +63,7 @@ Public Class CourierOrderListForm
     End Sub
 
     Private Sub btnalinansiparis_Click(sender As Object, e As EventArgs) Handles btnalinansiparis.Click
-        frmhrkkuryesiparis.Show()
+        CourierOrderForm.Show()
         Me.Close()
     End Sub
 
@@ -178,11 +178,11 @@ Public Class CourierOrderListForm
                 dt = vtb.oku_tabloya(sql)
                 dr = dt.Rows.Item(0)
                 If dt.Rows.Count > 0 Then
-                    frmhrkkuryesiparis.txt_int_siparis_id.Text = sa
-                    frmhrkkuryesiparis.txt_int_kurye_id.Text = dr.Item("kurye_id")
-                    frmhrkkuryesiparis.txt_int_musteri_id.Text = dr.Item("musteri_id")
+                    CourierOrderForm.txt_int_siparis_id.Text = sa
+                    CourierOrderForm.txt_int_kurye_id.Text = dr.Item("kurye_id")
+                    CourierOrderForm.txt_int_musteri_id.Text = dr.Item("musteri_id")
                     Me.Close()
-                    frmhrkkuryesiparis.Show()
+                    CourierOrderForm.Show()
                 End If
             Catch ex As Exception
                 lbluyari.Text = ex.Message
@@ -234,7 +234,7 @@ Public Class CourierOrderListForm
                 sql = " and tarih='" + StartDateMaskedTextBox.Text + "' "
             End If
 
-            If EndDateMaskedTextBox.Text = "  .  ." And StartDateMaskedTextBox.Text <> "  .  ." Then
+            If StartDateMaskedTextBox.Text = "  .  ." And EndDateMaskedTextBox.Text <> "  .  ." Then
                 sql = " and tarih  between '01.01.1900' and  '" + EndDateMaskedTextBox.Text + "' "
             End If
             If EndDateMaskedTextBox.Text = "  .  ." And StartDateMaskedTextBox.Text = "  .  ." Then

@@ -1,5 +1,5 @@
 Namespace restaurant
-Public Class CustomerListForm
+Public Class frmlstmusteriliste
 
 
     Dim opr1 As New operator1
@@ -35,7 +35,7 @@ Public Class CustomerListForm
                 id = CInt(dgv_tbl_masaliste.CurrentRow.Cells("musteri_id").Value)
                 Select Case secim.Text
                     Case "musteriliste"
-                        frmhrkkuryesiparis.txt_int_musteri_id.Text = CStr(id)
+                        CourierOrderForm.txt_int_musteri_id.Text = CStr(id)
                         Me.Close()
                     Case "menu"
                 End Select
@@ -68,7 +68,7 @@ Public Class CustomerListForm
     End Sub
 
     Private Sub btnyeni_Click(sender As Object, e As EventArgs) Handles AddCustomerButton.Click
-        frmtblmusteri.Show()
+        CustomerForm.Show()
     End Sub
 End Class
 End Namespace

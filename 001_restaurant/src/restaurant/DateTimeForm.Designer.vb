@@ -1,6 +1,6 @@
 Namespace restaurant
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class DateTimeForm
+Partial Class frmtarihsaat
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -23,7 +23,7 @@ Partial Class DateTimeForm
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(DateTimeForm))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmtarihsaat))
         Me.dtp_dat_tarih = New System.Windows.Forms.DateTimePicker()
         Me.secim = New System.Windows.Forms.Label()
         Me.SuspendLayout()

@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 
 Namespace restaurant
-Public Class DateTimeForm
+Public Class frmtarihsaat
     Dim vtb As New veritabani
     ''' <summary>
     ''' ValueChanged fires on every change while the calendar is open, so the field may be
@@ -19,11 +19,11 @@ Public Class DateTimeForm
             Case "siparislistetarih1"
                 ' The text is written in the current culture's short date format before
                 ' tarihduzelt receives the field.
-                frmlstsiparisliste.msk_dat_makbuztarihi.Text = Me.dtp_dat_tarih.Value.ToShortDateString
-                vtb.tarihduzelt(frmlstsiparisliste.msk_dat_makbuztarihi)
+                frmlstsiparisliste.ReceiptDate1Box.Text = Me.dtp_dat_tarih.Value.ToShortDateString
+                vtb.tarihduzelt(frmlstsiparisliste.ReceiptDate1Box)
             Case "siparislistetarih2"
-                frmlstsiparisliste.msk_dat_makbuztarihi1.Text = Me.dtp_dat_tarih.Value.ToShortDateString
-                vtb.tarihduzelt(frmlstsiparisliste.msk_dat_makbuztarihi1)
+                frmlstsiparisliste.ReceiptDate2Box.Text = Me.dtp_dat_tarih.Value.ToShortDateString
+                vtb.tarihduzelt(frmlstsiparisliste.ReceiptDate2Box)
 
             Case "siparislisteraportarih1"
                 rpmasahareket.msk_dat_makbuztarihi.Text = Me.dtp_dat_tarih.Value.ToShortDateString
@@ -33,11 +33,11 @@ Public Class DateTimeForm
                 vtb.tarihduzelt(rpmasahareket.msk_dat_makbuztarihi1)
 
             Case "siparislisterapordurumtarih1"
-                rpmasadurum.msk_dat_makbuztarihi.Text = Me.dtp_dat_tarih.Value.ToShortDateString
-                vtb.tarihduzelt(rpmasadurum.msk_dat_makbuztarihi)
+                rpmasadurum.StartDateBox.Text = Me.dtp_dat_tarih.Value.ToShortDateString
+                vtb.tarihduzelt(rpmasadurum.StartDateBox)
             Case "siparislisterapordurumtarih2"
-                rpmasadurum.msk_dat_makbuztarihi1.Text = Me.dtp_dat_tarih.Value.ToShortDateString
-                vtb.tarihduzelt(rpmasadurum.msk_dat_makbuztarihi1)
+                rpmasadurum.EndDateBox.Text = Me.dtp_dat_tarih.Value.ToShortDateString
+                vtb.tarihduzelt(rpmasadurum.EndDateBox)
 
             Case "siparislisterapordurumkuryetarih1"
                 rpkuryedurumyemek.msk_dat_makbuztarihi.Text = Me.dtp_dat_tarih.Value.ToShortDateString
@@ -47,25 +47,31 @@ Public Class DateTimeForm
                 vtb.tarihduzelt(rpkuryedurumyemek.msk_dat_makbuztarihi1)
 
             Case "siparislisterapordurumkuryekuryetarih1"
-                rpkuryedurumkurye.msk_dat_makbuztarihi.Text = Me.dtp_dat_tarih.Value.ToShortDateString
-                vtb.tarihduzelt(rpkuryedurumkurye.msk_dat_makbuztarihi)
+                rpkuryedurumkurye.StartDateMask.Text = Me.dtp_dat_tarih.Value.ToShortDateString
+                vtb.tarihduzelt(rpkuryedurumkurye.StartDateMask)
             Case "siparislisterapordurumkuryekuryetarih2"
-                rpkuryedurumkurye.msk_dat_makbuztarihi1.Text = Me.dtp_dat_tarih.Value.ToShortDateString
-                vtb.tarihduzelt(rpkuryedurumkurye.msk_dat_makbuztarihi1)
+                rpkuryedurumkurye.EndDateMask.Text = Me.dtp_dat_tarih.Value.ToShortDateString
+                vtb.tarihduzelt(rpkuryedurumkurye.EndDateMask)
 
             Case "sipariskuryelistetarih1"
-                frmlstkuryeislemliste.msk_dat_makbuztarihi.Text = Me.dtp_dat_tarih.Value.ToShortDateString
-                vtb.tarihduzelt(frmlstkuryeislemliste.msk_dat_makbuztarihi)
+                frmlstkuryeislemliste.StartDateMaskedTextBox.Text = Me.dtp_dat_tarih.Value.ToShortDateString
+                vtb.tarihduzelt(frmlstkuryeislemliste.StartDateMaskedTextBox)
             Case "sipariskuryelistetarih2"
-                frmlstkuryeislemliste.msk_dat_makbuztarihi1.Text = Me.dtp_dat_tarih.Value.ToShortDateString
-                vtb.tarihduzelt(frmlstkuryeislemliste.msk_dat_makbuztarihi1)
+                frmlstkuryeislemliste.EndDateMaskedTextBox.Text = Me.dtp_dat_tarih.Value.ToShortDateString
+                vtb.tarihduzelt(frmlstkuryeislemliste.EndDateMaskedTextBox)
 
             Case "kasalistemakbuztarihi"
-                frmlstkasaliste.msk_dat_makbuztarihi.Text = Me.dtp_dat_tarih.Value.ToShortDateString
-                vtb.tarihduzelt(frmlstkasaliste.msk_dat_makbuztarihi)
+                frmlstkasaliste.StartDateMask.Text = Me.dtp_dat_tarih.Value.ToShortDateString
+                vtb.tarihduzelt(frmlstkasaliste.StartDateMask)
             Case "kasalistemakbuztarihi1"
-                frmlstkasaliste.msk_dat_makbuztarihi1.Text = Me.dtp_dat_tarih.Value.ToShortDateString
-                vtb.tarihduzelt(frmlstkasaliste.msk_dat_makbuztarihi1)
+                frmlstkasaliste.EndDateMask.Text = Me.dtp_dat_tarih.Value.ToShortDateString
+                vtb.tarihduzelt(frmlstkasaliste.EndDateMask)
+            Case "kasadurumraporilktarih"
+                rpkasadurum.StartDateBox.Text = Me.dtp_dat_tarih.Value.ToShortDateString
+                vtb.tarihduzelt(rpkasadurum.StartDateBox)
+            Case "kasadurumraporsontarih"
+                rpkasadurum.msk_dat_sontarih.Text = Me.dtp_dat_tarih.Value.ToShortDateString
+                vtb.tarihduzelt(rpkasadurum.msk_dat_sontarih)
 
 
         End Select

@@ -30,7 +30,8 @@ Public Class Epos
     Public Sub AddUpdateRestaurantSelectedItem(ByVal Id As Integer, ByVal Bill_No As Integer, ByVal Bill_Date As Date, ByVal Item As String, ByVal Item_code As Integer, _
                                                ByVal Qty As Integer, ByVal VatAmt As Decimal, ByVal Amount As Decimal, ByVal Income_Date As Date, _
                                                ByVal IsVATAdded As Boolean, ByVal Staffcode As String, ByVal PrinterId As String, _
-                                               ByVal Temp_Id As Integer, ByVal Till As Integer, ByVal CatType As String, ByVal PopupId As Integer)
+                                               ByVal Temp_Id As Integer, ByVal Till As Integer, ByVal CatType As String, ByVal PopupId As Integer, _
+                                               Optional ByVal ItemNo As Integer = 0, Optional ByVal Half As Integer = 0)
 
 
         ' There is no Try in this method. A database error reaches the caller, unlike most methods
@@ -60,6 +61,8 @@ Public Class Epos
             .Parameters.Add("@CatType", SqlDbType.VarChar).Value = CatType
             ' The PopupId argument is sent under the name @PopupCount.
             .Parameters.Add("@PopupCount", SqlDbType.Int).Value = PopupId
+            .Parameters.Add("@itemno", SqlDbType.Int).Value = ItemNo
+            .Parameters.Add("@Half", SqlDbType.Int).Value = Half
             ' Conn is opened only if it is Closed. An already open connection is reused, so this
             ' method can run after OpenConnection without reopening.
             If Conn.State = ConnectionState.Closed Then Conn.Open()
@@ -1014,6 +1017,49 @@ Public Class Epos
         End Try
 
     End Sub
-
+    ' The driver's bill list (TempselectedBill / Web_TempselectedBill, frmAssignDriver and frmWebAssignDriver;
+    ' added by H7): GetSelectedbill reads it (driverbill, checkstatus, "" and their Web forms), AddUpdateSelectedBill
+    ' adds or deletes a bill (add, delete, Webadd, Webdelete), updateSelectedbill moves it on (updatetempbilldetail,
+    ' updatecheckout, updatetempbilling, updatetempbill, temptoselected and their Web forms).
+    Public Function GetSelectedbill(ByVal DriverId As String, ByVal GetValue As String, ByVal BillNo As Integer) As DataSet
+        Dim ds As New DataSet
+        Dim cmd As New SqlClient.SqlCommand("GetSelectedbill", Conn)
+        cmd.CommandType = CommandType.StoredProcedure
+        cmd.Parameters.Add("@Driver_Id", SqlDbType.Int).Value = Val(DriverId)
+        cmd.Parameters.Add("@GetValue", SqlDbType.NVarChar).Value = GetValue
+        cmd.Parameters.Add("@BillNo", SqlDbType.Int).Value = BillNo
+        Dim da As New SqlClient.SqlDataAdapter(cmd)
+        da.Fill(ds)
+        Return ds
+    End Function
+    Public Sub AddUpdateSelectedBill(ByVal BillNo As Integer, ByVal Fname As String, ByVal Phone As String, ByVal HouseNo As String, ByVal Address As String, ByVal Postcode As String, ByVal DriverName As String, ByVal Status As String, ByVal GetValue As String, ByVal BillDate As Date, ByVal DriverId As String, ByVal PaymentStatus As String)
+        Dim cmd As New SqlClient.SqlCommand("AddUpdateSelectedBill", Conn)
+        cmd.CommandType = CommandType.StoredProcedure
+        cmd.Parameters.Add("@BillNo", SqlDbType.Int).Value = BillNo
+        cmd.Parameters.Add("@Fname", SqlDbType.NVarChar).Value = Fname
+        cmd.Parameters.Add("@Phone", SqlDbType.NVarChar).Value = Phone
+        cmd.Parameters.Add("@HouseNo", SqlDbType.NVarChar).Value = HouseNo
+        cmd.Parameters.Add("@Address", SqlDbType.NVarChar).Value = Address
+        cmd.Parameters.Add("@Postcode", SqlDbType.NVarChar).Value = Postcode
+        cmd.Parameters.Add("@DriverName", SqlDbType.NVarChar).Value = DriverName
+        cmd.Parameters.Add("@Status", SqlDbType.NVarChar).Value = Status
+        cmd.Parameters.Add("@GetValue", SqlDbType.NVarChar).Value = GetValue
+        cmd.Parameters.Add("@BillDate", SqlDbType.DateTime).Value = BillDate
+        cmd.Parameters.Add("@Driver_Id", SqlDbType.Int).Value = Val(DriverId)
+        cmd.Parameters.Add("@PaymentStatus", SqlDbType.NVarChar).Value = PaymentStatus
+        If Conn.State = ConnectionState.Closed Then Conn.Open()
+        cmd.ExecuteNonQuery()
+        If Conn.State = ConnectionState.Open Then Conn.Close()
+    End Sub
+    Public Sub updateSelectedbill(ByVal DriverId As String, ByVal GetValue As String, ByVal BillNo As Integer)
+        Dim cmd As New SqlClient.SqlCommand("UpdateSelectedbill", Conn)
+        cmd.CommandType = CommandType.StoredProcedure
+        cmd.Parameters.Add("@Driver_Id", SqlDbType.Int).Value = Val(DriverId)
+        cmd.Parameters.Add("@GetValue", SqlDbType.NVarChar).Value = GetValue
+        cmd.Parameters.Add("@BillNo", SqlDbType.Int).Value = BillNo
+        If Conn.State = ConnectionState.Closed Then Conn.Open()
+        cmd.ExecuteNonQuery()
+        If Conn.State = ConnectionState.Open Then Conn.Close()
+    End Sub
 End Class
 End Namespace

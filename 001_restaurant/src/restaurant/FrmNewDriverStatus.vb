@@ -115,13 +115,13 @@ Public Class FrmNewDriverStatus
                 ' the value is null, the default image under EmpImages is shown.
                 If ds.Tables(0).Rows.Count <> 0 Then
                     If IsDBNull(ds.Tables(0).Rows(0).Item(1)) Then
-                        pboximage.Load(Application.StartupPath + "\EmpImages\Index.Jpeg")
+                        pboximage.Image = LoadImageFile(Application.StartupPath + "\EmpImages\Index.Jpeg")
                     Else
                         pboximage.BackgroundImageLayout = ImageLayout.Stretch
                         pboximage.Image = Image.FromStream(New MemoryStream(CType(ds.Tables(0).Rows(0).Item(1), Byte())))
                     End If
                 Else
-                    pboximage.Load(Application.StartupPath + "\EmpImages\Index.Jpeg")
+                    pboximage.Image = LoadImageFile(Application.StartupPath + "\EmpImages\Index.Jpeg")
 
                 End If
 
@@ -131,7 +131,7 @@ Public Class FrmNewDriverStatus
             End Try
         Else
             CmbDriverName.SelectedIndex = TotalDriver
-            pboximage.Load(Application.StartupPath + "\EmpImages\Index.Jpeg")
+            pboximage.Image = LoadImageFile(Application.StartupPath + "\EmpImages\Index.Jpeg")
         End If
 
         ' Only an order showing the "No Assign" placeholder keeps the driver box open here.
@@ -372,14 +372,14 @@ Public Class FrmNewDriverStatus
 
                 End If
                 If dsstatus.Tables(0).Rows.Count = 0 Then
-                    ObjOldOrder.AddUpdateDriverDetails("AddDriverStatus", CInt(GBillNO), CDate(ds.Tables(0).Rows(0)("Bill_date")), CDec(TxtAmountTendered.Text), CDec(LblChangeDue.Text), CmbDriverName.SelectedValue, _
+                    ObjOldOrder.AddUpdateDriverDetails("AddDriverStatus", CInt(GBillNO), CDate(ds.Tables(0).Rows(0)("Bill_date")), CDec(Val(TxtAmountTendered.Text)), CDec(Val(LblChangeDue.Text)), CmbDriverName.SelectedValue, _
                     CDate(Format(dtPickerStart.Value, "yyyy/MM/dd hh:mm:ss tt")), CDate(Format(dtPickerEnd.Value, "yyyy/MM/dd hh:mm:ss tt")), CmbPayment.Text, _
                     TxtCardName.Text, CDec(FormatNumber(LblTotalAmount1.Text, 2, TriState.True, TriState.UseDefault, TriState.False)), _
                     "Delivery", CInt(differance), CDate(Format(ds.Tables(0).Rows(0)("OrderTime"), "yyyy/MM/dd hh:mm:ss tt")), _
                     CmbStatus.Text, TxtDriverNotes.Text)
 
                 Else
-                    ObjOldOrder.AddUpdateDriverDetails("UpdateDriverStatus", CInt(GBillNO), CDate(ds.Tables(0).Rows(0)("Bill_date")), CDec(TxtAmountTendered.Text), CDec(LblChangeDue.Text), CmbDriverName.SelectedValue, _
+                    ObjOldOrder.AddUpdateDriverDetails("UpdateDriverStatus", CInt(GBillNO), CDate(ds.Tables(0).Rows(0)("Bill_date")), CDec(Val(TxtAmountTendered.Text)), CDec(Val(LblChangeDue.Text)), CmbDriverName.SelectedValue, _
                     CDate(Format(dtPickerStart.Value, "yyyy/MM/dd hh:mm:ss tt")), CDate(Format(dtPickerEnd.Value, "yyyy/MM/dd hh:mm:ss tt")), CmbPayment.Text, _
                     TxtCardName.Text, CDec(FormatNumber(LblTotalAmount1.Text, 2, TriState.True, TriState.UseDefault, TriState.False)), _
                     "Delivery", CInt(differance), CDate(Format(ds.Tables(0).Rows(0)("OrderTime"), "yyyy/MM/dd hh:mm:ss tt")), _
@@ -395,14 +395,14 @@ Public Class FrmNewDriverStatus
                     Exit Sub
                 End If
                 If dsstatus.Tables(0).Rows.Count = 0 Then
-                    ObjOldOrder.AddUpdateDriverDetails("AddDriverStatus", CInt(GBillNO), CDate(ds.Tables(0).Rows(0)("Bill_date")), CDec(TxtAmountTendered.Text), CDec(LblChangeDue.Text), CmbDriverName.SelectedValue, _
+                    ObjOldOrder.AddUpdateDriverDetails("AddDriverStatus", CInt(GBillNO), CDate(ds.Tables(0).Rows(0)("Bill_date")), CDec(Val(TxtAmountTendered.Text)), CDec(Val(LblChangeDue.Text)), CmbDriverName.SelectedValue, _
                   CDate(Format(dtPickerStart.Value, "yyyy/MM/dd hh:mm:ss tt")), CDate(Format(dtPickerEnd.Value, "yyyy/MM/dd hh:mm:ss tt")), CmbPayment.Text, _
                   TxtCardName.Text, CDec(FormatNumber(LblTotalAmount1.Text, 2, TriState.True, TriState.UseDefault, TriState.False)), _
                   "Delivery", CInt(differance), CDate(Format(ds.Tables(0).Rows(0)("OrderTime"), "yyyy/MM/dd hh:mm:ss tt")), _
                   CmbStatus.Text, TxtDriverNotes.Text)
 
                 Else
-                    ObjOldOrder.AddUpdateDriverDetails("UpdateDriverStatus", CInt(GBillNO), CDate(ds.Tables(0).Rows(0)("Bill_date")), CDec(TxtAmountTendered.Text), CDec(LblChangeDue.Text), CmbDriverName.SelectedValue, _
+                    ObjOldOrder.AddUpdateDriverDetails("UpdateDriverStatus", CInt(GBillNO), CDate(ds.Tables(0).Rows(0)("Bill_date")), CDec(Val(TxtAmountTendered.Text)), CDec(Val(LblChangeDue.Text)), CmbDriverName.SelectedValue, _
                     CDate(Format(dtPickerStart.Value, "yyyy/MM/dd hh:mm:ss tt")), CDate(Format(dtPickerEnd.Value, "yyyy/MM/dd hh:mm:ss tt")), CmbPayment.Text, _
                     TxtCardName.Text, CDec(FormatNumber(LblTotalAmount1.Text, 2, TriState.True, TriState.UseDefault, TriState.False)), _
                     "Delivery", CInt(differance), CDate(Format(ds.Tables(0).Rows(0)("OrderTime"), "yyyy/MM/dd hh:mm:ss tt")), _
@@ -473,19 +473,19 @@ Public Class FrmNewDriverStatus
             Format(Now, "yyyy/MM/dd hh:mm:ss tt"), Format(Now, "yyyy/MM/dd hh:mm:ss tt"), "", "", 0.0, "", 0)
             If ds.Tables(0).Rows.Count <> 0 Then
                 If IsDBNull(ds.Tables(0).Rows(0).Item(1)) Then
-                    pboximage.Load(Application.StartupPath + "\EmpImages\Index.Jpeg")
+                    pboximage.Image = LoadImageFile(Application.StartupPath + "\EmpImages\Index.Jpeg")
                 Else
                     pboximage.BackgroundImageLayout = ImageLayout.Stretch
                     pboximage.Image = Image.FromStream(New MemoryStream(CType(ds.Tables(0).Rows(0).Item(1), Byte())))
                 End If
             Else
-                pboximage.Load(Application.StartupPath + "\EmpImages\Index.Jpeg")
+                pboximage.Image = LoadImageFile(Application.StartupPath + "\EmpImages\Index.Jpeg")
 
             End If
 
 
         Catch ex As Exception
-            pboximage.Load(Application.StartupPath + "\EmpImages\Index.Jpeg")
+            pboximage.Image = LoadImageFile(Application.StartupPath + "\EmpImages\Index.Jpeg")
         End Try
     End Sub
 

@@ -41,6 +41,12 @@ Public Class FrmNewStockUnit
 
     'Function to bind item related data
     Sub BindItem()
+        Dim Ds As DataSet = ObjStock.GetStockUnit(0)
+        CmbUnit.Items.Clear()
+        For Units As Integer = 0 To Ds.Tables(0).Rows.Count - 1
+            CmbUnit.Items.Add(Ds.Tables(0).Rows(Units).Item(1).ToString)    'Collection of unit names
+        Next
+        CmbUnit.SelectedIndex = -1
         If LblItemId.Text = 0 Then
             TxtItem.Text = ""
             CmbUnit.Text = ""
@@ -51,13 +57,8 @@ Public Class FrmNewStockUnit
             TxtItem.Text = Ds1.Tables(0).Rows(0).Item(1).ToString   'Name of item
             CmbUnit.Text = Ds1.Tables(0).Rows(0).Item(2).ToString   'Name of serving unit
         End If
-        Dim Ds As DataSet = ObjStock.GetStockUnit(0)
-        CmbUnit.Items.Clear()
-        For Units As Integer = 0 To Ds.Tables(0).Rows.Count - 1
-            CmbUnit.Items.Add(Ds.Tables(0).Rows(Units).Item(1).ToString)    'Collection of unit names
-        Next
-        CmbUnit.SelectedIndex = -1
     End Sub
+
 
     '*********************Item Management*******************************
     'To Abort Item management

@@ -86,6 +86,10 @@ Module ModConn
     Public OffrCount As Integer
     Public GServiceOfferStatus, GDayOfferStatus As Boolean
     Public GOfferOrderAmount, GOfferDiscountAmt As Object
+    Public GSplitBill, GSplitbyHead, GSplitbyItem, GOptionChoose As Boolean
+    Public GWebBill As Boolean
+    Public Gcalleridport As String
+    Public SpecialId As Object
     Private s As String
 
     Public Sub Connection()
@@ -203,6 +207,16 @@ Module ModConn
     Public Sub Message1(ByVal Msg As String)
         GMessage1 = Msg
     End Sub
+
+    ''' <summary>
+    ''' An image file under the start-up folder (LoginImage\..., Admin images\...): read through a
+    ''' FileStream, which takes the backslash paths (MONO_IOMAP) that New Bitmap(path) hands to GDI+ as they are.
+    ''' </summary>
+    Public Function LoadImageFile(ByVal path As String) As Bitmap
+        Using fs As New IO.FileStream(path, IO.FileMode.Open, IO.FileAccess.Read)
+            Return New Bitmap(Image.FromStream(fs))
+        End Using
+    End Function
 
     Public Function KeyPadValue() As String
         If GNeedKeyboard = True Then

@@ -164,6 +164,60 @@ Public Class Offers
         Dim ds As New DataSet
         Return ds
     End Function
+    ''' <summary>
+    ''' Special (order-level) offers: "SpecialOffer" lists them (SP_Id 0) or returns one; "SpecialOfferProduct"
+    ''' the products linked to one.
+    ''' </summary>
+    Public Function GetRestaurantSpecialOffersList(ByVal SP_Id As Integer, ByVal GetValue As String) As DataSet
+        Dim ds As New DataSet
+        Dim cmd As New SqlClient.SqlCommand("GetRestaurantSpecialOffersList", Conn)
+        cmd.CommandType = CommandType.StoredProcedure
+        cmd.Parameters.Add("@SP_Id", SqlDbType.Int).Value = SP_Id
+        cmd.Parameters.Add("@GetValue", SqlDbType.NVarChar).Value = GetValue
+        Dim adp As New SqlClient.SqlDataAdapter(cmd)
+        adp.Fill(ds)
+        Return ds
+    End Function
+    ''' <summary>
+    ''' Product links of a special offer: "Insert" one, "Delete" all of an offer, "DeleteAll" the offer and its
+    ''' links, "Update" gives the links saved under offer 0 the new offer's id.
+    ''' </summary>
+    Public Sub AddUpdateRestaurantSpecialOffersProduct(ByVal SP_Id As Integer, ByVal CategoryId As Integer, ByVal Sub_Id As Object, ByVal Flag As Boolean, ByVal GetValue As String)
+        Dim cmd As New SqlClient.SqlCommand("AddUpdateRestaurantSpecialOffersProduct", Conn)
+        cmd.CommandType = CommandType.StoredProcedure
+        cmd.Parameters.Add("@SP_Id", SqlDbType.Int).Value = SP_Id
+        cmd.Parameters.Add("@CategoryId", SqlDbType.Int).Value = CategoryId
+        cmd.Parameters.Add("@Sub_Id", SqlDbType.Int).Value = CInt(Val(Sub_Id))
+        cmd.Parameters.Add("@Flag", SqlDbType.Bit).Value = Flag
+        cmd.Parameters.Add("@GetValue", SqlDbType.NVarChar).Value = GetValue
+        If Conn.State = ConnectionState.Closed Then Conn.Open()
+        cmd.ExecuteNonQuery()
+        If Conn.State = ConnectionState.Open Then Conn.Close()
+    End Sub
+    ''' <summary>
+    ''' Saves a special offer (SP_Id 0 = new) and returns its id. Blank amounts count as 0.
+    ''' </summary>
+    Public Function AddUpdateRestaurantSpecialOffersList(ByVal SP_Id As Integer, ByVal SP_OfferName As String, ByVal TakeOutOffer As String, ByVal OrderAmount As Object, ByVal DiscountAmount As Object, ByVal CategoryId As Integer, ByVal ProductId As Integer, ByVal product_Code As String, ByVal Status As Integer, ByVal DiscountType As String, ByVal deleted As Integer, ByVal Offer_Start_Date As Date, ByVal Offer_End_Date As Date) As Integer
+        Dim cmd As New SqlClient.SqlCommand("AddUpdateRestaurantSpecialOffersList", Conn)
+        cmd.CommandType = CommandType.StoredProcedure
+        cmd.Parameters.Add("@SP_Id", SqlDbType.Int).Value = SP_Id
+        cmd.Parameters.Add("@SP_OfferName", SqlDbType.NVarChar).Value = SP_OfferName
+        cmd.Parameters.Add("@TakeOutOffer", SqlDbType.NVarChar).Value = TakeOutOffer
+        cmd.Parameters.Add("@OrderAmount", SqlDbType.Decimal).Value = CDec(Val(OrderAmount))
+        cmd.Parameters.Add("@DiscountAmount", SqlDbType.Decimal).Value = CDec(Val(DiscountAmount))
+        cmd.Parameters.Add("@CategoryId", SqlDbType.Int).Value = CategoryId
+        cmd.Parameters.Add("@ProductId", SqlDbType.Int).Value = ProductId
+        cmd.Parameters.Add("@product_Code", SqlDbType.NVarChar).Value = product_Code
+        cmd.Parameters.Add("@Status", SqlDbType.Int).Value = Status
+        cmd.Parameters.Add("@DiscountType", SqlDbType.NVarChar).Value = DiscountType
+        cmd.Parameters.Add("@deleted", SqlDbType.Int).Value = deleted
+        cmd.Parameters.Add("@Offer_Start_Date", SqlDbType.DateTime).Value = Offer_Start_Date
+        cmd.Parameters.Add("@Offer_End_Date", SqlDbType.DateTime).Value = Offer_End_Date
+        If Conn.State = ConnectionState.Closed Then Conn.Open()
+        Dim id As Integer = CInt(cmd.ExecuteScalar())
+        If Conn.State = ConnectionState.Open Then Conn.Close()
+        Return id
+    End Function
 
 End Class
 End Namespace

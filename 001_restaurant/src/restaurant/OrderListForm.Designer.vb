@@ -1,6 +1,6 @@
 Namespace restaurant
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
-Partial Class OrderListForm
+Partial Class frmlstsiparisliste
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -23,7 +23,7 @@ Partial Class OrderListForm
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(OrderListForm))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmlstsiparisliste))
         Me.Date2Button = New System.Windows.Forms.Button()
         Me.Date1Button = New System.Windows.Forms.Button()
         Me.grbislem = New System.Windows.Forms.GroupBox()

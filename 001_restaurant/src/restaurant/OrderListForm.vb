@@ -1,5 +1,5 @@
 Namespace restaurant
-Public Class OrderListForm
+Public Class frmlstsiparisliste
 
     Dim opr1 As New operator1
     Dim ddl_deg As Integer

@@ -121,10 +121,11 @@ Public Class Supplier
         End Try
     End Sub
     ''' <summary>
-    ''' Amount is Integer, so a fractional amount from the caller cannot reach the procedure. Errors
-    ''' are caught, so a failed write returns normally.
+    ''' One purchase order line; Amount is the line's price. Errors are caught, so a failed write
+    ''' returns normally.
+
     ''' </summary>
-    Public Sub AddUpdateRestaurantPurchaseOrderDetails(ByVal Id As Integer, ByVal Dates As Date, ByVal PONo As String, ByVal Orderedby As String, ByVal Amount As Integer, ByVal SupplierId As String, ByVal ItemId As Integer, ByVal Item As String, ByVal ItemDesc As String, ByVal Qty As Integer, ByVal PName As String)
+    Public Sub AddUpdateRestaurantPurchaseOrderDetails(ByVal Id As Integer, ByVal Dates As Date, ByVal PONo As String, ByVal Orderedby As String, ByVal Amount As Decimal, ByVal SupplierId As String, ByVal ItemId As Integer, ByVal Item As String, ByVal ItemDesc As String, ByVal Qty As Integer, ByVal PName As String)
         Try
             Dim cm As New SqlClient.SqlCommand
             cm.Connection = Conn

@@ -1,6 +1,6 @@
 Namespace restaurant
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class TableListForm
+Partial Class frmlstmasaliste
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -23,7 +23,7 @@ Partial Class TableListForm
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(TableListForm))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmlstmasaliste))
         Me.dgv_tbl_masaliste = New System.Windows.Forms.DataGridView()
         Me.masa_id = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.masano = New System.Windows.Forms.DataGridViewTextBoxColumn()

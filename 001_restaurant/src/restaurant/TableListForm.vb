@@ -1,5 +1,5 @@
 Namespace restaurant
-Public Class TableListForm
+Public Class frmlstmasaliste
 
     Dim opr1 As New operator1
     Dim ddl_deg As Integer

@@ -21,11 +21,11 @@ Public Class frmAddUpddateKitchenExtras
             If lblId.Text.Trim = "" Then
                 ' New rows start with deleted set to False. Every rank lookup skips deleted rows,
                 ' so removed items hold no rank.
-                Dim CmdKitchen As New OleDb.OleDbCommand("Insert into tbl_ExtraKitchenItems (KitchenExtras,Price,rank,deleted) values(?,?,?,False)" _
+                Dim CmdKitchen As New SqlClient.SqlCommand("Insert into tbl_ExtraKitchenItems (KitchenExtras,Price,rank,deleted) values(@KitchenExtras,@Price,@rank,0)" _
                 , Conn)
                 CmdKitchen.Parameters.AddWithValue("@KitchenExtras", txtKitchenExtras.Text)
-                CmdKitchen.Parameters.AddWithValue("@Price", txtPrice.Text)
-                CmdKitchen.Parameters.AddWithValue("@rank", CmbRank.Text)
+                CmdKitchen.Parameters.AddWithValue("@Price", Val(txtPrice.Text))
+                CmdKitchen.Parameters.AddWithValue("@rank", Val(CmbRank.Text))
                 ' The shared connection is opened only if closed and closed again after each
                 ' command.
                 If Conn.State = ConnectionState.Closed Then Conn.Open()
@@ -35,24 +35,28 @@ Public Class frmAddUpddateKitchenExtras
                 Message("Kitchen Extras added Successfully")
             Else
                 'select if this rank exists if yes update its rank by the rank of the item thats been changed here
-                Dim DaS As New OleDb.OleDbDataAdapter("select * from tbl_ExtraKitchenItems where rank= " & Selectedrank & " and deleted=False", Conn)
+                Dim DaS As New SqlClient.SqlDataAdapter("select * from tbl_ExtraKitchenItems where rank=@rank and deleted=0", Conn)
+                DaS.SelectCommand.Parameters.AddWithValue("@rank", Selectedrank)
                 Dim DtS As New DataSet
                 DaS.Fill(DtS)
                 If DtS.Tables(0).Rows.Count > 0 Then
                     ' The item that already holds the chosen rank is moved to this item's old rank
                     ' first. This must run before the update below, or the rank lookup would find
                     ' this item itself and the two would not swap.
-                    Dim CmdSelected As New OleDb.OleDbCommand(" Update tbl_ExtraKitchenItems set rank=" & Currentrank & " where id=" & DtS.Tables(0).Rows(0).Item("id").ToString & " and Deleted=false", Conn)
+                    Dim CmdSelected As New SqlClient.SqlCommand(" Update tbl_ExtraKitchenItems set rank=@rank where id=@id and Deleted=0", Conn)
+                    CmdSelected.Parameters.AddWithValue("@rank", Currentrank)
+                    CmdSelected.Parameters.AddWithValue("@id", DtS.Tables(0).Rows(0).Item("id"))
                     If Conn.State = ConnectionState.Closed Then Conn.Open()
                     CmdSelected.ExecuteNonQuery()
                     If Conn.State = ConnectionState.Open Then Conn.Close()
                 End If
                 
                 'Update the current rank to the selected rank
-                Dim Cmd As New OleDb.OleDbCommand("Update  tbl_ExtraKitchenItems set KitchenExtras=?,Price=?,rank=" & Selectedrank & "   where id =? and deleted=False", Conn)
+                Dim Cmd As New SqlClient.SqlCommand("Update  tbl_ExtraKitchenItems set KitchenExtras=@KitchenExtras,Price=@Price,rank=@rank where id =@id and deleted=0", Conn)
                 Cmd.Parameters.AddWithValue("@KitchenExtras", txtKitchenExtras.Text)
-                Cmd.Parameters.AddWithValue("@Price", txtPrice.Text)
-                Cmd.Parameters.AddWithValue("@id", lblId.Text)
+                Cmd.Parameters.AddWithValue("@Price", Val(txtPrice.Text))
+                Cmd.Parameters.AddWithValue("@rank", Selectedrank)
+                Cmd.Parameters.AddWithValue("@id", Val(lblId.Text))
                 If Conn.State = ConnectionState.Closed Then Conn.Open()
                 Cmd.ExecuteNonQuery()
                 If Conn.State = ConnectionState.Open Then Conn.Close()
@@ -68,7 +72,7 @@ Public Class frmAddUpddateKitchenExtras
         If lblId.Text = "" Then
             ' A new item is offered one past the highest live rank, so ranks 1 to 5 offer 6. With
             ' no live rows MAX returns NULL, which is handled below as rank 1.
-            Dim DaRnk As New OleDb.OleDbDataAdapter("Select max(rank)+1 as rank from tbl_ExtraKitchenItems  where deleted=false", Conn)
+            Dim DaRnk As New SqlClient.SqlDataAdapter("Select max(rank)+1 as rank from tbl_ExtraKitchenItems  where deleted=0", Conn)
             Dim DtRnk As New DataSet
             If Conn.State = ConnectionState.Closed Then Conn.Open()
             DaRnk.Fill(DtRnk)
@@ -88,7 +92,7 @@ Public Class frmAddUpddateKitchenExtras
 
 
         Else
-            Dim DaRnk As New OleDb.OleDbDataAdapter("Select rank  from tbl_ExtraKitchenItems  where deleted='false'", Conn)
+            Dim DaRnk As New SqlClient.SqlDataAdapter("Select rank  from tbl_ExtraKitchenItems  where deleted=0", Conn)
             Dim DtRnk As New DataSet
             If Conn.State = ConnectionState.Closed Then Conn.Open()
             DaRnk.Fill(DtRnk)

@@ -45,9 +45,9 @@ Public Class frmAdminmain
                 frmMainEposScreen.btnClockin.Visible = True
                 frmMainEposScreen.btnClockout.Visible = True
                 frmMainEposScreen.btnClockin.BackgroundImageLayout = ImageLayout.Stretch
-                frmMainEposScreen.btnClockin.BackgroundImage = New Bitmap(Application.StartupPath & "\LoginImage\clockin-hide.png")
+                frmMainEposScreen.btnClockin.BackgroundImage = LoadImageFile(Application.StartupPath & "\LoginImage\clockin-hide.png")
                 frmMainEposScreen.btnClockout.BackgroundImageLayout = ImageLayout.Stretch
-                frmMainEposScreen.btnClockout.BackgroundImage = New Bitmap(Application.StartupPath & "\LoginImage\clock-out.png")
+                frmMainEposScreen.btnClockout.BackgroundImage = LoadImageFile(Application.StartupPath & "\LoginImage\clock-out.png")
                 frmMainEposScreen.btnClockin.Enabled = False
                 frmMainEposScreen.btnClockout.Enabled = True
                 frmMainEposScreen.Show()
@@ -61,9 +61,9 @@ Public Class frmAdminmain
                 frmMainEposScreen.btnClockout.Visible = True
 
                 frmMainEposScreen.btnClockin.BackgroundImageLayout = ImageLayout.Stretch
-                frmMainEposScreen.btnClockin.BackgroundImage = New Bitmap(Application.StartupPath & "\LoginImage\clock-in.png")
+                frmMainEposScreen.btnClockin.BackgroundImage = LoadImageFile(Application.StartupPath & "\LoginImage\clock-in.png")
                 frmMainEposScreen.btnClockout.BackgroundImageLayout = ImageLayout.Stretch
-                frmMainEposScreen.btnClockout.BackgroundImage = New Bitmap(Application.StartupPath & "\LoginImage\clockout-hide.png")
+                frmMainEposScreen.btnClockout.BackgroundImage = LoadImageFile(Application.StartupPath & "\LoginImage\clockout-hide.png")
                 frmMainEposScreen.btnClockin.Enabled = True
                 frmMainEposScreen.btnClockout.Enabled = False
                 frmMainEposScreen.Show()
@@ -77,9 +77,9 @@ Public Class frmAdminmain
             frmMainEposScreen.btnClockout.Visible = False
 
             frmMainEposScreen.btnLogin.BackgroundImageLayout = ImageLayout.Stretch
-            frmMainEposScreen.btnLogin.BackgroundImage = New Bitmap(Application.StartupPath & "\LoginImage\user-login.png")
+            frmMainEposScreen.btnLogin.BackgroundImage = LoadImageFile(Application.StartupPath & "\LoginImage\user-login.png")
             frmMainEposScreen.btnLogout.BackgroundImageLayout = ImageLayout.Stretch
-            frmMainEposScreen.btnLogout.BackgroundImage = New Bitmap(Application.StartupPath & "\LoginImage\userlogout-hide.png")
+            frmMainEposScreen.btnLogout.BackgroundImage = LoadImageFile(Application.StartupPath & "\LoginImage\userlogout-hide.png")
             frmMainEposScreen.btnLogin.Enabled = True
             frmMainEposScreen.btnLogout.Enabled = False
             frmMainEposScreen.Show()
@@ -132,7 +132,7 @@ Public Class frmAdminmain
             ' All icons are reset to black first, so only the section just chosen shows its green
             ' icon.
             LoadBlackImage()
-            SettingsToolStripMenuItem.Image = Image.FromFile(Application.StartupPath & "\Admin images\Home Green.png")
+            SettingsToolStripMenuItem.Image = LoadImageFile(Application.StartupPath & "\Admin images\Home Green.png")
             LoadButtons("Home")
         Catch ex As Exception
         End Try
@@ -142,14 +142,14 @@ Public Class frmAdminmain
     ''' own icon green.
     ''' </summary>
     Sub LoadBlackImage()
-        SettingsToolStripMenuItem.Image = Image.FromFile(Application.StartupPath & "\Admin images\Home Black.png")
-        EmployeeToolStripMenuItem.Image = Image.FromFile(Application.StartupPath & "\Admin images\Employee Black.png")
-        ManagementToolStripMenuItem.Image = Image.FromFile(Application.StartupPath & "\Admin images\Management Black.png")
-        SupplierStockToolStripMenuItem.Image = Image.FromFile(Application.StartupPath & "\Admin images\Stock Black.png")
-        PaymentToolStripMenuItem.Image = Image.FromFile(Application.StartupPath & "\Admin images\Payment Black.png")
-        ReportsToolStripMenuItem.Image = Image.FromFile(Application.StartupPath & "\Admin images\Reports Black.png")
-        LogOutToolStripMenuItem.Image = Image.FromFile(Application.StartupPath & "\Admin images\Logout Black.png")
-        ExitToolStripMenuItem.Image = Image.FromFile(Application.StartupPath & "\Admin images\Exit Black.png")
+        SettingsToolStripMenuItem.Image = LoadImageFile(Application.StartupPath & "\Admin images\Home Black.png")
+        EmployeeToolStripMenuItem.Image = LoadImageFile(Application.StartupPath & "\Admin images\Employee Black.png")
+        ManagementToolStripMenuItem.Image = LoadImageFile(Application.StartupPath & "\Admin images\Management Black.png")
+        SupplierStockToolStripMenuItem.Image = LoadImageFile(Application.StartupPath & "\Admin images\Stock Black.png")
+        PaymentToolStripMenuItem.Image = LoadImageFile(Application.StartupPath & "\Admin images\Payment Black.png")
+        ReportsToolStripMenuItem.Image = LoadImageFile(Application.StartupPath & "\Admin images\Reports Black.png")
+        LogOutToolStripMenuItem.Image = LoadImageFile(Application.StartupPath & "\Admin images\Logout Black.png")
+        ExitToolStripMenuItem.Image = LoadImageFile(Application.StartupPath & "\Admin images\Exit Black.png")
     End Sub
     Private Sub btn1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
@@ -269,7 +269,7 @@ Public Class frmAdminmain
     Private Sub PaymentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PaymentToolStripMenuItem.Click, ToolStripMenuItem5.Click
         Try
             LoadBlackImage()
-            PaymentToolStripMenuItem.Image = Image.FromFile(Application.StartupPath & "\Admin images\Payment Green.png")
+            PaymentToolStripMenuItem.Image = LoadImageFile(Application.StartupPath & "\Admin images\Payment Green.png")
             LoadButtons("Payment")
         Catch ex As Exception
         End Try
@@ -301,7 +301,7 @@ Public Class frmAdminmain
     Private Sub ReportsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ReportsToolStripMenuItem.Click, ToolStripMenuItem6.Click
         Try
             LoadBlackImage()
-            ReportsToolStripMenuItem.Image = Image.FromFile(Application.StartupPath & "\Admin images\Reports Green.png")
+            ReportsToolStripMenuItem.Image = LoadImageFile(Application.StartupPath & "\Admin images\Reports Green.png")
             LoadButtons("Reports")
         Catch ex As Exception
         End Try
@@ -310,7 +310,7 @@ Public Class frmAdminmain
     Private Sub EmployeeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EmployeeToolStripMenuItem.Click, ToolStripMenuItem2.Click
         Try
             LoadBlackImage()
-            EmployeeToolStripMenuItem.Image = Image.FromFile(Application.StartupPath & "\Admin images\Employee Green.png")
+            EmployeeToolStripMenuItem.Image = LoadImageFile(Application.StartupPath & "\Admin images\Employee Green.png")
             LoadButtons("Employee")
         Catch ex As Exception
         End Try
@@ -319,7 +319,7 @@ Public Class frmAdminmain
     Private Sub ManagementToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ManagementToolStripMenuItem.Click, ToolStripMenuItem3.Click
         Try
             LoadBlackImage()
-            ManagementToolStripMenuItem.Image = Image.FromFile(Application.StartupPath & "\Admin images\Management Green.png")
+            ManagementToolStripMenuItem.Image = LoadImageFile(Application.StartupPath & "\Admin images\Management Green.png")
             LoadButtons("Management")
         Catch ex As Exception
         End Try
@@ -328,7 +328,7 @@ Public Class frmAdminmain
     Private Sub SupplierStockToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SupplierStockToolStripMenuItem.Click, ToolStripMenuItem4.Click
         Try
             LoadBlackImage()
-            SupplierStockToolStripMenuItem.Image = Image.FromFile(Application.StartupPath & "\Admin images\Stock Green.png")
+            SupplierStockToolStripMenuItem.Image = LoadImageFile(Application.StartupPath & "\Admin images\Stock Green.png")
             ' The database category for this section is "Supplier", not the menu item's name.
             LoadButtons("Supplier")
         Catch ex As Exception
@@ -400,7 +400,7 @@ Public Class frmAdminmain
                         ' The image file name is the Items value plus ".Png" under "Admin images".
                         ' When that file cannot be loaded, the button shows the Items text in
                         ' upper case instead.
-                        MenuButton(i).Image = Image.FromFile(Application.StartupPath & "\Admin images\" & ds.Tables(0).Rows(i)("Items").ToString & ".Png")
+                        MenuButton(i).Image = LoadImageFile(Application.StartupPath & "\Admin images\" & ds.Tables(0).Rows(i)("Items").ToString & ".Png")
                     Catch ex As Exception
                         MenuButton(i).Text = ds.Tables(0).Rows(i)("Items").ToString.ToUpper
 
@@ -496,7 +496,7 @@ Public Class frmAdminmain
             ElseIf Btn.Tag = "Offer Product" Then
                 frmOfferProduct.ShowDialog()
             ElseIf Btn.Tag = "Special Offer" Then
-                frmSpecialOffer.ShowDialog()
+                frmOfferList.ShowDialog()
             ElseIf Btn.Tag = "Supplier List" Then
                 frmSupplierManagement.ShowDialog()
             ElseIf Btn.Tag = "New Purchase" Then

@@ -1,4 +1,3 @@
-Imports System.Data.OleDb
 Namespace Restaurant
 Public Class frmAssignDriver
     Dim ObjOldOrder As New oldOrder
@@ -352,9 +351,7 @@ Public Class frmAssignDriver
     End Sub
     Private Sub btncheckin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btncheckin.Click
         Try
-            Dim da As New OleDbDataAdapter(" select payment_status from TempselectedBill where driver_id=? ", Conn)
-            ' OleDb binds ? placeholders by position, so the parameter name is ignored and only
-            ' the order in which parameters are added counts.
+            Dim da As New SqlClient.SqlDataAdapter(" select payment_status from TempselectedBill where driver_id=@driver_id ", Conn)
             da.SelectCommand.Parameters.AddWithValue("@driver_id", Convert.ToString(dgDriverDetails.CurrentRow.Cells("Id").Value))
             Dim ds As New DataSet
             If Conn.State = ConnectionState.Closed Then Conn.Open()

@@ -274,7 +274,6 @@ Partial Class frmCashInout
         '
         Me.dtpDate.CalendarFont = New System.Drawing.Font("Times New Roman", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.dtpDate.CalendarForeColor = System.Drawing.Color.Black
-        Me.dtpDate.CalendarMonthBackground = System.Drawing.Color.Transparent
         Me.dtpDate.CalendarTitleBackColor = System.Drawing.SystemColors.ActiveCaptionText
         Me.dtpDate.CustomFormat = "dd/MM/yyyy"
         Me.dtpDate.Font = New System.Drawing.Font("Microsoft Sans Serif", 20.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

@@ -19,22 +19,20 @@ Public Class frmCustomerGetDirection
             txtAddress.Text = Address
             txtPostCode.Text = Postcode
             txtCountry.Text = GShopCity
-            ' Clears only the customer side, so the shop details loaded above stay.
-            clearText()
 
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub btnDirection_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDirection.Click
+    Public Sub btnDirection_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDirection.Click
         Try
-            If txtCusPostcode.Text = String.Empty Then
+            If txtPostCode.Text = String.Empty Then
                 Message("Please Enter from address postcode")
-                txtCusPostcode.Focus()
+                txtPostCode.Focus()
                 Exit Sub
             End If
             If txtCusPostcode.Text = String.Empty Then
                 Message("Please Enter To address postcode")
-                txtCusAddress.Focus()
+                txtCusPostcode.Focus()
                 Exit Sub
             End If
             If txtCusCity.Text = String.Empty Then
@@ -63,6 +61,8 @@ Public Class frmCustomerGetDirection
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         isCustomerGetDirection = False
         FromGetDirection = False
+        ' The customer side is cleared on leaving, so a caller can fill it before ShowDialog.
+        clearText()
         Me.Close()
     End Sub
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
@@ -108,7 +108,7 @@ Public Class frmCustomerGetDirection
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub btnToPostcode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnToPostcode.Click
+    Public Sub btnToPostcode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnToPostcode.Click
         Try
             If txtCusPostcode.Text = String.Empty Then
                 Message("Enter the postcode to get the customer details")

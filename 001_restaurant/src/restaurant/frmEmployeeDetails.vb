@@ -70,7 +70,7 @@ Public Class frmEmployeeDetails
                 txtlogo.Text = CStr(IIf(IsDBNull(.Item("EmpImage")), "", .Item("EmpImage")))
                 If txtlogo.Text <> "" Then
                     If txtlogo.Text = "" Then
-                        pboximage.Load(Application.StartupPath + "\EmpImages\Index.Jpeg")
+                        pboximage.Image = LoadImageFile(Application.StartupPath + "\EmpImages\Index.Jpeg")
                     Else
                         ' Convert to Stream 
                         Dim msstreem = New MemoryStream(CType(.Item("Images"), Byte()))
@@ -80,7 +80,7 @@ Public Class frmEmployeeDetails
                     End If
                 Else
                     txtlogo.Text = ""
-                    pboximage.Load(Application.StartupPath + "\EmpImages\Index.Jpeg")
+                    pboximage.Image = LoadImageFile(Application.StartupPath + "\EmpImages\Index.Jpeg")
                 End If
 
 
@@ -141,7 +141,7 @@ Public Class frmEmployeeDetails
         txtEmpId.ReadOnly = False
         rtxtNotes.Text = ""
         txtlogo.Text = ""
-        pboximage.Load(Application.StartupPath + "\EmpImages\Index.Jpeg")
+        pboximage.Image = LoadImageFile(Application.StartupPath + "\EmpImages\Index.Jpeg")
     End Sub
 
     Public Function EmailAddressCheck(ByVal emailAddress As String) As Boolean

@@ -1,4 +1,5 @@
 Namespace Restaurant
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmEposMenu
     Inherits System.Windows.Forms.Form
 
@@ -88,6 +89,7 @@ Partial Class frmEposMenu
         Me.Vat = New System.Windows.Forms.DataGridViewCheckBoxColumn()
         Me.PrinterId = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.VatAmt = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.colItemNo = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Panel9 = New System.Windows.Forms.Panel()
         Me.lblOrderNo = New System.Windows.Forms.Label()
         Me.lblOrderType = New System.Windows.Forms.Label()
@@ -993,7 +995,7 @@ Partial Class frmEposMenu
         Me.dgViewSelectedItem.ColumnHeadersHeight = 30
         Me.dgViewSelectedItem.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.DisableResizing
         Me.dgViewSelectedItem.ColumnHeadersVisible = False
-        Me.dgViewSelectedItem.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Qty, Me.ProductName, Me.Rate, Me.TotalAmount, Me.ItemCode, Me.Id, Me.Vat, Me.PrinterId, Me.VatAmt})
+        Me.dgViewSelectedItem.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Qty, Me.ProductName, Me.Rate, Me.TotalAmount, Me.ItemCode, Me.Id, Me.Vat, Me.PrinterId, Me.VatAmt, Me.colItemNo})
         Me.dgViewSelectedItem.GridColor = System.Drawing.Color.FromArgb(CType(CType(19, Byte), Integer), CType(CType(103, Byte), Integer), CType(CType(132, Byte), Integer))
         Me.dgViewSelectedItem.Location = New System.Drawing.Point(1, 44)
         Me.dgViewSelectedItem.MultiSelect = False
@@ -1090,6 +1092,12 @@ Partial Class frmEposMenu
         Me.VatAmt.Visible = False
         Me.VatAmt.Width = 5
         '
+        'colItemNo
+        '
+        Me.colItemNo.DataPropertyName = "itemno"
+        Me.colItemNo.Name = "itemno"
+        Me.colItemNo.Visible = False
+        '
         'Panel9
         '
         Me.Panel9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
@@ -1180,5 +1188,74 @@ Partial Class frmEposMenu
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnHalf As System.Windows.Forms.Button
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents cmdGridDown As System.Windows.Forms.Button
+    Friend WithEvents cmdGridTop As System.Windows.Forms.Button
+    Friend WithEvents btnMinus As System.Windows.Forms.Button
+    Friend WithEvents btnPlus As System.Windows.Forms.Button
+    Friend WithEvents btnRemove As System.Windows.Forms.Button
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents lblCurrency3 As System.Windows.Forms.Label
+    Friend WithEvents lblCurrency2 As System.Windows.Forms.Label
+    Friend WithEvents lblCurrency1 As System.Windows.Forms.Label
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents btnPrdDown As System.Windows.Forms.Button
+    Friend WithEvents btnPrdBtnUp As System.Windows.Forms.Button
+    Friend WithEvents btnCategoryUp As System.Windows.Forms.Button
+    Friend WithEvents btnSubCatbtnDown As System.Windows.Forms.Button
+    Friend WithEvents btnCategoryDown As System.Windows.Forms.Button
+    Friend WithEvents btnSubCatbtnUp As System.Windows.Forms.Button
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents Panel13 As System.Windows.Forms.Panel
+    Friend WithEvents pnlProductButton As System.Windows.Forms.Panel
+    Friend WithEvents Panel12 As System.Windows.Forms.Panel
+    Friend WithEvents pnlSubButtons As System.Windows.Forms.Panel
+    Friend WithEvents Panel11 As System.Windows.Forms.Panel
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents btnExit As System.Windows.Forms.Button
+    Friend WithEvents btnCashPayment As System.Windows.Forms.Button
+    Friend WithEvents btnOpenFood As System.Windows.Forms.Button
+    Friend WithEvents btnKitchenNotes As System.Windows.Forms.Button
+    Friend WithEvents btnCardPayment As System.Windows.Forms.Button
+    Friend WithEvents btnPayLater As System.Windows.Forms.Button
+    Friend WithEvents btnPrintReceipt As System.Windows.Forms.Button
+    Friend WithEvents FlowLayoutPanel1 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents btnMealdeal As System.Windows.Forms.Button
+    Friend WithEvents btnShowOffer As System.Windows.Forms.Button
+    Friend WithEvents btnSndTokitch As System.Windows.Forms.Button
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents btnNext As System.Windows.Forms.Button
+    Friend WithEvents prtdoc As System.Drawing.Printing.PrintDocument
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents Panel10 As System.Windows.Forms.Panel
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Qty As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ProductName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Rate As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TotalAmount As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ItemCode As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Vat As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents PrinterId As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents VatAmt As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colItemNo As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Friend WithEvents lblOrderNo As System.Windows.Forms.Label
+    Friend WithEvents lblOrderType As System.Windows.Forms.Label
 End Class
 End Namespace

@@ -19,7 +19,7 @@ Partial Public Class frmEposMenu
     Friend WithEvents Id As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents txtPrice As System.Windows.Forms.Button
 
-    Dim ObjEpos As Epos
+    Dim ObjEpos As New Epos
     Dim count
     Dim Qtys
     Dim i As Integer
@@ -87,14 +87,14 @@ Partial Public Class frmEposMenu
     End Sub
 
 
-    Private Sub btnCategoryDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCategoryDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCategoryDown.Click
         ' The panel moves up by one 500-pixel page only while its bottom edge is still below 464.
         If pnlButtonsCategory.Bottom > 464 Then
             pnlButtonsCategory.Top -= 500
         End If
     End Sub
 
-    Private Sub btnCategoryUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCategoryUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCategoryUp.Click
         Try
             ' -3 is the panel's top resting position. Snapping there keeps the panel from
             ' scrolling down past its first page.
@@ -107,7 +107,7 @@ Partial Public Class frmEposMenu
         End Try
     End Sub
 
-    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
         Try
             count = vbNullString
             Dim dsdelete As New DataSet
@@ -145,7 +145,7 @@ Partial Public Class frmEposMenu
 
     End Sub
 
-    Private Sub dgViewSelectedItem_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgViewSelectedItem_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgViewSelectedItem.CellClick
 
         If dgViewSelectedItem.Rows.Count <> 0 Then
 
@@ -158,7 +158,7 @@ Partial Public Class frmEposMenu
         End If
     End Sub
 
-    Private Sub btnPlus_Click(ByVal sender As System.Object, ByVal e As EventArgs)
+    Private Sub btnPlus_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles btnPlus.Click
 
         If dgViewSelectedItem.SelectedRows.Count <> 0 Then
             If Val(txtQty.Text) <> 0 Then
@@ -215,7 +215,7 @@ Partial Public Class frmEposMenu
         End If
     End Sub
 
-    Private Sub btnMinus_Click(ByVal sender As System.Object, ByVal e As EventArgs)
+    Private Sub btnMinus_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles btnMinus.Click
 
         If dgViewSelectedItem.SelectedRows.Count <> 0 Then
             ' The quantity never goes below 1 from this button. Removing the line is done with
@@ -276,7 +276,7 @@ Partial Public Class frmEposMenu
         End If
     End Sub
 
-    Private Sub txtQty_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtQty_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtQty.TextChanged
         If dgViewSelectedItem.Rows.Count <> 0 Then
             If Val(txtQty.Text) <> 0 Then
                 ' Val accepts a leading number such as "12abc", so IsNumeric is needed to reject
@@ -305,7 +305,7 @@ Partial Public Class frmEposMenu
         End If
     End Sub
 
-    Private Sub btnRemove_Click(ByVal sender As System.Object, ByVal e As EventArgs)
+    Private Sub btnRemove_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles btnRemove.Click
         Try
             ' Exactly one selected row is required, and its id cell must be non-empty. Otherwise
             ' nothing is removed.

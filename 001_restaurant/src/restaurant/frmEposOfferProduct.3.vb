@@ -115,7 +115,7 @@ Partial Public Class frmEposOfferProduct
                     cmdProductButton(i).BackgroundImageLayout = ImageLayout.Stretch
                     ' An image file under the startup folder's images directory replaces the text
                     ' label.
-                    Dim lstr As New Bitmap(Application.StartupPath & "\images\" & prdds.Tables(0).Rows(i).Item(3).ToString)
+                    Dim lstr As Bitmap = LoadImageFile(Application.StartupPath & "\images\" & prdds.Tables(0).Rows(i).Item(3).ToString)
 
                     cmdProductButton(i).BackgroundImage = lstr
                 End If

@@ -234,5 +234,18 @@ Partial Public Class frmEposOfferProduct
         CenterToScreen()
     End Sub
 
+    ' The offer lines of this bill (TempOffersSelectedItem: Amount is the unit rate).
+    Public Sub LoadTempOrderList()
+        Dim dt As New DataTable
+        Dim da As New SqlClient.SqlDataAdapter("select Qty, Item as item, Amount as rate, cast(Qty*Amount as decimal(18,2)) as total, Item_code as item_code, Id as id, IsVATAdded as IsVatAdded, PrinterId, VatAmt as vatamt, MealOfferId as Mealofferid from TempOffersSelectedItem where Bill_No=@BillNo order by MealOfferId, Id", Conn)
+        da.SelectCommand.Parameters.AddWithValue("@BillNo", Val(GBillNO))
+        da.Fill(dt)
+        If Conn.State = ConnectionState.Open Then Conn.Close()
+        dgViewSelectedItem.Rows.Clear()
+        For Each r As DataRow In dt.Rows
+            dgViewSelectedItem.Rows.Add(r("Qty"), r("item"), r("rate"), r("total"), r("item_code"), r("id"), Convert.ToBoolean(r("IsVatAdded")), r("PrinterId").ToString, r("vatamt").ToString, r("Mealofferid"))
+        Next
+    End Sub
+
 End Class
 End Namespace

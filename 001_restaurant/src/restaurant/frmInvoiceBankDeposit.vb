@@ -1,11 +1,9 @@
 Namespace Restaurant
 Public Class frmInvoiceBankDeposit
 
-    ''' <summary>
-    ''' Day of week from 0 (Sunday) to 6. Load reads it, so set it before the form is shown.
-    ''' </summary>
-    Public GWeekStartDay As Integer
+    ' The week starts on ModConn.GWeekStartDay (0 = Sunday to 6), read by the back office from businessdetails.
     Public ObjBankDeposit As New InvoiceInput
+
 
     Private Sub frmInvoiceBankDeposit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
@@ -146,7 +144,7 @@ Public Class frmInvoiceBankDeposit
                 k = 0
                 For i = 0 To .Rows.Count - 2
                     For j = 0 To mcount - 1
-                        mDate = Format(CDate(.Rows(i).HeaderCell.Value.ToString.Substring(.Rows(i).HeaderCell.Value.ToString.IndexOf(" - ") + 1)), "yyyy/MM/dd")
+                        mDate = Format(CDate(.Rows(i).HeaderCell.Value.ToString.Substring(.Rows(i).HeaderCell.Value.ToString.IndexOf(" ") + 1)), "yyyy/MM/dd")
                         If mDate = Format(DsBankDeposit.Tables(0).Rows(j).Item(0), "yyyy/MM/dd") Then
                             .Rows(i).Cells(0).Value = DsBankDeposit.Tables(0).Rows(j).Item(1)
                             .Rows(i).Cells(1).Value = DsBankDeposit.Tables(0).Rows(j).Item(2)

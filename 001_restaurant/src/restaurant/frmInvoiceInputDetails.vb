@@ -180,7 +180,7 @@ Public Class frmInvoiceInputDetails
             ' An empty amount leaves the VAT and net values as they are.
             If txtIncVat.Text <> "" Then
                 If radYes.Checked = True Then
-                    txtVatAmt.Text = FormatNumber(Val(txtIncVat.Text) / GVatAmount, 2, TriState.True, TriState.UseDefault, TriState.False)
+                    txtVatAmt.Text = FormatNumber(Val(txtIncVat.Text) - Val(txtIncVat.Text) / (GVatAmount / 100 + 1), 2, TriState.True, TriState.UseDefault, TriState.False)
                     txtNetAmt.Text = FormatNumber(Val(txtIncVat.Text) - Val(txtVatAmt.Text) - Val(txtDiscount.Text), 2, TriState.True, TriState.UseDefault, TriState.False)
                 Else
                     txtVatAmt.Text = "0.00"
@@ -223,7 +223,7 @@ Public Class frmInvoiceInputDetails
         Try
             ' A discount lowers the net amount only; VAT is worked out from the full amount.
             If radYes.Checked = True Then
-                txtVatAmt.Text = FormatNumber(Val(txtIncVat.Text) / GVatAmount, 2, TriState.True, TriState.UseDefault, TriState.False)
+                txtVatAmt.Text = FormatNumber(Val(txtIncVat.Text) - Val(txtIncVat.Text) / (GVatAmount / 100 + 1), 2, TriState.True, TriState.UseDefault, TriState.False)
                 txtNetAmt.Text = FormatNumber(Val(txtIncVat.Text) - Val(txtVatAmt.Text) - Val(txtDiscount.Text), 2, TriState.True, TriState.UseDefault, TriState.False)
             Else
                 txtNetAmt.Text = FormatNumber(Val(txtIncVat.Text) - Val(txtDiscount.Text), 2, TriState.True, TriState.UseDefault, TriState.False)

@@ -9,9 +9,15 @@ Namespace Restaurant
 Public Class frmKeyboard
 
     Private IsCapsOn As Boolean = False
+    ''' <summary>
+    ''' Set by a caller that asks for a password: the typed text is not shown. It holds for one showing.
+    ''' </summary>
+    Public IsPassword As Boolean = False
 
     Private Sub frmKeyboard_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         rtxtbox.Text = ""
+        rtxtbox.ForeColor = If(IsPassword, rtxtbox.BackColor, Color.Black)
+        IsPassword = False
 
     End Sub
 

@@ -346,6 +346,9 @@ Partial Public Class frmMainEposScreen
             End Try
             Try
                 'Start application on background thread
+                UdpReceiver = New CallerIdClass.UdpReceiverClass()
+                UdpReceiveThread = New System.Threading.Thread(AddressOf UdpReceiver.UdpIdleReceive)
+                Options.LoadOptions(Me)
                 UdpReceiveThread.IsBackground = True
                 UdpReceiveThread.Start()
                 WC2Download.connected = False
@@ -373,9 +376,9 @@ Partial Public Class frmMainEposScreen
                 btnClockin.Enabled = True
                 btnClockout.Enabled = False
                 btnClockin.BackgroundImageLayout = ImageLayout.Stretch
-                btnClockin.BackgroundImage = New Bitmap(Application.StartupPath & "\LoginImage\clock-in.png")
+                btnClockin.BackgroundImage = LoadImageFile(Application.StartupPath & "\LoginImage\clock-in.png")
                 btnClockout.BackgroundImageLayout = ImageLayout.Stretch
-                btnClockout.BackgroundImage = New Bitmap(Application.StartupPath & "\LoginImage\clockout-hide.png")
+                btnClockout.BackgroundImage = LoadImageFile(Application.StartupPath & "\LoginImage\clockout-hide.png")
             Else
                 btnClockin.Visible = False
                 btnClockout.Visible = False
@@ -386,9 +389,9 @@ Partial Public Class frmMainEposScreen
                 btnClockin.Enabled = False
                 btnClockout.Enabled = False
                 btnLogin.BackgroundImageLayout = ImageLayout.Stretch
-                btnLogin.BackgroundImage = New Bitmap(Application.StartupPath & "\LoginImage\user-login.png")
+                btnLogin.BackgroundImage = LoadImageFile(Application.StartupPath & "\LoginImage\user-login.png")
                 btnLogout.BackgroundImageLayout = ImageLayout.Stretch
-                btnLogout.BackgroundImage = New Bitmap(Application.StartupPath & "\LoginImage\userlogout-hide.png")
+                btnLogout.BackgroundImage = LoadImageFile(Application.StartupPath & "\LoginImage\userlogout-hide.png")
             End If
         Catch ex As Exception
             ModConn.Message(ex.ToString)
@@ -431,7 +434,7 @@ Partial Public Class frmMainEposScreen
 
     Private Sub btnLogin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLogin.Click
 
-        frmLoginEpos.ShowDialog()
+        frmUserLogin.ShowDialog()
 
     End Sub
 
@@ -637,13 +640,13 @@ Partial Public Class frmMainEposScreen
             DisableToolsFalse()
             Panel4.Enabled = False
             btnLogin.BackgroundImageLayout = ImageLayout.Stretch
-            btnLogin.BackgroundImage = New Bitmap(Application.StartupPath & "\LoginImage\user-login.png")
+            btnLogin.BackgroundImage = LoadImageFile(Application.StartupPath & "\LoginImage\user-login.png")
             btnLogout.BackgroundImageLayout = ImageLayout.Stretch
-            btnLogout.BackgroundImage = New Bitmap(Application.StartupPath & "\LoginImage\userlogout-hide.png")
+            btnLogout.BackgroundImage = LoadImageFile(Application.StartupPath & "\LoginImage\userlogout-hide.png")
             btnClockin.BackgroundImageLayout = ImageLayout.Stretch
-            btnClockin.BackgroundImage = New Bitmap(Application.StartupPath & "\LoginImage\clockin-hide.png")
+            btnClockin.BackgroundImage = LoadImageFile(Application.StartupPath & "\LoginImage\clockin-hide.png")
             btnClockout.BackgroundImageLayout = ImageLayout.Stretch
-            btnClockout.BackgroundImage = New Bitmap(Application.StartupPath & "\LoginImage\clockout-hide.png")
+            btnClockout.BackgroundImage = LoadImageFile(Application.StartupPath & "\LoginImage\clockout-hide.png")
             btnLogin.Enabled = True
             btnLogout.Enabled = False
             btnClockin.Enabled = False
@@ -739,7 +742,7 @@ Partial Public Class frmMainEposScreen
         End Try
     End Sub
 
-    Private Sub btnNoSale_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnNoSale_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNoSale.Click
         Try
             If ModConn.IsNoSale = True Then
                 frmManagerPassword.ShowDialog()
@@ -761,7 +764,7 @@ Partial Public Class frmMainEposScreen
         End Try
     End Sub
 
-    Private Sub btnEmail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnEmail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEmail.Click
         Try
             If ModConn.IsEmail = True Then
                 frmManagerPassword.ShowDialog()
@@ -797,12 +800,13 @@ Partial Public Class frmMainEposScreen
             ' and reports a mail failure.
             Grandtotal = FormatNumber(IIf(IsDBNull(dstTill.Tables(1).Rows(0).Item(0)) = True, 0, dstTill.Tables(1).Rows(0).Item(0)), 2, TriState.True, TriState.UseDefault, TriState.False)
             Dim SmtpMail As New SmtpClient
-            SmtpMail.Credentials = New NetworkCredential(ModConn.GMailFrom, ModConn.GMailPassword)
-            ' The server, port 587 and SSL are fixed here, and only the sender address and
-            ' password come from settings.
-            SmtpMail.Port = 587
-            SmtpMail.Host = "smtp.gmail.com"
-            SmtpMail.EnableSsl = True
+            SmtpMail.Credentials = New NetworkCredential(CStr(ModConn.GMailFrom), CStr(ModConn.GMailPassword))
+            ' The server is the mail-server setting ("host" or "host:port", port 587 when none is
+            ' given); SSL on the submission ports 587 and 465.
+            Dim server() As String = ModConn.GMailserver.ToString.Split(":")
+            SmtpMail.Port = If(server.Length > 1, CInt(server(1)), 587)
+            SmtpMail.Host = server(0)
+            SmtpMail.EnableSsl = (SmtpMail.Port = 587 Or SmtpMail.Port = 465)
             mail = New MailMessage
             ' Recipients are comma separated. An empty GMailTo yields one empty address, which
             ' throws in To.Add. The Byte counter limits the list to 256 entries.
@@ -869,9 +873,9 @@ Partial Public Class frmMainEposScreen
         End Try
     End Sub
 
-    Private Sub btnEmphours_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnEmphours_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEmphours.Click
         Try
-            frmEmployeeStatus.ShowDialog()
+            frmEmployeeHrs.ShowDialog()
         Catch ex As Exception
 
         End Try

@@ -497,11 +497,11 @@ Partial Public Class frmMainEposScreenNew
         Try
             ' Staff codes are tried first. Only if none match is the admin lookup tried, and an
             ' admin match opens the login options.
-            EmployeeClock = objEpos.GetEmployeePassword(, txtpassword.Text, "DallasEpos")
+            EmployeeClock = objEpos.GetEmployeePassword("", txtpassword.Text, "DallasEpos")
 
             If EmployeeClock.Tables(0).Rows.Count = 0 Then
                 Dim ds As New DataSet
-                ds = objEpos.GetEmployeePassword(, txtpassword.Text, "DallasAdmin")
+                ds = objEpos.GetEmployeePassword("", txtpassword.Text, "DallasAdmin")
                 If ds.Tables(0).Rows.Count <> 0 Then
                     Me.Hide()
                     txtpassword.Text = ""
@@ -512,7 +512,7 @@ Partial Public Class frmMainEposScreenNew
 
             JobId = EmployeeClock.Tables(0).Rows(0)(1).ToString()
             EmployeeClock.Clear()
-            EmployeeClock = objEpos.GetEmployeePassword(, JobId, "Jobtile")
+            EmployeeClock = objEpos.GetEmployeePassword("", JobId, "Jobtile")
             Dim Job As Integer
             ' Columns 0 and 1 of the job-title row pick the screen. Both gives 2 (options), only 0
             ' gives 0 (admin), only 1 gives 1 (ordering), and neither gives 3, which opens
@@ -528,7 +528,7 @@ Partial Public Class frmMainEposScreenNew
             End If
 
             EmployeeClock.Clear()
-            EmployeeClock = ObjGetEmployee.GetEmployeeCode(GDallsKey, "GetEmpNameDallas")
+            EmployeeClock = ObjGetEmployee.GetEmployeeCode(GDallsKey, "GetEmpNameDallas", "")
             GStaffcode = EmployeeClock.Tables(0).Rows(0)(0)
             GStaffname = EmployeeClock.Tables(0).Rows(0)(1)
             GEmpJobTitle = EmployeeClock.Tables(0).Rows(0)(2)

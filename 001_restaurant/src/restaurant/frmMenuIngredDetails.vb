@@ -14,8 +14,11 @@ Public Class frmMenuIngredDetails
     Private Sub frmMenuIngredDetails_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             LoadIng()
-            ' ProductCode must be set before LoadProd, which passes it to the product lookup.
-            If Val(lblMId.Text) <> 0 Then ProductCode = Val(lblMId.Text)
+            ' ProductCode (for an edited line, that line's product) must be set before LoadProd, which
+            ' passes it to the product lookup.
+
+            If Val(lblMId.Text) <> 0 Then ProductCode = ObjSupplier.GetRestaurantSupplierDetails(Val(lblMId.Text), " ", "MenuIngredients").Tables(0).Rows(0).Item("Product_Code")
+
             LoadProd()
             If Val(lblMId.Text) <> 0 Then
                 cmbProduct.Enabled = False

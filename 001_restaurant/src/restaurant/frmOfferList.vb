@@ -142,11 +142,11 @@ Public Class frmOfferList
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim da As New OleDbDataAdapter("SELECT Id,OfferName,BuyProduct,Buy,OfferCategory,Offer,OfferedBy,Pricing,convert(nvarchar(10),StartDate,111) as StartDate, convert(nvarchar(10), EndDate, 111)as EndDate  ,Deleted FROM Offers where Deleted='False'", Conn)
+        Dim da As New SqlClient.SqlDataAdapter("SELECT Id,OfferName,BuyProduct,Buy,OfferCategory,Offer,OfferedBy,Pricing,convert(nvarchar(10),StartDate,111) as StartDate, convert(nvarchar(10), EndDate, 111)as EndDate  ,Deleted FROM Offers where Deleted='False'", Conn)
         Dim ds As New DataSet
         da.Fill(ds, "Offers")
 
-        Dim da1 As New OleDbDataAdapter("SELECT Id,DisId,CatId,product_code,ProdName,AttributeId FROM OfferProduct", Conn)
+        Dim da1 As New SqlClient.SqlDataAdapter("SELECT Id,DisId,CatId,product_code,ProdName,AttributeId FROM OfferProduct", Conn)
         Dim ds1 As New DataSet
         da1.Fill(ds1, "OfferProduct")
         Message("Offers are updated Successfully!!!!")

@@ -96,7 +96,7 @@ Public Class frmOfferProduct
                 frmMessageAlert.lblMessage.Text = "Are you sure to delete this Offer Product?"
 
                 frmMessageAlert.ShowDialog()
-                If objOffer.ExecuteNonQuery(lngOfferCatIdId, "DeleteOfferProduct") Then
+                If GCheckOK AndAlso objOffer.ExecuteNonQuery(lngOfferCatIdId, "DeleteOfferProduct") Then
                     ModConn.Message("Offer Product Deleted Successfully")
                     ' Only the grid row is removed here; the product list is not reloaded from the
                     ' database.

@@ -155,7 +155,7 @@ Public Class frmPopUpMenu
                         cmdCatButton(counter).BackgroundImageLayout = ImageLayout.Stretch
                         ' Images are looked up in the images folder under the startup path. If the
                         ' bitmap cannot be loaded, the button falls back to its text name.
-                        cmdCatButton(counter).BackgroundImage = New Bitmap(Application.StartupPath & "\images\" & dsSubCategory.Tables(0).Rows(counter)("Images").ToString)
+                        cmdCatButton(counter).BackgroundImage = LoadImageFile(Application.StartupPath & "\images\" & dsSubCategory.Tables(0).Rows(counter)("Images").ToString)
 
                     Catch ex As Exception
                         Dim s As String = dsSubCategory.Tables(0).Rows(counter)(1)

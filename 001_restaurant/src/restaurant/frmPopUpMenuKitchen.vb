@@ -73,8 +73,8 @@ Public Class frmPopUpMenuKitchen
     Public Sub LoadMainButtons()
         Try
             Dim dt As New DataTable
-            Dim da As OleDb.OleDbDataAdapter
-            da = New OleDb.OleDbDataAdapter("select id,KitchenExtras,Price,rank,Images from tbl_ExtraKitchenItems where deleted=0", Conn)
+            Dim da As SqlClient.SqlDataAdapter
+            da = New SqlClient.SqlDataAdapter("select id,KitchenExtras,Price,rank,Images from tbl_ExtraKitchenItems where deleted=0", Conn)
             da.Fill(dt)
 
             TotalCatBtn = dt.Rows.Count
@@ -125,7 +125,7 @@ Public Class frmPopUpMenuKitchen
                 Else
                     Try
                         cmdCatButton(i).BackgroundImageLayout = ImageLayout.Stretch
-                        cmdCatButton(i).BackgroundImage = New Bitmap(Application.StartupPath & "\images\" & dt.Rows(i)("Images").ToString())
+                        cmdCatButton(i).BackgroundImage = LoadImageFile(Application.StartupPath & "\images\" & dt.Rows(i)("Images").ToString())
                     Catch ex As Exception
                         Dim Name As String = dt.Rows(i)(1)
                         If Name.Contains("&") Then
@@ -231,7 +231,7 @@ Public Class frmPopUpMenuKitchen
                 Else
                     Try
                         cmdCatButton(i).BackgroundImageLayout = ImageLayout.Stretch
-                        cmdCatButton(i).BackgroundImage = New Bitmap(Application.StartupPath & "\images\" & Ds.Tables(0).Rows(i)("Images").ToString())
+                        cmdCatButton(i).BackgroundImage = LoadImageFile(Application.StartupPath & "\images\" & Ds.Tables(0).Rows(i)("Images").ToString())
                     Catch ex As Exception
                         Dim Name As String = Ds.Tables(0).Rows(i)(1)
                         If Name.Contains("&") Then
@@ -284,19 +284,16 @@ Public Class frmPopUpMenuKitchen
             If SelectedButton.BackColor = Color.White Then
                 SelectedButton.BackColor = Color.CornflowerBlue
 
-                Dim da As OleDb.OleDbDataAdapter
+                Dim da As SqlClient.SqlDataAdapter
                 Dim Dt As DataTable
 
                 ' SelectedRows(0) throws when no bill row is selected; the outer Catch logs it and
                 ' no extra is added.
                 Dim ItemName As Object = frmEposMenu.dgViewSelectedItem.Rows(frmEposMenu.dgViewSelectedItem.SelectedRows(0).Index).Cells(1).Value.ToString
                 Dim ItemCode As Object = frmEposMenu.dgViewSelectedItem.Rows(frmEposMenu.dgViewSelectedItem.SelectedRows(0).Index).Cells("ItemCode").Value.ToString
-                Dim itemno As Object = (frmEposMenu.dgViewSelectedItem.Rows(frmEposMenu.dgViewSelectedItem.SelectedRows(0).Index).Cells(10).Value.ToString)
+                Dim itemno As Object = (frmEposMenu.dgViewSelectedItem.Rows(frmEposMenu.dgViewSelectedItem.SelectedRows(0).Index).Cells("itemno").Value.ToString)
 
-                ' OleDb binds "?" placeholders by position and ignores the parameter names, so the
-                ' three AddWithValue calls must stay in this order: item code, bill number, item
-                ' number.
-                da = New OleDb.OleDbDataAdapter("select Bill_No,Bill_Date,Item_Code,Qty,Amount,Staffcode,income_Date,IsVATAdded,Printerid,Till,VatAmt,Mealid,CatName,Half,PopupCount,FullName,CatRank,itemno from   tempselecteditem where item_code=?  and PopupCount=0 and Bill_No=? and itemno=?", Conn)
+                da = New SqlClient.SqlDataAdapter("select Bill_No,Bill_Date,Item_Code,Qty,Amount,Staffcode,income_Date,IsVATAdded,Printerid,Till,VatAmt,Mealid,CatName,Half,PopupCount,FullName,CatRank,itemno from   tempselecteditem where item_code=@ItemCode  and PopupCount=0 and Bill_No=@BillNo and itemno=@ItemNo", Conn)
                 da.SelectCommand.Parameters.AddWithValue("@ItemCode", CInt(ItemCode))
                 da.SelectCommand.Parameters.AddWithValue("@BillNo", CInt(GBillNO))
                 da.SelectCommand.Parameters.AddWithValue("@ItemNo", CInt(itemno))

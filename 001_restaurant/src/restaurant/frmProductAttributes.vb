@@ -114,7 +114,7 @@ Public Class frmProductAttributes
 
     Private LoadingEvent As Boolean = False
     ''' <summary>
-    ''' ItemCheck fires before the state changes, so e.NewValue holds the new tick. Each tick or
+    ''' ItemCheck fires before the state changes, so e.NewValue holds the new tick for item e.Index. Each tick or
     ''' untick is saved at once; there is no later save step.
     ''' </summary>
     Private Sub chkSubAttributeList_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles ChkSubAttributeList.ItemCheck
@@ -122,9 +122,9 @@ Public Class frmProductAttributes
             If LoadingEvent = False Then
                 If frmMenuManagementDetails.lblMenuId.Text <> 0 Then
                     If e.NewValue = CheckState.Unchecked Then
-                        ObjCategory.AddUpdateRestaurantMenuAttribute(0, CInt(Val(frmMenuManagementDetails.lblMenuId.Text)), CInt(Val(cmbAttributes.SelectedValue)), CInt(Val(ChkSubAttributeList.SelectedValue)), False)
+                        ObjCategory.AddUpdateRestaurantMenuAttribute(0, CInt(Val(frmMenuManagementDetails.lblMenuId.Text)), CInt(Val(cmbAttributes.SelectedValue)), CInt(Val(ChkId(e.Index))), False)
                     Else
-                        ObjCategory.AddUpdateRestaurantMenuAttribute(0, CInt(Val(frmMenuManagementDetails.lblMenuId.Text)), CInt(Val(cmbAttributes.SelectedValue)), CInt(Val(ChkSubAttributeList.SelectedValue)), True)
+                        ObjCategory.AddUpdateRestaurantMenuAttribute(0, CInt(Val(frmMenuManagementDetails.lblMenuId.Text)), CInt(Val(cmbAttributes.SelectedValue)), CInt(Val(ChkId(e.Index))), True)
                     End If
 
                 ElseIf frmMenuManagementDetails.lblMenuId.Text = 0 Then
@@ -136,9 +136,9 @@ Public Class frmProductAttributes
                         GProductCode = ds.Tables(0).Rows(0).Item("ProductCode")
                     End If
                     If e.NewValue = CheckState.Unchecked Then
-                        ObjCategory.AddUpdateRestaurantMenuAttribute(0, GProductCode, CInt(Val(cmbAttributes.SelectedValue)), CInt(Val(ChkSubAttributeList.SelectedValue)), False)
+                        ObjCategory.AddUpdateRestaurantMenuAttribute(0, GProductCode, CInt(Val(cmbAttributes.SelectedValue)), CInt(Val(ChkId(e.Index))), False)
                     Else
-                        ObjCategory.AddUpdateRestaurantMenuAttribute(0, GProductCode, CInt(Val(cmbAttributes.SelectedValue)), CInt(Val(ChkSubAttributeList.SelectedValue)), True)
+                        ObjCategory.AddUpdateRestaurantMenuAttribute(0, GProductCode, CInt(Val(cmbAttributes.SelectedValue)), CInt(Val(ChkId(e.Index))), True)
                     End If
                 End If
             End If

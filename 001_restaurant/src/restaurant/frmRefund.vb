@@ -384,7 +384,7 @@ Public Class frmRefund
     End Sub
 
 
-    Private Sub timerCard_Tick(sender As System.Object, e As System.EventArgs)
+    Private Sub timerCard_Tick(sender As System.Object, e As System.EventArgs) Handles timerCard.Tick
         Try
             Dim da As SqlDataAdapter
             Dim r As DataRow

@@ -852,7 +852,7 @@ Public Class frmReport
 
             ' There is one folder per shop id and report date. CreateDirectory also creates the
             ' ZReport folder when it is missing.
-            DirectoryName = Application.StartupPath & "\" & "ZReport\" & GShopId & " " & Format(GReportDate, "dd-MM-yy")
+            DirectoryName = Path.Combine(Application.StartupPath, "ZReport", GShopId & " " & Format(GReportDate, "dd-MM-yy"))
 
             If Not (Directory.Exists(DirectoryName)) Then
                 Directory.CreateDirectory(DirectoryName)
@@ -867,7 +867,7 @@ Public Class frmReport
             ' file is written and no email is sent.
             bytes = Me.ReportViewer1.LocalReport.Render("Excel", Nothing, mimeType, encoding, extension, streamids, warnings)
             ' FileMode.Create overwrites a file with the same name.
-            Dim fs = New FileStream(DirectoryName & "\" & FileName1 & ".xls", FileMode.Create)
+            Dim fs = New FileStream(Path.Combine(DirectoryName, FileName1 & ".xls"), FileMode.Create)
             fs.Write(bytes, 0, bytes.Length)
             fs.Close()
             ' Emailgrandtotal attaches the file found from DirectoryName and strFileName, so both
@@ -921,12 +921,13 @@ Public Class frmReport
             If Conn.State = ConnectionState.Open Then
                 Conn.Close()
             End If
-            ' The host and port are fixed here. GMailserver is only required to be non-empty.
             Dim SmtpServer As New Net.Mail.SmtpClient()
-            SmtpServer.Credentials = New Net.NetworkCredential(GMailFrom, GMailPassword)
-            SmtpServer.Port = 587
-            SmtpServer.Host = "smtp.gmail.com"
-            SmtpServer.EnableSsl = True
+            SmtpServer.Credentials = New Net.NetworkCredential(CStr(GMailFrom), CStr(GMailPassword))
+            ' The mail server setting is "host" or "host:port" (587 when no port is given).
+            Dim MailHost() As String = CStr(GMailserver).Split(":"c)
+            SmtpServer.Port = IIf(MailHost.Length > 1, Val(MailHost(MailHost.Length - 1)), 587)
+            SmtpServer.Host = MailHost(0)
+            SmtpServer.EnableSsl = (SmtpServer.Port = 587 Or SmtpServer.Port = 465)
             mail = New Net.Mail.MailMessage
             Dim str() As String
             ' Recipients are separated by commas, and each part is added as an address.
@@ -945,7 +946,7 @@ Public Class frmReport
             mail.Body = "All Till Grand Total :" & body1
             mail.ReplyTo = New Net.Mail.MailAddress(GMailFrom)
 
-            Dim Att As New Net.Mail.Attachment(DirectoryName & "\" & strFileName & ".xls")
+            Dim Att As New Net.Mail.Attachment(Path.Combine(DirectoryName, strFileName & ".xls"))
 
             mail.Attachments.Add(Att)
             SmtpServer.Send(mail)

@@ -126,7 +126,7 @@ Partial Public Class frmSettings
             If ds.Tables(0).Rows(0)("KitchenComm").ToString.Contains("P") Then
                 chkPrinter.Checked = True
 
-            Else : chkPrint.Checked = False
+            Else : chkPrinter.Checked = False
             End If
 
             ' KitchenComm holds letter flags, so "PS" means both printer and screen.
@@ -244,6 +244,89 @@ Partial Public Class frmSettings
         End If
     End Sub
 
+    ''' <summary>
+    ''' Saves every tab through UpdateRestaurantSettings. OwnerPassword, Till and EmailMessage have no box here:
+    ''' they keep the values Bind read. The globals are then reloaded.
+    ''' </summary>
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        Try
+            Dim r As DataRow = ds.Tables(0).Rows(0)
+            Dim ServiceTypes As String = IIf(chkTable.Checked, "Table.", "") & IIf(chkTakeaway.Checked, "Takeaway.", "") & IIf(chkDelivery.Checked, "Delivery.", "") & IIf(chkBar.Checked, "Bar.", "")
+            Dim KitchenComm As String = IIf(chkPrinter.Checked, "P", "") & IIf(chkScreen.Checked, "S", "")
+            Dim CashDraw As String = IIf(chkAfter.Checked, "After", IIf(chkBefore.Checked, "Before", ""))
+            ObjDataObject.UpdateRestaurantSettings(txtResName.Text, txtAddress.Text, txtPostCode.Text, txtcountry.Text, txtRegNo.Text, txtVatNo.Text, _
+                txtPhNo.Text, txtFAX.Text, txtWebsite.Text, txtEmail.Text, txtResId.Text, cmbCurrency.Text, CDec(Val(txtTax.Text)), txtthankNote.Text, _
+                txtadminUName.Text, r("OwnerPassword").ToString, cmbDefaultPrinter.Text, CDec(Val(txtServiceCharge.Text)), CInt(Val(r("Till").ToString)), _
+                ServiceTypes, IIf(chkNeedTakeaway.Checked, 1, 0), reportdate.Value, dtpStartTime.Value, dtpEndTime.Value, CDec(Val(txtHappyHrDiscPrcnt.Text)), _
+                DtpHHStart.Value, DtpHHEnd.Value, IIf(ckreceipt.Checked, 1, 0), Cmbport.Text, txtCustmessage.Text, IIf(chkPrint.Checked, 1, 0), _
+                IIf(chkNewOrder.Checked, 1, 0), txtCustmessage1.Text, KitchenComm, cmblblprinter.Text, txtMailServerName.Text, txtGmailId.Text, _
+                txtMailTo.Text, txtMailPassword.Text, r("EmailMessage").ToString, CashDraw, cmbxlogtimeout.Text, cmbCashDrawer.Text, txtcashothers.Text, _
+                rdbtautomail.Checked, txtAccountId.Text, txtCardReference.Text, txtTextfilePath.Text, CInt(nuLoyalty.Value), txtReceiptNote.Text, _
+                IIf(chkNeedTable.Checked, 1, 0), txtSupportEmail.Text, IIf(Needtable.Checked, 1, 0), IIf(needbar.Checked, 1, 0), chkNeedClockin.Checked, _
+                chkKitchenReceipt.Checked, CDec(Val(txtDeliveryOrdMinAmt.Text)), CDec(Val(txtDeliveryCharge.Text)), CDec(Val(TxtFreeDeliverMiles.Text)), _
+                ChkNeedDelivery.Checked, radActive.Checked, radItemwise.Checked, chkAdmin.Checked, chkEpos.Checked, chkNeedGuest.Checked, chkMeal.Checked, _
+                txtUsername.Text, chkWebOrder.Checked, chkNeedOffer.Checked, radOfferActive.Checked)
+            GLoadSettings()
+            Me.Close()
+        Catch ex As Exception
+            Message(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub btnAbort_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAbort.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Clears the orders through the ResetOrders procedure after a confirm.
+    ''' </summary>
+    Private Sub btnReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReset.Click
+        frmMessageAlert.lblMessage.Text = "Are you sure to reset all the orders?"
+        frmMessageAlert.ShowDialog()
+        If GCheckOK Then
+            ObjDataObject.ResetOrders()
+            Message("Orders are reset")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The card terminal's folder: its files are built as path & "T0000001.in", so the path ends with "\".
+    ''' </summary>
+    Private Sub btnBrowseTextfile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowseTextfile.Click
+        Dim dlg As New FolderBrowserDialog
+        If dlg.ShowDialog() = DialogResult.OK Then txtTextfilePath.Text = dlg.SelectedPath.TrimEnd("\"c) & "\"
+    End Sub
+
+    Private Sub ChkNeedDelivery_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChkNeedDelivery.CheckedChanged
+        GbDeliveryTerms.Visible = ChkNeedDelivery.Checked
+    End Sub
+
+    ''' <summary>
+    ''' The escape codes box (e.g. 27,112,0,100,250) is for the "Others" drawer only.
+    ''' </summary>
+    Private Sub cmbCashDrawer_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbCashDrawer.SelectedIndexChanged
+        Dim others As Boolean = (cmbCashDrawer.Text = "Others")
+        lblothers.Visible = others
+        lblothers1.Visible = others
+        txtcashothers.Visible = others
+    End Sub
+
+    Private Sub txtAccountId_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAccountId.Click, txtCardReference.Click, txtGmailId.Click, txtMailPassword.Click, txtMailServerName.Click, txtMailTo.Click, txtPostCode.Click, txtSupportEmail.Click, txtcashothers.Click
+        If GNeedAdminKeyboard Then
+            If frmKeyboard.ShowDialog = DialogResult.OK Then CType(sender, TextBox).Text = GKeypadValue1
+        End If
+    End Sub
+
+    Private Sub txtDeliveryOrdMinAmt_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDeliveryOrdMinAmt.Click, txtHappyHrDiscPrcnt.Click
+        If GNeedAdminKeyboard Then
+            frmQty.Text = "Enter Value"
+            If frmQty.ShowDialog = DialogResult.OK Then CType(sender, TextBox).Text = FormatNumber(GKeypadValue, 2, TriState.True, TriState.UseDefault, TriState.False)
+        End If
+    End Sub
+
+    Private Sub frmSettings_LocationChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.LocationChanged
+        Me.CenterToScreen()
+    End Sub
 
 End Class
 End Namespace

@@ -170,7 +170,7 @@ Public Class frmSpecialOfferList
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Dim TOffer As String = ""
         Dim SPiddd
-        Dim Command As System.Data.OleDb.OleDbCommand
+        Dim Command As SqlClient.SqlCommand
         ' Service types are saved as one dot-terminated string. For example, Dine-In plus Bar
         ' gives "Table.Bar.", and LoadSpecialOffers looks for each word inside it.
         If chkTableOffers.Checked Then TOffer = TOffer & "Table."
@@ -193,7 +193,7 @@ Public Class frmSpecialOfferList
                 Exit Sub
             End If
         End If
-        If txtDisAmount.Text.Trim = "" Then
+        If txtDisAmount.Text.Trim <> "" Then
             If Not IsNumeric(txtDisAmount.Text) Then
                 MsgBox("Please Enter Order Discount Amount in Numeric", MsgBoxStyle.Information)
                 txtDisAmount.Focus()
@@ -238,7 +238,7 @@ Public Class frmSpecialOfferList
             Pvalue &= "," & ProductsId(Idx)
             objOfferCategory.AddUpdateRestaurantSpecialOffersProduct(Val(lblSPId.Text), Val(cmbSubCategory.SelectedValue), ProductsId(Idx), True, "Insert")
         Next
-        Command = New System.Data.OleDb.OleDbCommand("Select Parent_Id from Category where id=?", Conn)
+        Command = New SqlClient.SqlCommand("Select Parent_Id from Category where id=@id", Conn)
         Command.Parameters.AddWithValue("@id", cmbSubCategory.SelectedValue)
         If Conn.State = ConnectionState.Closed Then
             Conn.Open()

@@ -22,12 +22,10 @@ Public Class frmSpecialOfferProductPopup
         Dim i As Integer
 
         Dim ds As New DataSet
-        Dim daCategory As New OleDbDataAdapter
+        Dim daCategory As New SqlClient.SqlDataAdapter
         ' Product_Price is the constant '0.00', so every offered product is listed as free.
-        daCategory = New OleDbDataAdapter("select a.Product_code,a.Product_name,'0.00' as Product_Price,a.MenuImages,a.Color,a.PrinterId from menu a, SpecialOffersProduct b  where a.product_code = b.Sub_Id and b.SP_Id=?", ModConn.Conn)
-        ' OleDb ignores parameter names and binds by position, so the order must match the single
-        ' "?".
-        daCategory.SelectCommand.Parameters.AddWithValue("?", ModConn.SpecialId)
+        daCategory = New SqlClient.SqlDataAdapter("select a.Product_code,a.Product_name,'0.00' as Product_Price,a.MenuImages,a.Color,a.PrinterId from menu a, SpecialOffersProduct b  where a.product_code = b.Sub_Id and b.SP_Id=@SPId", ModConn.Conn)
+        daCategory.SelectCommand.Parameters.AddWithValue("@SPId", ModConn.SpecialId)
         ' Fill is outside the Try, so a failed query is caught and logged by the Load handler and
         ' the popup opens with no buttons.
         daCategory.Fill(ds)
@@ -146,7 +144,7 @@ Public Class frmSpecialOfferProductPopup
             Dim clickButton As New Button
             clickButton = sender
             If clickButton.BackColor = Color.White Then
-                Dim cmd As OleDbCommand
+                Dim cmd As SqlClient.SqlCommand
                 clickButton.BackColor = Color.CornflowerBlue
                 frmEposMenu.dgViewSelectedItem.RowCount = frmEposMenu.dgViewSelectedItem.RowCount + 1
                 Dim RowIndex As Integer = frmEposMenu.dgViewSelectedItem.Rows.Count - 1
@@ -189,8 +187,8 @@ Public Class frmSpecialOfferProductPopup
 
                 ' Besides flagging the bill, this also zeroes its Discount. The removal at 306
                 ' does not restore it.
-                cmd = New OleDbCommand("Update Billing Set Free_Product='" & "True" & "',Discount='" & "0.00" & "' Where bill_no=?", Conn)
-                cmd.Parameters.AddWithValue("?", GBillNO)
+                cmd = New SqlClient.SqlCommand("Update Billing Set Free_Product='" & "True" & "',Discount='" & "0.00" & "' Where bill_no=@BillNo", Conn)
+                cmd.Parameters.AddWithValue("@BillNo", GBillNO)
                 cmd.ExecuteNonQuery()
                 If Conn.State = ConnectionState.Open Then
                     Conn.Close()
@@ -206,13 +204,13 @@ Public Class frmSpecialOfferProductPopup
                 frmEposMenu.LoadOldOrderList()
                 frmEposMenu.LoadTempOrderList()
                 frmEposMenu.SelectionTotal()
-                Dim cmd As OleDbCommand
+                Dim cmd As SqlClient.SqlCommand
                 If Conn.State = ConnectionState.Closed Then
                     Conn.Open()
                 End If
 
-                cmd = New OleDbCommand("Update Billing Set Free_Product='" & "False" & "' Where bill_no=?", Conn)
-                cmd.Parameters.AddWithValue("?", GBillNO)
+                cmd = New SqlClient.SqlCommand("Update Billing Set Free_Product='" & "False" & "' Where bill_no=@BillNo", Conn)
+                cmd.Parameters.AddWithValue("@BillNo", GBillNO)
                 cmd.ExecuteNonQuery()
                 If Conn.State = ConnectionState.Open Then
                     Conn.Close()

@@ -259,9 +259,10 @@ Public Class frmStockEmail
             ' supplier in the same minute get the same file name.
             Dim Day As String = now.ToString("ddMMyyyyhhmm")
 
-            Directory.CreateDirectory("C:\PurchaseOrder")
+            Dim OrderFolder As String = "C:\PurchaseOrder".Replace("\"c, Path.DirectorySeparatorChar)
+            Directory.CreateDirectory(OrderFolder)
 
-            Dim FileName As String = "C:\PurchaseOrder\EmailPurchaseOrders" & SupplierNames & "-" & Day & ".xls"
+            Dim FileName As String = Path.Combine(OrderFolder, "EmailPurchaseOrders" & SupplierNames & "-" & Day & ".xls")
 
             Dim IsFTrue As Boolean = False
             Try
@@ -286,11 +287,14 @@ Public Class frmStockEmail
             Try
                 Dim mail As New MailMessage()
                 Dim smtp As New SmtpClient()
-                smtp.Credentials = New System.Net.NetworkCredential(GMailFrom, GMailPassword)
-                ' Port 587 with EnableSsl uses STARTTLS for Gmail submission.
-                smtp.Port = 587
-                smtp.Host = "smtp.gmail.com"
-                smtp.EnableSsl = True
+                smtp.Credentials = New System.Net.NetworkCredential(CStr(GMailFrom), CStr(GMailPassword))
+                ' The mail server setting is "host" or "host:port" (587 when no port is given);
+                ' 587 and 465 use TLS.
+                Dim MailHost() As String = CStr(GMailserver).Split(":"c)
+                smtp.Port = IIf(MailHost.Length > 1, Val(MailHost(MailHost.Length - 1)), 587)
+                smtp.Host = MailHost(0)
+                smtp.EnableSsl = (smtp.Port = 587 Or smtp.Port = 465)
+
 
                 Dim e As New MailMessage()
                 e.From = New MailAddress(GMailFrom, "Require Purchase Items on " + Date.Now.ToString() + "", System.Text.Encoding.UTF8)

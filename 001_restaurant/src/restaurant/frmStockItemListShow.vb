@@ -256,7 +256,7 @@ Public Class frmStockItemListShow
             ' Box, Pieces and Loose are Integer, so each product is rounded to a whole number
             ' (12.5 becomes 12).
             Box = VolumeQty * Val(txtNoBox.Text)
-            Pieces = Val(txtNoPieces.Text) * (split(3) * Val(cmbVolumeBoxList.SelectedValue))
+            Pieces = Val(txtNoPieces.Text) * (split(0) * Val(cmbVolumeBoxList.SelectedValue))
             Loose = Val(txtNoLoQua.Text)
             txtStockSerUnit.Text = Val(Box) + Val(Pieces) + Val(Loose)
             ' Current stock always follows the computed total; this is the value that save sends
@@ -332,7 +332,7 @@ Public Class frmStockItemListShow
                 Dim VolumeQty = split(0) * split(3) * Val(cmbVolumeBoxList.SelectedValue)
 
                 Box = VolumeQty * Val(txtNoBox.Text)
-                Pieces = Val(txtNoPieces.Text) * (split(3) * Val(cmbVolumeBoxList.SelectedValue))
+                Pieces = Val(txtNoPieces.Text) * (split(0) * Val(cmbVolumeBoxList.SelectedValue))
                 Loose = Val(txtNoLoQua.Text)
                 txtStockSerUnit.Text = Val(Box) + Val(Pieces) + Val(Loose)
                 txtCurrStk.Text = txtStockSerUnit.Text

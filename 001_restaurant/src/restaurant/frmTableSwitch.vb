@@ -1,4 +1,3 @@
-Imports System.Data.OleDb
 Namespace Restaurant
 Public Class frmTableSwitch
 
@@ -11,14 +10,12 @@ Public Class frmTableSwitch
     Private Sub btnSwitch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSwitch.Click
         If cmbToTable.Text <> "" Then
             Conn.Open()
-            Dim command1 As New OleDbCommand("update BillingTableNumber Set Table_Number=? where Bill_No=?", Conn)
-            ' OLE DB binds ? markers by position, not name; add parameters in the order of the
-            ' markers.
+            Dim command1 As New SqlClient.SqlCommand("update BillingTableNumber Set Table_Number=@Table_Number where Bill_No=@Bill_No", Conn)
             command1.Parameters.AddWithValue("@Table_Number", cmbToTable.Text)
             command1.Parameters.AddWithValue("@Bill_No", frmTableStatus.lblOrderno.Text)
             command1.ExecuteNonQuery()
             ' Billing must get the same table for this bill as BillingTableNumber.
-            Dim command As New OleDbCommand("update Billing Set Table_No=? where Bill_No=?", Conn)
+            Dim command As New SqlClient.SqlCommand("update Billing Set Table_No=@Table_No where Bill_No=@Bill_No", Conn)
             command.Parameters.AddWithValue("@Table_No", cmbToTable.Text)
             command.Parameters.AddWithValue("@Bill_No", frmTableStatus.lblOrderno.Text)
             command.ExecuteNonQuery()

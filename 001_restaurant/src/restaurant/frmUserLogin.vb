@@ -87,9 +87,9 @@ Public Class frmUserLogin
                         frmMainEposScreen.btnClockin.Enabled = False
                         frmMainEposScreen.btnClockout.Enabled = False
                         frmMainEposScreen.btnLogin.BackgroundImageLayout = ImageLayout.Stretch
-                        frmMainEposScreen.btnLogin.BackgroundImage = New Bitmap(Application.StartupPath & "\LoginImage\userlogin-hide.png")
+                        frmMainEposScreen.btnLogin.BackgroundImage = LoadImageFile(Application.StartupPath & "\LoginImage\userlogin-hide.png")
                         frmMainEposScreen.btnLogout.BackgroundImageLayout = ImageLayout.Stretch
-                        frmMainEposScreen.btnLogout.BackgroundImage = New Bitmap(Application.StartupPath & "\LoginImage\log-out.png")
+                        frmMainEposScreen.btnLogout.BackgroundImage = LoadImageFile(Application.StartupPath & "\LoginImage\log-out.png")
                     ElseIf LevelId = 2 Then
                         Me.Hide()
                         frmLoginOption.ShowDialog()

@@ -455,9 +455,7 @@ Public Class frmWebAssignDriver
     Private Sub btncheckin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btncheckin.Click
         Try
 
-            Dim dataad As New OleDb.OleDbDataAdapter(" select payment_status from Web_TempselectedBill where driver_id=? ", Conn)
-            ' OleDb matches parameters to ? by position, not by name, so this must stay the only
-            ' parameter, or stay first.
+            Dim dataad As New SqlClient.SqlDataAdapter(" select payment_status from Web_TempselectedBill where driver_id=@driver_id ", Conn)
             dataad.SelectCommand.Parameters.AddWithValue("@driver_id", Convert.ToString(dgDriverDetails.CurrentRow.Cells("Id").Value))
             Dim dsFoc As New DataSet
             ' Opened only if closed, then closed again after the fill, so Conn ends up closed.
@@ -507,7 +505,7 @@ Public Class frmWebAssignDriver
                     sttime = dsStartTime.Tables(0).Rows(0).Item("Start_Time")
                     ' Whole minutes from start to now; for example, 18:40 to 19:15 gives 35. Now
                     ' is passed as text, so it has to parse back as a date in the current culture.
-                    Diff_mins = DateDiff(DateInterval.Minute, (sttime), Format(DateTime.Now, "yyyy/MM/dd hh:mm:ss tt"))
+                    Diff_mins = DateDiff(DateInterval.Minute, CDate(sttime), CDate(Format(DateTime.Now, "yyyy/MM/dd hh:mm:ss tt")))
                     ObjOldOrder.AddUpdateDriverStatus(dgCustomerDetails.Rows(n).Cells("BillNo").Value, Format(DtpDate.Value, "yyyy/MM/dd"), "Delivery", dgDriverDetails.CurrentRow.Cells("Id").Value, Format(DateTime.Now, "yyyy/MM/dd hh:mm:ss tt"), Format(DateTime.Now, "yyyy/MM/dd hh:mm:ss tt"), "On Road ", FormatNumber(LblTotalAmount1.Text, 2), "", Diff_mins, Format(DateTime.Now, "yyyy/MM/dd hh:mm:ss tt"), txtdrivernotes.Text, "WebUpdate")
                 End If
                 ' Marks each bill Completed for this driver once payment has been checked.

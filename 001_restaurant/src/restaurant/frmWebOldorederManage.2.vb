@@ -13,7 +13,7 @@ Partial Public Class frmWebOldorederManage
     ''' Shows one order's details for the row picked in dgBillno. Any exception ends the load, so
     ''' labels not yet reached keep the previous order's values.
     ''' </summary>
-    Private Sub dgBillno_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub dgBillno_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgBillno.SelectionChanged
         Try
             ' Acts only when exactly one row is selected; no selection or several selected rows
             ' leave the panel as it is.
@@ -53,28 +53,14 @@ Partial Public Class frmWebOldorederManage
 
                 Dim Cusid
 
-                ' Expects the time's text as date, time and AM/PM designator separated by spaces.
-                ' For a time part of "7:45:12 PM", splitting on spaces and then colons gives "7:45
-                ' PM". Text without a third part fails the index and stops the load here.
+                ' Times show as hours, minutes and AM/PM, e.g. "7:45 PM".
                 If Not IsDBNull(wds.Tables(0).Rows(0)("Start_time")) Then
-                    Dim aa As String = wds.Tables(0).Rows(0)("Start_time").ToString
-                    Dim ab As String() = aa.Split(" ")
-                    Dim ac As String() = ab(1).ToString.Split(":")
-
-                    Dim aft = ac(0) & ":" & ac(1) & " " & ab(2)
-
-                    lblOrderStartTime.Text = aft
+                    lblOrderStartTime.Text = Format(wds.Tables(0).Rows(0)("Start_time"), "h:mm tt")
                 Else
                     lblOrderStartTime.Text = ""
                 End If
                 If Not IsDBNull(wds.Tables(0).Rows(0)("End_time")) Then
-                    Dim acc As String = wds.Tables(0).Rows(0)("End_time").ToString
-                    Dim aab As String() = acc.Split(" ")
-                    Dim abb As String() = aab(1).ToString.Split(":")
-
-                    Dim afterc = abb(0) & ":" & abb(1) & " " & aab(2)
-
-                    lblOrderEndTime.Text = afterc
+                    lblOrderEndTime.Text = Format(wds.Tables(0).Rows(0)("End_time"), "h:mm tt")
                 Else
                     lblOrderEndTime.Text = ""
                 End If
@@ -166,7 +152,7 @@ Partial Public Class frmWebOldorederManage
                         CusDs = objWeborder.GetWebOrderCustomerDetails(Cusid, 0, 0)
                         Dim CusName = CusDs.Tables(0).Rows(0)("Fname") & " " & CusDs.Tables(0).Rows(0)("Lname")
                         lblCustomName.Text = CusName
-                        lblPhoneno.Text = CusDs.Tables(0).Rows(0)("Fname").ToString
+                        lblPhoneno.Text = CusDs.Tables(0).Rows(0)("phone").ToString
                         lblEmailId.Text = CusDs.Tables(0).Rows(0)("EmailId").ToString
                         lblCustomAddress.Text = CusDs.Tables(0).Rows(0)("Address").ToString
                     Else
@@ -240,7 +226,7 @@ Partial Public Class frmWebOldorederManage
 
     End Sub
 
-    Private Sub dtPicker_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub dtPicker_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtPicker.ValueChanged
         Try
             dateValue = Format(dtPicker.Value, "yyyy/MM/dd")
             ' Reloads the order list each time the picked date changes.
@@ -252,7 +238,7 @@ Partial Public Class frmWebOldorederManage
 
     End Sub
 
-    Private Sub btnViewItems_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnViewItems_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnViewItems.Click
         Try
             ' In Visual Basic a String compared with Nothing is treated as empty, so an empty
             ' order label blocks opening the items.
@@ -272,7 +258,7 @@ Partial Public Class frmWebOldorederManage
     End Sub
 
 
-    Private Sub btnPrint_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnPrint_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         Try
             If lblOrderno.Text <> Nothing Then
                 Dim printDialog1 As New PrintDialog()

@@ -123,7 +123,7 @@ Partial Public Class frmWebOldorederManage
         End Try
 
     End Sub
-    Private Sub btnSendToKitchen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSendToKitchen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSendToKitchen.Click
         If lblOrderno.Text <> Nothing Then
             PrintEnter(True)
         End If

@@ -29,22 +29,16 @@ Partial Public Class frmWebOldorederManage
 
             Dim dsselected1 As DataSet
             dsselected1 = New DataSet
-            dsselected1 = objWeborder.LoadWebSelectedBillDetails(BillNos, dateValue, "Web_SelectedItem")
+            dsselected1 = objWeborder.LoadWebSelectedBillDetails(WebBillNo, dateValue, "Web_SelectedItem")
 
             Dim dsBillDetails1 As DataSet
             dsBillDetails1 = New DataSet
-            dsBillDetails1 = objWeborder.LoadWebSelectedBillDetails(BillNos, dateValue, "LoadWebBill")
+            dsBillDetails1 = objWeborder.LoadWebSelectedBillDetails(WebBillNo, dateValue, "LoadWebBill")
 
             If dsselected1.Tables(0).Rows.Count > 0 Then
                 Ordertype = dsBillDetails1.Tables(0).Rows(0).Item("OrderType").ToString()
-                Dim datetime1 As String = dsBillDetails1.Tables(0).Rows(0).Item("OrderTime").ToString()
-                Dim arrDateTime As Object = datetime1.Split(" "c)
-                ' OrderTime must split on spaces into at least three parts, with hours and minutes
-                ' first in the second part. A time part of 7:45:10 followed by PM gives "7:45 PM".
-                ' Fewer parts throw, and nothing is printed.
-                Dim time As Object = arrDateTime(1).ToString().Split(":"c)
-                Dim hours As Object = time(0) & ":" & time(1) & " " & arrDateTime(2)
-                varDateTime = hours
+                ' The order time shows as hours, minutes and AM/PM, e.g. "7:45 PM".
+                varDateTime = Format(dsBillDetails1.Tables(0).Rows(0).Item("OrderTime"), "h:mm tt")
             End If
             Dim dsprinter As DataSet = New DataSet
 
@@ -246,7 +240,7 @@ Partial Public Class frmWebOldorederManage
 
     End Sub
 
-    Private Sub prtdoc_PrintPage(ByVal sender As Object, ByVal ev As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub prtdoc_PrintPage(ByVal sender As Object, ByVal ev As System.Drawing.Printing.PrintPageEventArgs) Handles prtdoc.PrintPage, prtWebdoc.PrintPage
 
         Dim LinesPerPage As Single = 0
         Dim YPos As Single = 0

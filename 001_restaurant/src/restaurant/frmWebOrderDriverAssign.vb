@@ -63,7 +63,7 @@ Public Class frmWebOrderDriverAssign
         Try
 
 
-            If BillNos = Nothing Then Clear() : Exit Sub
+            If BillNo = Nothing Then Clear() : Exit Sub
             GBillNO = BillNo
             Dim ds As New DataSet
             Dim strTime As Object
@@ -72,7 +72,7 @@ Public Class frmWebOrderDriverAssign
             Dim BillFormat As Date = FormatDateTime(BillDate, DateFormat.ShortDate)
             ds = objWeborder.LoadWebSelectedBillDetails(BillNo, BillFormat, "LoadWebSelectedBill")
 
-            LblBillNumber.Text = BillNos
+            LblBillNumber.Text = BillNo
 
             If Not IsDBNull(ds.Tables(0).Rows(0)("Bill_Date")) Then
                 LblBillDate.Text = Format(ds.Tables(0).Rows(0)("Bill_Date"), "dd/MM/yyyy")
@@ -113,11 +113,8 @@ Public Class frmWebOrderDriverAssign
 
 
             If Not IsDBNull(ds.Tables(0).Rows(0)("Start_time")) Then
-                strTime = ds.Tables(0).Rows(0)("Start_time").ToString.Split(" ")
-                ' This expects the Start_time text to have three space-separated parts: date,
-                ' time, and AM/PM. It keeps the hours, the minutes and the AM/PM part, so
-                ' "22/01/2012 7:45:10 PM" shows as "7:45 PM".
-                LblOrderTime.Text = strTime(1).ToString.Split(":")(0) & ":" & strTime(1).ToString.Split(":")(1) & " " & strTime(2)
+                ' The order time shows as hours, minutes and AM/PM, e.g. "7:45 PM".
+                LblOrderTime.Text = Format(ds.Tables(0).Rows(0)("Start_time"), "h:mm tt")
             Else
                 LblOrderTime.Text = ""
             End If
@@ -249,14 +246,14 @@ Public Class frmWebOrderDriverAssign
                 ' If there is no driver row for this bill yet, a row is added. Otherwise the
                 ' existing row is updated.
                 If dsDriver.Tables(0).Rows.Count = 0 Then
-                    ObjOldOrder.AddUpdateDriverDetails("AddWebDriverStatus", GBillNO, CDate(ds.Tables(0).Rows(0)("Bill_date")), CDec(TxtAmountTendered.Text), CDec(LblChangeDue.Text), CmbDriverName.SelectedValue, Format(dtPickerStart.Value, "yyyy/MM/dd hh:mm:ss tt"), Format(dtPickerEnd.Value, "yyyy/MM/dd hh:mm:ss tt"), CmbPayment.Text, TxtCardName.Text, FormatNumber(LblTotalAmount1.Text, 2, TriState.True, TriState.UseDefault, TriState.False), "Delivery", totTime, Format(ds.Tables(0).Rows(0)("OrderTime"), "yyyy/MM/dd hh:mm:ss tt"), CmbStatus.Text, TxtDriverNotes.Text)
+                    ObjOldOrder.AddUpdateDriverDetails("AddWebDriverStatus", GBillNO, CDate(ds.Tables(0).Rows(0)("Bill_date")), CDec(Val(TxtAmountTendered.Text)), CDec(Val(LblChangeDue.Text)), CmbDriverName.SelectedValue, Format(dtPickerStart.Value, "yyyy/MM/dd hh:mm:ss tt"), Format(dtPickerEnd.Value, "yyyy/MM/dd hh:mm:ss tt"), CmbPayment.Text, TxtCardName.Text, FormatNumber(LblTotalAmount1.Text, 2, TriState.True, TriState.UseDefault, TriState.False), "Delivery", totTime, Format(ds.Tables(0).Rows(0)("OrderTime"), "yyyy/MM/dd hh:mm:ss tt"), CmbStatus.Text, TxtDriverNotes.Text)
                     If ds.Tables(0).Rows(0)("status") = "Completed" Then
 
                     Else
 
                     End If
                 Else
-                    ObjOldOrder.AddUpdateDriverDetails("UpdateWebDriverStatus", GBillNO, CDate(ds.Tables(0).Rows(0)("Bill_date")), CDec(TxtAmountTendered.Text), CDec(LblChangeDue.Text), CmbDriverName.SelectedValue, Format(dtPickerStart.Value, "yyyy/MM/dd hh:mm:ss tt"), Format(dtPickerEnd.Value, "yyyy/MM/dd hh:mm:ss tt"), CmbPayment.Text, TxtCardName.Text, FormatNumber(LblTotalAmount1.Text, 2, TriState.True, TriState.UseDefault, TriState.False), "Delivery", totTime, Format(ds.Tables(0).Rows(0)("OrderTime"), "yyyy/MM/dd hh:mm:ss tt"), CmbStatus.Text, TxtDriverNotes.Text)
+                    ObjOldOrder.AddUpdateDriverDetails("UpdateWebDriverStatus", GBillNO, CDate(ds.Tables(0).Rows(0)("Bill_date")), CDec(Val(TxtAmountTendered.Text)), CDec(Val(LblChangeDue.Text)), CmbDriverName.SelectedValue, Format(dtPickerStart.Value, "yyyy/MM/dd hh:mm:ss tt"), Format(dtPickerEnd.Value, "yyyy/MM/dd hh:mm:ss tt"), CmbPayment.Text, TxtCardName.Text, FormatNumber(LblTotalAmount1.Text, 2, TriState.True, TriState.UseDefault, TriState.False), "Delivery", totTime, Format(ds.Tables(0).Rows(0)("OrderTime"), "yyyy/MM/dd hh:mm:ss tt"), CmbStatus.Text, TxtDriverNotes.Text)
 
                 End If
 
@@ -267,10 +264,10 @@ Public Class frmWebOrderDriverAssign
                     Exit Sub
                 End If
                 If dsDriver.Tables(0).Rows.Count = 0 Then
-                    ObjOldOrder.AddUpdateDriverDetails("AddWebDriverStatus", GBillNO, CDate(ds.Tables(0).Rows(0)("Bill_date")), CDec(TxtAmountTendered.Text), CDec(LblChangeDue.Text), CmbDriverName.SelectedValue, Format(dtPickerStart.Value, "yyyy/MM/dd hh:mm:ss tt"), Format(dtPickerEnd.Value, "yyyy/MM/dd hh:mm:ss tt"), CmbPayment.Text, TxtCardName.Text, FormatNumber(LblTotalAmount1.Text, 2, TriState.True, TriState.UseDefault, TriState.False), "Delivery", totTime, Format(ds.Tables(0).Rows(0)("OrderTime"), "yyyy/MM/dd hh:mm:ss tt"), CmbStatus.Text, TxtDriverNotes.Text)
+                    ObjOldOrder.AddUpdateDriverDetails("AddWebDriverStatus", GBillNO, CDate(ds.Tables(0).Rows(0)("Bill_date")), CDec(Val(TxtAmountTendered.Text)), CDec(Val(LblChangeDue.Text)), CmbDriverName.SelectedValue, Format(dtPickerStart.Value, "yyyy/MM/dd hh:mm:ss tt"), Format(dtPickerEnd.Value, "yyyy/MM/dd hh:mm:ss tt"), CmbPayment.Text, TxtCardName.Text, FormatNumber(LblTotalAmount1.Text, 2, TriState.True, TriState.UseDefault, TriState.False), "Delivery", totTime, Format(ds.Tables(0).Rows(0)("OrderTime"), "yyyy/MM/dd hh:mm:ss tt"), CmbStatus.Text, TxtDriverNotes.Text)
 
                 Else
-                    ObjOldOrder.AddUpdateDriverDetails("UpdateWebDriverStatus", GBillNO, CDate(ds.Tables(0).Rows(0)("Bill_date")), CDec(TxtAmountTendered.Text), CDec(LblChangeDue.Text), CmbDriverName.SelectedValue, Format(dtPickerStart.Value, "yyyy/MM/dd hh:mm:ss tt"), Format(dtPickerEnd.Value, "yyyy/MM/dd hh:mm:ss tt"), CmbPayment.Text, TxtCardName.Text, FormatNumber(LblTotalAmount1.Text, 2, TriState.True, TriState.UseDefault, TriState.False), "Delivery", totTime, Format(ds.Tables(0).Rows(0)("OrderTime"), "yyyy/MM/dd hh:mm:ss tt"), CmbStatus.Text, TxtDriverNotes.Text)
+                    ObjOldOrder.AddUpdateDriverDetails("UpdateWebDriverStatus", GBillNO, CDate(ds.Tables(0).Rows(0)("Bill_date")), CDec(Val(TxtAmountTendered.Text)), CDec(Val(LblChangeDue.Text)), CmbDriverName.SelectedValue, Format(dtPickerStart.Value, "yyyy/MM/dd hh:mm:ss tt"), Format(dtPickerEnd.Value, "yyyy/MM/dd hh:mm:ss tt"), CmbPayment.Text, TxtCardName.Text, FormatNumber(LblTotalAmount1.Text, 2, TriState.True, TriState.UseDefault, TriState.False), "Delivery", totTime, Format(ds.Tables(0).Rows(0)("OrderTime"), "yyyy/MM/dd hh:mm:ss tt"), CmbStatus.Text, TxtDriverNotes.Text)
                 End If
 
             End If

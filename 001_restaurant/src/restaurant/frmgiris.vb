@@ -180,10 +180,10 @@ Public Class frmgiris
 
     Private Sub frmtblgiris_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         grpserver.Visible = False
-        txtserver.Text = "203.0.113.10"
+        txtserver.Text = My.Settings.ServerName
         txtdatabase.Text = "restaurant"
         txtuser.Text = "appuser"
-        txtpassword.Text = "<DB_PASSWORD>"
+        txtpassword.Text = My.Settings.DbPassword
 
         txt_nva_sifre.PasswordChar = "*"
         txtlisansno.Visible = False

@@ -1,6 +1,6 @@
 Namespace restaurant
 Public Class frmhrkalinansiparis
-    Dim opr1 As New restaurant.operator1
+    Dim opr1 As New operator1
     Dim ddl_deg As Integer
     Dim vtb As New veritabani
     Dim id As Integer

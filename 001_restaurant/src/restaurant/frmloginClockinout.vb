@@ -137,9 +137,9 @@ Public Class frmloginClockinout
                     frmMainEposScreen.btnClockin.BackgroundImageLayout = ImageLayout.Stretch
                     ' The images load from LoginImage under the startup folder; a missing file
                     ' raises an error that the outer Catch reports.
-                    frmMainEposScreen.btnClockin.BackgroundImage = New Bitmap(Application.StartupPath + "\LoginImage\clockin-hide.png")
+                    frmMainEposScreen.btnClockin.BackgroundImage = LoadImageFile(Application.StartupPath + "\LoginImage\clockin-hide.png")
                     frmMainEposScreen.btnClockout.BackgroundImageLayout = ImageLayout.Stretch
-                    frmMainEposScreen.btnClockout.BackgroundImage = New Bitmap(Application.StartupPath + "\LoginImage\clock-out.png")
+                    frmMainEposScreen.btnClockout.BackgroundImage = LoadImageFile(Application.StartupPath + "\LoginImage\clock-out.png")
                 ElseIf IntUserType = 2 Then
                     Me.Close()
                     frmLoginOption.ShowDialog()
@@ -162,12 +162,12 @@ Public Class frmloginClockinout
                             If CDate(StartTime) > CDate(EndTime) Then
                                 'getting minute difference + elapsedminute
 
-                                Dim diff = DateDiff(DateInterval.Minute, StartTime, "23:59")
+                                Dim diff = DateDiff(DateInterval.Minute, CDate(StartTime), CDate("23:59"))
                                 ' diffTotalsec starts as Nothing, which += treats as zero; it
                                 ' holds minutes, not seconds.
                                 diffTotalsec += diff + 1
 
-                                diff = DateDiff(DateInterval.Minute, "00:00", EndTime)
+                                diff = DateDiff(DateInterval.Minute, CDate("00:00"), CDate(EndTime))
                                 diffTotalsec += diff
 
                             Else
@@ -221,9 +221,9 @@ Public Class frmloginClockinout
                     frmMainEposScreen.DisableToolsFalse()
                     frmMainEposScreen.Panel4.Enabled = False
                     frmMainEposScreen.btnClockin.BackgroundImageLayout = ImageLayout.Stretch
-                    frmMainEposScreen.btnClockin.BackgroundImage = New Bitmap(Application.StartupPath + "\LoginImage\clock-in.png")
+                    frmMainEposScreen.btnClockin.BackgroundImage = LoadImageFile(Application.StartupPath + "\LoginImage\clock-in.png")
                     frmMainEposScreen.btnClockout.BackgroundImageLayout = ImageLayout.Stretch
-                    frmMainEposScreen.btnClockout.BackgroundImage = New Bitmap(Application.StartupPath + "\LoginImage\clockout-hide.png")
+                    frmMainEposScreen.btnClockout.BackgroundImage = LoadImageFile(Application.StartupPath + "\LoginImage\clockout-hide.png")
                     frmMainEposScreen.btnClockin.Enabled = True
                     frmMainEposScreen.btnClockout.Enabled = False
 

@@ -116,7 +116,7 @@ Public Class frmlstkuryekartiliste
     Private Sub btnyeni_Click(sender As Object, e As EventArgs) Handles btnyeni.Click
 
 
-        frmsbtkurye.Show()
+        CourierCardForm.Show()
     End Sub
 
 End Class

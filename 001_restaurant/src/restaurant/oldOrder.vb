@@ -240,5 +240,53 @@ Public Class oldOrder
         End If
     End Sub
 
+    ' The lines of a bill, sent and unsent (LoadSelectedBillDetails; GetValue names the list).
+    Public Function GetSelectedBillDetails(ByVal GetValue As String, ByVal BillNo As Integer) As DataSet
+        Dim ds As New DataSet
+        Try
+            Dim cmd As New SqlClient.SqlCommand("LoadSelectedBillDetails", Conn)
+            cmd.CommandType = CommandType.StoredProcedure
+            cmd.Parameters.Add("@BillNo", SqlDbType.Int).Value = BillNo
+            cmd.Parameters.Add("@GetValue", SqlDbType.NVarChar).Value = GetValue
+            Dim da As New SqlClient.SqlDataAdapter(cmd)
+            da.Fill(ds)
+        Catch ex As Exception
+        End Try
+        Return ds
+    End Function
+    ' Driver assignment (frmAssignDriver, frmWebAssignDriver; added by H7). GetDriverBills reads through
+    ' GetDriverStatus in GetDetails' shape; the others write or read the driver-status rows of a bill or of
+    ' a comma list of bills (AddUpdateDriverStatus, GetValue add/Update/Webadd/WebUpdate,
+    ' Updatedriverstatus/WebUpdatedriverstatus, GetStartTime/WebGetStartTime).
+    Public Function GetDriverBills(ByVal Task As String, ByVal BillNumber As Integer, ByVal BillDate As Date, ByVal Paid_Amt As Decimal, ByVal Balance_Amt As Decimal, ByVal Driver_Id As String, ByVal StartTime As Date, ByVal EndTime As Date, ByVal Pay_Type As String, ByVal Card_Type As String, ByVal TotalAmt As Decimal, ByVal OrderType As String, ByVal TotalHrs As Integer) As DataSet
+        Return GetDetails(Task, BillNumber, BillDate, Paid_Amt, Balance_Amt, Driver_Id, StartTime, EndTime, Pay_Type, Card_Type, TotalAmt, OrderType, TotalHrs)
+    End Function
+    Public Function GetUpdateDriverStatus(ByVal BillNos As String, ByVal BillDate As Date, ByVal OrderType As String, ByVal DriverId As String, ByVal StartTime As Date, ByVal EndTime As Date, ByVal Status As String, ByVal TotalAmt As Decimal, ByVal PayType As String, ByVal TotalMins As Integer, ByVal OrderTime As Date, ByVal DriverNotes As String, ByVal GetValue As String) As DataSet
+        Dim ds As New DataSet
+        Dim cmd As New SqlClient.SqlCommand("AddUpdateDriverStatus", Conn)
+        cmd.CommandType = CommandType.StoredProcedure
+        cmd.Parameters.Add("@BillNos", SqlDbType.NVarChar).Value = BillNos
+        cmd.Parameters.Add("@BillDate", SqlDbType.DateTime).Value = BillDate
+        cmd.Parameters.Add("@OrderType", SqlDbType.NVarChar).Value = OrderType
+        cmd.Parameters.Add("@Driver_Id", SqlDbType.Int).Value = Val(DriverId)
+        cmd.Parameters.Add("@Start_Time", SqlDbType.DateTime).Value = StartTime
+        cmd.Parameters.Add("@End_Time", SqlDbType.DateTime).Value = EndTime
+        cmd.Parameters.Add("@Status", SqlDbType.NVarChar).Value = Trim(Status)
+        cmd.Parameters.Add("@TotalAmt", SqlDbType.Decimal).Value = TotalAmt
+        cmd.Parameters.Add("@Pay_Type", SqlDbType.NVarChar).Value = PayType
+        cmd.Parameters.Add("@TotalMins", SqlDbType.Int).Value = TotalMins
+        cmd.Parameters.Add("@OrderTime", SqlDbType.DateTime).Value = OrderTime
+        cmd.Parameters.Add("@DriverNotes", SqlDbType.NVarChar).Value = DriverNotes
+        cmd.Parameters.Add("@GetValue", SqlDbType.NVarChar).Value = GetValue
+        Dim da As New SqlClient.SqlDataAdapter(cmd)
+        da.Fill(ds)
+        Return ds
+    End Function
+    Public Sub AddUpdateDriverStatus(ByVal BillNos As String, ByVal BillDate As Date, ByVal OrderType As String, ByVal DriverId As String, ByVal StartTime As Date, ByVal EndTime As Date, ByVal Status As String, ByVal TotalAmt As Decimal, ByVal PayType As String, ByVal TotalMins As Integer, ByVal OrderTime As Date, ByVal DriverNotes As String, ByVal GetValue As String)
+        GetUpdateDriverStatus(BillNos, BillDate, OrderType, DriverId, StartTime, EndTime, Status, TotalAmt, PayType, TotalMins, OrderTime, DriverNotes, GetValue)
+    End Sub
+    Public Sub UpdateDriverStatus(ByVal BillNos As String, ByVal BillDate As Date, ByVal OrderType As String, ByVal DriverId As String, ByVal StartTime As Date, ByVal EndTime As Date, ByVal Status As String, ByVal TotalAmt As Decimal, ByVal PayType As String, ByVal TotalMins As Integer, ByVal OrderTime As Date, ByVal DriverNotes As String, ByVal GetValue As String)
+        GetUpdateDriverStatus(BillNos, BillDate, OrderType, DriverId, StartTime, EndTime, Status, TotalAmt, PayType, TotalMins, OrderTime, DriverNotes, GetValue)
+    End Sub
 End Class
 End Namespace

@@ -20,8 +20,8 @@ Public Class restaurant
 
     Private Sub KategoriToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KategoriToolStripMenuItem.Click
 
-        frmsbtkategori.MdiParent = Me
-        frmsbtkategori.Show()
+        CategoryForm.MdiParent = Me
+        CategoryForm.Show()
 
     End Sub
     ''' <summary>
@@ -33,7 +33,7 @@ Public Class restaurant
         Dim sayi As Integer = 0
         Try
             Dim spr As String
-            spr = "select MAX(CONVERT(int,makbuzno)) AS makbuzno from tbl_kasahareket where kasaislemturu_id=" & kasaislemturu.ToString
+            spr = "select MAX(CONVERT(int,makbuzno)) AS makbuzno from hrk_kasahareket where kasaislemturu_id=" & kasaislemturu.ToString
             dt = vtb.oku_tabloya(spr)
 
             dr = dt.Rows(0)
@@ -125,13 +125,13 @@ Public Class restaurant
     End Sub
 
     Private Sub KuryeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KuryeToolStripMenuItem.Click
-        frmsbtkurye.MdiParent = Me
-        frmsbtkurye.Show()
+        CourierCardForm.MdiParent = Me
+        CourierCardForm.Show()
     End Sub
 
     Private Sub MusteriToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MusteriToolStripMenuItem.Click
-        frmtblmusteri.MdiParent = Me
-        frmtblmusteri.Show()
+        CustomerForm.MdiParent = Me
+        CustomerForm.Show()
     End Sub
 
     Private Sub KasaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KasaToolStripMenuItem.Click
@@ -288,8 +288,8 @@ Public Class restaurant
     End Sub
 
     Private Sub KullanıcıToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KullanıcıToolStripMenuItem.Click
-        frmtblkullanici.MdiParent = Me
-        frmtblkullanici.Show()
+        UserForm.MdiParent = Me
+        UserForm.Show()
     End Sub
 
     Private Sub YiyecekİçecekToolStripMenuItem_Click_1(sender As Object, e As EventArgs) Handles YiyecekİçecekToolStripMenuItem.Click

@@ -152,7 +152,7 @@ Public Class rpkasadurum
 
             report.RegisterData(ds)
 
-            report.Load("c:\data\restaurantrapor\yemeksipariskasadurumraporu.frx")
+            report.Load(My.Settings.ReportFolder & "yemeksipariskasadurumraporu.frx")
 
             report.AutoFillDataSet = True
             report.Show()

@@ -141,7 +141,7 @@ Public Class rpkuryedurumyemek
             da.Fill(ds)
             Dim rprtkarpaka As New FastReport.Report
             rprtkarpaka.RegisterData(ds)
-            rprtkarpaka.Load("c:\data\restaurantrapor\kuryeyemeksiparissayisi.frx")
+            rprtkarpaka.Load(My.Settings.ReportFolder & "kuryeyemeksiparissayisi.frx")
             ' Lets the report fill its registered data itself when it runs.
             rprtkarpaka.AutoFillDataSet = True
             rprtkarpaka.Show()

@@ -121,7 +121,7 @@ Public Class rpmasadurum
             da.Fill(ds)
             Dim rpr As New Report
             rpr.RegisterData(ds)
-            rpr.Load("c:\data\restaurantrapor\masayemeksiparissayisi.frx")
+            rpr.Load(My.Settings.ReportFolder & "masayemeksiparissayisi.frx")
             rpr.AutoFillDataSet = True
             rpr.Show()
         Catch ex As Exception

@@ -129,7 +129,7 @@ Public Class rpmasahareket
             detay.Fill(ds)
             Dim rapor As New FastReport.Report
             rapor.RegisterData(ds)
-            rapor.Load("c:\data\restaurantrapor\yemeksipariskucuk.frx")
+            rapor.Load(My.Settings.ReportFolder & "yemeksipariskucuk.frx")
             rapor.AutoFillDataSet = True
             rapor.Show()
         Catch ex As Exception

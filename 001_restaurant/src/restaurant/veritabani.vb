@@ -29,7 +29,7 @@ Public Class veritabani
     End Function
     Function CreateRemoteConnection() As SqlClient.SqlConnection
         Dim baglanti As SqlClient.SqlConnection
-        baglanti = New SqlClient.SqlConnection("server=203.0.113.10;database=onmuhasebe;uid=DB_USER;pwd=DB_PASSWORD")
+        baglanti = New SqlClient.SqlConnection("server=" & My.Settings.LicenceServer & ";database=onmuhasebe;uid=DB_USER;pwd=DB_PASSWORD")
         Return baglanti
     End Function
     Function oku_tabloya(ByVal komut As String) As DataTable
