@@ -12,7 +12,7 @@ Partial Public Class frmOldOrderManagement
             l.Text = GCurrency
         Next
         dgBillno.AutoGenerateColumns = False
-        dtPicker.Value = IIf(GReportDate = Nothing, Now.Date, GReportDate)
+        dtPicker.Value = If(GReportDate = Nothing, Now.Date, GReportDate)
         dateValue = Format(dtPicker.Value, "yyyy/MM/dd")
         loadOldOrder(dateValue, "ShowAllOrder", 0)
     End Sub
@@ -47,8 +47,8 @@ Partial Public Class frmOldOrderManagement
         lblOrderno.Text = r("Bill_No").ToString
         lblOrderDate.Text = Format(r("Bill_Date"), "dd/MM/yyyy")
         lblOrderType.Text = r("OrderType").ToString
-        lblOrderStartTime.Text = IIf(IsDBNull(r("Start_Time")), "", Format(r("Start_Time"), "HH:mm"))
-        lblOrderEndTime.Text = IIf(IsDBNull(r("End_Time")), "", Format(r("End_Time"), "HH:mm"))
+        lblOrderStartTime.Text = If(IsDBNull(r("Start_Time")), "", Format(r("Start_Time"), "HH:mm"))
+        lblOrderEndTime.Text = If(IsDBNull(r("End_Time")), "", Format(r("End_Time"), "HH:mm"))
         lblTableno.Text = r("Table_No").ToString
         lblStaffName.Text = r("StaffName").ToString
         lblPaytype.Text = r("Pay_Type").ToString

@@ -25,7 +25,8 @@ Public Class frmStockEmail
                 dgStock.ClearSelection()
                 dgStock.DataSource = dsetStock.Tables(0)
                 Dim CellStyle As DataGridViewButtonColumn = dgStock.Columns("ItemSelect")
-                CellStyle.FlatStyle = FlatStyle.Popup
+                ' Flat, as Mono's button cells refuse Popup.
+                CellStyle.FlatStyle = FlatStyle.Flat
                 CellStyle.DefaultCellStyle.ForeColor = Color.Navy
                 CellStyle.DefaultCellStyle.BackColor = Color.Yellow
                 dgStock.ClearSelection()
@@ -64,13 +65,13 @@ Public Class frmStockEmail
             If dgStock.Rows(e.RowIndex).Cells("ItemSelect").Value = "Select" Then
                 dgStock.Rows(e.RowIndex).Cells("ItemSelect").Value = "DeSelect"
                 Dim CellStyle As DataGridViewButtonCell = dgStock.Rows(e.RowIndex).Cells("ItemSelect")
-                CellStyle.FlatStyle = FlatStyle.Popup
+                CellStyle.FlatStyle = FlatStyle.Flat
                 CellStyle.Style.BackColor = Color.Green
                 dgStock.ClearSelection()
             Else
                 dgStock.Rows(e.RowIndex).Cells("ItemSelect").Value = "Select"
                 Dim CellStyle As DataGridViewButtonCell = dgStock.Rows(e.RowIndex).Cells("ItemSelect")
-                CellStyle.FlatStyle = FlatStyle.Popup
+                CellStyle.FlatStyle = FlatStyle.Flat
                 CellStyle.Style.BackColor = Color.Yellow
                 dgStock.ClearSelection()
             End If

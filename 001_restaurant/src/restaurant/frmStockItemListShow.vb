@@ -50,9 +50,12 @@ Public Class frmStockItemListShow
         Try
             Dim dsItems = New DataSet
             dsItems = objStock.GetRestaurantStockItems(Val(lblIngId.Text), "StockItems")
-            cmbIngredients.DataSource = dsItems.Tables(0)
+            ' The members are set before the list, so that the first selection already carries the
+            ' ingredient's Id to its pack list.
             cmbIngredients.DisplayMember = "Item"
             cmbIngredients.ValueMember = "Id"
+            cmbIngredients.DataSource = dsItems.Tables(0)
+
             ' In edit mode lblIngId holds the ingredient to preselect. It also filters the item
             ' list above.
             If Val(lblSId.Text) <> 0 Then
