@@ -168,7 +168,8 @@ public sealed class Session
                 sql = TSql.Rewrite(st, this);
                 if (string.IsNullOrWhiteSpace(sql)) { if (last) w.Done(doneToken, more, 0, 0); continue; }
                 using var cmd = new MySqlCommand(sql, db);
-                foreach (var p in pars) cmd.Parameters.Add(p.Clone());
+                // a string parameter that is a date is read under the DATEFORMAT in force now (the text may have set it)
+                foreach (var p in pars) { var q = p.Clone(); q.Value = TSql.ParamValue(p.Value, this); cmd.Parameters.Add(q); }
                 ushort curCmd = TSql.CurCmd(st);
                 using var r = await cmd.ExecuteReaderAsync();
                 int sets = 0;
@@ -317,7 +318,7 @@ public sealed class Session
     async Task ExecuteSql(List<RpcParam> pars, TdsWriter w, bool final)
     {
         string text = pars.Count > 0 ? Convert.ToString(pars[0].Value) : "";
-        var bound = pars.Skip(2).Select(p => new MySqlParameter(p.Name, TSql.ParamValue(p.Value, this))).ToList();
+        var bound = pars.Skip(2).Select(p => new MySqlParameter(p.Name, p.Value)).ToList();
         bool ok = await RunText(text, bound, w, 0xFF, false);
         if (!ok) { w.Done(0xFE, final ? (ushort)0 : TdsWriter.DoneMore, 0, 0); return; }
         w.ReturnStatus(0);

@@ -1,5 +1,5 @@
 // Part of the SQL Server stand-in: splits a T-SQL batch into statements and rewrites each into
-// MariaDB's dialect: [names], "names", N'..', TOP n, ISNULL, GETDATE, LEN, CHARINDEX, CONVERT/CAST,
+// MariaDB's dialect: [names], "names", N'..', TOP n, select-list aliases (name = expr), ISNULL, GETDATE, LEN, CHARINDEX, CONVERT/CAST,
 // DATEADD/DATEDIFF/DATEPART/DATENAME, SCOPE_IDENTITY/@@IDENTITY, dbo., table hints, DECLARE,
 // BEGIN/COMMIT/ROLLBACK TRAN, day-first date strings under SET DATEFORMAT dmy, and 'True'/'False'
 // written against a bit column.
@@ -240,7 +240,41 @@ public static class TSql
             var args = Emit(new Ctx(s, t), from, t.Count).Trim();
             return $"CALL `{name}`({args})";
         }
+        SelectAliases(t);
         return Emit(new Ctx(s, t), 0, t.Count);
+    }
+
+    static readonly HashSet<string> ListEnds = new(StringComparer.OrdinalIgnoreCase)
+    { "FROM", "INTO", "WHERE", "GROUP", "ORDER", "HAVING", "UNION", "EXCEPT", "INTERSECT", "FOR", "OPTION" };
+
+    /// <summary>A select list's T-SQL alias "name = expr" (at the top of an item) -> "expr AS name", reordering t in place.</summary>
+    static void SelectAliases(List<Tok> t)
+    {
+        for (int s = 0; s < t.Count; s++)
+        {
+            if (!t[s].Is("SELECT")) continue;
+            int i = Next(t, s);
+            if (i < t.Count && (t[i].Is("DISTINCT") || t[i].Is("ALL"))) i = Next(t, i);
+            if (i < t.Count && t[i].Is("TOP")) { i = Next(t, i); if (i < t.Count && t[i].Is("(")) i = Match(t, i); i = Next(t, i); if (i < t.Count && t[i].Is("PERCENT")) i = Next(t, i); }
+            for (int start = i, depth = 0; i <= t.Count; i++)
+            {
+                bool end = i == t.Count || (depth == 0 && (t[i].Is(")") || (t[i].Kind == TK.Word && ListEnds.Contains(t[i].Text))));
+                if (end || (depth == 0 && t[i].Is(",")))
+                {
+                    int a = start < t.Count && t[start].Kind == TK.Ws ? Next(t, start) : start, eq = Next(t, a);
+                    if (eq < i && t[a].Kind is TK.Word or TK.QIdent or TK.Str && t[eq].Is("="))
+                    {
+                        var item = t.GetRange(eq + 1, i - eq - 1);
+                        item.AddRange(new[] { new Tok(TK.Ws, " "), new Tok(TK.Word, "AS"), new Tok(TK.Ws, " "), t[a], new Tok(TK.Ws, " ") });
+                        t.RemoveRange(a, i - a); t.InsertRange(a, item); i = a + item.Count;
+                    }
+                    if (end) break;
+                    start = i + 1;
+                }
+                else if (t[i].Is("(")) depth++;
+                else if (t[i].Is(")")) depth--;
+            }
+        }
     }
 
     static int Next(List<Tok> t, int i) { i++; while (i < t.Count && t[i].Kind == TK.Ws) i++; return i; }

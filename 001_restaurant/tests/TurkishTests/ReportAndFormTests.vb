@@ -9,6 +9,7 @@ Public Class ReportAndFormTests
                    End Sub)
         Dim rapor = IO.File.ReadAllText(IO.Path.Combine(Program.Rapor, "yemeksipariskasadurumraporu.txt"))
         Assert.Contains("Merkez Kasa", rapor)
+        Assert.Contains("TÜM TARİHLER", rapor)
         Assert.Contains(Application.OpenForms.Cast(Of Form)(), Function(f) f.Text = "Önizleme - yemeksipariskasadurumraporu")
     End Sub
 
