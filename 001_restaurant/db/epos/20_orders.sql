@@ -458,8 +458,7 @@ BEGIN
     SELECT s.Id, s.Item, s.Qty, s.Amount FROM SelectedItem s WHERE s.Bill_No = BillNo;
   ELSE
     INSERT INTO Cancellation (Bill_No, Reason, Cancel_Date, Type)
-    VALUES (BillNo, Reason, COALESCE(STR_TO_DATE(DateValue, '%Y/%m/%d %H:%i:%s'), STR_TO_DATE(DateValue, '%Y/%m/%d'),
-                                     STR_TO_DATE(DateValue, '%d/%m/%Y'), STR_TO_DATE(DateValue, '%Y-%m-%d'), NOW()), Type);
+    VALUES (BillNo, Reason, COALESCE(CAST(DateValue AS DATETIME), NOW()), Type);
   END IF;
 END //
 
@@ -690,7 +689,7 @@ BEGIN
          b.StaffName
     FROM Billing b LEFT JOIN Customer c ON c.Id = b.CusId AND b.CusId <> 0
    WHERE (COALESCE(Billno, 0) = 0 OR b.Bill_No = Billno)
-     AND (COALESCE(Billno, 0) <> 0 OR COALESCE(dateValue, '') = '' OR DATE(b.Bill_Date) = DATE(STR_TO_DATE(dateValue, '%Y/%m/%d')))
+     AND (COALESCE(Billno, 0) <> 0 OR COALESCE(dateValue, '') = '' OR DATE(b.Bill_Date) = CAST(dateValue AS DATE))
      AND (COALESCE(orderStatus, '') = '' OR b.Status = orderStatus)
      AND (COALESCE(orderType, '') = '' OR b.OrderType = orderType)
    ORDER BY b.Bill_No DESC;

@@ -267,7 +267,7 @@ BEGIN
     END IF;
     SELECT m.product_code, m.Product_Name FROM Menu m WHERE m.Deleted = 0 ORDER BY m.Product_Name;
   ELSEIF p_CatName = 'MenuList' THEN
-    SELECT m.product_code, m.Product_Name, s.Catg_Name, m.Selling_Price
+    SELECT m.product_code, m.Product_Name, s.Catg_Name, m.Cost_Price AS Price
       FROM Menu m LEFT JOIN Category s ON s.Id = m.Categ_id WHERE m.Deleted = 0 ORDER BY s.Catg_Name, m.`Rank`, m.Product_Name;
   ELSEIF p_CatName IN ('Menu', 'MenuDetails') THEN
     SELECT m.product_code, m.Categ_id, m.Product_Name, COALESCE(m.Product_Description, '') AS Product_Description, m.Cost_Price,

@@ -248,18 +248,32 @@ BEGIN
   END IF;
 END //
 
--- The reorder list: ingredients at or below their minimum stock, with each supplier that sells
+-- The reorder list: ingredients with a minimum stock and at or below it, with each supplier that sells
 -- them (rows of one supplier together), the quantity needed to reach the default stock.
 CREATE PROCEDURE GetStockEmail()
 BEGIN
   SELECT DISTINCT 'Select' AS Selects, s.id AS ID, s.item AS Item, d.SupplierName, d.EmailAddress, s.CurrentStock,
          s.MinimumStock, GREATEST(s.DefaultStock - s.CurrentStock, 0) AS NeedStock, '' AS Notes
     FROM stockitems s JOIN supplierproduct p ON p.Pid = s.id JOIN Supplierdetails d ON CAST(d.ID AS CHAR) = p.SupplierId
-   WHERE s.CurrentStock <= s.MinimumStock
+   WHERE s.MinimumStock > 0 AND s.CurrentStock <= s.MinimumStock
+
    ORDER BY d.SupplierName, d.ID, s.item;
 END //
 
+-- The till's stock moves: a product sold ("Minus") or taken back ("Plus") ItemQty times takes its
+-- recipe's ingredients out of (or back into) their current stock.
+CREATE PROCEDURE AddUpdateEposStocks(IN GetValue VARCHAR(20), IN ItemCode VARCHAR(50), IN ItemQty VARCHAR(20), IN Vol INT,
+  IN PerBox INT, IN BuyUnit VARCHAR(50), IN IngredientsId INT, IN NoofBox INT, IN NoofPieces INT, IN Looseqty INT, IN TotalStock INT)
+BEGIN
+  IF GetValue IN ('Minus', 'Plus') THEN
+    UPDATE stockitems s JOIN MenuIngredients m ON m.Ing_Id = s.id
+       SET s.CurrentStock = s.CurrentStock + IF(GetValue = 'Plus', 1, -1) * m.Qty * CAST(ItemQty AS SIGNED)
+     WHERE m.Product_Code = CAST(ItemCode AS SIGNED);
+  END IF;
+END //
+
 -- ---------------------------------------------------------------- supplier procedures
+
 CREATE PROCEDURE AddUpdateSupplier(IN id INT, IN SupplierId VARCHAR(50), IN SupplierName VARCHAR(150), IN Address VARCHAR(255),
   IN Town VARCHAR(100), IN Country VARCHAR(100), IN PostCode VARCHAR(20), IN TelNo VARCHAR(50), IN MobNo VARCHAR(50),
   IN FaxNo VARCHAR(50), IN BankName VARCHAR(100), IN AccountHolderName VARCHAR(100), IN BranchDetails VARCHAR(255),

@@ -295,7 +295,7 @@ BEGIN
   ELSEIF LoadTills = 'LoadManagerPassword' THEN
     SELECT s.AutoPrintXReport, s.AutoPrintZReport FROM settings s LIMIT 1;
   ELSEIF LoadTills = 'LoadStaff' THEN
-    SELECT e.Id, e.EmpId, e.FName, e.SurName, e.Email, e.Address, e.Town, e.County, e.PostCode, e.TelNo, e.MobNo, e.Sex,
+    SELECT e.Id, CAST(e.EmpId AS SIGNED) AS EmpId, e.FName, e.SurName, e.Email, e.Address, e.Town, e.County, e.PostCode, e.TelNo, e.MobNo, e.Sex,
            e.DOB, e.TaxCode, e.TaxAmount, e.InsuranceNo, e.AccountName, e.BankAccNo, e.BranchDetails, e.ContractedHours,
            e.DayPerWeek, e.RateOfPay, e.JobId, e.JobTitle, e.DallasKey, e.StartDate, e.Status, e.DisplayName
       FROM Employeedetails e ORDER BY e.DisplayName;

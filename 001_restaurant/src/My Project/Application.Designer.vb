@@ -20,6 +20,18 @@ Namespace My
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.Restaurant.frmMainEposScreen
+            AddHandler Global.System.Windows.Forms.Application.Idle, AddressOf EnableMainScreen
+        End Sub
+
+        'Mono's modal loops disable the other forms and enable them again when the dialog ends; where a
+        'dialog closes or hides itself and opens the next one (login -> chooser -> back office), the
+        'main screen stays disabled. Nothing in the EPOS disables it: once no dialog is open, enable it.
+        Private Sub EnableMainScreen(ByVal sender As Object, ByVal e As Global.System.EventArgs)
+            If Me.MainForm Is Nothing OrElse Me.MainForm.Enabled OrElse Not Me.MainForm.Visible Then Return
+            For Each f As Global.System.Windows.Forms.Form In Global.System.Windows.Forms.Application.OpenForms
+                If f.Visible AndAlso f.Modal Then Return
+            Next
+            Me.MainForm.Enabled = True
         End Sub
     End Class
 End Namespace

@@ -59,7 +59,6 @@ Public Class FrmNewStockUnit
         End If
     End Sub
 
-
     '*********************Item Management*******************************
     'To Abort Item management
     Private Sub BtnItemAbort_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnItemAbort.Click

@@ -123,7 +123,6 @@ Public Class Supplier
     ''' <summary>
     ''' One purchase order line; Amount is the line's price. Errors are caught, so a failed write
     ''' returns normally.
-
     ''' </summary>
     Public Sub AddUpdateRestaurantPurchaseOrderDetails(ByVal Id As Integer, ByVal Dates As Date, ByVal PONo As String, ByVal Orderedby As String, ByVal Amount As Decimal, ByVal SupplierId As String, ByVal ItemId As Integer, ByVal Item As String, ByVal ItemDesc As String, ByVal Qty As Integer, ByVal PName As String)
         Try

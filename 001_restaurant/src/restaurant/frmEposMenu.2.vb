@@ -238,6 +238,13 @@ Partial Public Class frmEposMenu
             Exit Sub
         End If
         GPayType = payType
+        ' A special offer for this order type whose order amount the bill reaches gives a free
+        ' product once (frmSpecialOfferProductPopup marks the bill's Free_Product).
+        Dim sp As DataTable = GetTable("select SP_Id from SpecialOffers where deleted=0 and Status=1 and coalesce(Offer_Start_Date, @p2) <= @p2 and coalesce(Offer_End_Date, @p2) >= @p2 and TakeOutOffer like @p0 and OrderAmount <= @p1 and SP_Id in (select SP_Id from SpecialOffersProduct)", "%" & GOrderType & "%", Val(lblTotal.Text), Now)
+        If sp.Rows.Count > 0 AndAlso GetTable("select Bill_No from Billing where Bill_No=@p0 and Free_Product='True'", Val(GBillNO)).Rows.Count = 0 Then
+            SpecialId = sp.Rows(0)(0)
+            frmSpecialOfferProductPopup.ShowDialog()
+        End If
         GCompleteReceipt = False
         frmNewOrderPayment.ShowDialog()
         ' Mono leaves this form disabled after the payment's nested dialogs, and a disabled form ignores Close.

@@ -4,7 +4,6 @@ Public Class frmInvoiceBankDeposit
     ' The week starts on ModConn.GWeekStartDay (0 = Sunday to 6), read by the back office from businessdetails.
     Public ObjBankDeposit As New InvoiceInput
 
-
     Private Sub frmInvoiceBankDeposit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
 

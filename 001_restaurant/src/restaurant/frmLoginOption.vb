@@ -6,13 +6,12 @@ Namespace Restaurant
 Public Class frmLoginOption
 
     Private Sub btnBackOffice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBackOffice.Click
-        Me.Hide()
+        Me.Close()
         frmMainEposScreen.DisableToolsTrue()
         frmMainEposScreen.Panel4.Enabled = True
         frmMainEposScreen.Hide()
         frmAdminmain.SettingsToolStripMenuItem_Click(sender, e)
         frmAdminmain.ShowDialog()
-        Me.Close()
     End Sub
 
     Private Sub btnEpos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEpos.Click

@@ -16,9 +16,7 @@ Public Class frmMenuIngredDetails
             LoadIng()
             ' ProductCode (for an edited line, that line's product) must be set before LoadProd, which
             ' passes it to the product lookup.
-
             If Val(lblMId.Text) <> 0 Then ProductCode = ObjSupplier.GetRestaurantSupplierDetails(Val(lblMId.Text), " ", "MenuIngredients").Tables(0).Rows(0).Item("Product_Code")
-
             LoadProd()
             If Val(lblMId.Text) <> 0 Then
                 cmbProduct.Enabled = False

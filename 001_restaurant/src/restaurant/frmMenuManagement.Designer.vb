@@ -79,7 +79,7 @@ Partial Class frmMenuManagement
         '
         'colPrice
         '
-        Me.colPrice.DataPropertyName = "Selling_Price"
+        Me.colPrice.DataPropertyName = "Price"
         Me.colPrice.HeaderText = "Price"
         Me.colPrice.Name = "colPrice"
         Me.colPrice.ReadOnly = True

@@ -25,10 +25,8 @@ Partial Class frmMenuManagementDetails
         Me.txtProdName = New System.Windows.Forms.TextBox()
         Me.lblDescription = New System.Windows.Forms.Label()
         Me.txtDescription = New System.Windows.Forms.TextBox()
-        Me.lblCostPrice = New System.Windows.Forms.Label()
-        Me.txtCostPrice = New System.Windows.Forms.TextBox()
-        Me.lblSellingPrice = New System.Windows.Forms.Label()
-        Me.txtSellingPrice = New System.Windows.Forms.TextBox()
+        Me.lblPrice = New System.Windows.Forms.Label()
+        Me.txtPrice = New System.Windows.Forms.TextBox()
         Me.lblRank = New System.Windows.Forms.Label()
         Me.txtRank = New System.Windows.Forms.TextBox()
         Me.lblUpsellMessage = New System.Windows.Forms.Label()
@@ -100,148 +98,133 @@ Partial Class frmMenuManagementDetails
         Me.txtDescription.Size = New System.Drawing.Size(300, 24)
         Me.txtDescription.TabIndex = 6
         '
-        'lblCostPrice
+        'lblPrice
         '
-        Me.lblCostPrice.Location = New System.Drawing.Point(20, 125)
-        Me.lblCostPrice.Name = "lblCostPrice"
-        Me.lblCostPrice.Size = New System.Drawing.Size(130, 22)
-        Me.lblCostPrice.TabIndex = 7
-        Me.lblCostPrice.Text = "Cost Price"
+        Me.lblPrice.Location = New System.Drawing.Point(20, 125)
+        Me.lblPrice.Name = "lblPrice"
+        Me.lblPrice.Size = New System.Drawing.Size(130, 22)
+        Me.lblPrice.TabIndex = 7
+        Me.lblPrice.Text = "Price"
         '
-        'txtCostPrice
+        'txtPrice
         '
-        Me.txtCostPrice.Location = New System.Drawing.Point(160, 122)
-        Me.txtCostPrice.Name = "txtCostPrice"
-        Me.txtCostPrice.Size = New System.Drawing.Size(300, 24)
-        Me.txtCostPrice.TabIndex = 8
-        '
-        'lblSellingPrice
-        '
-        Me.lblSellingPrice.Location = New System.Drawing.Point(20, 159)
-        Me.lblSellingPrice.Name = "lblSellingPrice"
-        Me.lblSellingPrice.Size = New System.Drawing.Size(130, 22)
-        Me.lblSellingPrice.TabIndex = 9
-        Me.lblSellingPrice.Text = "Selling Price"
-        '
-        'txtSellingPrice
-        '
-        Me.txtSellingPrice.Location = New System.Drawing.Point(160, 156)
-        Me.txtSellingPrice.Name = "txtSellingPrice"
-        Me.txtSellingPrice.Size = New System.Drawing.Size(300, 24)
-        Me.txtSellingPrice.TabIndex = 10
+        Me.txtPrice.Location = New System.Drawing.Point(160, 122)
+        Me.txtPrice.Name = "txtPrice"
+        Me.txtPrice.Size = New System.Drawing.Size(300, 24)
+        Me.txtPrice.TabIndex = 8
         '
         'lblRank
         '
-        Me.lblRank.Location = New System.Drawing.Point(20, 193)
+        Me.lblRank.Location = New System.Drawing.Point(20, 159)
         Me.lblRank.Name = "lblRank"
         Me.lblRank.Size = New System.Drawing.Size(130, 22)
-        Me.lblRank.TabIndex = 11
+        Me.lblRank.TabIndex = 9
         Me.lblRank.Text = "Rank"
         '
         'txtRank
         '
-        Me.txtRank.Location = New System.Drawing.Point(160, 190)
+        Me.txtRank.Location = New System.Drawing.Point(160, 156)
         Me.txtRank.Name = "txtRank"
         Me.txtRank.Size = New System.Drawing.Size(300, 24)
-        Me.txtRank.TabIndex = 12
+        Me.txtRank.TabIndex = 10
         '
         'lblUpsellMessage
         '
-        Me.lblUpsellMessage.Location = New System.Drawing.Point(20, 227)
+        Me.lblUpsellMessage.Location = New System.Drawing.Point(20, 193)
         Me.lblUpsellMessage.Name = "lblUpsellMessage"
         Me.lblUpsellMessage.Size = New System.Drawing.Size(130, 22)
-        Me.lblUpsellMessage.TabIndex = 13
+        Me.lblUpsellMessage.TabIndex = 11
         Me.lblUpsellMessage.Text = "Upsell Message"
         '
         'txtUpsellMessage
         '
-        Me.txtUpsellMessage.Location = New System.Drawing.Point(160, 224)
+        Me.txtUpsellMessage.Location = New System.Drawing.Point(160, 190)
         Me.txtUpsellMessage.Name = "txtUpsellMessage"
         Me.txtUpsellMessage.Size = New System.Drawing.Size(300, 24)
-        Me.txtUpsellMessage.TabIndex = 14
+        Me.txtUpsellMessage.TabIndex = 12
         '
         'lblImage
         '
-        Me.lblImage.Location = New System.Drawing.Point(20, 261)
+        Me.lblImage.Location = New System.Drawing.Point(20, 227)
         Me.lblImage.Name = "lblImage"
         Me.lblImage.Size = New System.Drawing.Size(130, 22)
-        Me.lblImage.TabIndex = 15
+        Me.lblImage.TabIndex = 13
         Me.lblImage.Text = "Image"
         '
         'txtImage
         '
-        Me.txtImage.Location = New System.Drawing.Point(160, 258)
+        Me.txtImage.Location = New System.Drawing.Point(160, 224)
         Me.txtImage.Name = "txtImage"
         Me.txtImage.Size = New System.Drawing.Size(300, 24)
-        Me.txtImage.TabIndex = 16
+        Me.txtImage.TabIndex = 14
         '
         'btnImage
         '
-        Me.btnImage.Location = New System.Drawing.Point(470, 256)
+        Me.btnImage.Location = New System.Drawing.Point(470, 222)
         Me.btnImage.Name = "btnImage"
         Me.btnImage.Size = New System.Drawing.Size(60, 28)
-        Me.btnImage.TabIndex = 17
+        Me.btnImage.TabIndex = 15
         Me.btnImage.Text = "..."
         Me.btnImage.UseVisualStyleBackColor = True
         '
         'chkVat
         '
-        Me.chkVat.Location = New System.Drawing.Point(160, 292)
+        Me.chkVat.Location = New System.Drawing.Point(160, 258)
         Me.chkVat.Name = "chkVat"
         Me.chkVat.Size = New System.Drawing.Size(140, 24)
-        Me.chkVat.TabIndex = 18
+        Me.chkVat.TabIndex = 16
         Me.chkVat.Text = "VAT Added"
         '
         'chkUpSell
         '
-        Me.chkUpSell.Location = New System.Drawing.Point(310, 292)
+        Me.chkUpSell.Location = New System.Drawing.Point(310, 258)
         Me.chkUpSell.Name = "chkUpSell"
         Me.chkUpSell.Size = New System.Drawing.Size(140, 24)
-        Me.chkUpSell.TabIndex = 19
+        Me.chkUpSell.TabIndex = 17
         Me.chkUpSell.Text = "Up Sell"
         '
         'lblColour
         '
-        Me.lblColour.Location = New System.Drawing.Point(20, 329)
+        Me.lblColour.Location = New System.Drawing.Point(20, 295)
         Me.lblColour.Name = "lblColour"
         Me.lblColour.Size = New System.Drawing.Size(130, 22)
-        Me.lblColour.TabIndex = 20
+        Me.lblColour.TabIndex = 18
         Me.lblColour.Text = "Colour"
         '
         'btnColour
         '
-        Me.btnColour.Location = New System.Drawing.Point(160, 326)
+        Me.btnColour.Location = New System.Drawing.Point(160, 292)
         Me.btnColour.Name = "btnColour"
         Me.btnColour.Size = New System.Drawing.Size(120, 28)
-        Me.btnColour.TabIndex = 21
+        Me.btnColour.TabIndex = 19
         Me.btnColour.Text = ""
         Me.btnColour.UseVisualStyleBackColor = True
         Me.btnColour.BackColor = System.Drawing.Color.White
         '
         'btnAttributes
         '
-        Me.btnAttributes.Location = New System.Drawing.Point(20, 366)
+        Me.btnAttributes.Location = New System.Drawing.Point(20, 332)
         Me.btnAttributes.Name = "btnAttributes"
         Me.btnAttributes.Size = New System.Drawing.Size(120, 45)
-        Me.btnAttributes.TabIndex = 22
+        Me.btnAttributes.TabIndex = 20
         Me.btnAttributes.Text = "Attributes"
         Me.btnAttributes.UseVisualStyleBackColor = True
         '
         'btnSave
         '
-        Me.btnSave.Location = New System.Drawing.Point(150, 366)
+        Me.btnSave.Location = New System.Drawing.Point(150, 332)
         Me.btnSave.Name = "btnSave"
         Me.btnSave.Size = New System.Drawing.Size(120, 45)
-        Me.btnSave.TabIndex = 23
+        Me.btnSave.TabIndex = 21
         Me.btnSave.Text = "Save"
         Me.btnSave.UseVisualStyleBackColor = True
         '
         'btnAbort
         '
-        Me.btnAbort.Location = New System.Drawing.Point(280, 366)
+        Me.btnAbort.Location = New System.Drawing.Point(280, 332)
         Me.btnAbort.Name = "btnAbort"
         Me.btnAbort.Size = New System.Drawing.Size(120, 45)
-        Me.btnAbort.TabIndex = 24
+        Me.btnAbort.TabIndex = 22
         Me.btnAbort.Text = "Close"
         Me.btnAbort.UseVisualStyleBackColor = True
         '
@@ -250,7 +233,7 @@ Partial Class frmMenuManagementDetails
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(138, Byte), Integer), CType(CType(158, Byte), Integer), CType(CType(150, Byte), Integer))
-        Me.ClientSize = New System.Drawing.Size(550, 426)
+        Me.ClientSize = New System.Drawing.Size(550, 392)
         Me.Controls.Add(Me.lblMenuId)
         Me.Controls.Add(Me.lblCategory)
         Me.Controls.Add(Me.cmbCategory)
@@ -258,10 +241,8 @@ Partial Class frmMenuManagementDetails
         Me.Controls.Add(Me.txtProdName)
         Me.Controls.Add(Me.lblDescription)
         Me.Controls.Add(Me.txtDescription)
-        Me.Controls.Add(Me.lblCostPrice)
-        Me.Controls.Add(Me.txtCostPrice)
-        Me.Controls.Add(Me.lblSellingPrice)
-        Me.Controls.Add(Me.txtSellingPrice)
+        Me.Controls.Add(Me.lblPrice)
+        Me.Controls.Add(Me.txtPrice)
         Me.Controls.Add(Me.lblRank)
         Me.Controls.Add(Me.txtRank)
         Me.Controls.Add(Me.lblUpsellMessage)
@@ -295,10 +276,8 @@ Partial Class frmMenuManagementDetails
     Friend WithEvents txtProdName As System.Windows.Forms.TextBox
     Friend WithEvents lblDescription As System.Windows.Forms.Label
     Friend WithEvents txtDescription As System.Windows.Forms.TextBox
-    Friend WithEvents lblCostPrice As System.Windows.Forms.Label
-    Friend WithEvents txtCostPrice As System.Windows.Forms.TextBox
-    Friend WithEvents lblSellingPrice As System.Windows.Forms.Label
-    Friend WithEvents txtSellingPrice As System.Windows.Forms.TextBox
+    Friend WithEvents lblPrice As System.Windows.Forms.Label
+    Friend WithEvents txtPrice As System.Windows.Forms.TextBox
     Friend WithEvents lblRank As System.Windows.Forms.Label
     Friend WithEvents txtRank As System.Windows.Forms.TextBox
     Friend WithEvents lblUpsellMessage As System.Windows.Forms.Label

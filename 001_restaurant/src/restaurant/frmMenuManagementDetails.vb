@@ -1,7 +1,7 @@
 Namespace Restaurant
 ''' <summary>
 ''' Adds a product (menu item) when lblMenuId holds 0 and edits that product otherwise: sub-category,
-''' name, description, prices, rank, VAT and up-sell flags, colour and image; Attributes opens
+''' name, description, price (the till's rate), rank, VAT and up-sell flags, colour and image; Attributes opens
 ''' frmProductAttributes, which links attribute values to this product (or to the next product code).
 ''' </summary>
 Public Class frmMenuManagementDetails
@@ -22,8 +22,7 @@ Public Class frmMenuManagementDetails
         cmbCategory.SelectedIndex = -1
         txtProdName.Clear()
         txtDescription.Clear()
-        txtCostPrice.Text = "0.00"
-        txtSellingPrice.Text = "0.00"
+        txtPrice.Text = "0.00"
         txtRank.Text = "1"
         txtUpsellMessage.Clear()
         txtImage.Clear()
@@ -39,8 +38,7 @@ Public Class frmMenuManagementDetails
         cmbCategory.SelectedValue = r("Categ_id")
         txtProdName.Text = r("Product_Name").ToString
         txtDescription.Text = r("Product_Description").ToString
-        txtCostPrice.Text = FormatNumber(r("Cost_Price"), 2, TriState.True, TriState.UseDefault, TriState.False)
-        txtSellingPrice.Text = FormatNumber(r("Selling_Price"), 2, TriState.True, TriState.UseDefault, TriState.False)
+        txtPrice.Text = FormatNumber(r("Cost_Price"), 2, TriState.True, TriState.UseDefault, TriState.False)
         txtRank.Text = r("Rank").ToString
         txtUpsellMessage.Text = r("UpsellMessage").ToString
         txtImage.Text = r("Images").ToString
@@ -59,17 +57,18 @@ Public Class frmMenuManagementDetails
             txtProdName.Focus()
             Exit Sub
         End If
-        If Not IsNumeric(txtSellingPrice.Text) Or Not IsNumeric(txtCostPrice.Text) Then
+        If Not IsNumeric(txtPrice.Text) Then
             Message("Please Enter the Price in Numeric")
-            txtSellingPrice.Focus()
+            txtPrice.Focus()
             Exit Sub
         End If
         Try
+            ' The till sells at Cost_Price (the menu's rate); Selling_Price carries the same price.
             ' A stored image keeps its name; a new file is read from the path chosen.
             Dim FileLocation As String = IIf(IO.File.Exists(txtImage.Text), txtImage.Text, "")
-            ObjCategory.AddUpdateRestaurantMenuDetails(CInt(cmbCategory.SelectedValue), CInt(Val(lblMenuId.Text)), txtProdName.Text.Trim, CDec(txtCostPrice.Text), _
+            ObjCategory.AddUpdateRestaurantMenuDetails(CInt(cmbCategory.SelectedValue), CInt(Val(lblMenuId.Text)), txtProdName.Text.Trim, CDec(txtPrice.Text), _
                 IO.Path.GetFileName(txtImage.Text), CInt(Val(txtRank.Text)), btnColour.BackColor.ToArgb.ToString, chkVat.Checked, chkUpSell.Checked, _
-                txtUpsellMessage.Text, False, IIf(txtDescription.Text.Trim = "", txtProdName.Text.Trim, txtDescription.Text), CDec(txtSellingPrice.Text), "", FileLocation)
+                txtUpsellMessage.Text, False, IIf(txtDescription.Text.Trim = "", txtProdName.Text.Trim, txtDescription.Text), CDec(txtPrice.Text), "", FileLocation)
             Me.Close()
         Catch ex As Exception
             Message(ex.Message)
@@ -96,7 +95,7 @@ Public Class frmMenuManagementDetails
         End If
     End Sub
 
-    Private Sub txtCostPrice_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCostPrice.Click, txtSellingPrice.Click, txtRank.Click
+    Private Sub txtPrice_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPrice.Click, txtRank.Click
         If GNeedAdminKeyboard Then
             frmQty.Text = "Enter Value"
             If frmQty.ShowDialog = DialogResult.OK Then CType(sender, TextBox).Text = GKeypadValue

@@ -45,6 +45,7 @@ Public Class frmSpecialOfferProductPopup
                 cmdCatButton(i).Name = i
                 cmdCatButton(i).Font = New System.Drawing.Font("Times New Roman", 12.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
                 cmdCatButton(i).Tag = ds.Tables(0).Rows(i)(0)
+                PrinterId(i) = ds.Tables(0).Rows(i)("PrinterId").ToString
 
                 If IsDBNull(ds.Tables(0).Rows(i)("MenuImages")) Then
                     Dim ButtTx As String = ds.Tables(0).Rows(i)(1)
@@ -160,7 +161,7 @@ Public Class frmSpecialOfferProductPopup
                 frmEposMenu.dgViewSelectedItem.Rows(RowIndex).Cells(1).Value = " (Free) " & clickButton.Text
                 frmEposMenu.dgViewSelectedItem.Rows(RowIndex).Cells(2).Value = ItemRate(clickButton.Name) ' rate
                 frmEposMenu.dgViewSelectedItem.Rows(RowIndex).Cells(3).Value = ItemRate(clickButton.Name) ' price
-                PopPrinterId = PrinterIds(clickButton.Name)
+                PopPrinterId = PrinterId(clickButton.Name)
                 frmEposMenu.dgViewSelectedItem.Rows(RowIndex).Cells(4).Value = clickButton.Tag ' Product_code
                 frmEposMenu.dgViewSelectedItem.Rows(RowIndex).Cells(5).Value = 0
                 frmEposMenu.dgViewSelectedItem.Rows(RowIndex).Cells(6).Value = 0

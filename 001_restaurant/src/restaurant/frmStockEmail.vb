@@ -296,7 +296,6 @@ Public Class frmStockEmail
                 smtp.Host = MailHost(0)
                 smtp.EnableSsl = (smtp.Port = 587 Or smtp.Port = 465)
 
-
                 Dim e As New MailMessage()
                 e.From = New MailAddress(GMailFrom, "Require Purchase Items on " + Date.Now.ToString() + "", System.Text.Encoding.UTF8)
                 e.CC.Add(GMailFrom)

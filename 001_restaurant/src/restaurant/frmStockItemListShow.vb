@@ -55,7 +55,6 @@ Public Class frmStockItemListShow
             cmbIngredients.DisplayMember = "Item"
             cmbIngredients.ValueMember = "Id"
             cmbIngredients.DataSource = dsItems.Tables(0)
-
             ' In edit mode lblIngId holds the ingredient to preselect. It also filters the item
             ' list above.
             If Val(lblSId.Text) <> 0 Then

@@ -43,7 +43,7 @@ Public Class frmUserLogin
             ' employee lookup.
             UserKey = ObjEpos.GetOwnerPassword(txtPassword.Text, "Admin", txtPassword.Text)
             If UserKey <> Nothing Then
-                Me.Hide()
+                Me.Close() ' Close, not Hide: under Mono a modal form hidden before the next ShowDialog leaves the main screen disabled.
                 frmMainEposScreen.DisableToolsTrue()
                 frmMainEposScreen.Panel4.Enabled = True
                 frmMainEposScreen.Hide()
@@ -91,7 +91,7 @@ Public Class frmUserLogin
                         frmMainEposScreen.btnLogout.BackgroundImageLayout = ImageLayout.Stretch
                         frmMainEposScreen.btnLogout.BackgroundImage = LoadImageFile(Application.StartupPath & "\LoginImage\log-out.png")
                     ElseIf LevelId = 2 Then
-                        Me.Hide()
+                        Me.Close() ' Close, not Hide: under Mono a modal form hidden before the next ShowDialog leaves the main screen disabled.
                         frmLoginOption.ShowDialog()
                     End If
                 End If

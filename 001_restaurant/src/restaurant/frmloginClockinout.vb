@@ -79,7 +79,7 @@ Public Class frmloginClockinout
                 ' In VB, a string compared with Nothing also matches "", so an empty key counts as
                 ' not admin.
                 If UserKey <> Nothing Then
-                    Me.Hide()
+                    Me.Close() ' Close, not Hide: under Mono a modal form hidden before the next ShowDialog leaves the main screen disabled.
                     frmMainEposScreen.DisableToolsTrue()
                     frmMainEposScreen.Panel4.Enabled = True
                     frmMainEposScreen.Hide()
