@@ -164,7 +164,7 @@ Partial Public Class frmNewOrderPayment
     End Sub
 
     Private Sub lblAmountTender_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblAmountTender.TextChanged
-        lblChangeDue.Text = FormatNumber(Val(lblAmountTender.Text) - Val(lblAmountDue.Text), 2)
+        lblChangeDue.Text = If(Val(lblAmountTender.Text) = 0, "0.00", FormatNumber(Val(lblAmountTender.Text) - Val(lblAmountDue.Text), 2))
     End Sub
 
     Private Sub lblDiscount_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblDiscount.TextChanged, lblTips.TextChanged
