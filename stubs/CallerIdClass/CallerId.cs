@@ -32,6 +32,7 @@ namespace CallerIdClass
         public int Port;
         UdpClient client;
         volatile bool stop;
+        static UdpReceiverClass listening;   // one receiver per process: a newer one takes the port over
 
         public UdpReceiverClass() : this(3520) { }
         public UdpReceiverClass(int port) { Port = port; }
@@ -39,6 +40,7 @@ namespace CallerIdClass
         /// <summary>The receive loop: run it on a thread. Commands sent to the unit ("^^Id-F" ...) are not records and are skipped.</summary>
         public void UdpIdleReceive()
         {
+            lock (typeof(UdpReceiverClass)) { listening?.Close(); listening = this; }
             try
             {
                 client = new UdpClient();

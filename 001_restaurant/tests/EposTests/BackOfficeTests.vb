@@ -1,0 +1,400 @@
+Imports System.Collections.Generic
+Imports System.Linq
+
+' Issues 11 and 12 (the back office), from the EPOS's start: the owner (password 9999) logs in, clicks
+' buttons of the admin screen and works the forms they open; what is saved is read back.
+Public Class BackOfficeTests
+
+    Private ReadOnly U As String = Now.ToString("HHmmssfff")
+
+    ' Logs the owner in, opens `section` and clicks its `buttons` in turn, then logs out; `inner`
+    ' queues the answers to the forms those buttons open.
+    Private Sub InBackOffice(ByVal section As String, ByVal buttons As String(), ByVal inner As Action)
+        Reset()
+        Dim m = Main
+        If OnUi(Function() m.Panel4.Enabled) Then OnUi(Sub() OrderTests.Tap(m.btnLogout))
+        Answer(Of frmUserLogin)(Sub(f)
+                                    f.txtPassword.Text = "9999"
+                                    f.btnEnter.PerformClick()
+                                End Sub)
+        Answer(Of frmAdminmain)(Sub(a)
+                                    Select Case section
+                                        Case "Home" : a.SettingsToolStripMenuItem.PerformClick()
+                                        Case "Employee" : a.EmployeeToolStripMenuItem.PerformClick()
+                                        Case Else : a.ManagementToolStripMenuItem.PerformClick()
+                                    End Select
+                                    For Each tag As String In buttons
+                                        CType(a.FLPAdmin.Controls(tag), Button).PerformClick()
+                                    Next
+                                    a.LogOutToolStripMenuItem.PerformClick()
+                                End Sub)
+        inner()
+        OnUi(Sub() OrderTests.Tap(m.btnLogin))
+        Assert.Equal(0, PendingAnswers())
+        Assert.Empty(Unanswered)
+    End Sub
+
+    Private Sub ReadMessage(ByVal into As List(Of String))
+        Answer(Of FrmMessageBox)(Sub(f)
+                                     into.Add(f.lblMessage.Text)
+                                     f.btnOk.PerformClick()
+                                 End Sub)
+    End Sub
+
+    ' Employee Management -> Add: an employee with the seeded Manager title and PIN `key`.
+    Private Sub AddEmployee(ByVal empId As String, ByVal key As String, ByVal refused As List(Of String))
+        InBackOffice("Employee", {"Employee Management"},
+                     Sub()
+                         Answer(Of frmEmployeeList)(Sub(f)
+                                                        f.btnAdd.PerformClick()
+                                                        f.btnClose.PerformClick()
+                                                    End Sub)
+                         Answer(Of frmEmployeeDetails)(Sub(f)
+                                                           f.txtEmpId.Text = empId
+                                                           f.txtFname.Text = "Ann"
+                                                           f.txtDisplayName.Text = "Ann"
+                                                           f.txtTelNo.Text = "0123"
+                                                           f.txtAddress.Text = "1 Road"
+                                                           f.dtDob.Value = New Date(1990, 1, 1)
+                                                           f.cmbJobTitle.Text = "Manager"
+                                                           f.txtDallasKey.Text = key
+                                                           f.txtRateofPay.Text = "9.50"
+                                                           f.cmbDaysPerWeek.Text = "5"
+                                                           f.btnSave.PerformClick()
+                                                       End Sub)
+                         If refused IsNot Nothing Then
+                             ReadMessage(refused)
+                             Answer(Of frmEmployeeDetails)(Sub(f) f.btnAbort.PerformClick())
+                         End If
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AdminChangesASettingAndSeesItAfterReopening()
+        Dim old = CStr(DbValue("SELECT RestaurantName FROM settings"))
+        Dim seen As String = Nothing
+        InBackOffice("Home", {"Settings", "Settings"},
+                     Sub()
+                         Answer(Of frmSettings)(Sub(f)
+                                                    f.txtResName.Text = "Cafe " & U
+                                                    f.btnSave.PerformClick()
+                                                End Sub)
+                         Answer(Of frmSettings)(Sub(f)
+                                                    seen = f.txtResName.Text
+                                                    f.txtResName.Text = old
+                                                    f.btnSave.PerformClick()
+                                                End Sub)
+                     End Sub)
+        Assert.Equal("Cafe " & U, seen)
+        Assert.Equal(old, CStr(DbValue("SELECT RestaurantName FROM settings")))
+    End Sub
+
+    <Fact>
+    Public Sub AdminAddsAnEmployeeWhoCanThenLogIn()
+        AddEmployee("E" & U, "7" & U, Nothing)
+        Dim m = Main
+        Answer(Of frmUserLogin)(Sub(f)
+                                    f.txtPassword.Text = "7" & U
+                                    f.btnEnter.PerformClick()
+                                End Sub)
+        Answer(Of frmLoginOption)(Sub(f) f.btnEpos.PerformClick())
+        OnUi(Sub() m.btnLogin.PerformClick())
+        Assert.Equal("E" & U, CStr(ModConn.GStaffcode))
+        OnUi(Sub() m.btnLogout.PerformClick())
+        Db("DELETE FROM Employeedetails WHERE EmpId = @p0", "E" & U)
+    End Sub
+
+    <Fact>
+    Public Sub ADuplicateDallasKeyIsRefused()
+        AddEmployee("F" & U, "8" & U, Nothing)
+        Dim refused As New List(Of String)
+        AddEmployee("G" & U, "8" & U, refused)
+        Assert.Equal({"Employee Passowrd already Exits,Please Enter Unique Password"}, refused.ToArray())
+        Assert.Equal(1, CInt(DbValue("SELECT COUNT(*) FROM Employeedetails WHERE DallasKey = @p0", "8" & U)))
+        Db("DELETE FROM Employeedetails WHERE EmpId = @p0", "F" & U)
+    End Sub
+
+    <Fact>
+    Public Sub AdminDefinesAPrinter()
+        Db("INSERT INTO PrinterLocation (LocationName) VALUES (@p0)", "Bar" & U)
+        InBackOffice("Home", {"Printer"},
+                     Sub()
+                         Answer(Of frmPrinterManagement)(Sub(f)
+                                                             f.BtnAddWhole.PerformClick()
+                                                             f.btnexit.PerformClick()
+                                                         End Sub)
+                         Answer(Of frmPrinterManagementDetails)(Sub(f)
+                                                                    f.cmbprintername.SelectedItem = "ReceiptPrinter"
+                                                                    f.cmblocation.Text = "Bar" & U
+                                                                    f.BtnDetailsSave.PerformClick()
+                                                                End Sub)
+                     End Sub)
+        Assert.Equal("ReceiptPrinter", CStr(DbValue("SELECT PrinterName FROM Printers WHERE PrinterLocation = @p0", "Bar" & U)))
+        Db("DELETE FROM Printers WHERE PrinterLocation = @p0", "Bar" & U)
+        Db("DELETE FROM PrinterLocation WHERE LocationName = @p0", "Bar" & U)
+    End Sub
+
+    <Fact>
+    Public Sub ACategorySubCategoryAndProductWithAnAttributeAreCreatedAndOrdered()
+        Dim bill As Object = Nothing
+        Try
+            InBackOffice("Management", {"Category", "Sub Category", "Attributes", "Menu"},
+                         Sub()
+                             Answer(Of frmCategoryManagement)(Sub(f)
+                                                                  f.btnAdd.PerformClick()
+                                                                  f.btnClose.PerformClick()
+                                                              End Sub)
+                             Answer(Of frmCategoryDetails)(Sub(f)
+                                                               f.txtCatName.Text = "Cat" & U
+                                                               f.CmbCategory.Text = "MAIN"
+                                                               f.btnSave.PerformClick()
+                                                           End Sub)
+                             Answer(Of frmSubCategoryMgmt)(Sub(f)
+                                                               f.btnAdd.PerformClick()
+                                                               f.btnClose.PerformClick()
+                                                           End Sub)
+                             Answer(Of frmSubCatMgmtDetails)(Sub(f)
+                                                                 f.cmbCategory.Text = "Cat" & U
+                                                                 f.txtSubCatName.Text = "Sub" & U
+                                                                 f.btnSave.PerformClick()
+                                                             End Sub)
+                             Answer(Of frmAttributes)(Sub(f)
+                                                          f.btnAdd.PerformClick()
+                                                          f.TabControl1.SelectedTab = f.TabPage2
+                                                          f.btnAdd.PerformClick()
+                                                          f.btnClose.PerformClick()
+                                                      End Sub)
+                             Answer(Of frmAttributeDetails)(Sub(f)
+                                                                f.txtCatName.Text = "Size" & U
+                                                                f.btnSave.PerformClick()
+                                                            End Sub)
+                             Answer(Of frmAttributeDetails)(Sub(f)
+                                                                f.cmbCategory.Text = "Size" & U
+                                                                f.txtProdName.Text = "Large" & U
+                                                                f.txtPrice.Text = "1.50"
+                                                                f.btnSave.PerformClick()
+                                                            End Sub)
+                             Answer(Of frmMenuManagement)(Sub(f)
+                                                              f.btnAdd.PerformClick()
+                                                              f.btnClose.PerformClick()
+                                                          End Sub)
+                             Answer(Of frmMenuManagementDetails)(Sub(f)
+                                                                     f.cmbCategory.Text = "Sub" & U
+                                                                     f.txtProdName.Text = "Pizza" & U
+                                                                     f.txtPrice.Text = "8.50"
+                                                                     f.btnAttributes.PerformClick()
+                                                                     f.btnSave.PerformClick()
+                                                                 End Sub)
+                             Answer(Of frmProductAttributes)(Sub(f)
+                                                                 f.cmbAttributes.Text = "Size" & U
+                                                                 f.ChkSubAttributeList.SetItemChecked(0, True)
+                                                                 f.BtnExit.PerformClick()
+                                                             End Sub)
+                         End Sub)
+            Dim product = Db("SELECT m.product_code, c.Catg_Name, p.Catg_Name, p.CategoryType FROM Menu m JOIN Category c ON c.Id = m.Categ_id " &
+                             "JOIN Category p ON p.Id = c.Parent_id WHERE m.Product_Name = @p0", "Pizza" & U).Rows(0)
+            Assert.Equal({"Sub" & U, "Cat" & U, "MAIN"}, {product(1), product(2), product(3)})
+            ' The order screen finds the attribute and its value for the product.
+            Dim attr = New Category().GetRestaurantCategoryDetails(0, product(0), "GetAttribute").Tables(0)
+            Assert.Equal("Size" & U, attr.Rows(0)("AttributeName"))
+            Dim values = New Category().GetRestaurantCategoryDetails(attr.Rows(0)("Id"), product(0), "GetAttributeValue").Tables(0)
+            Assert.Equal("Large" & U, values.Rows(0)("AttName"))
+            ' The till sells it: category, sub-category, product and its attribute value.
+            OrderTests.LogIn()
+            bill = OrderTests.PendingBill()
+            Answer(Of frmEposMenu)(Sub(f)
+                                       OrderTests.Tap(OrderTests.Btn(f.pnlButtonsCategory, "Cat" & U))
+                                       OrderTests.Tap(OrderTests.Btn(f.pnlSubButtons, "Sub" & U))
+                                       Answer(Of frmPopUpMenu)(Sub(p)
+                                                                   OrderTests.Tap(OrderTests.Btn(p.pnlButtons, "Size" & U))
+                                                                   OrderTests.Tap(OrderTests.Btn(p.pnlButtons, "Large" & U))
+                                                                   p.Close()
+                                                               End Sub)
+                                       OrderTests.Tap(OrderTests.Btn(f.pnlProductButton, "Pizza" & U))
+                                       f.Close()
+                                   End Sub)
+            OnUi(Sub() Global.My.MyProject.Forms.frmEposMenu.ShowDialog())
+            Dim lines = Db("SELECT Item, Amount FROM TempSelectedItem WHERE Bill_No = @p0 ORDER BY Id", bill)
+            Assert.Equal({"Pizza" & U, "8.50", " - Large" & U, "1.50"}, lines.Rows.Cast(Of DataRow).SelectMany(Function(r) {CStr(r(0)), CStr(r(1))}).ToArray())
+        Finally
+            OrderTests.RemoveBill(bill)
+            OnUi(Sub() OrderTests.Tap(Main.btnLogout))
+            Db("DELETE FROM MenuAttribute WHERE Prod_Id IN (SELECT product_code FROM Menu WHERE Product_Name = @p0)", "Pizza" & U)
+            Db("DELETE FROM Menu WHERE Product_Name = @p0", "Pizza" & U)
+            Db("DELETE FROM SubAttribute WHERE AttName = @p0", "Large" & U)
+            Db("DELETE FROM Attribute WHERE AttributeName = @p0", "Size" & U)
+            Db("DELETE FROM Category WHERE Catg_Name IN (@p0, @p1)", "Cat" & U, "Sub" & U)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AMealDealWhoseCourseCountsDoNotAddUpIsRefused()
+        Dim messages As New List(Of String)
+        InBackOffice("Management", {"Meal Deal"},
+                     Sub()
+                         Answer(Of frmMealDeal)(Sub(f)
+                                                    f.cmdAdd.PerformClick()
+                                                    f.TxtDealName.Text = "Deal" & U
+                                                    f.txtMealCount.Text = "3"
+                                                    f.txtPrice.Text = "9.99"
+                                                    f.cmbStarters.Text = "1"
+                                                    f.cmbMain.Text = "1"
+                                                    f.cmdSave.PerformClick()
+                                                    f.cmdExit.PerformClick()
+                                                End Sub)
+                         ReadMessage(messages)
+                     End Sub)
+        Assert.Equal({"You Cannot Select Less Meal Count"}, messages.ToArray())
+        Assert.Equal(0, CInt(DbValue("SELECT COUNT(*) FROM MealCategory WHERE DealName = @p0", "Deal" & U)))
+    End Sub
+
+    <Fact>
+    Public Sub AnOfferIsCreated()
+        InBackOffice("Management", {"Offers"},
+                     Sub()
+                         Answer(Of frmOfferCategory)(Sub(f)
+                                                         f.BtnAddWhole.PerformClick()
+                                                         f.btnexit.PerformClick()
+                                                     End Sub)
+                         Answer(Of frmOfferCategoryDetails)(Sub(f)
+                                                                f.cmbOfferType.SelectedIndex = 0
+                                                                CType(f.Controls.Find("nuXvalue", True)(0), NumericUpDown).Value = 2
+                                                                CType(f.Controls.Find("nuYvalue", True)(0), NumericUpDown).Value = 5
+                                                                f.txtOffer.Text = "Offer" & U
+                                                                f.btnSave.PerformClick()
+                                                            End Sub)
+                     End Sub)
+        Dim offer = Db("SELECT OfferCategory, Buy, Offer, OfferedBy, BuyProduct FROM Offers WHERE OfferName = @p0", "Offer" & U).Rows(0)
+        Assert.Equal({"MM", "2.00", "5.00", "Amount", "Any"}, offer.ItemArray.Select(Function(v) CStr(v)).ToArray())
+        Db("DELETE FROM Offers WHERE OfferName = @p0", "Offer" & U)
+    End Sub
+
+    <Fact>
+    Public Sub BackOfficeSettingsKeepTheManagerPasswordFlagsAndReceiptCopies()
+        Dim old = Db("SELECT NoSale FROM ManagerPasswordSettings").Rows(0)(0)
+        Dim oldCopies = Db("SELECT Tables FROM ReceiptSettings").Rows(0)(0)
+        Try
+            InBackOffice("Home", {"BackOffice"},
+                         Sub()
+                             Answer(Of frmBackOfficeSettings)(Sub(f)
+                                                                  f.chkNoSale.Checked = True
+                                                                  f.txtTable.Text = "3"
+                                                                  f.btnSave.PerformClick()
+                                                              End Sub)
+                         End Sub)
+            Assert.Equal(1, CInt(DbValue("SELECT NoSale FROM ManagerPasswordSettings")))
+            Assert.Equal(3, CInt(DbValue("SELECT Tables FROM ReceiptSettings")))
+        Finally
+            Db("UPDATE ManagerPasswordSettings SET NoSale = @p0", old)
+            Db("UPDATE ReceiptSettings SET Tables = @p0", oldCopies)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AJobTitleIsDefinedWithItsRights()
+        InBackOffice("Employee", {"Employee Access"},
+                     Sub()
+                         Answer(Of frmEmployeeAccess)(Sub(f)
+                                                          OrderTests.Tap(f.btnAdd)
+                                                          f.btnClose.PerformClick()
+                                                      End Sub)
+                         Answer(Of frmAccessRightsSetting)(Sub(f)
+                                                               f.txtJobTitle.Text = "Waiter" & U
+                                                               f.chkEpos.Checked = True
+                                                               f.btnSave.PerformClick()
+                                                           End Sub)
+                     End Sub)
+        Dim j = Db("SELECT Admin, Epos, Refund FROM JobTitle WHERE JobTitle = @p0", "Waiter" & U).Rows(0)
+        Assert.Equal({False, True, False}, {CBool(j(0)), CBool(j(1)), CBool(j(2))})
+        Db("DELETE FROM JobTitle WHERE JobTitle = @p0", "Waiter" & U)
+    End Sub
+
+    <Fact>
+    Public Sub HoursAreShownAndExportedToASpreadsheet()
+        Dim day As New Date(2001, 2, 3)
+        Db("INSERT INTO ClockInOut (EmpId, ClockDate, ClockIn, ClockOut, Status, TotalMin, TotalHrs, TotalAmt) VALUES ('1001', @p0, @p0, @p0, 0, 90, 1.5, 15)", day)
+        Dim rows As Integer, file As String = IO.Path.Combine(Application.StartupPath, "EmpHrs.xls")
+        Try
+            InBackOffice("Employee", {"Hours Calculator"},
+                         Sub()
+                             Answer(Of frmEmployeeHrs)(Sub(f)
+                                                           f.cmbEmpname.SelectedValue = "1001"
+                                                           f.radDay.Checked = True
+                                                           f.dtpValue.Value = day
+                                                           f.btnView.PerformClick()
+                                                           rows = f.dgView.Rows.Count
+                                                           f.btnExport.PerformClick()
+                                                           f.btnClose.PerformClick()
+                                                       End Sub)
+                         End Sub)
+            Assert.Equal(1, rows)
+            Dim sheet = IO.File.ReadAllText(file)
+            Assert.True(sheet.Contains(">90.00<") AndAlso sheet.Contains(">15.00<"), sheet)
+        Finally
+            Db("DELETE FROM ClockInOut WHERE EmpId = '1001' AND ClockDate = @p0", day)
+            IO.File.Delete(file)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AnAreaAndItsTableAreAdded()
+        Dim area = 900 + CInt(U) Mod 99
+        Try
+            InBackOffice("Management", {"Table Settings"},
+                         Sub()
+                             Answer(Of frmTableManagement)(Sub(f)
+                                                               f.btnAdd.PerformClick()
+                                                               f.TabControl1.SelectedTab = f.TabPage2
+                                                               f.btnAdd.PerformClick()
+                                                               f.btnClose.PerformClick()
+                                                           End Sub)
+                             Answer(Of frmTableManagementDetails)(Sub(f)
+                                                                      f.txtArea.Text = area
+                                                                      f.txtAreaName.Text = "Patio" & U
+                                                                      f.btnSave.PerformClick()
+                                                                  End Sub)
+                             Answer(Of frmTableManagementDetails)(Sub(f)
+                                                                      f.cmbArea.SelectedValue = area
+                                                                      f.txtTableName.Text = "7"
+                                                                      f.txtCapacity.Text = "4"
+                                                                      f.btnSave.PerformClick()
+                                                                  End Sub)
+                         End Sub)
+            Assert.Equal("Patio" & U, DbValue("SELECT AreaName FROM TableArea WHERE AreaId = @p0", area))
+            Assert.Equal(4, CInt(DbValue("SELECT Capacity FROM RestaurantTable WHERE AreaId = @p0 AND Table_No = 7", area)))
+        Finally
+            Db("DELETE FROM RestaurantTable WHERE AreaId = @p0", area)
+            Db("DELETE FROM TableArea WHERE AreaId = @p0", area)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CustomersAreImportedFromASpreadsheet()
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "customers" & U & ".csv")
+        IO.File.WriteAllText(file, "Id,CustomerId,FirstName,LastName,phone,mobile,HouseNo,Street,CompanyName,city,State/Prov,Postcode,EmailId,DonotEmail,CustomerComments,DeliveryConnection,CheckExceDelCharge" & vbLf &
+                             "0,C" & U & ",Ivy,Stone,0111,0777,5,High St,,York,Yorks,YO1 1AA,ivy@example.com,0,,,0" & vbLf)
+        Dim messages As New List(Of String)
+        Try
+            InBackOffice("Management", {"Customer List"},
+                         Sub()
+                             Answer(Of frmCustomerManagement)(Sub(f)
+                                                                  f.btnImport_From_Excel.PerformClick()
+                                                                  f.Close()
+                                                              End Sub)
+                             Answer(Of frmImportDataBase)(Sub(f)
+                                                              f.txtExcelFile.Text = file
+                                                              f.cmbExcelWorkSheet.Items.Add("customers$")
+                                                              f.cmbExcelWorkSheet.SelectedIndex = 0
+                                                              f.btnOk.PerformClick()
+                                                          End Sub)
+                             ReadMessage(messages)
+                         End Sub)
+            Assert.Equal({"Customer Details Export to DataBase Successfully"}, messages.ToArray())
+            Assert.Equal("Ivy", DbValue("SELECT Fname FROM Customer WHERE CustomerId = @p0", "C" & U))
+        Finally
+            Db("DELETE FROM Customer WHERE CustomerId = @p0", "C" & U)
+            IO.File.Delete(file)
+        End Try
+    End Sub
+
+End Class

@@ -1,0 +1,295 @@
+Imports System.Collections.Generic
+Imports System.Linq
+
+' Issue 7 (taking an order), from the EPOS's main screen, logged in as the seeded employee
+' 1001 / PIN 1234, on a small menu each test adds and removes: category "H6 Pizzas", sub-category
+' "H6 Classic", Margherita 12.00 (VAT in it, attribute Size: Large +2.00) and Cola 1.50 (in the
+' offer "Buy Any 2 Get 1 Free"), kitchen printer 1 = the CUPS queue KitchenPrinter1.
+Public Class OrderTests
+
+    ' Raises a control's Click even while Mono still keeps its form disabled after a modal dialog.
+    Public Shared Sub Tap(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
+    Public Shared Function Btn(ByVal parent As Control, ByVal text As String) As Button
+        Return parent.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&&", "&") = text)
+    End Function
+
+    ' Logs employee 1001 (PIN 1234) into the till through the login and the chooser, unless it is open.
+    Public Shared Sub LogIn()
+        If OnUi(Function() Main.Panel4.Enabled) Then Exit Sub
+        ' The main screen's start goes on for a while after it shows.
+        For i = 1 To 300
+            If OnUi(Function() Main.Enabled AndAlso Main.btnLogin.Enabled) Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Answer(Of frmUserLogin)(Sub(f)
+                                    f.txtPassword.Text = "1234"
+                                    Tap(f.btnEnter)
+                                End Sub)
+        Answer(Of frmLoginOption)(Sub(f) Tap(f.btnEpos))
+        OnUi(Sub() Tap(Main.btnLogin))
+        Assert.True(OnUi(Function() Main.Panel4.Enabled), "till unlocked")
+    End Sub
+
+    Public Shared Sub SeedMenu()
+        RemoveMenu()
+        Dim cat = DbValue("INSERT INTO Category (Catg_Name, Parent_id, `Rank`) VALUES ('H6 Pizzas', 0, 99); SELECT LAST_INSERT_ID()")
+        Dim subc = DbValue("INSERT INTO Category (Catg_Name, Parent_id) VALUES ('H6 Classic', @p0); SELECT LAST_INSERT_ID()", cat)
+        Dim pizza = DbValue("INSERT INTO Menu (Categ_id, Product_Name, Cost_Price, IsVATAdded, PrinterId) VALUES (@p0, 'Margherita', 12.00, 1, ',1'); SELECT LAST_INSERT_ID()", subc)
+        Dim cola = DbValue("INSERT INTO Menu (Categ_id, Product_Name, Cost_Price, IsVATAdded, PrinterId) VALUES (@p0, 'Cola', 1.50, 0, ',1'); SELECT LAST_INSERT_ID()", subc)
+        Dim att = DbValue("INSERT INTO Attribute (AttributeName) VALUES ('H6 Size'); SELECT LAST_INSERT_ID()")
+        Dim large = DbValue("INSERT INTO SubAttribute (AttId, AttName, Price) VALUES (@p0, 'Large', 2.00); SELECT LAST_INSERT_ID()", att)
+        Db("INSERT INTO MenuAttribute (Prod_Id, Attribute_Id, Sub_AttributeId) VALUES (@p0, @p1, @p2)", pizza, att, large)
+        Dim offer = DbValue("INSERT INTO Offers (OfferName, BuyProduct, Buy, OfferCategory, Offer, OfferedBy, StartDate, EndDate) VALUES ('Buy Any 2 Get 1 Free', 'Any', 2, 'BG', 1, 'Number', NOW() - INTERVAL 1 DAY, NOW() + INTERVAL 1 DAY); SELECT LAST_INSERT_ID()")
+        Db("INSERT INTO OfferProduct (DisId, product_code) VALUES (@p0, @p1)", offer, cola)
+    End Sub
+
+    Public Shared Sub RemoveMenu()
+        Db("DELETE FROM OfferProduct WHERE DisId IN (SELECT Id FROM Offers WHERE OfferName = 'Buy Any 2 Get 1 Free')")
+        Db("DELETE FROM Offers WHERE OfferName = 'Buy Any 2 Get 1 Free'")
+        Db("DELETE FROM MenuAttribute WHERE Attribute_Id IN (SELECT Id FROM Attribute WHERE AttributeName = 'H6 Size')")
+        Db("DELETE FROM SubAttribute WHERE AttId IN (SELECT Id FROM Attribute WHERE AttributeName = 'H6 Size')")
+        Db("DELETE FROM Attribute WHERE AttributeName = 'H6 Size'")
+        Db("DELETE FROM Menu WHERE Categ_id IN (SELECT Id FROM Category WHERE Catg_Name = 'H6 Classic')")
+        Db("DELETE FROM Category WHERE Catg_Name IN ('H6 Classic', 'H6 Pizzas')")
+    End Sub
+
+    Public Shared Sub RemoveBill(ByVal bill As Object)
+        If bill Is Nothing Then Exit Sub
+        For Each t In New String() {"TempSelectedItem", "SelectedItem", "Refund", "Cancellation", "Void", "TempOffersSelectedItem", "TempOrderOffer", "Billing"}
+            Db("DELETE FROM " & t & " WHERE Bill_No = @p0", bill)
+        Next
+    End Sub
+
+    ' A pending takeaway bill of the till (for the screens that start from one).
+    Public Shared Function PendingBill(ByVal ParamArray lines() As Object) As Integer
+        Dim bill As Integer = CInt(DbValue("SELECT COALESCE(MAX(Bill_No), 0) + 1 FROM Billing"))
+        Db("INSERT INTO Billing (Bill_No, Bill_Date, OrderType, Till, Status, Staff_Code) VALUES (@p0, NOW(), 'Takeaway', @p1, 'Pending', '1001')", bill, OnUi(Function() ModConn.GTillNo))
+        For i As Integer = 0 To lines.Length - 1 Step 4
+            Db("INSERT INTO TempSelectedItem (Bill_No, Bill_Date, Item, Item_Code, Qty, Amount, VatAmt, IsVATAdded, Staffcode, PrinterId, Till, itemno) VALUES (@p0, NOW(), @p1, 1, @p2, @p3, @p4, @p5, '1001', ',1', 0, @p6)",
+               bill, lines(i), lines(i + 1), lines(i + 2), lines(i + 3), CDec(lines(i + 3)) <> 0, i \ 4 + 1)
+        Next
+        OnUi(Sub()
+                 ModConn.GBillNO = bill
+                 ModConn.GOrderType = "Takeaway"
+                 ModConn.GCusId = 0
+             End Sub)
+        Return bill
+    End Function
+
+    Public Shared Function WaitPrinted(ByVal queue As String, ByVal before As Integer) As Integer
+        For i = 1 To 100
+            If Printed(queue) > before Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Return Printed(queue)
+    End Function
+
+    <Fact>
+    Public Sub OrderIsTakenSentToTheKitchenAndPaid()
+        Reset()
+        LogIn()
+        SeedMenu()
+        Dim bill As Object = Nothing, offerLines As Integer
+        Dim tickets As Integer = Printed("KitchenPrinter1")
+        OnUi(Sub() ModConn.GNeedOffer = True)
+        Try
+            Answer(Of frmNewOrder)(Sub(f) Tap(f.cmdTakeaway))
+            Answer(Of frmEposMenu)(
+                Sub(f)
+                    bill = ModConn.GBillNO
+                    Tap(Btn(f.pnlButtonsCategory, "H6 Pizzas"))
+                    Tap(Btn(f.pnlSubButtons, "H6 Classic"))
+                    Answer(Of frmPopUpMenu)(Sub(p)
+                                                Tap(Btn(p.pnlButtons, "H6 Size"))
+                                                Tap(Btn(p.pnlButtons, "Large"))
+                                                p.Close()
+                                            End Sub)
+                    Tap(Btn(f.pnlProductButton, "Margherita"))
+                    Answer(Of frmOpenFood)(Sub(o)
+                                               o.txtaddproductName.Text = "Garlic bread"
+                                               o.txtqty.Text = "2"
+                                               o.txtCostRate.Text = "3.00"
+                                               o.chkPrinter.SelectedIndex = 0
+                                               o.chkPrinter.SetItemChecked(0, True)
+                                               Tap(o.cmdaddok)
+                                           End Sub)
+                    Tap(f.btnOpenFood)
+                    Answer(Of frmEposOfferProduct)(Sub(o)
+                                                       Tap(Btn(o.pnlButtonsOffers, "BUY ANY 2 GET 1 FREE"))
+                                                       Answer(Of frmShowOrderOfferProd)(Sub(c)
+                                                                                            For Each r As DataGridViewRow In c.dgOrderedItem.Rows
+                                                                                                r.Cells("ColSelect").Value = True
+                                                                                            Next
+                                                                                            Tap(c.btnOk)
+                                                                                        End Sub)
+                                                       For i = 1 To 3
+                                                           Tap(Btn(o.pnlProduct, "Cola"))
+                                                       Next
+                                                       Tap(o.btnAdd)
+                                                   End Sub)
+                    Tap(f.btnShowOffer)
+                    offerLines = f.dgViewSelectedItem.Rows.Cast(Of DataGridViewRow).Count(Function(r) r.Cells(1).Value.ToString.Contains("Buy Any 2"))
+                    Tap(f.btnSndTokitch)
+                    Answer(Of frmNewOrderPayment)(Sub(p)
+                                                      Tap(p.btnexactAmount)
+                                                      Answer(Of frmCompleteOrder)(Sub(c) Tap(c.btnOk))
+                                                      Tap(p.btnMakePayment)
+                                                  End Sub)
+                    Tap(f.btnCashPayment)
+                End Sub)
+            OnUi(Sub() Tap(Main.btnOrderBegin))
+            Assert.True(PendingAnswers() = 0, "pending " & PendingAnswers() & ": " & String.Join("; ", Unanswered) & " | temp: " & String.Join(",", Db("SELECT Item FROM TempSelectedItem WHERE Bill_No = @p0", bill).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString)) & " | sent: " & String.Join(",", Db("SELECT Item FROM SelectedItem WHERE Bill_No = @p0", bill).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString)))
+            Dim lines = Db("SELECT Item, Qty, Amount FROM SelectedItem WHERE Bill_No = @p0 ORDER BY Id", bill)
+            Assert.Equal(New String() {"Margherita", " - Large", "Garlic bread- (Open Food)", "Cola..Buy Any 2 Get 1 Free"}, lines.Rows.Cast(Of DataRow).Select(Function(r) r("Item").ToString).ToArray())
+            Assert.Equal(1, offerLines)
+            Assert.Equal(0, CInt(DbValue("SELECT COUNT(*) FROM TempSelectedItem WHERE Bill_No = @p0", bill)))
+            Assert.True(WaitPrinted("KitchenPrinter1", tickets) > tickets, "kitchen ticket printed")
+            Dim b = Db("SELECT Status, Total_Amt + VatAmt AS Total, Paid_Amt FROM Billing WHERE Bill_No = @p0", bill).Rows(0)
+            Assert.Equal("Completed", b("Status"))
+            Assert.Equal(CDec(b("Total")), CDec(b("Paid_Amt")))
+            Assert.Empty(Unanswered)
+        Finally
+            RemoveBill(bill)
+            RemoveMenu()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub QuantityAndRemovalChangeTheTotals()
+        Reset()
+        LogIn()
+        Dim bill = PendingBill("Cola", 1, 1.5D, 0D, "Tea", 1, 2D, 0D)
+        Dim total1 As String = Nothing, total2 As String = Nothing
+        Try
+            Answer(Of frmEposMenu)(Sub(f)
+                                       f.dgViewSelectedItem.Rows(0).Selected = True
+                                       f.dgViewSelectedItem.CurrentCell = f.dgViewSelectedItem.Rows(0).Cells(1)
+                                       CallPrivate(f, "dgViewSelectedItem_CellClick", f.dgViewSelectedItem, New DataGridViewCellEventArgs(1, 0))
+                                       Tap(f.btnPlus)
+                                       total1 = f.lblTotal.Text
+                                       f.dgViewSelectedItem.Rows(1).Selected = True
+                                       f.dgViewSelectedItem.CurrentCell = f.dgViewSelectedItem.Rows(1).Cells(1)
+                                       Tap(f.btnRemove)
+                                       total2 = f.lblTotal.Text
+                                       f.Close()
+                                   End Sub)
+            OnUi(Sub() Global.My.MyProject.Forms.frmEposMenu.ShowDialog())
+            Assert.Equal("5.00", total1)
+            Assert.Equal("3.00", total2)
+            Assert.Equal(2, CInt(DbValue("SELECT Qty FROM TempSelectedItem WHERE Bill_No = @p0 AND Item = 'Cola'", bill)))
+            Assert.Equal(0, CInt(DbValue("SELECT COUNT(*) FROM TempSelectedItem WHERE Bill_No = @p0 AND Item = 'Tea'", bill)))
+        Finally
+            RemoveBill(bill)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub EmptyOrderIsRefusedAndDroppedOnSuspend()
+        Reset()
+        LogIn()
+        Dim bill = PendingBill()
+        Dim refused As String = Nothing
+        Try
+            Answer(Of frmEposMenu)(Sub(f)
+                                       Answer(Of FrmMessageBox)(Sub(m)
+                                                                    refused = ModConn.GMessage
+                                                                    m.Close()
+                                                                End Sub)
+                                       Tap(f.btnCashPayment)
+                                       Tap(f.btnExit)
+                                   End Sub)
+            OnUi(Sub() Global.My.MyProject.Forms.frmEposMenu.ShowDialog())
+            Assert.Equal("There is No Item !!!", refused)
+            Assert.Equal(0, CInt(DbValue("SELECT COUNT(*) FROM Billing WHERE Bill_No = @p0", bill)))
+        Finally
+            RemoveBill(bill)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub OrderIsCancelledOnlyWithAReason()
+        Reset()
+        LogIn()
+        Dim bill = PendingBill("Cola", 1, 1.5D, 0D)
+        Dim asked As String = Nothing
+        Try
+            Answer(Of frmEposMenu)(Sub(f)
+                                       Answer(Of frmCancellation)(Sub(c)
+                                                                      Answer(Of FrmMessageBox)(Sub(m)
+                                                                                                   asked = ModConn.GMessage
+                                                                                                   m.Close()
+                                                                                               End Sub)
+                                                                      Tap(c.btnCancelOrder)
+                                                                      c.txtReason.Text = "Customer left"
+                                                                      Tap(c.btnCancelOrder)
+                                                                  End Sub)
+                                       Tap(f.btnExit)
+                                   End Sub)
+            OnUi(Sub() Global.My.MyProject.Forms.frmEposMenu.ShowDialog())
+            Assert.Equal("Please enter the reason", asked)
+            Assert.Equal("Cancellation", DbValue("SELECT Status FROM Billing WHERE Bill_No = @p0", bill))
+            Assert.Equal("Customer left", DbValue("SELECT Reason FROM Cancellation WHERE Bill_No = @p0", bill))
+        Finally
+            RemoveBill(bill)
+        End Try
+    End Sub
+    <Fact>
+    Public Sub SpecialOfferGivesAFreeProductBeforePayment()
+        Reset()
+        LogIn()
+        SeedMenu()
+        Dim bill = PendingBill("Margherita", 1, 12D, 2D)
+        Dim sp = DbValue("INSERT INTO SpecialOffers (SP_OfferName, TakeOutOffer, OrderAmount, Status) VALUES ('H6 free drink', 'Takeaway.', 10, 1); SELECT LAST_INSERT_ID()")
+        Db("INSERT INTO SpecialOffersProduct (SP_Id, Sub_Id) SELECT @p0, product_code FROM Menu WHERE Product_Name = 'Cola' AND Categ_id IN (SELECT Id FROM Category WHERE Catg_Name = 'H6 Classic')", sp)
+        Try
+            Answer(Of frmEposMenu)(Sub(f)
+                                       Answer(Of frmSpecialOfferProductPopup)(Sub(o)
+                                                                                  Tap(Btn(o.pnlButtons, "Cola"))
+                                                                                  Tap(o.btnAccept)
+                                                                              End Sub)
+                                       Answer(Of frmNewOrderPayment)(Sub(p) p.Close())
+                                       Tap(f.btnCashPayment)
+                                       f.Enabled = True
+                                       f.Close()
+                                   End Sub)
+            OnUi(Sub() Global.My.MyProject.Forms.frmEposMenu.ShowDialog())
+            Assert.Equal(0, PendingAnswers())
+            Assert.Equal(" (Free) Cola", DbValue("SELECT Item FROM TempSelectedItem WHERE Bill_No = @p0 AND Amount = 0", bill))
+            Assert.Equal("True", DbValue("SELECT Free_Product FROM Billing WHERE Bill_No = @p0", bill))
+        Finally
+            RemoveBill(bill)
+            Db("DELETE FROM SpecialOffersProduct WHERE SP_Id = @p0", sp)
+            Db("DELETE FROM SpecialOffers WHERE SP_Id = @p0", sp)
+            RemoveMenu()
+        End Try
+    End Sub
+    <Fact>
+    Public Sub KitchenNoteIsAddedUnderTheSelectedItem()
+        Reset()
+        LogIn()
+        Dim bill = PendingBill("Margherita", 1, 12D, 2D, "Cola", 1, 1.5D, 0D)
+        Db("DELETE FROM tbl_ExtraKitchenItems WHERE KitchenExtras = 'H6 no onion'")
+        Db("INSERT INTO tbl_ExtraKitchenItems (KitchenExtras, Price) VALUES ('H6 no onion', 0)")
+        Dim items As String() = Nothing
+        Try
+            Answer(Of frmEposMenu)(Sub(f)
+                                       f.dgViewSelectedItem.Rows(0).Selected = True
+                                       Answer(Of frmPopUpMenuKitchen)(Sub(k)
+                                                                          Tap(Btn(k.pnlButtons, "H6 no onion"))
+                                                                          k.Close()
+                                                                      End Sub)
+                                       Tap(f.btnKitchenNotes)
+                                       items = f.dgViewSelectedItem.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Value.ToString).ToArray()
+                                       f.Close()
+                                   End Sub)
+            OnUi(Sub() Global.My.MyProject.Forms.frmEposMenu.ShowDialog())
+            Assert.Equal(New String() {"Margherita", "-H6 no onion", "Cola"}, items)
+        Finally
+            RemoveBill(bill)
+            Db("DELETE FROM tbl_ExtraKitchenItems WHERE KitchenExtras = 'H6 no onion'")
+        End Try
+    End Sub
+End Class

@@ -1,0 +1,192 @@
+Imports System.Collections.Generic
+Imports System.Net.Sockets
+Imports System.Text
+
+' Issue 9 (tables, reservations, customers, caller ID), from the EPOS's main screen, logged in as
+' the seeded employee 1001 / PIN 1234.
+Public Class TableCustomerTests
+
+    <Fact>
+    Public Sub TableOrderIsTakenOnATablePickedFromTheLayout()
+        Reset()
+        LogIntoTill()
+        Db("DELETE FROM RestaurantTable WHERE AreaId = 97")
+        Db("DELETE FROM TableArea WHERE AreaId = 97")
+        Db("INSERT INTO TableArea (AreaId, AreaName, X, Y) VALUES (97, 'Terrace', 0, 0)")
+        Db("INSERT INTO RestaurantTable (Table_No, Capacity, AreaId, X, Y) VALUES (41, 4, 97, 20, 20)")
+        Dim bill As Object = Nothing, shown As String = Nothing, busy As Boolean
+        Answer(Of frmNewOrder)(Sub(f) f.cmdTable.PerformClick())
+        Answer(Of frmTableLayoutDesign)(Sub(f)
+                                            ClickButton(f.pnlAreas, "Terrace")
+                                            ClickButton(f.pnlTableLayout, "41")
+                                        End Sub)
+        Answer(Of frmGuestSeatno)(Sub(f)
+                                      f.txtGuests.Text = "3"
+                                      f.btnOk.PerformClick()
+                                  End Sub)
+        Answer(Of frmEposMenu)(Sub(f)
+                                   bill = ModConn.GBillNO
+                                   shown = f.lblOrderType.Text
+                                   f.Close()
+                               End Sub)
+        OnUi(Sub() Main.btnOrderBegin.PerformClick())
+        Try
+            Assert.Equal(0, PendingAnswers())
+            Assert.Equal("41", shown)
+            Dim b = Db("SELECT OrderType, Table_No, AreaId, SeatNo, Status FROM Billing WHERE Bill_No = @p0", bill).Rows(0)
+            Assert.Equal(New Object() {"Table", 41, 97, 3, "Pending"}, b.ItemArray)
+            ' The layout now shows the table busy.
+            OnUi(Sub()
+                     Dim layout As New frmTableLayoutDesign
+                     layout.Show()
+                     busy = FindButton(layout.pnlTableLayout, "41").BackColor = layout.BusyColor
+                     layout.Close()
+                 End Sub)
+            Assert.True(busy)
+            Assert.Empty(Unanswered)
+        Finally
+            Db("DELETE FROM Billing WHERE Bill_No = @p0", bill)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ReservationIsMadeAndAClashingOneRefused()
+        Reset()
+        LogIntoTill()
+        Db("DELETE FROM TableReservation WHERE AreaId = 96")
+        Db("DELETE FROM RestaurantTable WHERE AreaId = 96")
+        Db("DELETE FROM TableArea WHERE AreaId = 96")
+        Db("INSERT INTO TableArea (AreaId, AreaName, X, Y) VALUES (96, 'Garden', 0, 0)")
+        Db("INSERT INTO RestaurantTable (Table_No, Capacity, AreaId, X, Y) VALUES (42, 4, 96, 0, 0)")
+        Dim day = Today.AddDays(1)
+        Dim messages As New List(Of String)
+        Answer(Of frmTableReservation)(Sub(f)
+                                           Book(f, "Ann Guest", day.AddHours(19))
+                                           Book(f, "Bob Late", day.AddHours(19).AddMinutes(30))
+                                           f.btnClose.PerformClick()
+                                       End Sub)
+        For i = 1 To 2
+            Answer(Of FrmMessageBox)(Sub(f)
+                                         messages.Add(f.lblMessage.Text)
+                                         f.btnOk.PerformClick()
+                                     End Sub)
+        Next
+        OnUi(Sub() Main.btnTblResr.PerformClick())
+        Assert.Equal(New String() {"Table booked successfully", "This Table Already booked ,you can't select this table "}, messages.ToArray())
+        Dim booked = Db("SELECT Name, Table_No, SeatNo, Status, ReserveTime FROM TableReservation WHERE AreaId = 96")
+        Assert.Equal(1, booked.Rows.Count)
+        Assert.Equal(New Object() {"Ann Guest", 42, 2, "Booked", day.AddHours(19)}, booked.Rows(0).ItemArray)
+        Assert.Empty(Unanswered)
+    End Sub
+
+    Private Sub Book(ByVal f As frmTableReservation, ByVal name As String, ByVal at As Date)
+        f.txtCustName.Text = name
+        f.txtMobileno.Text = "07700900555"
+        f.cmbArea.SelectedValue = 96
+        f.cmbTable.SelectedValue = 42
+        f.cmbSeat.SelectedItem = 2
+        f.dtpDate.Value = at.Date
+        f.dtpTime.Value = at
+        f.btnAccept.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub CustomerIsFoundByPhoneAndEdited()
+        Reset()
+        LogIntoTill()
+        Db("DELETE FROM Customer WHERE phone = '07700900321'")
+        Db("INSERT INTO Customer (Fname, Lname, phone, HouseNo, Street, city, postcode, DateAdded) VALUES ('Dora', 'Diner', '07700900321', '7', 'Elm Road', 'York', 'YO1 7AA', '2026-01-05')")
+        Dim found As String = Nothing, saved As String = Nothing
+        Answer(Of frmCustomerFindManagement)(Sub(f)
+                                                 f.dgSearchCustomer.Rows(0).Selected = True
+                                                 f.dgSearchCustomer.CurrentCell = f.dgSearchCustomer.Rows(0).Cells("phone")
+                                                 GetType(frmCustomerFindManagement).GetMethod("dgSearchCustomer_CellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, New Object() {f.dgSearchCustomer, New DataGridViewCellEventArgs(0, 0)})
+                                                 found = f.txtFirstName.Text & " " & f.txtStreet.Text
+                                                 f.btnEditCustomer.PerformClick()
+                                                 f.txtStreet.Text = "Oak Avenue"
+                                                 f.btnSave.PerformClick()
+                                                 f.btnClose.PerformClick()
+                                             End Sub)
+        Answer(Of FrmMessageBox)(Sub(f)
+                                     saved = f.lblMessage.Text
+                                     f.btnOk.PerformClick()
+                                 End Sub)
+        OnUi(Sub()
+                 Main.txtPhoneNumber.Text = "07700900321"
+                 Main.btnFindCustomer.PerformClick()
+             End Sub)
+        Assert.Equal("Dora Elm Road", found)
+        Assert.Equal("Customer added Successfully", saved)
+        Assert.Equal("Oak Avenue", DbValue("SELECT Street FROM Customer WHERE phone = '07700900321'"))
+        Assert.Equal(1, CInt(DbValue("SELECT COUNT(*) FROM Customer WHERE phone = '07700900321'")))
+        Assert.Empty(Unanswered)
+    End Sub
+
+    <Fact>
+    Public Sub ACallSentToTheCallerIdUnitPopsUpTheBanner()
+        Reset()
+        Db("DELETE FROM Customer WHERE phone = '07700900777'")
+        Db("INSERT INTO Customer (Fname, Lname, phone, Street, postcode) VALUES ('Cara', 'Caller', '07700900777', 'Mill Lane', 'LS2 2BB')")
+        Dim calls = CInt(DbValue("SELECT COUNT(*) FROM CallerId WHERE PhoneNumber = '07700900777'"))
+        Dim text As String = Nothing, customer As String = Nothing
+        Answer(Of PopBanner)(Sub(f)
+                                 text = f.PopupText
+                                 customer = f.lblCustomer.Text
+                                 f.btnTakeOrder.PerformClick()
+                             End Sub)
+        Dim m = Main
+        Using udp As New UdpClient()
+            Dim datagram = Encoding.ASCII.GetBytes("^^Id-00A1F010001     01 I S 05/16 10:30 07700900777 CARA CALLER")
+            udp.Send(datagram, datagram.Length, "127.0.0.1", 3520)
+        End Using
+        Dim waited = 0
+        While CInt(DbValue("SELECT COUNT(*) FROM CallerId WHERE PhoneNumber = '07700900777'")) = calls AndAlso waited < 100
+            Threading.Thread.Sleep(100) : waited += 1
+        End While
+        Assert.Equal("1: CARA CALLER 07700900777", text)
+        Assert.StartsWith("Cara Caller", customer)
+        Assert.Equal("07700900777", OnUi(Function() m.txtPhoneNumber.Text))
+        Assert.Equal(calls + 1, CInt(DbValue("SELECT COUNT(*) FROM CallerId WHERE PhoneNumber = '07700900777' AND CallType = '1'")))
+        OnUi(Sub() m.txtPhoneNumber.Clear())
+    End Sub
+End Class
+
+''' <summary>Helpers of the table, customer and web order tests.</summary>
+Friend Module TillHelpers
+    ''' <summary>Logs employee 1001 into the till (EPOS side of the chooser) unless the till is already open.</summary>
+    Public Sub LogIntoTill()
+        ' The main screen's start is still running for some seconds after it shows.
+        For i = 1 To 300
+            If OnUi(Function() Main.btnLogin.Enabled OrElse Main.lblStatus.Text <> "Not Logged in") Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        If Not OnUi(Function() Main.btnLogin.Enabled) Then Exit Sub
+        Answer(Of frmUserLogin)(Sub(f)
+                                    f.txtPassword.Text = "1234"
+                                    f.btnEnter.PerformClick()
+                                End Sub)
+        Answer(Of frmLoginOption)(Sub(f) f.btnEpos.PerformClick())
+        OnUi(Sub() Main.btnLogin.PerformClick())
+    End Sub
+
+    Public Function FindButton(ByVal parent As Control, ByVal text As String) As Button
+        For Each c As Control In parent.Controls
+            If TypeOf c Is Button AndAlso c.Text = text Then Return DirectCast(c, Button)
+        Next
+        Throw New Exception("no button " & text)
+    End Function
+
+    Public Sub ClickButton(ByVal parent As Control, ByVal text As String)
+        FindButton(parent, text).PerformClick()
+    End Sub
+
+    ''' <summary>The PDFs the printer stand-in (run/printers/queue) has written.</summary>
+    Public Function Printed(ByVal queue As String) As Integer
+        Dim dir = New IO.DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
+        While dir IsNot Nothing AndAlso Not IO.Directory.Exists(IO.Path.Combine(dir.FullName, "scripts"))
+            dir = dir.Parent
+        End While
+        Dim folder = IO.Path.Combine(dir.FullName, "run", "printers", queue)
+        Return If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder).Length, 0)
+    End Function
+End Module

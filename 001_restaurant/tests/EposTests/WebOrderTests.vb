@@ -1,0 +1,117 @@
+Imports System.Collections.Generic
+
+' Issue 10 (web orders, drivers, card settings), from the EPOS's main screen, logged in as the
+' seeded employee 1001. Web orders come from outside: the test places its own in the database.
+Public Class WebOrderTests
+
+    <Fact>
+    Public Sub WebOrdersAreListedSentToTheKitchenPrintedAndADriverPaidInCash()
+        Reset()
+        LogIntoTill()
+        Dim day = CDate(DbValue("SELECT Report_date FROM settings"))
+        Db("DELETE FROM Web_SelectedItem WHERE Bill_No IN (9101, 9102)")
+        Db("DELETE FROM Web_Billing WHERE Bill_No IN (9101, 9102)")
+        Db("DELETE FROM DriverStatus WHERE Bill_No = 9101")
+        Db("DELETE FROM Customer WHERE phone = '07700900888'")
+        Db("INSERT INTO Customer (Fname, Lname, phone, HouseNo, Street, city, postcode) VALUES ('Wes', 'Web', '07700900888', '3', 'Park Row', 'Leeds', 'LS1 2AB')")
+        Dim cus = DbValue("SELECT Id FROM Customer WHERE phone = '07700900888'")
+        For Each bill In New Integer() {9101, 9102}
+            Db("INSERT INTO Web_Billing (Bill_No, Bill_Date, OrderType, CusId, Status, Start_Time, OrderTime, Total_Amt, DelCharge) " &
+               "VALUES (@p0, @p1, 'Delivery', @p2, 'Pending', @p3, @p3, 22.50, 2.50)", bill, day, cus, Now.AddMinutes(-30))
+        Next
+        Db("INSERT INTO Web_SelectedItem (Bill_No, Bill_Date, Item, Item_Code, Qty, Amount, PrinterId) VALUES (9101, @p0, 'Chicken Tikka Masala', 1, 2, 10.00, ',1')", day)
+        If DbValue("SELECT COUNT(*) FROM Employeedetails WHERE JobTitle = 'Driver'") = 0 Then
+            Db("INSERT INTO Employeedetails (EmpId, FName, SurName, JobTitle, DallasKey) VALUES ('2001', 'Dan', 'Driver', 'Driver', '7777')")
+        End If
+        Dim driver = DbValue("SELECT MIN(Id) FROM Employeedetails WHERE JobTitle = 'Driver'")
+        Dim kitchen = Printed("KitchenPrinter1"), receipts = Printed("ReceiptPrinter")
+        Dim listed As New List(Of Integer), saved As String = Nothing
+        Answer(Of frmWebOldorederManage)(Sub(f)
+                                             For Each r As DataGridViewRow In f.dgBillno.Rows
+                                                 listed.Add(CInt(r.Cells(0).Value))
+                                             Next
+                                             f.dgBillno.CurrentCell = f.dgBillno.Rows(listed.IndexOf(9101)).Cells(0)
+                                             f.btnSendToKitchen.PerformClick()
+                                             f.btnPrint.PerformClick()
+                                             f.btnDriverAssign.PerformClick()
+                                             f.btnExit.PerformClick()
+                                         End Sub)
+        Answer(Of frmWebOrderDriverAssign)(Sub(f)
+                                               f.CmbDriverName.SelectedValue = CStr(driver)
+                                               f.CmbStatus.SelectedItem = "Completed"
+                                               f.CmbPayment.SelectedItem = "Cash"
+                                               f.TxtAmountTendered.Text = "25.00"
+                                               f.BtnSave.PerformClick()
+                                               f.BtnExit.PerformClick()
+                                           End Sub)
+        Answer(Of FrmMessageBox)(Sub(f)
+                                     saved = f.lblMessage.Text
+                                     f.btnOk.PerformClick()
+                                 End Sub)
+        Db("UPDATE settings SET WebOrder = 1")
+        Try
+            OnUi(Sub()
+                     ModConn.GLoadSettings()
+                     Main.btnWebOrder.PerformClick()
+                 End Sub)
+        Finally
+            Db("UPDATE settings SET WebOrder = 0")
+            OnUi(Sub() ModConn.GLoadSettings())
+        End Try
+        Assert.Equal(0, PendingAnswers())
+        Assert.Equal(New Integer() {9101, 9102}, listed.FindAll(Function(b) b > 9100).ToArray())
+        Assert.Equal("Successfully Updated!!!!", saved)
+        Dim paid = Db("SELECT Status, Pay_Type, Paid_Amt, Balance_Amt, Driver_Id FROM Web_Billing WHERE Bill_No = 9101").Rows(0)
+        Assert.Equal(New Object() {"Completed", "Cash", 25D, 0D, CInt(driver)}, paid.ItemArray)
+        Assert.Equal(1, CInt(DbValue("SELECT COUNT(*) FROM DriverStatus WHERE Bill_No = 9101 AND IsWeb = 1 AND Status = 'Completed'")))
+        Assert.Equal("Pending", DbValue("SELECT Status FROM Web_Billing WHERE Bill_No = 9102"))
+        For i = 1 To 100
+            If Printed("KitchenPrinter1") > kitchen AndAlso Printed("ReceiptPrinter") > receipts Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.Equal(kitchen + 1, Printed("KitchenPrinter1"))
+        Assert.Equal(receipts + 1, Printed("ReceiptPrinter"))
+        Assert.Empty(Unanswered)
+    End Sub
+
+    <Fact>
+    Public Sub CardSettingsAddEditAndDeleteACard()
+        Reset()
+        Db("DELETE FROM Cards WHERE CardName LIKE 'Test Card%'")
+        Dim names As New List(Of String)
+        Answer(Of FrmCardSettings)(Sub(f)
+                                       f.BtnNew.PerformClick()
+                                       names.Add(CardRow(f, "Test Card") & "")
+                                       f.BtnEdit.PerformClick()
+                                       names.Add(CardRow(f, "Test Card 2") & "")
+                                       f.BtnDelete.PerformClick()
+                                       names.Add(CardRow(f, "Test Card 2") & "")
+                                       f.BtnExit.PerformClick()
+                                   End Sub)
+        Answer(Of FrmCardDetails)(Sub(f)
+                                      f.TxtCardName.Text = "Test Card"
+                                      f.BtnSave.PerformClick()
+                                  End Sub)
+        Answer(Of FrmCardDetails)(Sub(f)
+                                      f.TxtCardName.Text = "Test Card 2"
+                                      f.BtnSave.PerformClick()
+                                  End Sub)
+        Answer(Of frmMessageAlert)(Sub(f) f.btnYes.PerformClick())
+        OnUi(Sub() Global.My.MyProject.Forms.FrmCardSettings.ShowDialog())
+        Assert.Equal(New String() {"Test Card", "Test Card 2", ""}, names.ToArray())
+        Assert.Equal(0, CInt(DbValue("SELECT COUNT(*) FROM Cards WHERE CardName LIKE 'Test Card%'")))
+        Assert.Empty(Unanswered)
+    End Sub
+
+    ' Selects the card named name in the list (Nothing when it is not there).
+    Private Function CardRow(ByVal f As FrmCardSettings, ByVal name As String) As String
+        For Each r As DataGridViewRow In f.DgCardNames.Rows
+            If r.Cells("CardName").Value & "" = name Then
+                r.Selected = True
+                f.DgCardNames.CurrentCell = r.Cells("CardName")
+                Return name
+            End If
+        Next
+        Return Nothing
+    End Function
+End Class
