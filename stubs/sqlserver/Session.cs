@@ -335,12 +335,15 @@ public sealed class Session
             using var r = await q.ExecuteReaderAsync();
             while (await r.ReadAsync()) formal.Add((r.GetString(0), r.GetString(1)));
         }
-        if (formal.Count == 0)
+        // A procedure declared with COMMENT 'SET NOCOUNT ON' runs as the T-SQL one did: no rows-affected count.
+        string comment;
+        using (var q = new MySqlCommand("SELECT ROUTINE_COMMENT FROM information_schema.ROUTINES WHERE ROUTINE_SCHEMA = DATABASE() AND ROUTINE_NAME = @n AND ROUTINE_TYPE = 'PROCEDURE'", db))
         {
-            using var q = new MySqlCommand("SELECT COUNT(*) FROM information_schema.ROUTINES WHERE ROUTINE_SCHEMA = DATABASE() AND ROUTINE_NAME = @n AND ROUTINE_TYPE = 'PROCEDURE'", db);
             q.Parameters.AddWithValue("@n", name);
-            if (Convert.ToInt64(await q.ExecuteScalarAsync()) == 0) throw new TSqlException(2812, $"Could not find stored procedure '{proc}'.");
+            comment = await q.ExecuteScalarAsync() as string;
         }
+        if (comment == null) throw new TSqlException(2812, $"Could not find stored procedure '{proc}'.");
+        bool procNoCount = string.Equals(comment, "SET NOCOUNT ON", StringComparison.OrdinalIgnoreCase);
         var cmd = new MySqlCommand { Connection = db };
         var args = new List<string>();
         var used = new HashSet<RpcParam>();
@@ -366,7 +369,7 @@ public sealed class Session
             } while (await r.NextResultAsync());
             affected = r.RecordsAffected;
         }
-        if (affected > 0 && !noCount) w.Done(0xFF, (ushort)(TdsWriter.DoneMore | TdsWriter.DoneCount), 0xC5, affected);
+        if (affected > 0 && !noCount && !procNoCount) w.Done(0xFF, (ushort)(TdsWriter.DoneMore | TdsWriter.DoneCount), 0xC5, affected);
         w.ReturnStatus(0);
         w.Done(0xFE, (ushort)(final ? 0 : TdsWriter.DoneMore), 0, 0);
     }
