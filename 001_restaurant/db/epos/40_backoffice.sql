@@ -507,9 +507,10 @@ END //
 
 -- ---------------------------------------------------------------- offers
 -- Multi-buy offers and their products, one mode per @OfferType. The callers of the non-query modes
--- count success as "no row count" (SQL Server's NOCOUNT), so those modes end with a statement that
--- touches no row.
+-- count success as "no row count", as SQL Server's SET NOCOUNT ON gives (the procedure's comment
+-- asks the SQL Server stand-in for it).
 CREATE PROCEDURE LoadOfferCategory(IN p_OfferId INT, IN p_OfferType VARCHAR(50))
+COMMENT 'SET NOCOUNT ON'
 BEGIN
   SET p_OfferId = COALESCE(p_OfferId, 0);
   IF p_OfferType IN ('OfferLoad', 'LoadAllOffers') THEN
@@ -519,7 +520,6 @@ BEGIN
   ELSEIF p_OfferType = 'OfferDelete' THEN
     DELETE p FROM OfferProduct p WHERE p.DisId = p_OfferId;
     UPDATE Offers o SET o.Deleted = 1 WHERE o.Id = p_OfferId;
-    DO 0;
   ELSEIF p_OfferType = 'OfferProduct' THEN
     SELECT p.Id, CONCAT(m.Product_Name, IF(p.AttributeId <> 0, CONCAT(' - ', COALESCE(s.AttName, '')), '')) AS Product_Name,
            p.AttributeId AS attributeid
@@ -527,7 +527,6 @@ BEGIN
      WHERE p.DisId = p_OfferId ORDER BY p.Id;
   ELSEIF p_OfferType = 'DeleteOfferProduct' THEN
     DELETE p FROM OfferProduct p WHERE p.Id = p_OfferId;
-    DO 0;
   ELSEIF p_OfferType = 'LoadCategory' THEN
     SELECT c.Id, c.Catg_Name, (SELECT COUNT(*) FROM Category k WHERE k.Parent_id = c.Id AND k.Deleted = 0) AS childnodecount
       FROM Category c WHERE c.Parent_id = p_OfferId AND c.Deleted = 0 ORDER BY c.`Rank`, c.Id;
@@ -553,6 +552,7 @@ END //
 CREATE PROCEDURE LoadOfferCategoryAddUpdate(IN p_OfferName VARCHAR(150), IN p_OfferCategory VARCHAR(10), IN p_Buy DECIMAL(18,2),
   IN p_Offer DECIMAL(18,2), IN p_Pricing DECIMAL(18,2), IN p_OfferedBy VARCHAR(20), IN p_BuyProduct VARCHAR(20),
   IN p_StartDate DATETIME, IN p_EndDate DATETIME, IN p_OfferId INT, IN p_OfferType VARCHAR(20))
+COMMENT 'SET NOCOUNT ON'
 BEGIN
   IF p_OfferType = 'INSERT' THEN
     INSERT INTO Offers (OfferName, OfferCategory, Buy, Offer, Pricing, OfferedBy, BuyProduct, StartDate, EndDate)
@@ -563,7 +563,6 @@ BEGIN
       o.Offer = COALESCE(p_Offer, 0), o.Pricing = COALESCE(p_Pricing, 0), o.OfferedBy = p_OfferedBy, o.BuyProduct = p_BuyProduct,
       o.StartDate = p_StartDate, o.EndDate = p_EndDate WHERE o.Id = p_OfferId;
   END IF;
-  DO 0;
 END //
 
 -- Special (order-level) offers (frmOfferList, frmSpecialOfferList): "SpecialOffer" lists them (id 0)

@@ -96,14 +96,7 @@ Public Class frmEmployeeHrs
 
             ' get month 
             Dim Days As Integer = System.DateTime.DaysInMonth(GReportDate.Year, GReportDate.Month)
-            Dim startmonth As Date
-            If GWeekStartDay > ReportDate.Month Then
-                startmonth = ReportDate.AddDays((7 - (GWeekStartDay - ReportDate.Month)) * (-1))
-            ElseIf GWeekStartDay = ReportDate.Month Then
-                startmonth = ReportDate.Date
-            ElseIf GWeekStartDay < ReportDate.Month Then
-                startmonth = ReportDate.AddDays(GWeekStartDay - ReportDate.Month - 1)
-            End If
+            Dim startmonth As Date = New Date(ReportDate.Year, ReportDate.Month, 1)
 
             ' Sized to the number of days in GReportDate's month, so arrMon(Days - 1) is the last
             ' day of the range.

@@ -117,21 +117,24 @@ Public Class BackOfficeTests
     <Fact>
     Public Sub AdminDefinesAPrinter()
         Db("INSERT INTO PrinterLocation (LocationName) VALUES (@p0)", "Bar" & U)
-        InBackOffice("Home", {"Printer"},
-                     Sub()
-                         Answer(Of frmPrinterManagement)(Sub(f)
-                                                             f.BtnAddWhole.PerformClick()
-                                                             f.btnexit.PerformClick()
-                                                         End Sub)
-                         Answer(Of frmPrinterManagementDetails)(Sub(f)
-                                                                    f.cmbprintername.SelectedItem = "ReceiptPrinter"
-                                                                    f.cmblocation.Text = "Bar" & U
-                                                                    f.BtnDetailsSave.PerformClick()
-                                                                End Sub)
-                     End Sub)
-        Assert.Equal("ReceiptPrinter", CStr(DbValue("SELECT PrinterName FROM Printers WHERE PrinterLocation = @p0", "Bar" & U)))
-        Db("DELETE FROM Printers WHERE PrinterLocation = @p0", "Bar" & U)
-        Db("DELETE FROM PrinterLocation WHERE LocationName = @p0", "Bar" & U)
+        Try
+            InBackOffice("Home", {"Printer"},
+                         Sub()
+                             Answer(Of frmPrinterManagement)(Sub(f)
+                                                                 f.BtnAddWhole.PerformClick()
+                                                                 f.btnexit.PerformClick()
+                                                             End Sub)
+                             Answer(Of frmPrinterManagementDetails)(Sub(f)
+                                                                        f.cmbprintername.SelectedItem = "ReceiptPrinter"
+                                                                        f.cmblocation.Text = "Bar" & U
+                                                                        f.BtnDetailsSave.PerformClick()
+                                                                    End Sub)
+                         End Sub)
+            Assert.Equal("ReceiptPrinter", CStr(DbValue("SELECT PrinterName FROM Printers WHERE PrinterLocation = @p0", "Bar" & U)))
+        Finally
+            Db("DELETE FROM Printers WHERE PrinterLocation = @p0", "Bar" & U)
+            Db("DELETE FROM PrinterLocation WHERE LocationName = @p0", "Bar" & U)
+        End Try
     End Sub
 
     <Fact>
@@ -394,6 +397,163 @@ Public Class BackOfficeTests
         Finally
             Db("DELETE FROM Customer WHERE CustomerId = @p0", "C" & U)
             IO.File.Delete(file)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub WebSettingsAreSaved()
+        Dim old = DbValue("SELECT KitchenPrint FROM WebOrderSettings ORDER BY id")
+        Try
+            InBackOffice("Home", {"Web Settings"},
+                         Sub()
+                             Answer(Of FrmWebOrderNeeds)(Sub(f)
+                                                             f.txtServerName.Text = "127.0.0.1"
+                                                             f.chkKitchenPrint.Checked = True
+                                                             f.btnSave.PerformClick()
+                                                         End Sub)
+                             ReadMessage(New List(Of String))
+                         End Sub)
+            Assert.Equal(True, CBool(DbValue("SELECT KitchenPrint FROM WebOrderSettings ORDER BY id")))
+        Finally
+            Db("UPDATE WebOrderSettings SET KitchenPrint = @p0, ServerName = ''", old)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ADiscountReasonIsAddedAndDeleted()
+        Dim count As Integer
+        InBackOffice("Management", {"Discount Reason"},
+                     Sub()
+                         Answer(Of FrmDiscountReason)(Sub(f)
+                                                          f.txtReason.Text = "Staff" & U
+                                                          f.txtPercent.Text = "15"
+                                                          f.btnSave.PerformClick()
+                                                          count = CInt(DbValue("SELECT COUNT(*) FROM DiscountReason WHERE DiscountReason = @p0 AND DiscountPercent = 15", "Staff" & U))
+                                                          Dim row = f.dgDiscount.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("colReason").Value) = "Staff" & U)
+                                                          CallPrivate(f, "dgDiscount_CellClick", f.dgDiscount, New DataGridViewCellEventArgs(1, row.Index))
+                                                          f.btnDelete.PerformClick()
+                                                          f.btnClose.PerformClick()
+                                                      End Sub)
+                         Answer(Of frmMessageAlert)(Sub(f) f.btnYes.PerformClick())
+                     End Sub)
+        Assert.Equal(1, count)
+        Assert.Equal(0, CInt(DbValue("SELECT COUNT(*) FROM DiscountReason WHERE DiscountReason = @p0", "Staff" & U)))
+    End Sub
+
+    <Fact>
+    Public Sub SupportMailGoesToTheSupportAddress()
+        Dim old = Db("SELECT MailServername, MailFrom, SupportEmail FROM settings").Rows(0)
+        Dim mail = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../../run/mail"))
+        Db("UPDATE settings SET MailServername = 'localhost:2525', MailFrom = 'till@example.com', SupportEmail = 'help@example.com'")
+        Dim messages As New List(Of String)
+        Try
+            InBackOffice("Home", {"Support Mail"},
+                         Sub()
+                             Answer(Of frmMailOption)(Sub(f)
+                                                          f.txtSubject.Text = "Help " & U
+                                                          f.txtMessage.Text = "The drawer sticks."
+                                                          f.btnSend.PerformClick()
+                                                      End Sub)
+                             ReadMessage(messages)
+                         End Sub)
+            Assert.Equal({"Mail Send Successfully"}, messages.ToArray())
+            Assert.Contains(IO.Directory.GetFiles(mail, "*.eml"), Function(f) IO.File.ReadAllText(f).Contains("Help " & U))
+        Finally
+            Db("UPDATE settings SET MailServername = @p0, MailFrom = @p1, SupportEmail = @p2", old(0), old(1), old(2))
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ConfigureServerTestsTheConnection()
+        Dim messages As New List(Of String)
+        InBackOffice("Home", {"Configure Server"},
+                     Sub()
+                         Answer(Of frmConfigureServer)(Sub(f)
+                                                           f.btnTest.PerformClick()
+                                                           f.txtPassword.Text = "wrong"
+                                                           f.btnTest.PerformClick()
+                                                           f.btnAbort.PerformClick()
+                                                       End Sub)
+                         ReadMessage(messages)
+                         ReadMessage(messages)
+                     End Sub)
+        Assert.Equal({"Connection Succeeded", "Connection Failed"}, messages.ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub ASpecialOfferIsSavedWithItsProducts()
+        Dim cat = DbValue("INSERT INTO Category (Catg_Name, Parent_id) VALUES (@p0, 0); SELECT LAST_INSERT_ID()", "Cat" & U)
+        Dim subc = DbValue("INSERT INTO Category (Catg_Name, Parent_id) VALUES (@p0, @p1); SELECT LAST_INSERT_ID()", "Sub" & U, cat)
+        Dim product = DbValue("INSERT INTO Menu (Categ_id, Product_Name, Cost_Price) VALUES (@p0, @p1, 4); SELECT LAST_INSERT_ID()", subc, "Soup" & U)
+        Try
+            InBackOffice("Management", {"Special Offer"},
+                         Sub()
+                             Answer(Of frmOfferList)(Sub(f)
+                                                         f.BtnAddWhole.PerformClick()
+                                                         f.btnexit.PerformClick()
+                                                     End Sub)
+                             Answer(Of frmSpecialOfferList)(Sub(f)
+                                                                f.txtOfferName.Text = "Special" & U
+                                                                f.chkTableOffers.Checked = True
+                                                                f.chkBarOffers.Checked = True
+                                                                f.txtAmtOver.Text = "20"
+                                                                f.txtDisAmount.Text = "5"
+                                                                f.OptPrice.Checked = True
+                                                                f.radOn.Checked = True
+                                                                f.cmbSubCategory.SelectedValue = subc
+                                                                f.chkProduct.SetItemChecked(0, True)
+                                                                f.btnSave.PerformClick()
+                                                            End Sub)
+                         End Sub)
+            Dim o = Db("SELECT SP_Id, TakeOutOffer, OrderAmount, DiscountAmount, DiscountType, Status, CategoryId, ProductId, product_Code FROM SpecialOffers WHERE SP_OfferName = @p0", "Special" & U).Rows(0)
+            Assert.Equal({"Table.Bar.", "20.00", "5.00", "Price", "True", CStr(cat), CStr(subc), "," & product}, o.ItemArray.Skip(1).Select(Function(v) CStr(v)).ToArray())
+            Assert.Equal(product, DbValue("SELECT Sub_Id FROM SpecialOffersProduct WHERE SP_Id = @p0", o(0)))
+        Finally
+            Db("DELETE FROM SpecialOffersProduct WHERE SP_Id IN (SELECT SP_Id FROM SpecialOffers WHERE SP_OfferName = @p0)", "Special" & U)
+            Db("DELETE FROM SpecialOffers WHERE SP_OfferName = @p0", "Special" & U)
+            Db("DELETE FROM Menu WHERE product_code = @p0", product)
+            Db("DELETE FROM Category WHERE Id IN (@p0, @p1)", cat, subc)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub OfferProductsArePickedFromTheCategoryTreeAndRemoved()
+        Dim cat = DbValue("INSERT INTO Category (Catg_Name, Parent_id) VALUES (@p0, 0); SELECT LAST_INSERT_ID()", "Cat" & U)
+        Dim subc = DbValue("INSERT INTO Category (Catg_Name, Parent_id) VALUES (@p0, @p1); SELECT LAST_INSERT_ID()", "Sub" & U, cat)
+        Dim product = DbValue("INSERT INTO Menu (Categ_id, Product_Name, Cost_Price) VALUES (@p0, @p1, 2); SELECT LAST_INSERT_ID()", subc, "Tea" & U)
+        Dim offer = DbValue("INSERT INTO Offers (OfferName, OfferCategory, Buy, Offer, OfferedBy, BuyProduct) VALUES (@p0, 'MM', 2, 3, 'Amount', 'Any'); SELECT LAST_INSERT_ID()", "Offer" & U)
+        Dim added, removed As Integer
+        Try
+            InBackOffice("Management", {"Offer Product"},
+                         Sub()
+                             Answer(Of frmOfferProduct)(Sub(f)
+                                                            Dim row = f.dgOffers.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("colid").Value) = CStr(offer))
+                                                            f.dgOffers.CurrentCell = row.Cells("coladd")
+                                                            CallPrivate(f, "dgOffers_CellClick", f.dgOffers, New DataGridViewCellEventArgs(f.dgOffers.Columns("coladd").Index, row.Index))
+                                                            added = CInt(DbValue("SELECT COUNT(*) FROM OfferProduct WHERE DisId = @p0 AND product_code = @p1", offer, product))
+                                                            CallPrivate(f, "dgOfferProducts_CellClick", f.dgOfferProducts, New DataGridViewCellEventArgs(f.dgOfferProducts.Columns("colOfferProdRemove").Index, 0))
+                                                            removed = f.dgOfferProducts.Rows.Count
+                                                            f.cmdExit.PerformClick()
+                                                        End Sub)
+                             Answer(Of frmOfferProductAdd)(Sub(f)
+                                                               Dim tree = CType(f.Controls.Find("trvCategory", True)(0), TreeView)
+                                                               tree.SelectedNode = tree.Nodes.Find(CStr(subc), True)(0)
+                                                               Dim row = f.dgProduct.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("prodname").Value) = "Tea" & U)
+                                                               f.dgProduct.CurrentCell = row.Cells("colAdd")
+                                                               CallPrivate(f, "dgProduct_CellClick", f.dgProduct, New DataGridViewCellEventArgs(f.dgProduct.Columns("colAdd").Index, row.Index))
+                                                               f.btnOk.PerformClick()
+                                                           End Sub)
+                             Answer(Of frmMessageAlert)(Sub(f) f.btnYes.PerformClick())
+                             ReadMessage(New List(Of String))
+                         End Sub)
+            Assert.Equal(1, added)
+            Assert.Equal(0, removed)
+            Assert.Equal(0, CInt(DbValue("SELECT COUNT(*) FROM OfferProduct WHERE DisId = @p0", offer)))
+        Finally
+            Db("DELETE FROM OfferProduct WHERE DisId = @p0", offer)
+            Db("DELETE FROM Offers WHERE Id = @p0", offer)
+            Db("DELETE FROM Menu WHERE product_code = @p0", product)
+            Db("DELETE FROM Category WHERE Id IN (@p0, @p1)", cat, subc)
         End Try
     End Sub
 

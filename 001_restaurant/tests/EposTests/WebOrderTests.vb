@@ -58,7 +58,7 @@ Public Class WebOrderTests
             Db("UPDATE settings SET WebOrder = 0")
             OnUi(Sub() ModConn.GLoadSettings())
         End Try
-        Assert.Equal(0, PendingAnswers())
+        Assert.True(PendingAnswers() = 0, "not opened; closed unanswered: " & String.Join("; ", Unanswered) & "; listed " & String.Join(",", listed))
         Assert.Equal(New Integer() {9101, 9102}, listed.FindAll(Function(b) b > 9100).ToArray())
         Assert.Equal("Successfully Updated!!!!", saved)
         Dim paid = Db("SELECT Status, Pay_Type, Paid_Amt, Balance_Amt, Driver_Id FROM Web_Billing WHERE Bill_No = 9101").Rows(0)
