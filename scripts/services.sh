@@ -29,7 +29,7 @@ if ! sql -e 'select 1' >/dev/null 2>&1; then
     mariadb-install-db --user=root --datadir="$DATA" --lower-case-table-names=1 \
       --auth-root-authentication-method=normal --skip-test-db > "$RUN/mariadb-install.log" 2>&1
   fi
-  nohup mariadbd --no-defaults --user=root --datadir="$DATA" --socket="$SOCK" --pid-file="$RUN/mariadb.pid" \
+  setsid nohup mariadbd --no-defaults --user=root --datadir="$DATA" --socket="$SOCK" --pid-file="$RUN/mariadb.pid" \
     --bind-address=127.0.0.1 --port=3306 --lower-case-table-names=1 \
     --character-set-server=utf8mb4 --collation-server=utf8mb4_general_ci \
     --sql-mode=NO_ENGINE_SUBSTITUTION,NO_BACKSLASH_ESCAPES --log-bin-trust-function-creators=1 \
@@ -63,7 +63,7 @@ start_stub() {
   local dir="$ROOT/stubs/$name" out="$RUN/stubs/$name"
   dotnet build "$dir" -c Release -o "$out" -nologo -v q > "$RUN/$name-build.log" 2>&1 \
     || { cat "$RUN/$name-build.log" >&2; exit 1; }
-  nohup env $STUB_ENV dotnet "$out/$name.dll" "$@" > "$RUN/$name.log" 2>&1 &
+  setsid nohup env $STUB_ENV dotnet "$out/$name.dll" "$@" > "$RUN/$name.log" 2>&1 &
   echo $! > "$RUN/$name.pid"
   for i in $(seq 1 60); do listening "$port" && return 0; sleep 0.5; done
   echo "services.sh: $name did not start, see $RUN/$name.log" >&2; exit 1
