@@ -519,7 +519,7 @@ BEGIN
 END //
 
 -- ---------------------------------------------------------------- web orders
--- The web orders of a date ('yyyy/MM/dd', '' = any) by status and type, or one order (p_Billno).
+-- The web orders of a date ('yyyy/MM/dd' or the stand-in's ISO form, '' = any) by status and type, or one order (p_Billno).
 CREATE PROCEDURE GetWebOrder(IN p_dateValue VARCHAR(30), IN p_orderStatus VARCHAR(20), IN p_orderType VARCHAR(20), IN p_Billno INT)
 BEGIN
   SELECT b.Bill_No AS BillNo, b.SeatNo AS Seat, b.Table_No AS TableNumber, b.OrderType AS Ordertype, b.Status,
@@ -528,7 +528,7 @@ BEGIN
          b.StaffName
     FROM Web_Billing b LEFT JOIN Customer c ON c.Id = b.CusId
    WHERE (COALESCE(p_Billno, 0) = 0 OR b.Bill_No = p_Billno)
-     AND (COALESCE(p_Billno, 0) <> 0 OR COALESCE(p_dateValue, '') = '' OR DATE(b.Bill_Date) = DATE(STR_TO_DATE(p_dateValue, '%Y/%m/%d')))
+     AND (COALESCE(p_Billno, 0) <> 0 OR COALESCE(p_dateValue, '') = '' OR DATE(b.Bill_Date) = DATE(REPLACE(p_dateValue, '/', '-')))
      AND (COALESCE(p_orderStatus, '') IN ('', 'ShowAllOrder') OR b.Status = p_orderStatus)
      AND (COALESCE(p_orderType, '') = '' OR b.OrderType = p_orderType)
    ORDER BY b.Bill_No;

@@ -144,18 +144,18 @@ Public Class FrmNewDriverStatus
 
         ' A stored time locks its picker. Without one, the picker is reset and left editable.
         If (Not IsDBNull(dsorderno.Tables(0).Rows(0)("Start_Time"))) Then
-            dtPickerStart.Text = Format(dsorderno.Tables(0).Rows(0)("Start_Time"), "hh:mm:ss tt")
+            dtPickerStart.Value = Today.Add(CDate(dsorderno.Tables(0).Rows(0)("Start_Time")).TimeOfDay)
             dtPickerStart.Enabled = False
 
         Else
-            dtPickerStart.Text = "00:00:00 PM"
+            dtPickerStart.Value = Today.AddHours(12)
             dtPickerStart.Enabled = True
         End If
         If (Not IsDBNull(dsorderno.Tables(0).Rows(0)("End_Time"))) Then
-            dtPickerEnd.Text = Format(dsorderno.Tables(0).Rows(0)("End_Time"), "hh:mm:ss tt")
+            dtPickerEnd.Value = Today.Add(CDate(dsorderno.Tables(0).Rows(0)("End_Time")).TimeOfDay)
             dtPickerEnd.Enabled = False
         Else
-            dtPickerEnd.Text = "00:00:00 PM"
+            dtPickerEnd.Value = Today.AddHours(12)
             dtPickerEnd.Enabled = True
         End If
         ' Total shown is Total_Amt plus VatAmt, e.g. 20.00 + 4.00 = 24.00.
@@ -232,8 +232,8 @@ Public Class FrmNewDriverStatus
         lblCusName.Text = ""
         lblHouse.Text = ""
         lblPhone.Text = ""
-        dtPickerStart.Text = "00:00:00 PM"
-        dtPickerEnd.Text = "00:00:00 PM"
+        dtPickerStart.Value = Today.AddHours(12)
+        dtPickerEnd.Value = Today.AddHours(12)
         LblNetAmount.Text = ""
         LblOrderTime.Text = ""
         LblTotalAmount1.Text = ""
@@ -302,7 +302,7 @@ Public Class FrmNewDriverStatus
             PnlCash.Visible = False
         End If
         ' Every change of payment type sets the end time to now.
-        dtPickerEnd.Text = FormatDateTime(Now, DateFormat.LongTime)
+        dtPickerEnd.Value = Now
     End Sub
     Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
      
@@ -457,9 +457,9 @@ Public Class FrmNewDriverStatus
             ' Picking a real driver sets the start time to now. The placeholder or an empty
             ' selection resets it.
             If CmbDriverName.Text <> Nothing And CmbDriverName.Text <> "No Assign" Then
-                dtPickerStart.Text = FormatDateTime(Now, DateFormat.LongTime)
+                dtPickerStart.Value = Now
             Else
-                dtPickerStart.Text = "00:00:00 PM"
+                dtPickerStart.Value = Today.AddHours(12)
             End If
 
 

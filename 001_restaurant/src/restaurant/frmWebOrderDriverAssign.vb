@@ -49,8 +49,8 @@ Public Class frmWebOrderDriverAssign
         LblBillNumber.Text = ""
         LblChangeDue.Text = ""
         LblDeliveryCharge.Text = ""
-        dtPickerStart.Text = "00:00:00 PM"
-        dtPickerEnd.Text = "00:00:00 PM"
+        dtPickerStart.Value = Today.AddHours(12)
+        dtPickerEnd.Value = Today.AddHours(12)
         LblNetAmount.Text = ""
         LblOrderTime.Text = ""
         LblTotalAmount1.Text = ""
@@ -122,18 +122,18 @@ Public Class frmWebOrderDriverAssign
             ' A stored time locks its picker so a later save keeps the recorded time. A missing
             ' time resets the picker to the reset value used in Clear and leaves it editable.
             If Not IsDBNull(ds.Tables(0).Rows(0)("Start_Time")) Then
-                dtPickerStart.Text = Format(ds.Tables(0).Rows(0)("Start_Time"), "hh:mm:ss tt")
+                dtPickerStart.Value = Today.Add(CDate(ds.Tables(0).Rows(0)("Start_Time")).TimeOfDay)
                 dtPickerStart.Enabled = False
             Else
-                dtPickerStart.Text = "00:00:00 PM"
+                dtPickerStart.Value = Today.AddHours(12)
                 dtPickerStart.Enabled = True
             End If
 
             If Not IsDBNull(ds.Tables(0).Rows(0)("End_Time")) Then
-                dtPickerEnd.Text = Format(ds.Tables(0).Rows(0)("End_Time"), "hh:mm:ss tt")
+                dtPickerEnd.Value = Today.Add(CDate(ds.Tables(0).Rows(0)("End_Time")).TimeOfDay)
                 dtPickerEnd.Enabled = False
             Else
-                dtPickerEnd.Text = "00:00:00 PM"
+                dtPickerEnd.Value = Today.AddHours(12)
                 dtPickerEnd.Enabled = True
             End If
             LblTotalAmount1.Text = ds.Tables(0).Rows(0)("Total_Amt")
@@ -313,14 +313,14 @@ Public Class frmWebOrderDriverAssign
         ' With no payment chosen, the end time is cleared. Choosing Cash or Card stamps the end
         ' time with the current time.
         If CmbPayment.Text = "" Or CmbPayment.Text = "No Paid" Then
-            dtPickerEnd.Text = "00:00:00 PM"
+            dtPickerEnd.Value = Today.AddHours(12)
         Else
             If CmbPayment.Text = "Card" Then
                 PnlCard.Visible = True
             Else
                 PnlCard.Visible = False
             End If
-            dtPickerEnd.Text = FormatDateTime(Now, DateFormat.LongTime)
+            dtPickerEnd.Value = Now
 
         End If
     End Sub
@@ -330,9 +330,9 @@ Public Class frmWebOrderDriverAssign
             If CmbDriverName.Text <> Nothing And CmbDriverName.Text <> "No Assign" Then
                 ' Choosing a real driver stamps the start time with Now. "No Assign" or an empty
                 ' choice resets the start time.
-                dtPickerStart.Text = FormatDateTime(Now, DateFormat.LongTime)
+                dtPickerStart.Value = Now
             Else
-                dtPickerStart.Text = "00:00:00 PM"
+                dtPickerStart.Value = Today.AddHours(12)
             End If
 
         Catch ex As Exception

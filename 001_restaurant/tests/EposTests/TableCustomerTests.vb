@@ -157,7 +157,7 @@ Friend Module TillHelpers
     Public Sub LogIntoTill()
         ' The main screen's start is still running for some seconds after it shows.
         For i = 1 To 300
-            If OnUi(Function() Main.btnLogin.Enabled OrElse Main.lblStatus.Text <> "Not Logged in") Then Exit For
+            If OnUi(Function() Main.btnLogin.Enabled OrElse Main.Panel4.Enabled) Then Exit For
             Threading.Thread.Sleep(100)
         Next
         If Not OnUi(Function() Main.btnLogin.Enabled) Then Exit Sub

@@ -25,7 +25,7 @@ Public Class WebOrderTests
         End If
         Dim driver = DbValue("SELECT MIN(Id) FROM Employeedetails WHERE JobTitle = 'Driver'")
         Dim kitchen = Printed("KitchenPrinter1"), receipts = Printed("ReceiptPrinter")
-        Dim listed As New List(Of Integer), saved As String = Nothing
+        Dim listed As New List(Of Integer), searched As New List(Of Integer), saved As String = Nothing
         Answer(Of frmWebOldorederManage)(Sub(f)
                                              For Each r As DataGridViewRow In f.dgBillno.Rows
                                                  listed.Add(CInt(r.Cells(0).Value))
@@ -34,6 +34,10 @@ Public Class WebOrderTests
                                              f.btnSendToKitchen.PerformClick()
                                              f.btnPrint.PerformClick()
                                              f.btnDriverAssign.PerformClick()
+                                             f.btnOrderNoSearch.PerformClick()
+                                             For Each r As DataGridViewRow In f.dgBillno.Rows
+                                                 searched.Add(CInt(r.Cells(0).Value))
+                                             Next
                                              f.btnExit.PerformClick()
                                          End Sub)
         Answer(Of frmWebOrderDriverAssign)(Sub(f)
@@ -48,6 +52,13 @@ Public Class WebOrderTests
                                      saved = f.lblMessage.Text
                                      f.btnOk.PerformClick()
                                  End Sub)
+        ' The order number search lists that one order.
+        Answer(Of frmOrderNumberSearch)(Sub(f)
+                                            For Each b In New Button() {f.btn9, f.btn1, f.btn0, f.btn2}
+                                                b.PerformClick()
+                                            Next
+                                            f.txtOk.PerformClick()
+                                        End Sub)
         Db("UPDATE settings SET WebOrder = 1")
         Try
             OnUi(Sub()
@@ -61,6 +72,7 @@ Public Class WebOrderTests
         Assert.True(PendingAnswers() = 0, "not opened; closed unanswered: " & String.Join("; ", Unanswered) & "; listed " & String.Join(",", listed))
         Assert.Equal(New Integer() {9101, 9102}, listed.FindAll(Function(b) b > 9100).ToArray())
         Assert.Equal("Successfully Updated!!!!", saved)
+        Assert.Equal(New Integer() {9102}, searched.ToArray())
         Dim paid = Db("SELECT Status, Pay_Type, Paid_Amt, Balance_Amt, Driver_Id FROM Web_Billing WHERE Bill_No = 9101").Rows(0)
         Assert.Equal(New Object() {"Completed", "Cash", 25D, 0D, CInt(driver)}, paid.ItemArray)
         Assert.Equal(1, CInt(DbValue("SELECT COUNT(*) FROM DriverStatus WHERE Bill_No = 9101 AND IsWeb = 1 AND Status = 'Completed'")))
