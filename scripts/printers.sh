@@ -8,9 +8,9 @@
 set -e
 ROOT="$(cd "$(dirname "${BASH_SOURCE[0]}")/.." && pwd)"
 PPD=/usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd
-if ! lpstat -r >/dev/null 2>&1; then
+if ! lpstat -r 2>/dev/null | grep -q "is running"; then
   cupsd
-  for i in $(seq 1 20); do lpstat -r >/dev/null 2>&1 && break; sleep 0.5; done
+  for i in $(seq 1 20); do lpstat -r 2>/dev/null | grep -q "is running" && break; sleep 0.5; done
 fi
 for q in ReceiptPrinter KitchenPrinter1 "$@"; do
   mkdir -p "$ROOT/run/printers/$q"
