@@ -31,7 +31,7 @@ Public Class frmlstkuryeislemliste
         dt = vtb.oku_tabloya(sql)
         dr = dt.Rows.Item(0)
         lbltoplamtutar.Text = ""
-        lbltoplamtutar.Text = dr.Item(0)
+        lbltoplamtutar.Text = dr.Item(0).ToString
     End Sub
     Public Function siparisnoolustur()
         Dim sayi As Integer = 0

@@ -250,7 +250,9 @@ Public Class PaymentTests
                                          said.Add(CStr(ModConn.GMessage))
                                          m.Close()
                                      End Sub)
-            OnUi(Sub() OrderTests.Tap(Main.btnEmail))
+            Using UseMailStandIn()
+                OnUi(Sub() OrderTests.Tap(Main.btnEmail))
+            End Using
             Assert.Equal(New String() {"Today No sales", "Mail Send Successfully"}, said.ToArray())
             Assert.Equal(noSales + 1, CInt(DbValue("SELECT COUNT(*) FROM NoSale")))
             Dim newest = IO.Directory.GetFiles(MailFolder()).OrderBy(Function(f) IO.File.GetLastWriteTime(f)).Last()

@@ -8,6 +8,7 @@ Friend Module BackOfficeDriver
     ''' answers queues the answers to the screens that button opens.</summary>
     Public Sub FromBackOffice(ByVal section As String, ByVal item As String, ByVal answers As Action)
         Failures.Clear()
+        If OnUi(Function() Main.Panel4.Enabled) Then OnUi(Sub() OrderTests.Tap(Main.btnLogout))
         Answer(Of frmUserLogin)(Sub(f)
                                     f.txtPassword.Text = "1234"
                                     f.btnEnter.PerformClick()

@@ -114,6 +114,7 @@ Public Class TableCustomerTests
         OnUi(Sub()
                  Main.txtPhoneNumber.Text = "07700900321"
                  Main.btnFindCustomer.PerformClick()
+                 Main.txtPhoneNumber.Clear()
              End Sub)
         Assert.Equal("Dora Elm Road", found)
         Assert.Equal("Customer added Successfully", saved)
