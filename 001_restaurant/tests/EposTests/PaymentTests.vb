@@ -262,13 +262,4 @@ Public Class PaymentTests
             OrderTests.RemoveBill(b)
         End Try
     End Sub
-
-    ' run/mail: the SMTP stand-in's folder (beside scripts/ at the top of the project).
-    Private Shared Function MailFolder() As String
-        Dim dir = New IO.DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
-        While dir IsNot Nothing AndAlso Not IO.Directory.Exists(IO.Path.Combine(dir.FullName, "scripts"))
-            dir = dir.Parent
-        End While
-        Return IO.Path.Combine(dir.FullName, "run", "mail")
-    End Function
 End Class
