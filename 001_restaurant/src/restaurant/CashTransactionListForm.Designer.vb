@@ -24,7 +24,7 @@ Partial Class frmlstkasaliste
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmlstkasaliste))
-        Me.EndDateMask = New System.Windows.Forms.MaskedTextBox()
+        Me.EndDateMask = New MaskedDateBox()
         Me.cari_id = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ReceiptDateColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ReceiptTimeColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -58,7 +58,7 @@ Partial Class frmlstkasaliste
         Me.dgv_tbl_kasaislem = New System.Windows.Forms.DataGridView()
         Me.kasahareket_id = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.CashRegisterNameColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.StartDateMask = New System.Windows.Forms.MaskedTextBox()
+        Me.StartDateMask = New MaskedDateBox()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.lbltoplamtutar = New System.Windows.Forms.Label()
         Me.Label5 = New System.Windows.Forms.Label()

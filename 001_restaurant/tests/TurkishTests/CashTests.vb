@@ -38,4 +38,26 @@ Public Class CashTests
                    End Sub)
         Assert.Equal(0, Program.Sql("select * from hrk_kasahareket where aciklama='Ödeme " & ek & "'").Rows.Count)
     End Sub
+
+    <Fact>
+    Public Sub TemizleAfterADateFilterListsEveryReceiptAgainWithItsTotal()
+        Dim ana = Program.Login()
+        Dim ek = "Filtre " & Now.ToString("HHmmssf")
+        Program.Sql("insert into hrk_kasahareket (makbuzno,makbuztarihi,kasaislemturu_id,kasa_id,cari_id,tutar,aciklama) values ('F1','" & Today.AddDays(-1).ToString("yyyy-MM-dd") & "',1,1,1,10,'" & ek & "'),('F2','" & Today.ToString("yyyy-MM-dd") & "',1,1,1,5,'" & ek & "')")
+        Try
+            Program.Ui(Sub() ana.KasaListeToolStripMenuItem.PerformClick())
+            Dim liste = Program.Open(Of frmlstkasaliste)()
+            Dim satirlar = Function() DirectCast(liste.dgv_tbl_kasaislem.DataSource, DataTable).Select("aciklama='" & ek & "'").Length
+            ' The start date typed into its box, then Temizle.
+            Program.Ui(Sub() liste.StartDateMask.Text = Today.ToString("dd.MM.yyyy"))
+            Assert.Equal(1, satirlar())
+            Program.Ui(Sub() liste.btntemizle.PerformClick())
+            Dim tum = Program.Sql("select count(*), sum(tutar) from view_kasahareket").Rows(0)
+            Assert.Equal(2, satirlar())
+            Assert.Equal(tum(0), DirectCast(liste.dgv_tbl_kasaislem.DataSource, DataTable).Rows.Count)
+            Assert.Equal(tum(1), Decimal.Parse(liste.lbltoplamtutar.Text, New Globalization.CultureInfo("tr-TR")))
+        Finally
+            Program.Sql("delete from hrk_kasahareket where aciklama='" & ek & "'")
+        End Try
+    End Sub
 End Class
