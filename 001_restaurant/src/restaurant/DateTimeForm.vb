@@ -3,6 +3,7 @@ Imports System.Windows.Forms
 Namespace restaurant
 Public Class frmtarihsaat
     Dim vtb As New veritabani
+    Dim acik As Boolean
     ''' <summary>
     ''' ValueChanged fires on every change while the calendar is open, so the field may be
     ''' overwritten several times before the window closes.
@@ -79,11 +80,18 @@ Public Class frmtarihsaat
 
     End Sub
 
+    Private Sub dtp_dat_tarih_DropDown(sender As Object, e As EventArgs) Handles dtp_dat_tarih.DropDown
+        acik = True
+    End Sub
+
     ''' <summary>
     ''' The window closes as soon as the calendar drops closed. If the date is unchanged,
-    ''' ValueChanged never fires and nothing is written.
+    ''' ValueChanged never fires and nothing is written. Mono raises no CloseUp: it hides the
+    ''' calendar and gives the picker the focus back, so that focus closes the window too.
     ''' </summary>
-    Private Sub dtp_dat_tarih_CloseUp(sender As Object, e As EventArgs) Handles dtp_dat_tarih.CloseUp
+    Private Sub dtp_dat_tarih_CloseUp(sender As Object, e As EventArgs) Handles dtp_dat_tarih.CloseUp, dtp_dat_tarih.GotFocus
+        If Not acik Then Return
+        acik = False
         Me.Close()
     End Sub
 
