@@ -2,7 +2,7 @@
 # Installs, on a fresh Debian machine (as root), the system packages the project needs. Idempotent:
 # apt-get runs only when a package of the list is missing. Add a package by adding its name to PACKAGES.
 set -e
-PACKAGES="mono-complete xvfb xauth mariadb-server socat cups printer-driver-cups-pdf openssl ca-certificates-mono"
+PACKAGES="mono-complete xvfb xauth mariadb-server socat cups printer-driver-cups-pdf poppler-utils openssl ca-certificates-mono"
 missing=""
 for p in $PACKAGES; do
   dpkg-query -W -f='${Status}' "$p" 2>/dev/null | grep -q "install ok installed" || missing="$missing $p"

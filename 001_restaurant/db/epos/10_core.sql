@@ -146,13 +146,16 @@ CREATE TABLE Printers (
 );
 
 -- ---------------------------------------------------------------- seed: what a first start reads
--- The printer names are the CUPS queues that scripts/printers.sh creates.
+-- The printer names are the CUPS queues that scripts/printers.sh creates; the mail server ("host:port") is the
+-- SMTP stand-in that scripts/services.sh starts (any account is taken).
 INSERT INTO settings (RestaurantName, Address, PostCode, Country, Currency_Set, Tax, Admin_UserName, OwnerPassword,
   Default_Printer_Name, Label_Printer_Name, servicetypes, Report_date, StartTime, EndTime, HappyHrFrom, HappyHrTo,
-  CashDraw, CashDrawerModelName, KitchenComm, Customer_Message, Customer_Message1)
+  CashDraw, CashDrawerModelName, KitchenComm, Customer_Message, Customer_Message1,
+  MailServername, MailFrom, MailTo, MailPassword, SupportEmail)
 VALUES ('Restaurant', '', '', '', '£', 20, 'admin', '9999', 'ReceiptPrinter', 'ReceiptPrinter', 'Table.Takeaway.Delivery.Bar.',
   CURDATE(), '2000-01-01 09:00:00', '2000-01-01 23:00:00', '2000-01-01 17:00:00', '2000-01-01 19:00:00',
-  'After', 'Epson Any', 'P', 'Welcome', 'Thank you');
+  'After', 'Epson Any', 'P', 'Welcome', 'Thank you',
+  'localhost:2525', 'shop@example.com', 'owner@example.com', 'password', 'support@example.com');
 INSERT INTO WebOrderSettings (ServerName) VALUES ('');
 INSERT INTO OffersSpecial (ServiceType) VALUES ('');
 INSERT INTO OnOffSettings () VALUES ();

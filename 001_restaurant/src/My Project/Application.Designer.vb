@@ -19,6 +19,9 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
+            'The EPOS is a UK till (pounds, VAT, dd/MM/yyyy dates read back as text): it runs with the en-GB culture.
+            Global.System.Threading.Thread.CurrentThread.CurrentCulture = New Global.System.Globalization.CultureInfo("en-GB")
+            Global.System.Threading.Thread.CurrentThread.CurrentUICulture = New Global.System.Globalization.CultureInfo("en-GB")
             Me.MainForm = Global.Restaurant.frmMainEposScreen
             AddHandler Global.System.Windows.Forms.Application.Idle, AddressOf EnableMainScreen
         End Sub

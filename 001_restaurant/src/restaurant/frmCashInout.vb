@@ -144,10 +144,10 @@ Public Class frmCashInout
             For i = 0 To ds.Tables(0).Rows.Count - 1
                 str1 = Space(2) & "Name:" & Space(1) & GStaffname & vbCrLf & _
                 Space(2) & "Till:" & Space(1) & tillno(i) & vbCrLf & _
-                Space(2) & "Cash In:" & Space(4) & StaffCode(i) & vbCrLf & _
-                Space(2) & "Cashout:" & Space(4) & Cashin(i) & vbCrLf & _
-                Space(2) & "Total:" & Space(6) & cashout(i) & vbCrLf & _
-                Space(2) & "Reason:" & Space(1) & total(i) & vbCrLf
+                Space(2) & "Cash In:" & Space(4) & Cashin(i) & vbCrLf & _
+                Space(2) & "Cashout:" & Space(4) & cashout(i) & vbCrLf & _
+                Space(2) & "Total:" & Space(6) & total(i) & vbCrLf & _
+                Space(2) & "Reason:" & Space(1) & reason(i) & vbCrLf
             Next
 
 
@@ -217,7 +217,7 @@ Public Class frmCashInout
                             height = top + (level * fontHead.GetHeight)
                             Dim rect As New RectangleF(left, height, 250.0F, fontHead.GetHeight(ev.Graphics))
 
-                            ev.Graphics.DrawString(Mid(lineOut, tindex, c), fontHead, brush, rect, New StringFormat())
+                            ev.Graphics.DrawString(Mid(lineOut, tindex, c), fontHead, brush, rect, New StringFormat(StringFormatFlags.NoClip))
                             level += 1
                             tindex = c + 1
                         End If
@@ -229,7 +229,7 @@ Public Class frmCashInout
                             height = top + (level * fontHead.GetHeight)
                             Dim rect As New RectangleF(left, height, 250.0F, fontHead.GetHeight(ev.Graphics))
 
-                            ev.Graphics.DrawString(Mid(lineOut, tindex, c - tindex + 2), fontHead, brush, rect, New StringFormat())
+                            ev.Graphics.DrawString(Mid(lineOut, tindex, c - tindex + 2), fontHead, brush, rect, New StringFormat(StringFormatFlags.NoClip))
                             level += 1
                         End If
                     Else
@@ -239,7 +239,7 @@ Public Class frmCashInout
                             height = top + (level * font.GetHeight)
                             Dim rect As New RectangleF(left, height, 250.0F, font.GetHeight(ev.Graphics))
 
-                            ev.Graphics.DrawString(Mid(lineOut, tindex, c), font, brush, rect, New StringFormat())
+                            ev.Graphics.DrawString(Mid(lineOut, tindex, c), font, brush, rect, New StringFormat(StringFormatFlags.NoClip))
                             level += 1
                             tindex = c + 1
                         End If
@@ -248,7 +248,7 @@ Public Class frmCashInout
                             height = top + (level * font.GetHeight)
                             Dim rect As New RectangleF(left, height, 250.0F, font.GetHeight(ev.Graphics))
 
-                            ev.Graphics.DrawString(Mid(lineOut, tindex, c - tindex + 2), font, brush, rect, New StringFormat())
+                            ev.Graphics.DrawString(Mid(lineOut, tindex, c - tindex + 2), font, brush, rect, New StringFormat(StringFormatFlags.NoClip))
                             level += 1
 
                         End If

@@ -545,7 +545,7 @@ Public Class frmRefund
                         If sizeF.Width < 250 And ev.Graphics.MeasureString(Mid(stringToPrint, i, ((f + 2) - i) + 1), PrtFont2).Width > 250 Then
                             yMargin = iLine + (curr_length * PrtFont2.GetHeight)
                             Dim r1 As New RectangleF(xMargin, yMargin, 250, PrtFont2.GetHeight(ev.Graphics))
-                            ev.Graphics.DrawString(Mid(stringToPrint, i, f), PrtFont2, myBrush, r1, New StringFormat)
+                            ev.Graphics.DrawString(Mid(stringToPrint, i, f), PrtFont2, myBrush, r1, New StringFormat(StringFormatFlags.NoClip))
                             curr_length = curr_length + 1
                             i = f + 1
                         End If
@@ -554,7 +554,7 @@ Public Class frmRefund
                         If f = IIf(stringToPrint.Length Mod 2 = 1, stringToPrint.Length, stringToPrint.Length - 1) Then
                             yMargin = iLine + (curr_length * PrtFont2.GetHeight)
                             Dim r2 As New RectangleF(xMargin, yMargin, 250, PrtFont2.GetHeight(ev.Graphics))
-                            ev.Graphics.DrawString(Mid(stringToPrint, i, ((f) - i) + 2), PrtFont2, myBrush, r2, New StringFormat)
+                            ev.Graphics.DrawString(Mid(stringToPrint, i, ((f) - i) + 2), PrtFont2, myBrush, r2, New StringFormat(StringFormatFlags.NoClip))
                             curr_length = curr_length + 1
                         End If
                     Else
@@ -562,14 +562,14 @@ Public Class frmRefund
                         If sizeF.Width < 250 And ev.Graphics.MeasureString(Mid(stringToPrint, i, ((f + 2) - i) + 1), PrtFont).Width > 250 Then
                             yMargin = iLine + (curr_length * PrtFont.GetHeight)
                             Dim r3 As New RectangleF(xMargin, yMargin, 250, PrtFont.GetHeight(ev.Graphics))
-                            ev.Graphics.DrawString(Mid(stringToPrint, i, f), PrtFont, myBrush, r3, New StringFormat)
+                            ev.Graphics.DrawString(Mid(stringToPrint, i, f), PrtFont, myBrush, r3, New StringFormat(StringFormatFlags.NoClip))
                             curr_length = curr_length + 1
                             i = f + 1
                         End If
                         If f = IIf(stringToPrint.Length Mod 2 = 1, stringToPrint.Length, stringToPrint.Length - 1) Then
                             yMargin = iLine + (curr_length * PrtFont.GetHeight)
                             Dim r4 As New RectangleF(xMargin, yMargin, 250, PrtFont.GetHeight(ev.Graphics))
-                            ev.Graphics.DrawString(Mid(stringToPrint, i, ((f) - i) + 2), PrtFont, myBrush, r4, New StringFormat)
+                            ev.Graphics.DrawString(Mid(stringToPrint, i, ((f) - i) + 2), PrtFont, myBrush, r4, New StringFormat(StringFormatFlags.NoClip))
                             curr_length = curr_length + 1
                         End If
                     End If

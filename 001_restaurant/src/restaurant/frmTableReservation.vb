@@ -357,7 +357,7 @@ Public Class frmTableReservation
                         If FontMeasure.Width < 250 And ev.Graphics.MeasureString(Mid$(textToPrint, i, (n + 2) - i + 1), boldFont).Width > 250 Then
                             yPos = topMargin + (count * boldFont.GetHeight())
                             Dim rectF1 As New RectangleF(leftMargin, yPos, 250, boldFont.GetHeight(ev.Graphics))
-                            ev.Graphics.DrawString(Mid$(textToPrint, i, n), boldFont, brush1, rectF1, New StringFormat())
+                            ev.Graphics.DrawString(Mid$(textToPrint, i, n), boldFont, brush1, rectF1, New StringFormat(StringFormatFlags.NoClip))
                             count += 1
                             i = n + 1
                         End If
@@ -366,7 +366,7 @@ Public Class frmTableReservation
                         If n = IIf(textToPrint.Length Mod 2 = 1, textToPrint.Length, textToPrint.Length - 1) Then
                             yPos = topMargin + (count * boldFont.GetHeight())
                             Dim rectF1 As New RectangleF(leftMargin, yPos, 250, boldFont.GetHeight(ev.Graphics))
-                            ev.Graphics.DrawString(Mid$(textToPrint, i, n - i + 2), boldFont, brush1, rectF1, New StringFormat())
+                            ev.Graphics.DrawString(Mid$(textToPrint, i, n - i + 2), boldFont, brush1, rectF1, New StringFormat(StringFormatFlags.NoClip))
                             count += 1
                         End If
                     Else
@@ -374,14 +374,14 @@ Public Class frmTableReservation
                         If FontMeasure.Width < 250 And ev.Graphics.MeasureString(Mid$(textToPrint, i, (n + 2) - i + 1), regularFont).Width > 250 Then
                             yPos = topMargin + (count * regularFont.GetHeight())
                             Dim rectF1 As New RectangleF(leftMargin, yPos, 250, regularFont.GetHeight(ev.Graphics))
-                            ev.Graphics.DrawString(Mid$(textToPrint, i, n), regularFont, brush1, rectF1, New StringFormat())
+                            ev.Graphics.DrawString(Mid$(textToPrint, i, n), regularFont, brush1, rectF1, New StringFormat(StringFormatFlags.NoClip))
                             count += 1
                             i = n + 1
                         End If
                         If n = IIf(textToPrint.Length Mod 2 = 1, textToPrint.Length, textToPrint.Length - 1) Then
                             yPos = topMargin + (count * regularFont.GetHeight())
                             Dim rectF1 As New RectangleF(leftMargin, yPos, 250, regularFont.GetHeight(ev.Graphics))
-                            ev.Graphics.DrawString(Mid$(textToPrint, i, n - i + 2), regularFont, brush1, rectF1, New StringFormat())
+                            ev.Graphics.DrawString(Mid$(textToPrint, i, n - i + 2), regularFont, brush1, rectF1, New StringFormat(StringFormatFlags.NoClip))
                             count += 1
                         End If
                     End If

@@ -271,7 +271,7 @@ Partial Public Class frmWebOldorederManage
                     'Print & increase vertical position
                     Position = TopMargin + (Count * printfont.GetHeight())
                     Dim rectPrintSpace As New RectangleF(LeftMargin, Position, 250, printfont.GetHeight(ev.Graphics))
-                    ev.Graphics.DrawString(Mid(stringtoprint, a, (Y)), printfont, myBrush, rectPrintSpace, New StringFormat())
+                    ev.Graphics.DrawString(Mid(stringtoprint, a, (Y)), printfont, myBrush, rectPrintSpace, New StringFormat(StringFormatFlags.NoClip))
                     Count = Count + 1
                     a = Y + 1
                 End If
@@ -280,7 +280,7 @@ Partial Public Class frmWebOldorederManage
                 If Y = IIf(stringtoprint.Length Mod 2 = 1, stringtoprint.Length, stringtoprint.Length - 1) Then
                     Position = TopMargin + (Count * printfont.GetHeight())
                     Dim rectPrintSpace As New RectangleF(LeftMargin, Position, 250, printfont.GetHeight(ev.Graphics))
-                    ev.Graphics.DrawString(Mid(stringtoprint, a, (Y - a + 2)), printfont, myBrush, rectPrintSpace, New StringFormat())
+                    ev.Graphics.DrawString(Mid(stringtoprint, a, (Y - a + 2)), printfont, myBrush, rectPrintSpace, New StringFormat(StringFormatFlags.NoClip))
                     Count = Count + 1
                 End If
             Next

@@ -7,6 +7,9 @@ Partial Public Class frmWebOldorederManage
     Inherits System.Windows.Forms.Form
 
     Private Sub frmWebOldorederManage_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        For Each l As Label In New Label() {lblCurrency1, lblCurrency2, lblCurrency3, lblCurrency4, lblCurrency5, lblCurrency6, lblCurrency7}
+            l.Text = GCurrency
+        Next
         objWeborder = New webOrder
         ObjPrint = New PrinterSetup
         ObjeposSetting = New Settings

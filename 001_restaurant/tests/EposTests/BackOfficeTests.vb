@@ -442,25 +442,19 @@ Public Class BackOfficeTests
 
     <Fact>
     Public Sub SupportMailGoesToTheSupportAddress()
-        Dim old = Db("SELECT MailServername, MailFrom, SupportEmail FROM settings").Rows(0)
         Dim mail = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../../run/mail"))
-        Db("UPDATE settings SET MailServername = 'localhost:2525', MailFrom = 'till@example.com', SupportEmail = 'help@example.com'")
         Dim messages As New List(Of String)
-        Try
-            InBackOffice("Home", {"Support Mail"},
-                         Sub()
-                             Answer(Of frmMailOption)(Sub(f)
-                                                          f.txtSubject.Text = "Help " & U
-                                                          f.txtMessage.Text = "The drawer sticks."
-                                                          f.btnSend.PerformClick()
-                                                      End Sub)
-                             ReadMessage(messages)
-                         End Sub)
-            Assert.Equal({"Mail Send Successfully"}, messages.ToArray())
-            Assert.Contains(IO.Directory.GetFiles(mail, "*.eml"), Function(f) IO.File.ReadAllText(f).Contains("Help " & U))
-        Finally
-            Db("UPDATE settings SET MailServername = @p0, MailFrom = @p1, SupportEmail = @p2", old(0), old(1), old(2))
-        End Try
+        InBackOffice("Home", {"Support Mail"},
+                     Sub()
+                         Answer(Of frmMailOption)(Sub(f)
+                                                      f.txtSubject.Text = "Help " & U
+                                                      f.txtMessage.Text = "The drawer sticks."
+                                                      f.btnSend.PerformClick()
+                                                  End Sub)
+                         ReadMessage(messages)
+                     End Sub)
+        Assert.Equal({"Mail Send Successfully"}, messages.ToArray())
+        Assert.Contains(IO.Directory.GetFiles(mail, "*.eml"), Function(f) IO.File.ReadAllText(f).Contains("Help " & U))
     End Sub
 
     <Fact>

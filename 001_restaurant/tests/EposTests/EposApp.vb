@@ -85,6 +85,8 @@ Public Module EposApp
         Settle()
         Dim result As T, failure As Exception = Nothing
         Dim done As New ManualResetEvent(False)
+        ' The call runs with the UI thread's own culture (the EPOS's start sets en-GB), not the test thread's.
+        Dim noFlow = ExecutionContext.SuppressFlow()
         marshal.BeginInvoke(New MethodInvoker(Sub()
                                                   Try
                                                       result = f()
@@ -93,6 +95,7 @@ Public Module EposApp
                                                   End Try
                                                   done.Set()
                                               End Sub))
+        noFlow.Undo()
         If Not done.WaitOne(timeoutSeconds * 1000) Then Throw New TimeoutException("UI call still running; open forms: " & OpenForms())
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
         Return result

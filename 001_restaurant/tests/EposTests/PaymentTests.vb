@@ -136,8 +136,10 @@ Public Class PaymentTests
                                      Answer(Of FrmMessageBox)(Sub(m) m.Close())
                                      OrderTests.Tap(f.btnRefundbyCash)
                                  End Sub)
+            Dim since = Now
             OnUi(Sub() OrderTests.Tap(Main.btnRefund))
             Assert.Equal("Please enter refund reason", asked)
+            Assert.Contains("Refund Amount", PrintedText("ReceiptPrinter", since, "BillNo:" & b))
             Dim rf = Db("SELECT Item, Qty, Amount, Reason, Status FROM Refund WHERE Bill_No = @p0", b).Rows(0)
             Assert.Equal(New Object() {"Cola( Refunded )", 2, 1.5D, "Spilt", "Refunded"}, rf.ItemArray)
             Assert.Equal(0, CInt(DbValue("SELECT COUNT(*) FROM SelectedItem WHERE Bill_No = @p0 AND Item = 'Cola'", b)))
@@ -166,7 +168,9 @@ Public Class PaymentTests
                                         OrderTests.Tap(f.btnSave)
                                         f.Close()
                                     End Sub)
+            Dim since = Now
             OnUi(Sub() OrderTests.Tap(Main.btnCashout))
+            Assert.Contains("Reason: H6 milk", PrintedText("ReceiptPrinter", since, "H6 milk"))
             Assert.Equal(floats + 1, CInt(DbValue("SELECT COUNT(*) FROM FloatDetails")))
             Assert.Equal(20D, CDec(DbValue("SELECT cashout FROM cashout WHERE reason = 'H6 milk' AND till = @p0", till)))
         Finally
@@ -250,9 +254,7 @@ Public Class PaymentTests
                                          said.Add(CStr(ModConn.GMessage))
                                          m.Close()
                                      End Sub)
-            Using UseMailStandIn()
-                OnUi(Sub() OrderTests.Tap(Main.btnEmail))
-            End Using
+            OnUi(Sub() OrderTests.Tap(Main.btnEmail))
             Assert.Equal(New String() {"Today No sales", "Mail Send Successfully"}, said.ToArray())
             Assert.Equal(noSales + 1, CInt(DbValue("SELECT COUNT(*) FROM NoSale")))
             Dim newest = IO.Directory.GetFiles(MailFolder()).OrderBy(Function(f) IO.File.GetLastWriteTime(f)).Last()

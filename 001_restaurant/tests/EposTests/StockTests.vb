@@ -86,28 +86,6 @@ Friend Module BackOfficeDriver
         Loop
         Return Path.Combine(d.FullName, "run", "mail")
     End Function
-
-    ''' <summary>Points the program's mail settings at the mail stand-in for the length of a test.</summary>
-    Public Function UseMailStandIn() As IDisposable
-        Dim old = Db("SELECT MailServername, MailFrom, MailTo, MailPassword FROM settings").Rows(0).ItemArray
-        Db("UPDATE settings SET MailServername = 'localhost:2525', MailFrom = 'shop@example.com', MailTo = 'owner@example.com', MailPassword = 'x'")
-        OnUi(Sub() ModConn.GLoadSettings())
-        Return New Restore(Sub()
-                               Db("UPDATE settings SET MailServername = @p0, MailFrom = @p1, MailTo = @p2, MailPassword = @p3", old)
-                               OnUi(Sub() ModConn.GLoadSettings())
-                           End Sub)
-    End Function
-
-    Private Class Restore
-        Implements IDisposable
-        Private ReadOnly undo As Action
-        Public Sub New(ByVal undo As Action)
-            Me.undo = undo
-        End Sub
-        Public Sub Dispose() Implements IDisposable.Dispose
-            undo()
-        End Sub
-    End Class
 End Module
 
 Public Class StockTests
@@ -239,17 +217,15 @@ Public Class StockTests
         OnUi(Sub() stock.udpateStockItems("Kitchen", 100, 2000, 5000, itemId))
         Dim before = Directory.GetFiles(MailFolder()).Length
         Dim seen As New List(Of String)
-        Using UseMailStandIn()
-            FromBackOffice("Supplier", "Email Stock", Sub()
-                [On](Of frmStockEmail)(Sub(f)
-                                             Dim r = RowWith(f.dgStock, "ItemName", tag & " Flour")
-                                             seen.Add(CStr(r.Cells("NeedStock").Value))
-                                             Fire(f, "dgStock_CellContentClick", f.dgStock, New DataGridViewCellEventArgs(0, r.Index))
-                                             f.btnSendEmail.PerformClick()
-                                         End Sub)
-                Ok(seen)
-            End Sub)
-        End Using
+        FromBackOffice("Supplier", "Email Stock", Sub()
+            [On](Of frmStockEmail)(Sub(f)
+                                         Dim r = RowWith(f.dgStock, "ItemName", tag & " Flour")
+                                         seen.Add(CStr(r.Cells("NeedStock").Value))
+                                         Fire(f, "dgStock_CellContentClick", f.dgStock, New DataGridViewCellEventArgs(0, r.Index))
+                                         f.btnSendEmail.PerformClick()
+                                     End Sub)
+            Ok(seen)
+        End Sub)
         Assert.Equal({"4900", "Stock mail send successfully"}, seen.ToArray())
         Dim mail = Directory.GetFiles(MailFolder()).OrderBy(Function(p) File.GetLastWriteTime(p)).Skip(before).Select(Function(p) File.ReadAllText(p)).
                    FirstOrDefault(Function(t) t.Contains("orders@foods.example.com"))
@@ -477,7 +453,7 @@ Public Class StockTests
                                                  End Sub)
             End Sub)
         Next
-        Dim d = CDate(day.Substring(day.IndexOf(" ") + 1))
+        Dim d = OnUi(Function() CDate(day.Substring(day.IndexOf(" ") + 1)))
         Assert.Equal(123.45D, CDec(shown))
         Assert.Equal(0, CInt(DbValue("SELECT COUNT(*) FROM BankDeposit WHERE Dates = @p0 AND Amount = 123.45", d)))
     End Sub

@@ -71,8 +71,12 @@ Public Class TableCustomerTests
                                          f.btnOk.PerformClick()
                                      End Sub)
         Next
+        Dim since = Now
         OnUi(Sub() Main.btnTblResr.PerformClick())
         Assert.Equal(New String() {"Table booked successfully", "This Table Already booked ,you can't select this table "}, messages.ToArray())
+        Dim ticket = PrintedText("ReceiptPrinter", since, "Ann Guest")
+        Assert.Contains("Garden", ticket)
+        Assert.Contains("Thanking You", ticket)
         Dim booked = Db("SELECT Name, Table_No, SeatNo, Status, ReserveTime FROM TableReservation WHERE AreaId = 96")
         Assert.Equal(1, booked.Rows.Count)
         Assert.Equal(New Object() {"Ann Guest", 42, 2, "Booked", day.AddHours(19)}, booked.Rows(0).ItemArray)
@@ -95,7 +99,7 @@ Public Class TableCustomerTests
         Reset()
         LogIntoTill()
         Db("DELETE FROM Customer WHERE phone = '07700900321'")
-        Db("INSERT INTO Customer (Fname, Lname, phone, HouseNo, Street, city, postcode, DateAdded) VALUES ('Dora', 'Diner', '07700900321', '7', 'Elm Road', 'York', 'YO1 7AA', '2026-01-05')")
+        Db("INSERT INTO Customer (Fname, Lname, phone, HouseNo, Street, city, postcode, DateAdded) VALUES ('Dora', 'Diner', '07700900321', '7', 'Elm Road', 'York', 'YO1 7AA', '2026-01-15')")
         Dim found As String = Nothing, saved As String = Nothing
         Answer(Of frmCustomerFindManagement)(Sub(f)
                                                  f.dgSearchCustomer.Rows(0).Selected = True
@@ -118,9 +122,33 @@ Public Class TableCustomerTests
              End Sub)
         Assert.Equal("Dora Elm Road", found)
         Assert.Equal("Customer added Successfully", saved)
-        Assert.Equal("Oak Avenue", DbValue("SELECT Street FROM Customer WHERE phone = '07700900321'"))
+        Assert.Equal(New Object() {"Oak Avenue", New Date(2026, 1, 15)}, Db("SELECT Street, DateAdded FROM Customer WHERE phone = '07700900321'").Rows(0).ItemArray)
         Assert.Equal(1, CInt(DbValue("SELECT COUNT(*) FROM Customer WHERE phone = '07700900321'")))
         Assert.Empty(Unanswered)
+    End Sub
+
+    <Fact>
+    Public Sub CustomerIsAddedFromTheCustomersList()
+        Reset()
+        Db("DELETE FROM Customer WHERE phone = '07700900432'")
+        FromBackOffice("Management", "Customer List", Sub()
+            [On](Of frmCustomerManagement)(Sub(f)
+                                               f.btnAddCustomer.PerformClick()
+                                               f.btnClose.PerformClick()
+                                           End Sub)
+            [On](Of frmCustomerInformations)(Sub(f)
+                                                 f.txtFirstName.Text = "Lena"
+                                                 f.txtPoneNumber.Text = "07700900432"
+                                                 f.txtStreet.Text = "Ash Grove"
+                                                 f.txtZipPostcode.Text = "LS6 1AA"
+                                                 f.btnSave.PerformClick()
+                                             End Sub)
+        End Sub)
+        Try
+            Assert.Equal(New Object() {"Lena", "Ash Grove", Today}, Db("SELECT Fname, Street, DateAdded FROM Customer WHERE phone = '07700900432'").Rows(0).ItemArray)
+        Finally
+            Db("DELETE FROM Customer WHERE phone = '07700900432'")
+        End Try
     End Sub
 
     <Fact>
@@ -183,11 +211,32 @@ Friend Module TillHelpers
 
     ''' <summary>The PDFs the printer stand-in (run/printers/queue) has written.</summary>
     Public Function Printed(ByVal queue As String) As Integer
+        Dim folder = PrinterFolder(queue)
+        Return If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder).Length, 0)
+    End Function
+
+    Private Function PrinterFolder(ByVal queue As String) As String
         Dim dir = New IO.DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
         While dir IsNot Nothing AndAlso Not IO.Directory.Exists(IO.Path.Combine(dir.FullName, "scripts"))
             dir = dir.Parent
         End While
-        Dim folder = IO.Path.Combine(dir.FullName, "run", "printers", queue)
-        Return If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder).Length, 0)
+        Return IO.Path.Combine(dir.FullName, "run", "printers", queue)
+    End Function
+
+    ''' <summary>The text (pdftotext) of the PDFs written to queue since a time, once one holds expected (waits up to 10 s).</summary>
+    Public Function PrintedText(ByVal queue As String, ByVal since As Date, ByVal expected As String) As String
+        Dim text = ""
+        For i = 1 To 100
+            text = ""
+            For Each pdf In IO.Directory.GetFiles(PrinterFolder(queue))
+                If IO.File.GetLastWriteTime(pdf) < since Then Continue For
+                Dim p = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+                text &= p.StandardOutput.ReadToEnd()
+                p.WaitForExit()
+            Next
+            If text.Contains(expected) Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Return text
     End Function
 End Module

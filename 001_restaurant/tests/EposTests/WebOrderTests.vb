@@ -24,13 +24,15 @@ Public Class WebOrderTests
             Db("INSERT INTO Employeedetails (EmpId, FName, SurName, JobTitle, DallasKey) VALUES ('2001', 'Dan', 'Driver', 'Driver', '7777')")
         End If
         Dim driver = DbValue("SELECT MIN(Id) FROM Employeedetails WHERE JobTitle = 'Driver'")
-        Dim kitchen = Printed("KitchenPrinter1"), receipts = Printed("ReceiptPrinter")
         Dim listed As New List(Of Integer), searched As New List(Of Integer), saved As String = Nothing
+        Dim items As New List(Of String), currency As String = Nothing, since = Now
         Answer(Of frmWebOldorederManage)(Sub(f)
                                              For Each r As DataGridViewRow In f.dgBillno.Rows
                                                  listed.Add(CInt(r.Cells(0).Value))
                                              Next
                                              f.dgBillno.CurrentCell = f.dgBillno.Rows(listed.IndexOf(9101)).Cells(0)
+                                             currency = f.lblCurrency1.Text
+                                             f.btnViewItems.PerformClick()
                                              f.btnSendToKitchen.PerformClick()
                                              f.btnPrint.PerformClick()
                                              f.btnDriverAssign.PerformClick()
@@ -40,6 +42,12 @@ Public Class WebOrderTests
                                              Next
                                              f.btnExit.PerformClick()
                                          End Sub)
+        Answer(Of frmWebOrderItemsManagement)(Sub(f)
+                                                  For Each r As DataGridViewRow In f.dgViewSelectedItem.Rows
+                                                      items.Add(r.Cells(0).Value & " x" & r.Cells(1).Value)
+                                                  Next
+                                                  f.btnClose.PerformClick()
+                                              End Sub)
         Answer(Of frmWebOrderDriverAssign)(Sub(f)
                                                f.CmbDriverName.SelectedValue = CStr(driver)
                                                f.CmbStatus.SelectedItem = "Completed"
@@ -72,17 +80,15 @@ Public Class WebOrderTests
         Assert.True(PendingAnswers() = 0, "not opened; closed unanswered: " & String.Join("; ", Unanswered) & "; listed " & String.Join(",", listed))
         Assert.Equal(New Integer() {9101, 9102}, listed.FindAll(Function(b) b > 9100).ToArray())
         Assert.Equal("Successfully Updated!!!!", saved)
+        Assert.Equal(New String() {"Chicken Tikka Masala x2"}, items.ToArray())
+        Assert.Equal("£", currency)
         Assert.Equal(New Integer() {9102}, searched.ToArray())
         Dim paid = Db("SELECT Status, Pay_Type, Paid_Amt, Balance_Amt, Driver_Id FROM Web_Billing WHERE Bill_No = 9101").Rows(0)
         Assert.Equal(New Object() {"Completed", "Cash", 25D, 0D, CInt(driver)}, paid.ItemArray)
         Assert.Equal(1, CInt(DbValue("SELECT COUNT(*) FROM DriverStatus WHERE Bill_No = 9101 AND IsWeb = 1 AND Status = 'Completed'")))
         Assert.Equal("Pending", DbValue("SELECT Status FROM Web_Billing WHERE Bill_No = 9102"))
-        For i = 1 To 100
-            If Printed("KitchenPrinter1") > kitchen AndAlso Printed("ReceiptPrinter") > receipts Then Exit For
-            Threading.Thread.Sleep(100)
-        Next
-        Assert.Equal(kitchen + 1, Printed("KitchenPrinter1"))
-        Assert.Equal(receipts + 1, Printed("ReceiptPrinter"))
+        Assert.Contains("Chicken Tikka Masala", PrintedText("KitchenPrinter1", since, "Chicken Tikka Masala"))
+        Assert.Contains("Chicken Tikka Masala", PrintedText("ReceiptPrinter", since, "Chicken Tikka Masala"))
         Assert.Empty(Unanswered)
     End Sub
 
