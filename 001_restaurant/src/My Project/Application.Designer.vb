@@ -20,18 +20,25 @@ Namespace My
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.Restaurant.frmMainEposScreen
-            AddHandler Global.System.Windows.Forms.Application.Idle, AddressOf EnableMainScreen
+            AddHandler Global.System.Windows.Forms.Application.Idle, AddressOf EnableScreens
         End Sub
 
-        'Mono's modal loops disable the other forms and enable them again when the dialog ends; where a
-        'dialog closes or hides itself and opens the next one (login -> chooser -> back office), the
-        'main screen stays disabled. Nothing in the EPOS disables it: once no dialog is open, enable it.
-        Private Sub EnableMainScreen(ByVal sender As Object, ByVal e As Global.System.EventArgs)
-            If Me.MainForm Is Nothing OrElse Me.MainForm.Enabled OrElse Not Me.MainForm.Visible Then Return
+        'Mono's ShowDialog disables every open form and enables them again only when the dialog closes;
+        'a dialog that hides itself instead (frmOpenFood, frmNewOrder, the table screens) leaves them
+        'disabled: the screen below it and the next ShowDialog of them fail. Nothing in the EPOS disables
+        'a form: once idle, enable the innermost visible dialog (or, with none, every form) and every
+        'hidden form.
+        Private ReadOnly SeenForms As New Global.System.Collections.Generic.List(Of Global.System.Windows.Forms.Form)
+        Private Sub EnableScreens(ByVal sender As Object, ByVal e As Global.System.EventArgs)
+            Dim top As Global.System.Windows.Forms.Form = Nothing
             For Each f As Global.System.Windows.Forms.Form In Global.System.Windows.Forms.Application.OpenForms
-                If f.Visible AndAlso f.Modal Then Return
+                If Not SeenForms.Contains(f) Then SeenForms.Add(f)
+                If f.Visible AndAlso f.Modal Then top = f
             Next
-            Me.MainForm.Enabled = True
+            SeenForms.RemoveAll(Function(f) f.IsDisposed)
+            For Each f In SeenForms
+                If Not f.Enabled AndAlso (top Is Nothing OrElse f Is top OrElse Not f.Visible) Then f.Enabled = True
+            Next
         End Sub
     End Class
 End Namespace

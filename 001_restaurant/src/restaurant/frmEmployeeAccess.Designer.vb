@@ -93,7 +93,6 @@ Partial Class frmEmployeeAccess
         Me.btnAdd.Size = New System.Drawing.Size(112, 57)
         Me.btnAdd.TabIndex = 12
         Me.btnAdd.UseVisualStyleBackColor = True
-        Me.btnAdd.Visible = False
         '
         'cmdSaveJobTitle
         '

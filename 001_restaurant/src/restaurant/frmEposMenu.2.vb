@@ -18,6 +18,7 @@ Partial Public Class frmEposMenu
 
     Private Sub frmEposMenu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
+            FirstPage()
             lblOrderNo.Text = GBillNO
             If GOrderType = "Table" Then lblOrderType.Text = GTableNo Else lblOrderType.Text = GOrderType
             lblCurrency1.Text = GCurrency
@@ -303,6 +304,25 @@ Partial Public Class frmEposMenu
     Private Sub btnMealdeal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMealdeal.Click
         LoadProductButtons(GetTable("select 11111 as product_code, DealName as Product_Name, '' as Color, DealPrice as Cost_Price, IsVat as IsVATAdded, '' as PrinterId, 0 as popup, 0 as UpSell, '' as UpsellMessage from MealCategory where Deleted=0 order by Id"))
     End Sub
+
+    ' "<>" pages the command buttons: the buttons that fit the panel give way to the rows below it,
+    ' and back. Each order starts on the first page.
+    Dim PagedButtons As New List(Of Control)
+    Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click
+        If FirstPage() OrElse Not FlowLayoutPanel1.Controls.Cast(Of Control).Any(Function(b) b.Visible AndAlso b.Bottom > FlowLayoutPanel1.Height) Then Exit Sub
+        For Each b As Control In FlowLayoutPanel1.Controls
+            If b.Visible Then PagedButtons.Add(b)
+        Next
+        PagedButtons.RemoveAll(Function(b) b.Bottom > FlowLayoutPanel1.Height)
+        For Each b In PagedButtons : b.Visible = False : Next
+    End Sub
+
+    ' Shows the buttons paged away again; True when there were any.
+    Private Function FirstPage() As Boolean
+        For Each b In PagedButtons : b.Visible = True : Next
+        FirstPage = PagedButtons.Count > 0
+        PagedButtons.Clear()
+    End Function
 
     Private Sub btnSubCatbtnDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSubCatbtnDown.Click
         If pnlSubButtons.Bottom > pnlSubButtons.Parent.Height Then pnlSubButtons.Top -= 128

@@ -1151,6 +1151,9 @@ Partial Class frmEposMenu
         Me.Controls.Add(Me.Panel6)
         Me.Controls.Add(Me.GroupBox2)
         Me.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        'The caption's text before the border style: Mono sizes a dialog with no control box and no text
+        'without a caption, and the caption the text adds later takes the bottom of the screen.
+        Me.Text = "Order Epos Screen"
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.MaximizeBox = False
@@ -1158,7 +1161,6 @@ Partial Class frmEposMenu
         Me.ShowIcon = False
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "Order Epos Screen"
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
         Me.Panel1.ResumeLayout(False)

@@ -67,6 +67,8 @@ Partial Class frmMainEposScreen
         Me.btnNoSale = New System.Windows.Forms.Button()
         Me.btnEmail = New System.Windows.Forms.Button()
         Me.btnEmphours = New System.Windows.Forms.Button()
+        Me.btnPrev = New System.Windows.Forms.Button()
+        Me.btnNext = New System.Windows.Forms.Button()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.lblDay = New System.Windows.Forms.Label()
         Me.lblTime = New System.Windows.Forms.Label()
@@ -95,9 +97,9 @@ Partial Class frmMainEposScreen
         Me.Panel3.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.Panel3.Controls.Add(Me.PictureBox3)
         Me.Panel3.Controls.Add(Me.FlowLayoutPanel2)
+        Me.Panel3.Controls.Add(Me.Panel2)
         Me.Panel3.Controls.Add(Me.Panel7)
         Me.Panel3.Controls.Add(Me.Panel4)
-        Me.Panel3.Controls.Add(Me.Panel2)
         Me.Panel3.Controls.Add(Me.lblDay)
         Me.Panel3.Controls.Add(Me.lblTime)
         Me.Panel3.Location = New System.Drawing.Point(0, 98)
@@ -440,9 +442,11 @@ Partial Class frmMainEposScreen
         Me.Panel2.Controls.Add(Me.btnEmail)
         Me.Panel2.Controls.Add(Me.btnEmphours)
         Me.Panel2.Controls.Add(Me.PictureBox1)
+        Me.Panel2.Controls.Add(Me.btnPrev)
+        Me.Panel2.Controls.Add(Me.btnNext)
         Me.Panel2.Location = New System.Drawing.Point(3, 36)
         Me.Panel2.Name = "Panel2"
-        Me.Panel2.Size = New System.Drawing.Size(306, 537)
+        Me.Panel2.Size = New System.Drawing.Size(306, 612)
         Me.Panel2.TabIndex = 60
         '
         'btnOpenDrawer
@@ -634,7 +638,7 @@ Partial Class frmMainEposScreen
         Me.btnNoSale.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnNoSale.Font = New System.Drawing.Font("Times New Roman", 18.0!, System.Drawing.FontStyle.Bold)
         Me.btnNoSale.ForeColor = System.Drawing.SystemColors.ButtonHighlight
-        Me.btnNoSale.Location = New System.Drawing.Point(8, 538)
+        Me.btnNoSale.Location = New System.Drawing.Point(8, 516)
         Me.btnNoSale.Name = "btnNoSale"
         Me.btnNoSale.Size = New System.Drawing.Size(93, 93)
         Me.btnNoSale.TabIndex = 63
@@ -650,7 +654,7 @@ Partial Class frmMainEposScreen
         Me.btnEmail.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnEmail.Font = New System.Drawing.Font("Times New Roman", 18.0!, System.Drawing.FontStyle.Bold)
         Me.btnEmail.ForeColor = System.Drawing.SystemColors.ButtonHighlight
-        Me.btnEmail.Location = New System.Drawing.Point(107, 538)
+        Me.btnEmail.Location = New System.Drawing.Point(107, 516)
         Me.btnEmail.Name = "btnEmail"
         Me.btnEmail.Size = New System.Drawing.Size(93, 93)
         Me.btnEmail.TabIndex = 62
@@ -666,12 +670,36 @@ Partial Class frmMainEposScreen
         Me.btnEmphours.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnEmphours.Font = New System.Drawing.Font("Times New Roman", 18.0!, System.Drawing.FontStyle.Bold)
         Me.btnEmphours.ForeColor = System.Drawing.SystemColors.ButtonHighlight
-        Me.btnEmphours.Location = New System.Drawing.Point(206, 538)
+        Me.btnEmphours.Location = New System.Drawing.Point(206, 516)
         Me.btnEmphours.Name = "btnEmphours"
         Me.btnEmphours.Size = New System.Drawing.Size(93, 93)
         Me.btnEmphours.TabIndex = 71
         Me.btnEmphours.UseVisualStyleBackColor = False
         Me.btnEmphours.Visible = False
+        '
+        'btnPrev
+        '
+        Me.btnPrev.BackColor = System.Drawing.Color.FromArgb(CType(CType(37, Byte), Integer), CType(CType(88, Byte), Integer), CType(CType(84, Byte), Integer))
+        Me.btnPrev.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnPrev.Font = New System.Drawing.Font("Arial Black", 18.0!, System.Drawing.FontStyle.Bold)
+        Me.btnPrev.ForeColor = System.Drawing.Color.White
+        Me.btnPrev.Location = New System.Drawing.Point(8, 19)
+        Me.btnPrev.Name = "btnPrev"
+        Me.btnPrev.Size = New System.Drawing.Size(60, 49)
+        Me.btnPrev.Text = "<"
+        Me.btnPrev.UseVisualStyleBackColor = False
+        '
+        'btnNext
+        '
+        Me.btnNext.BackColor = System.Drawing.Color.FromArgb(CType(CType(37, Byte), Integer), CType(CType(88, Byte), Integer), CType(CType(84, Byte), Integer))
+        Me.btnNext.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnNext.Font = New System.Drawing.Font("Arial Black", 18.0!, System.Drawing.FontStyle.Bold)
+        Me.btnNext.ForeColor = System.Drawing.Color.White
+        Me.btnNext.Location = New System.Drawing.Point(235, 19)
+        Me.btnNext.Name = "btnNext"
+        Me.btnNext.Size = New System.Drawing.Size(60, 49)
+        Me.btnNext.Text = ">"
+        Me.btnNext.UseVisualStyleBackColor = False
         '
         'PictureBox1
         '
@@ -815,6 +843,8 @@ Partial Class frmMainEposScreen
     Friend WithEvents btnNoSale As System.Windows.Forms.Button
     Friend WithEvents btnEmail As System.Windows.Forms.Button
     Friend WithEvents btnEmphours As System.Windows.Forms.Button
+    Friend WithEvents btnPrev As System.Windows.Forms.Button
+    Friend WithEvents btnNext As System.Windows.Forms.Button
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
 End Class
 End Namespace

@@ -831,7 +831,7 @@ Partial Public Class frmMainEposScreen
             ModConn.Message("Mail Send failure,Please resend mail")
         End Try
     End Sub
-    Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click
         Try
             btnCashout.Visible = False
             btnXReport.Visible = False
@@ -844,7 +844,7 @@ Partial Public Class frmMainEposScreen
         End Try
     End Sub
 
-    Private Sub btnPrev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnPrev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrev.Click
         Try
             btnAssignDriver.Visible = True
             btnOrderReceipt.Visible = True

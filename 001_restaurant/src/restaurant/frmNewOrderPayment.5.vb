@@ -178,13 +178,17 @@ Partial Public Class frmNewOrderPayment
     Private Sub txtPayAmount_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPayAmount.TextChanged
         lblAmountTender.Text = FormatNumber(Val(txtPayAmount.Text) + Val(txtCardPayment.Text) + Val(redeemAmount), 2)
     End Sub
-    ' Split bill (frmSplitbillOption): by head shows the share of each of txtHeadCount guests.
-    Friend WithEvents btnSplitBill As New Button With {.Text = "Split Bill", .Location = New Point(5, 238), .Size = New Size(240, 40), .Font = New Font("Arial", 9.75!, FontStyle.Bold)}
-    Friend WithEvents txtHeadCount As New TextBox With {.Location = New Point(5, 284), .Width = 60, .Enabled = False}
-    Friend WithEvents txtHeadAmount As New TextBox With {.Location = New Point(75, 284), .Width = 100, .ReadOnly = True}
+    ' Split bill (frmSplitbillOption): by head shows the share of each of txtHeadCount guests. The
+    ' three sit in the free row between the charge buttons and Make Payment.
+    Friend WithEvents btnSplitBill As New Button With {.Text = "Split Bill", .Size = New Size(110, 40), .Font = New Font("Arial", 9.75!, FontStyle.Bold)}
+    Friend WithEvents txtHeadCount As New TextBox With {.Width = 40, .Enabled = False}
+    Friend WithEvents txtHeadAmount As New TextBox With {.Width = 78, .ReadOnly = True}
 
     Private Sub frmNewOrderPayment_LoadSplit(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        If Not Panel9.Controls.Contains(btnSplitBill) Then Panel9.Controls.AddRange(New Control() {btnSplitBill, txtHeadCount, txtHeadAmount})
+        If Not Panel5.Controls.Contains(btnSplitBill) Then Panel5.Controls.AddRange(New Control() {btnSplitBill, txtHeadCount, txtHeadAmount})
+        btnSplitBill.Location = New Point(btnMakePayment.Left, Panel9.Bottom + 2)
+        txtHeadCount.Location = New Point(btnSplitBill.Right + 6, btnSplitBill.Top + 9)
+        txtHeadAmount.Location = New Point(txtHeadCount.Right + 6, txtHeadCount.Top)
         GSplitBill = False : GSplitbyHead = False : GSplitbyItem = False
         txtHeadCount.Clear() : txtHeadCount.Enabled = False : txtHeadAmount.Clear()
     End Sub

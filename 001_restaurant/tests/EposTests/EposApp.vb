@@ -142,13 +142,11 @@ Public Module EposApp
             answers.Clear()
         End SyncLock
         Unanswered.Clear()
-        ' Each test starts from the main screen alone: a form an earlier test left open is closed, and the
-        ' default forms that Mono's nested modal loops left disabled are enabled.
+        ' Each test starts from the main screen alone: a form an earlier test left open is closed.
         OnUi(Sub()
                  For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                      If f IsNot Main AndAlso f.Visible Then f.Close()
                  Next
-                 EnableForms()
              End Sub)
     End Sub
 

@@ -7,8 +7,19 @@ Imports System.Linq
 ' offer "Buy Any 2 Get 1 Free"), kitchen printer 1 = the CUPS queue KitchenPrinter1.
 Public Class OrderTests
 
-    ' Raises a control's Click even while Mono still keeps its form disabled after a modal dialog.
+    ' Clicks a control as a user can: the test fails unless it is visible and enabled on a shown,
+    ' enabled form, with its middle on the screen, inside each parent and under no control in front.
+    ' Before a user's click the program has gone idle once, as after the test's last step it may not.
     Public Shared Sub Tap(ByVal c As Control)
+        Application.RaiseIdle(EventArgs.Empty)
+        Dim f = c.FindForm(), middle = c.PointToScreen(New Drawing.Point(c.Width \ 2, c.Height \ 2)), p As Control = c
+        Dim shown = f IsNot Nothing AndAlso f.Visible AndAlso f.Enabled AndAlso c.Visible AndAlso c.Enabled AndAlso Screen.PrimaryScreen.Bounds.Contains(middle)
+        While shown AndAlso p.Parent IsNot Nothing
+            Dim at = p.Parent.PointToClient(middle), inFront = p.Parent.Controls.Cast(Of Control).TakeWhile(Function(s) s IsNot p)
+            shown = p.Parent.ClientRectangle.Contains(at) AndAlso Not inFront.Any(Function(s) s.Visible AndAlso s.Bounds.Contains(at))
+            p = p.Parent
+        End While
+        Assert.True(shown, "a user can't click " & c.Name & " """ & c.Text & """ on " & If(f Is Nothing, "no form", f.Name))
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
     End Sub
 
@@ -117,6 +128,15 @@ Public Class OrderTests
                                                Tap(o.cmdaddok)
                                            End Sub)
                     Tap(f.btnOpenFood)
+                    Answer(Of frmOpenFood)(Sub(o)
+                                               o.txtaddproductName.Text = "Soup"
+                                               o.txtqty.Text = "1"
+                                               o.txtCostRate.Text = "2.50"
+                                               o.chkPrinter.SetItemChecked(0, True)
+                                               o.chkPrinter.SelectedIndex = 0
+                                               Tap(o.cmdaddok)
+                                           End Sub)
+                    Tap(f.btnOpenFood)
                     Answer(Of frmEposOfferProduct)(Sub(o)
                                                        Tap(Btn(o.pnlButtonsOffers, "BUY ANY 2 GET 1 FREE"))
                                                        Answer(Of frmShowOrderOfferProd)(Sub(c)
@@ -143,7 +163,7 @@ Public Class OrderTests
             OnUi(Sub() Tap(Main.btnOrderBegin))
             Assert.True(PendingAnswers() = 0, "pending " & PendingAnswers() & ": " & String.Join("; ", Unanswered) & " | temp: " & String.Join(",", Db("SELECT Item FROM TempSelectedItem WHERE Bill_No = @p0", bill).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString)) & " | sent: " & String.Join(",", Db("SELECT Item FROM SelectedItem WHERE Bill_No = @p0", bill).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString)))
             Dim lines = Db("SELECT Item, Qty, Amount FROM SelectedItem WHERE Bill_No = @p0 ORDER BY Id", bill)
-            Assert.Equal(New String() {"Margherita", " - Large", "Garlic bread- (Open Food)", "Cola..Buy Any 2 Get 1 Free"}, lines.Rows.Cast(Of DataRow).Select(Function(r) r("Item").ToString).ToArray())
+            Assert.Equal(New String() {"Margherita", " - Large", "Garlic bread- (Open Food)", "Soup- (Open Food)", "Cola..Buy Any 2 Get 1 Free"}, lines.Rows.Cast(Of DataRow).Select(Function(r) r("Item").ToString).ToArray())
             Assert.Equal(1, offerLines)
             Assert.Equal(0, CInt(DbValue("SELECT COUNT(*) FROM TempSelectedItem WHERE Bill_No = @p0", bill)))
             Assert.True(WaitPrinted("KitchenPrinter1", tickets) > tickets, "kitchen ticket printed")
@@ -252,7 +272,6 @@ Public Class OrderTests
                                                                               End Sub)
                                        Answer(Of frmNewOrderPayment)(Sub(p) p.Close())
                                        Tap(f.btnCashPayment)
-                                       f.Enabled = True
                                        f.Close()
                                    End Sub)
             OnUi(Sub() Global.My.MyProject.Forms.frmEposMenu.ShowDialog())

@@ -20,7 +20,7 @@ Public Class PaymentTests
         Answer(Of frmEposMenu)(Sub(f)
                                    Answer(Of frmNewOrderPayment)(Sub(p) inPayment(p))
                                    OrderTests.Tap(If(cash, f.btnCashPayment, f.btnCardPayment))
-                                   If f.Visible Then f.Enabled = True : f.Close()
+                                   If f.Visible Then f.Close()
                                End Sub)
         OnUi(Sub() Global.My.MyProject.Forms.frmEposMenu.ShowDialog())
         Assert.Equal(0, PendingAnswers())
@@ -213,7 +213,6 @@ Public Class PaymentTests
                                                  OrderTests.Tap(o.btnOrderNoSearch)
                                                  Answer(Of frmEposMenu)(Sub(f)
                                                                             recalled = If(o.lblOrderno.Text = CStr(b), f.dgViewSelectedItem.Rows.Count, -1)
-                                                                            f.Enabled = True
                                                                             f.Close()
                                                                         End Sub)
                                                  OrderTests.Tap(o.btnRecallOrder)
@@ -245,6 +244,8 @@ Public Class PaymentTests
                                          said.Add(CStr(ModConn.GMessage))
                                          m.Close()
                                      End Sub)
+            ' No Sale and E-mail till total show on the main screen's "<" page.
+            OnUi(Sub() OrderTests.Tap(Main.btnPrev))
             OnUi(Sub() OrderTests.Tap(Main.btnNoSale))
             Answer(Of FrmMessageBox)(Sub(m)
                                          said.Add(CStr(ModConn.GMessage))

@@ -100,11 +100,7 @@ Public Class ReportTests
                                     f.btnEnter.PerformClick()
                                 End Sub)
         Answer(Of frmLoginOption)(Sub(f) f.btnEpos.PerformClick())
-        OnUi(Sub()
-                 EnableForms()
-                 Main.btnLogin.PerformClick()
-                 EnableForms()
-             End Sub)
+        OnUi(Sub() Main.btnLogin.PerformClick())
         Try
             act()
         Finally

@@ -22,26 +22,12 @@ Friend Module BackOfficeDriver
                                   f.LogOutToolStripMenuItem.PerformClick()
                               End Sub)
         answers()
-        OnUi(Sub()
-                 EnableForms()
-                 Main.btnLogin.PerformClick()
-                 EnableForms()
-             End Sub)
+        OnUi(Sub() Main.btnLogin.PerformClick())
         Assert.True(PendingAnswers() = 0 AndAlso Unanswered.Count = 0 AndAlso Failures.Count = 0,
                     PendingAnswers() & " answers left; unanswered: " & String.Join(" | ", Unanswered) & "; failed: " & String.Join(" | ", Failures))
     End Sub
 
     Private ReadOnly Failures As New List(Of String)
-
-    ' Under Mono the nested login dialogs (each hides itself and opens the next) leave forms disabled
-    ' once they have all closed, where Windows enables them again: with no dialog open, do the same.
-    Public Sub EnableForms()
-        Dim forms As Object = Global.My.MyProject.Forms
-        For Each fi In forms.GetType().GetFields(BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
-            Dim f = TryCast(fi.GetValue(forms), Form)
-            If f IsNot Nothing AndAlso Not f.IsDisposed Then f.Enabled = True
-        Next
-    End Sub
 
     ' Answers the next TForm with act; a failure in act is kept for FromBackOffice to report.
     Public Sub [On](Of TForm As Form)(ByVal act As Action(Of TForm))

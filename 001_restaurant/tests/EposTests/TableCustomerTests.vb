@@ -14,22 +14,39 @@ Public Class TableCustomerTests
         Db("DELETE FROM TableArea WHERE AreaId = 97")
         Db("INSERT INTO TableArea (AreaId, AreaName, X, Y) VALUES (97, 'Terrace', 0, 0)")
         Db("INSERT INTO RestaurantTable (Table_No, Capacity, AreaId, X, Y) VALUES (41, 4, 97, 20, 20)")
-        Dim bill As Object = Nothing, shown As String = Nothing, busy As Boolean
-        Answer(Of frmNewOrder)(Sub(f) f.cmdTable.PerformClick())
-        Answer(Of frmTableLayoutDesign)(Sub(f)
-                                            ClickButton(f.pnlAreas, "Terrace")
-                                            ClickButton(f.pnlTableLayout, "41")
-                                        End Sub)
+        Dim bill As Object = Nothing, shown As String = Nothing, busy As Boolean, deals = OnUi(Function() {ModConn.GNeedMealDeal, ModConn.GNeedOffer})
+        Dim pickTable = Sub() Answer(Of frmTableLayoutDesign)(Sub(f)
+                                                                   OrderTests.Tap(FindButton(f.pnlAreas, "Terrace"))
+                                                                   OrderTests.Tap(FindButton(f.pnlTableLayout, "41"))
+                                                               End Sub)
+        ' With meal deals and offers on, SUSPEND ORDER is on the second page of the order screen's buttons.
+        OnUi(Sub()
+                 ModConn.GNeedMealDeal = True
+                 ModConn.GNeedOffer = True
+             End Sub)
+        Answer(Of frmNewOrder)(Sub(f) OrderTests.Tap(f.cmdTable))
+        pickTable()
         Answer(Of frmGuestSeatno)(Sub(f)
                                       f.txtGuests.Text = "3"
-                                      f.btnOk.PerformClick()
+                                      OrderTests.Tap(f.btnOk)
                                   End Sub)
         Answer(Of frmEposMenu)(Sub(f)
                                    bill = ModConn.GBillNO
                                    shown = f.lblOrderType.Text
-                                   f.Close()
+                                   Answer(Of frmOpenFood)(Sub(o)
+                                                              o.txtaddproductName.Text = "H6 Tea"
+                                                              o.txtqty.Text = "2"
+                                                              o.txtCostRate.Text = "1.50"
+                                                              o.chkPrinter.SetItemChecked(0, True)
+                                                              o.chkPrinter.SelectedIndex = 0
+                                                              OrderTests.Tap(o.cmdaddok)
+                                                          End Sub)
+                                   OrderTests.Tap(f.btnOpenFood)
+                                   Answer(Of frmCancellation)(Sub(c) OrderTests.Tap(c.btnSuspend))
+                                   OrderTests.Tap(f.btnNext)
+                                   OrderTests.Tap(f.btnExit)
                                End Sub)
-        OnUi(Sub() Main.btnOrderBegin.PerformClick())
+        OnUi(Sub() OrderTests.Tap(Main.btnOrderBegin))
         Try
             Assert.Equal(0, PendingAnswers())
             Assert.Equal("41", shown)
@@ -43,9 +60,30 @@ Public Class TableCustomerTests
                      layout.Close()
                  End Sub)
             Assert.True(busy)
+            ' The table's bill is settled from the layout and paid; then the till takes the next order.
+            Answer(Of frmNewOrder)(Sub(f) OrderTests.Tap(f.cmdTable))
+            pickTable()
+            Answer(Of frmTableStatus)(Sub(f) OrderTests.Tap(f.btnSettle))
+            Answer(Of frmEposMenu)(Sub(f)
+                                       Answer(Of frmNewOrderPayment)(Sub(p)
+                                                                         OrderTests.Tap(p.btnexactAmount)
+                                                                         Answer(Of frmCompleteOrder)(Sub(c) OrderTests.Tap(c.btnOk))
+                                                                         OrderTests.Tap(p.btnMakePayment)
+                                                                     End Sub)
+                                       OrderTests.Tap(f.btnCashPayment)
+                                   End Sub)
+            OnUi(Sub() OrderTests.Tap(Main.btnOrderBegin))
+            Assert.Equal(New Object() {"Completed", 3D}, Db("SELECT Status, Paid_Amt FROM Billing WHERE Bill_No = @p0", bill).Rows(0).ItemArray)
+            Answer(Of frmNewOrder)(Sub(f) OrderTests.Tap(f.cmdCancel))
+            OnUi(Sub() OrderTests.Tap(Main.btnOrderBegin))
+            Assert.Equal(0, PendingAnswers())
             Assert.Empty(Unanswered)
         Finally
-            Db("DELETE FROM Billing WHERE Bill_No = @p0", bill)
+            OnUi(Sub()
+                     ModConn.GNeedMealDeal = deals(0)
+                     ModConn.GNeedOffer = deals(1)
+                 End Sub)
+            OrderTests.RemoveBill(bill)
         End Try
     End Sub
 
