@@ -307,7 +307,7 @@ CREATE TABLE Cards (
 CREATE TABLE DiscountReason (
   Id INT AUTO_INCREMENT PRIMARY KEY,
   DiscountReason VARCHAR(150),
-  DiscountPercent INT NOT NULL DEFAULT 0
+  DiscountPercent DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 
 -- ---------------------------------------------------------------- procedures
@@ -640,7 +640,7 @@ CREATE PROCEDURE GetDiscount(IN id INT)
 BEGIN
   SELECT d.Id, d.DiscountReason, d.DiscountPercent FROM DiscountReason d WHERE COALESCE(id, 0) = 0 OR d.Id = id ORDER BY d.Id;
 END //
-CREATE PROCEDURE AddUpdateDiscount(IN id INT, IN DiscountReason VARCHAR(150), IN DiscountPercent INT)
+CREATE PROCEDURE AddUpdateDiscount(IN id INT, IN DiscountReason VARCHAR(150), IN DiscountPercent DECIMAL(18,2))
 BEGIN
   IF COALESCE(id, 0) = 0 THEN
     INSERT INTO DiscountReason (DiscountReason, DiscountPercent) VALUES (DiscountReason, DiscountPercent);

@@ -306,7 +306,8 @@ END //
 
 -- CName: "Supplier" (Id 0 all suppliers, else that one), "SupplierItemList" (the price list of
 -- supplier SupplierId, with a Purchase button text), "SupplierList" (RS0 the price list of supplier
--- SupplierId, or its entry Id; RS1 that supplier's entry for ingredient Id), "IngredientList" (the
+-- SupplierId, or its entry Id; RS1 that supplier's entry for ingredient Id; SupplierId as the number the
+-- supplier boxes select by), "IngredientList" (the
 -- recipe of product Id, RS1 its totals), "MenuIngredients" (recipe line Id).
 CREATE PROCEDURE GetRestaurantSupplierDetails(IN Id INT, IN SupplierId VARCHAR(50), IN CName VARCHAR(50))
 BEGIN
@@ -319,9 +320,9 @@ BEGIN
            p.UnitQty AS unitqty, 'Purchase' AS Purchase
       FROM supplierproduct p WHERE p.SupplierId = TRIM(SupplierId) ORDER BY p.Item;
   ELSEIF CName = 'SupplierList' THEN
-    SELECT p.ID, p.Pid AS PId, p.Item, p.Unit, p.Volume, p.VolPerBox, p.Price, p.SupplierId, p.UnitQty, p.PerGramAmt
+    SELECT p.ID, p.Pid AS PId, p.Item, p.Unit, p.Volume, p.VolPerBox, p.Price, CAST(p.SupplierId AS SIGNED) AS SupplierId, p.UnitQty, p.PerGramAmt
       FROM supplierproduct p WHERE p.SupplierId = TRIM(SupplierId) AND (COALESCE(Id, 0) = 0 OR p.ID = Id) ORDER BY p.Item;
-    SELECT p.ID, p.Pid AS PId, p.Item, p.Unit, p.Volume, p.VolPerBox, p.Price, p.SupplierId, p.UnitQty, p.PerGramAmt
+    SELECT p.ID, p.Pid AS PId, p.Item, p.Unit, p.Volume, p.VolPerBox, p.Price, CAST(p.SupplierId AS SIGNED) AS SupplierId, p.UnitQty, p.PerGramAmt
       FROM supplierproduct p WHERE p.SupplierId = TRIM(SupplierId) AND p.Pid = Id;
   ELSEIF CName = 'IngredientList' THEN
     SELECT m.Ing_Name, m.Ing_Id, m.Unit, m.Qty, m.id FROM MenuIngredients m WHERE m.Product_Code = Id ORDER BY m.id;
@@ -376,11 +377,12 @@ BEGIN
 END //
 
 -- ---------------------------------------------------------------- invoice procedures
--- Id 0: the invoices paid through InvoiceName (ALL = every one); else invoice Id.
+-- Id 0: the invoices paid through InvoiceName (ALL = every one); else invoice Id. SupplierId as the number
+-- the supplier box selects by.
 CREATE PROCEDURE GetRestaurantInvoiceInputDetails(IN Id INT, IN InvoiceName VARCHAR(20))
 BEGIN
   SELECT i.ID, i.Dates, i.InvNo, i.InvDate, i.Discount, i.IncVat, i.VatAmt, i.NetVat, i.IsAddVat, i.PaidThrough, i.IsPaid,
-         i.SupplierId, i.Supplier
+         CAST(i.SupplierId AS SIGNED) AS SupplierId, i.Supplier
     FROM InvoiceInput i
    WHERE (COALESCE(Id, 0) <> 0 AND i.ID = Id)
       OR (COALESCE(Id, 0) = 0 AND (COALESCE(InvoiceName, 'ALL') IN ('ALL', '') OR i.PaidThrough = InvoiceName))

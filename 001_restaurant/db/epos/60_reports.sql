@@ -46,7 +46,7 @@ BEGIN
 
   IF reportType = 'Total Sales of Product' THEN
     SELECT s.Item, s.Item_Code AS Item_code, SUM(s.Qty) AS Qty, CAST(SUM(s.Qty * s.Amount) AS DECIMAL(18,2)) AS Total,
-           CAST(SUM(s.Qty * s.Amount) / IF(COALESCE(vatAmount + 0, 0) > 0, vatAmount + 0, 1) AS DECIMAL(18,2)) AS ExVatTotal,
+           CAST(SUM(s.Qty * (s.Amount - s.VatAmt)) AS DECIMAL(18,2)) AS ExVatTotal,
            vFrom AS FromDate, vTo AS ToDate
       FROM SelectedItem s JOIN Billing b ON b.Bill_No = s.Bill_No
      WHERE b.Status IN ('Completed', 'Refunded') AND DATE(b.Bill_Date) BETWEEN d1 AND d2 AND RptTill(Till, b.Till)

@@ -8,10 +8,9 @@ Public Class Discount
 
 #Region "Add Update Discount"
     ''' <summary>
-    ''' Percent is an Integer, so only whole percentages can be stored. There is no Try here, so
-    ''' errors reach the caller.
+    ''' There is no Try here, so errors reach the caller.
     ''' </summary>
-    Public Sub AddUpdateDiscount(ByVal id As Integer, ByVal Reason As String, ByVal Percent As Integer)
+    Public Sub AddUpdateDiscount(ByVal id As Integer, ByVal Reason As String, ByVal Percent As Decimal)
         Dim cmd As New SqlCommand
         cmd.CommandType = CommandType.StoredProcedure
         cmd.CommandText = "AddUpdateDiscount"

@@ -39,7 +39,7 @@ Public Class FrmDiscountReason
             Message("Please Enter the Percent (0 - 100)")
             Exit Sub
         End If
-        ObjDiscount.AddUpdateDiscount(CInt(Val(lblId.Text)), txtReason.Text.Trim, CInt(Val(txtPercent.Text)))
+        ObjDiscount.AddUpdateDiscount(CInt(Val(lblId.Text)), txtReason.Text.Trim, CDec(Val(txtPercent.Text)))
         LoadGrid()
         ClearBoxes()
     End Sub

@@ -170,6 +170,9 @@ Public Class frmImportDataBase
         Else
             Exit Sub
         End If
+        ' Mono has no OleDb: its OleDbConnection throws in New, and again when the collector finalizes the
+        ' half-built object, which ends the program. There the sheet list stays empty and OK reads the file.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then Exit Sub
 
         Dim excelTable As DataTable = Nothing
         Dim excelConnectionString As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & txtExcelFile.Text & ";Extended Properties=""Excel 12.0 Xml;HDR=YES"""

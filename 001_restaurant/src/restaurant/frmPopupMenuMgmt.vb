@@ -97,7 +97,17 @@ Public Class frmPopupMenuMgmt
         Try
             Dim ds As New DataSet
             ds = objCategory.GetRestaurantCategoryDetails(Val(cmbProduct.SelectedValue), 0, "PopUpMenu")
-            dgIngredients.DataSource = ds.Tables(0)
+            ' The rows are copied in, not bound: Mono's bound grid loses what is typed into its new row.
+            ' Leaving the current cell ends the last product's new row; the first cell is then made
+            ' current again and its edit box shows the copied value, so a click on the new row edits it.
+            dgIngredients.CurrentCell = Nothing
+            dgIngredients.DataSource = Nothing
+            dgIngredients.Rows.Clear()
+            For Each r As DataRow In ds.Tables(0).Rows
+                dgIngredients.Rows.Add(r("Id"), r("Product_Code"), r("Item"), r("Rank"), r("Rate"))
+            Next
+            dgIngredients.CurrentCell = dgIngredients.Rows(0).Cells("Item")
+            dgIngredients.RefreshEdit()
         Catch ex As Exception
 
         End Try

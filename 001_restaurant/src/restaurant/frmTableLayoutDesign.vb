@@ -36,7 +36,7 @@ Public Class frmTableLayoutDesign
             pnlAreas.Controls.Add(btn)
             If Val(GAreaID) = Val(row("AreaId")) Then found = True
         Next
-        If Not found Then GAreaID = IIf(ds.Tables(0).Rows.Count > 0, ds.Tables(0).Rows(0)("AreaId"), 0)
+        If Not found Then GAreaID = If(ds.Tables(0).Rows.Count > 0, ds.Tables(0).Rows(0)("AreaId"), 0)
     End Sub
 
     Private Sub AreaButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)

@@ -72,20 +72,29 @@ Public Class BackOfficeTests
     <Fact>
     Public Sub AdminChangesASettingAndSeesItAfterReopening()
         Dim old = CStr(DbValue("SELECT RestaurantName FROM settings"))
-        Dim seen As String = Nothing
+        Dim seen As String = Nothing, delivery(1) As Boolean
+        ' "Need delivery charge" (Additional Settings) is ticked over and read back, then set back.
+        Dim tick = Sub(f As frmSettings, i As Integer)
+                       f.TabControl1.SelectedTab = f.TabPage4
+                       delivery(i) = f.ChkNeedDelivery.Checked
+                       OrderTests.Tap(f.ChkNeedDelivery)
+                   End Sub
         InBackOffice("Home", {"Settings", "Settings"},
                      Sub()
                          Answer(Of frmSettings)(Sub(f)
                                                     f.txtResName.Text = "Cafe " & U
+                                                    tick(f, 0)
                                                     f.btnSave.PerformClick()
                                                 End Sub)
                          Answer(Of frmSettings)(Sub(f)
                                                     seen = f.txtResName.Text
                                                     f.txtResName.Text = old
+                                                    tick(f, 1)
                                                     f.btnSave.PerformClick()
                                                 End Sub)
                      End Sub)
         Assert.Equal("Cafe " & U, seen)
+        Assert.Equal(Not delivery(0), delivery(1))
         Assert.Equal(old, CStr(DbValue("SELECT RestaurantName FROM settings")))
     End Sub
 
@@ -372,6 +381,56 @@ Public Class BackOfficeTests
     End Sub
 
     <Fact>
+    Public Sub TheTableLayoutOpensWhileNoAreaIsSetUp()
+        Dim areas = Db("SELECT AreaId, AreaName, X, Y FROM TableArea")
+        Dim shown As Integer = -1
+        Db("DELETE FROM TableArea")
+        Try
+            InBackOffice("Management", {"Table Layout"},
+                         Sub() Answer(Of frmTableLayoutDesign)(Sub(f)
+                                                                   shown = f.pnlAreas.Controls.Count
+                                                                   OrderTests.Tap(f.btnClose)
+                                                               End Sub))
+        Finally
+            For Each r As DataRow In areas.Rows
+                Db("INSERT INTO TableArea (AreaId, AreaName, X, Y) VALUES (@p0, @p1, @p2, @p3)", r.ItemArray)
+            Next
+        End Try
+        Assert.Equal(0, shown)
+    End Sub
+
+    <Fact>
+    Public Sub TwoAddOnsTypedIntoTheSubMenuAreStored()
+        Db("INSERT INTO Menu (Categ_id, Product_Name, Cost_Price) VALUES (0, @p0, 5)", "Soup" & U)
+        Dim product = DbValue("SELECT product_code FROM Menu WHERE Product_Name = @p0", "Soup" & U)
+        Try
+            InBackOffice("Management", {"Sub Menu"},
+                         Sub()
+                             Answer(Of frmPopupMenuMgmt)(Sub(f)
+                                                             Dim g = f.dgIngredients
+                                                             f.cmbProduct.SelectedValue = product
+                                                             For Each addOn In {"Bread", "Croutons"}
+                                                                 Dim row = g.NewRowIndex
+                                                                 For Each typed In {"Item=" & addOn & U, "Rank=1", "Rate=0.50"}
+                                                                     ' A click on the new row's cell, then what is typed into it.
+                                                                     g.CurrentCell = g.Rows(row).Cells(typed.Split("="c)(0))
+                                                                     g.BeginEdit(True)
+                                                                     g.EditingControl.Text = typed.Split("="c)(1)
+                                                                 Next
+                                                             Next
+                                                             OrderTests.Tap(f.cmdSave)
+                                                             OrderTests.Tap(f.cmdExit)
+                                                         End Sub)
+                             ReadMessage(New List(Of String))
+                         End Sub)
+            Assert.Equal({"Bread" & U, "Croutons" & U}, Db("SELECT item FROM popupmenu WHERE product_code = @p0 ORDER BY item", product).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray())
+        Finally
+            Db("DELETE FROM popupmenu WHERE product_code = @p0", product)
+            Db("DELETE FROM Menu WHERE product_code = @p0", product)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub CustomersAreImportedFromASpreadsheet()
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "customers" & U & ".csv")
         IO.File.WriteAllText(file, "Id,CustomerId,FirstName,LastName,phone,mobile,HouseNo,Street,CompanyName,city,State/Prov,Postcode,EmailId,DonotEmail,CustomerComments,DeliveryConnection,CheckExceDelCharge" & vbLf &
@@ -385,13 +444,26 @@ Public Class BackOfficeTests
                                                                   f.Close()
                                                               End Sub)
                              Answer(Of frmImportDataBase)(Sub(f)
-                                                              f.txtExcelFile.Text = file
-                                                              f.cmbExcelWorkSheet.Items.Add("customers$")
-                                                              f.cmbExcelWorkSheet.SelectedIndex = 0
-                                                              f.btnOk.PerformClick()
+                                                              OrderTests.Tap(f.btnBrowse)
+                                                              OrderTests.Tap(f.btnOk)
                                                           End Sub)
+                             ' Mono's file dialog: the file name is typed, then Open.
+                             Answer(Function(d) d.Text = "Import Excel or CSV file",
+                                    Sub(d)
+                                        Dim all As New List(Of Control)
+                                        Dim walk As Action(Of Control) = Sub(c)
+                                                                             all.Add(c)
+                                                                             For Each k As Control In c.Controls : walk(k) : Next
+                                                                         End Sub
+                                        walk(d)
+                                        all.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                                        OrderTests.Tap(all.OfType(Of Button).First(Function(b) b.Text = "Open"))
+                                    End Sub)
                              ReadMessage(messages)
                          End Sub)
+            ' The program is still up once the collector has run the finalizers of what the import left.
+            GC.Collect()
+            GC.WaitForPendingFinalizers()
             Assert.Equal({"Customer Details Export to DataBase Successfully"}, messages.ToArray())
             Assert.Equal("Ivy", DbValue("SELECT Fname FROM Customer WHERE CustomerId = @p0", "C" & U))
         Finally
@@ -426,9 +498,9 @@ Public Class BackOfficeTests
                      Sub()
                          Answer(Of FrmDiscountReason)(Sub(f)
                                                           f.txtReason.Text = "Staff" & U
-                                                          f.txtPercent.Text = "15"
+                                                          f.txtPercent.Text = "12.5"
                                                           f.btnSave.PerformClick()
-                                                          count = CInt(DbValue("SELECT COUNT(*) FROM DiscountReason WHERE DiscountReason = @p0 AND DiscountPercent = 15", "Staff" & U))
+                                                          count = CInt(DbValue("SELECT COUNT(*) FROM DiscountReason WHERE DiscountReason = @p0 AND DiscountPercent = 12.5", "Staff" & U))
                                                           Dim row = f.dgDiscount.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("colReason").Value) = "Staff" & U)
                                                           CallPrivate(f, "dgDiscount_CellClick", f.dgDiscount, New DataGridViewCellEventArgs(1, row.Index))
                                                           f.btnDelete.PerformClick()

@@ -71,6 +71,7 @@ Public Class ReportTests
 
     <Theory>
     <InlineData("Total Sales of Product", "TotalProductSalesDataset_TotalProductsTbl", "Item", "H9 Pizza", "Total", "12.00")>
+    <InlineData("Total Sales of Product", "TotalProductSalesDataset_TotalProductsTbl", "Item", "H9 Open", "ExVatTotal", "3.00")>
     <InlineData("Top Sales", "TopSalesProductDataset_TopSalesTbl", "Item", "H9 Pizza", "qtys", "2")>
     <InlineData("Worst Sales", "TopSalesProductDataset_TopSalesTbl", "Item", "H9 Open", "qtys", "1")>
     <InlineData("Cancellation", "CancelReportDataset_CancelTbl", "Reason", "H9 test", "Total_Amt", "4.80")>

@@ -369,6 +369,22 @@ Public Class StockTests
         Assert.Equal("0.00300000", perGram)
         Assert.Equal(1, listed)
         Assert.Equal(0.003D, CDec(DbValue("SELECT PerGramAmt FROM supplierproduct WHERE Pid = @p0", itemId)))
+        ' Edit opens the entry with its supplier and saves the new price over it.
+        Dim shown As String = Nothing
+        FromBackOffice("Supplier", "Product List", Sub()
+            [On](Of frmPurchaseList)(Sub(f)
+                                           f.CmbSupplierName.SelectedValue = sid
+                                           OrderTests.Tap(f.BtnEdit)
+                                           f.btnClose.PerformClick()
+                                       End Sub)
+            [On](Of frmPurchaseListDetails)(Sub(d)
+                                                  shown = d.cmbSupplier.Text
+                                                  d.TxtPrice.Text = "16"
+                                                  OrderTests.Tap(d.btnSave)
+                                              End Sub)
+        End Sub)
+        Assert.Equal("AAA " & tag, shown)
+        Assert.Equal({16D}, Db("SELECT Price FROM supplierproduct WHERE Pid = @p0", itemId).Rows.Cast(Of DataRow).Select(Function(r) CDec(r(0))).ToArray())
     End Sub
 
     <Fact>
@@ -421,7 +437,7 @@ Public Class StockTests
         Reset()
         OnUi(Sub() supplier.addupdatesupplier(0, tag, "AAA " & tag, "4 Quay", "", "", "", "0123", "", "", "", "", "", "", "Cash", "", "", ""))
         Dim sid = CInt(DbValue("SELECT ID FROM Supplierdetails WHERE SupplierId = @p0", tag))
-        Dim vat As String = Nothing, net As String = Nothing, bank As New List(Of String), cash As New List(Of String)
+        Dim vat As String = Nothing, net As String = Nothing, reopened As String = Nothing, bank As New List(Of String), cash As New List(Of String)
         Dim invNo = CInt(Now.ToString("HHmmss"))
         FromBackOffice("Payment", "Supplier Invoice Details", Sub()
             [On](Of frmInvoiceInput)(Sub(f)
@@ -437,6 +453,10 @@ Public Class StockTests
 
                                                Next
                                            Next
+                                           ' Edit opens the invoice with its supplier.
+                                           f.cmbPaymentType.Text = "Bank"
+                                           f.dgInvoice.CurrentCell = RowWith(f.dgInvoice, "InvNo", CStr(invNo)).Cells("InvNo")
+                                           OrderTests.Tap(f.btnSave)
                                            f.btnAbort.PerformClick()
                                        End Sub)
             [On](Of frmInvoiceInputDetails)(Sub(d)
@@ -451,7 +471,12 @@ Public Class StockTests
                                                   d.radPaid.Checked = True
                                                   d.btnSave.PerformClick()
                                               End Sub)
+            [On](Of frmInvoiceInputDetails)(Sub(d)
+                                                  reopened = d.cmbSupplierName.Text
+                                                  d.btnAbort.PerformClick()
+                                              End Sub)
         End Sub)
+        Assert.Equal("AAA " & tag, reopened)
         Assert.Equal("20.00", vat)
         Assert.Equal("90.00", net)
         Assert.Equal({CStr(invNo)}, bank.ToArray())
