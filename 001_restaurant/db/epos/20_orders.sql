@@ -214,7 +214,8 @@ CREATE TABLE Billing (
 );
 
 -- Lines not yet sent to the kitchen (TempSelectedItem) and the bill's lines (SelectedItem: sent
--- to the kitchen, or moved over at payment). PopupCount ties attribute lines to their product,
+-- to the kitchen, or moved over at payment, keeping its Id: a line's Id is one line of one bill in
+-- either table, as the order screen's line actions take it). PopupCount ties attribute lines to their product,
 -- itemno numbers the products of a bill (kitchen extras carry their product's itemno), Mealid
 -- ties meal-deal items to their deal line.
 CREATE TABLE TempSelectedItem (
@@ -437,9 +438,9 @@ BEGIN
       DELETE t FROM TempSelectedItem t WHERE t.Bill_No = Billno;
       DELETE b FROM Billing b WHERE b.Bill_No = Billno AND b.Status = 'Pending';
     ELSE
-      INSERT INTO SelectedItem (Bill_No, Bill_Date, Item, Item_Code, Qty, Amount, VatAmt, Income_Date, IsVATAdded, Staffcode,
+      INSERT INTO SelectedItem (Id, Bill_No, Bill_Date, Item, Item_Code, Qty, Amount, VatAmt, Income_Date, IsVATAdded, Staffcode,
                                 PrinterId, Till, Temp_Id, Mealid, CatName, Half, PopupCount, FullName, CatRank, itemno)
-      SELECT t.Bill_No, t.Bill_Date, t.Item, t.Item_Code, t.Qty, t.Amount, t.VatAmt, t.Income_Date, t.IsVATAdded, t.Staffcode,
+      SELECT t.Id, t.Bill_No, t.Bill_Date, t.Item, t.Item_Code, t.Qty, t.Amount, t.VatAmt, t.Income_Date, t.IsVATAdded, t.Staffcode,
              t.PrinterId, t.Till, t.Temp_Id, t.Mealid, t.CatName, t.Half, t.PopupCount, t.FullName, t.CatRank, t.itemno
         FROM TempSelectedItem t WHERE t.Bill_No = Billno ORDER BY t.Id;
       DELETE t FROM TempSelectedItem t WHERE t.Bill_No = Billno;
@@ -471,9 +472,9 @@ CREATE PROCEDURE AddPaymentDetails(IN GetValue VARCHAR(50), IN Billno INT, IN Ta
   IN Card DECIMAL(18,2), IN Reedem DECIMAL(18,2))
 BEGIN
   IF GetValue = 'AddSelectedItem' THEN
-    INSERT INTO SelectedItem (Bill_No, Bill_Date, Item, Item_Code, Qty, Amount, VatAmt, Income_Date, IsVATAdded, Staffcode,
+    INSERT INTO SelectedItem (Id, Bill_No, Bill_Date, Item, Item_Code, Qty, Amount, VatAmt, Income_Date, IsVATAdded, Staffcode,
                               PrinterId, Till, Temp_Id, Mealid, CatName, Half, PopupCount, FullName, CatRank, itemno)
-    SELECT t.Bill_No, t.Bill_Date, t.Item, t.Item_Code, t.Qty, t.Amount, t.VatAmt, t.Income_Date, t.IsVATAdded, t.Staffcode,
+    SELECT t.Id, t.Bill_No, t.Bill_Date, t.Item, t.Item_Code, t.Qty, t.Amount, t.VatAmt, t.Income_Date, t.IsVATAdded, t.Staffcode,
            t.PrinterId, t.Till, t.Temp_Id, t.Mealid, t.CatName, t.Half, t.PopupCount, t.FullName, t.CatRank, t.itemno
       FROM TempSelectedItem t WHERE t.Bill_No = Billno ORDER BY t.Id;
     DELETE t FROM TempSelectedItem t WHERE t.Bill_No = Billno;

@@ -185,11 +185,11 @@ Partial Public Class frmEposMenu
                 If dgViewSelectedItem.Rows(dgViewSelectedItem.SelectedRows(0).Index).Cells(6).Value = True Then
                     Dim tt = (CDec(GTax) / 100) + 1
 
-                    totalAmount = txtPr * tt
-                    ' This is the tax on one unit at rate GTax: price × (GTax/100 + 1) − price.
-                    ' Example: price 10.00 at GTax 20 gives 2.00. SelectionTotal later multiplies
-                    ' it by the quantity.
-                    tax_total = totalAmount - (txtPr)
+                    totalAmount = txtPr / tt
+                    ' This is the tax in one unit's price at rate GTax, as the line was added with:
+                    ' price − price / (GTax/100 + 1). Example: price 12.00 at GTax 20 gives 2.00.
+                    ' SelectionTotal later multiplies it by the quantity.
+                    tax_total = Math.Round(txtPr - totalAmount, 2)
 
                 Else
                     tax_total = 0
@@ -239,8 +239,8 @@ Partial Public Class frmEposMenu
                 If dgViewSelectedItem.Rows(dgViewSelectedItem.SelectedRows(0).Index).Cells(6).Value = True Then
                     Dim tt = (CDec(GTax) / 100) + 1
 
-                    totalAmount = txtPr * tt
-                    tax_total = totalAmount - (txtPr)
+                    totalAmount = txtPr / tt
+                    tax_total = Math.Round(txtPr - totalAmount, 2)
 
                 Else
                     tax_total = 0

@@ -114,10 +114,10 @@ Partial Public Class frmEposOfferProduct
                     Dim orderoffcount As Object = getbuy + getoff
                     Dim tempOffCounter As Decimal = Buycount / orderoffcount
                     ' N0 rounds the ratio to a whole number rather than truncating, so 5 items on
-                    ' a deal of 3 give 1.67, formatted as "2". The loop runs from 0 to Minval
-                    ' inclusive, with one dialog per pass.
+                    ' a deal of 3 give 1.67, formatted as "2". One dialog per deal, as in the
+                    ' discount offers below.
                     Dim Minval As String = tempOffCounter.ToString("N0")
-                    For i As Integer = 0 To CInt(Minval)
+                    For i As Integer = 0 To CInt(Minval) - 1
                         Dim FBOffProduct As New DataSet
                         FBOffProduct = GetTempOrderOfferRecord("Any")
                         Dim minpri As Decimal = 0
@@ -135,13 +135,13 @@ Partial Public Class frmEposOfferProduct
                             ttQty += _Qty
                             Dim _Price As Decimal = objShowOrder.dgOrderedItem.Rows(dgOffRow).Cells("ColPrice").Value
                             ' getpricing picks the charge for the paid units of a split row: 1
-                            ' uses the dialog's MinPrice, 3 its MaxPrice and 2 the row's own
-                            ' price. Any other value leaves minpri at 0.
+                            ' uses the dialog's MinPrice, 3 its MaxPrice and any other value the
+                            ' row's own price.
                             If getpricing = 1 Then
                                 minpri = objShowOrder.MinPrice
                             ElseIf getpricing = 3 Then
                                 minpri = objShowOrder.MaxPrice
-                            ElseIf getpricing = 2 Then
+                            Else
                                 minpri = _Price
                             End If
                             ' Rows still within the paid count are charged their own price in
@@ -150,7 +150,7 @@ Partial Public Class frmEposOfferProduct
                                 Quanty1 = _Qty
                                 ProdPrice1 = _Price
                                 ProdAmount = Quanty1 * ProdPrice1
-                                disProPrice = ProdAmount
+                                disProPrice = ProdPrice1
                                 ' Prices include VAT, so VAT is the gross minus gross / (1 + rate
                                 ' / 100): 12.00 at GTax 20 gives 12.00 - 10.00 = 2.00. The zero
                                 ' test reads the grid's last row, not the offered row, and matches
@@ -201,7 +201,7 @@ Partial Public Class frmEposOfferProduct
                                     ' Paid units of a split row are charged at minpri. Rows wholly
                                     ' inside the paid count keep their own price instead.
                                     ProdAmount = Quanty1 * minpri
-                                    disProPrice = ProdAmount
+                                    disProPrice = minpri
                                 Else
                                     Quanty1 = D2Qty
                                     ProdPrice1 = _Price
@@ -210,9 +210,8 @@ Partial Public Class frmEposOfferProduct
                                     disProPrice = ProdAmount
                                     D2Qty = 0
                                 End If
-                                ' Same VAT rule as above, but this branch tests the
-                                ' ProductVatAmount cell.
-                                If dgViewSelectedItem.Rows(dgViewSelectedItem.RowCount - 1).Cells("ProductVatAmount").Value = "0.00" Then
+                                ' Same VAT rule as above.
+                                If dgViewSelectedItem.Rows(dgViewSelectedItem.RowCount - 1).Cells("VatAmt").Value = "0.00" Then
                                     VatAmount = Decimal.Zero
                                 Else
                                     VatAmount = disProPrice - (disProPrice / ((GTax / 100) + 1))
@@ -232,7 +231,7 @@ Partial Public Class frmEposOfferProduct
                                 ' Free units are added as a new zero-amount detail linked to the
                                 ' offer.
                                 If D2Qty > 0 Then
-                                    ProdPrice1 = _Price
+                                    ProdPrice1 = Decimal.Zero : VatAmount = Decimal.Zero
                                     Quanty1 = D2Qty 'value
                                     ProdAmount = Quanty1 * Decimal.Zero
                                     disProPrice = ProdAmount
@@ -253,6 +252,7 @@ Partial Public Class frmEposOfferProduct
                                 ' pool, so they can count toward the next deal.
                                 If D1Qty > 0 Then
                                     ProdPrice1 = _Price
+                                    If dgViewSelectedItem.Rows(dgViewSelectedItem.RowCount - 1).Cells("VatAmt").Value <> "0.00" Then VatAmount = ProdPrice1 - (ProdPrice1 / ((GTax / 100) + 1))
                                     Quanty1 = D1Qty 'value
                                     ProdAmount = Quanty1 * ProdPrice1
                                     disProPrice = ProdAmount

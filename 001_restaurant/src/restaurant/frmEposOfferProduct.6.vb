@@ -191,7 +191,7 @@ Partial Public Class frmEposOfferProduct
 		Try
             sqlCmd = New SqlCommand("Insert into TempOffersSelectedItem(Bill_No,Item,Item_Code,Qty,Amount,VatAmt,Mealofferid,Bill_Date,StaffCode) values(" & _
             BillNo & ",@Item," & _
-            ProdId & "," & Qty & "," & ProdPrice1 & "," & _
+            ProdId & "," & Quanty1 & "," & ProdPrice1 & "," & _
             VatAmount & "," & offerMealId & "," & _
             "@BillDate," & _
             "@StaffCode)", Conn)

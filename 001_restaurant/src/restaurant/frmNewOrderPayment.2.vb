@@ -20,8 +20,8 @@ Partial Public Class frmNewOrderPayment
             ' Tender is reduced before change is worked out, because the change line reads the new
             ' tender. Example: tendered 50.00, pay box 20.00, due 42.50 gives tender 30.00 and
             ' change -12.50.
-            lblAmountTender.Text = FormatNumber(Val(lblAmountTender.Text) - Val(txtPayAmount.Text), 2)
-            lblChangeDue.Text = FormatNumber(Val(lblAmountTender.Text) - Val(lblAmountDue.Text), 2)
+            lblAmountTender.Text = FormatNumber(Val(lblAmountTender.Text) - Val(txtPayAmount.Text), 2, TriState.True, TriState.UseDefault, TriState.False)
+            lblChangeDue.Text = FormatNumber(Val(lblAmountTender.Text) - Val(lblAmountDue.Text), 2, TriState.True, TriState.UseDefault, TriState.False)
 
         End If
         txtPayAmount.Focus()
@@ -39,7 +39,7 @@ Partial Public Class frmNewOrderPayment
                 txtPayAmount.Text = ""
             End If
 
-            GTotal = FormatNumber(Val(lblAmountDue.Text), 2)
+            GTotal = FormatNumber(Val(lblAmountDue.Text), 2, TriState.True, TriState.UseDefault, TriState.False)
 
             Dim b As Button = CType(sender, Button)
             ' Key presses build the amount as text, and Val reads it, so pressing 1, 2, . and 5
@@ -48,7 +48,7 @@ Partial Public Class frmNewOrderPayment
             btnval = btnval & b.Text
             If GPayType = "Cash" Then
 
-                txtPayAmount.Text = FormatNumber(Val(btnval), 2)
+                txtPayAmount.Text = FormatNumber(Val(btnval), 2, TriState.True, TriState.UseDefault, TriState.False)
 
             ElseIf GPayType = "Card" Then
                 If lblCardType.Text = "" Then
@@ -58,13 +58,13 @@ Partial Public Class frmNewOrderPayment
                     Message("Please Add Card")
                     Exit Sub
                 Else
-                    focusedbox.Text = FormatNumber(Val(btnval), 2)
+                    focusedbox.Text = FormatNumber(Val(btnval), 2, TriState.True, TriState.UseDefault, TriState.False)
                 End If
 
             ElseIf GPayType = "DualPay" Then
                 ' focusedbox must already be set. Any error here ends in the empty Catch, and the
                 ' press does nothing.
-                focusedbox.Text = FormatNumber(Val(btnval), 2)
+                focusedbox.Text = FormatNumber(Val(btnval), 2, TriState.True, TriState.UseDefault, TriState.False)
             End If
         Catch ex As Exception
 
@@ -81,18 +81,18 @@ Partial Public Class frmNewOrderPayment
             Dim b As Button = CType(sender, Button)
             If GPayType = "Cash" Then
 
-                txtPayAmount.Text = FormatNumber(Val(b.Text), 2)
+                txtPayAmount.Text = FormatNumber(Val(b.Text), 2, TriState.True, TriState.UseDefault, TriState.False)
 
             ElseIf GPayType = "Card" Then
                 If lblCardType.Text = "" Then
                     Message("Please Add Card")
                     Exit Sub
                 Else
-                    focusedbox.Text = FormatNumber(Val(b.Text), 2)
+                    focusedbox.Text = FormatNumber(Val(b.Text), 2, TriState.True, TriState.UseDefault, TriState.False)
                 End If
 
             ElseIf GPayType = "DualPay" Then
-                focusedbox.Text = FormatNumber(Val(b.Text), 2)
+                focusedbox.Text = FormatNumber(Val(b.Text), 2, TriState.True, TriState.UseDefault, TriState.False)
             End If
         Catch ex As Exception
 

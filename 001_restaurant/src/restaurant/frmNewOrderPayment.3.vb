@@ -14,7 +14,7 @@ Partial Public Class frmNewOrderPayment
                     If GPayType = "DualPay" Then GPayType = "Cash"
                     GCompleteReceipt = True
                     Objepos.AddSelectedItem(GBillNO)
-                    Objepos.UpdateBilling("UpdateBilling", GBillNO, 0, Val(lblTotalAmount.Text), Val(lblAmountTender.Text), Val(lblTax.Text), Val(lblChangeDue.Text), Val(lblDiscount.Text), Val(lblTips.Text), Val(lblServiceCharge.Text), Val(txtPayAmount.Text), Val(txtCardPayment.Text), Val(txtReedem.Text), GStaffcode, "Completed", lblPayType.Text, lblCardType.Text, Format(Now, "yyyy/MM/dd h:mm:ss tt"), Val(lblDeliveryCharge.Text))
+                    Objepos.UpdateBilling("UpdateBilling", GBillNO, 0, Val(lblTotalAmount.Text), Val(lblAmountTender.Text), Val(lblTax.Text), Val(lblChangeDue.Text), Val(lblDiscount.Text), Val(lblTips.Text), Val(lblServiceCharge.Text), Val(txtPayAmount.Text), Val(txtCardPayment.Text), Val(redeemAmount), GStaffcode, "Completed", lblPayType.Text, lblCardType.Text, Format(Now, "yyyy/MM/dd h:mm:ss tt"), Val(lblDeliveryCharge.Text))
                     Try
                         If GCusId > 0 Then
 
@@ -124,7 +124,7 @@ Partial Public Class frmNewOrderPayment
                     End Try
 
                     Objepos.AddSelectedItem(GBillNO)
-                    Objepos.UpdateBilling("UpdateBilling", GBillNO, 0, Val(lblTotalAmount.Text), Val(lblAmountTender.Text), Val(lblTax.Text), Val(lblChangeDue.Text), Val(lblDiscount.Text), Val(lblTips.Text), Val(lblServiceCharge.Text), Val(txtPayAmount.Text), Val(txtCardPayment.Text), Val(txtReedem.Text), GStaffcode, "Completed", lblPayType.Text, lblCardType.Text, Format(Now, "yyyy/MM/dd h:mm:ss tt"), Val(lblDeliveryCharge.Text))
+                    Objepos.UpdateBilling("UpdateBilling", GBillNO, 0, Val(lblTotalAmount.Text), Val(lblAmountTender.Text), Val(lblTax.Text), Val(lblChangeDue.Text), Val(lblDiscount.Text), Val(lblTips.Text), Val(lblServiceCharge.Text), Val(txtPayAmount.Text), Val(txtCardPayment.Text), Val(redeemAmount), GStaffcode, "Completed", lblPayType.Text, lblCardType.Text, Format(Now, "yyyy/MM/dd h:mm:ss tt"), Val(lblDeliveryCharge.Text))
                     Me.Close()
                     frmCompleteOrder.lblAmtTender.Text = lblAmountTender.Text
                     frmCompleteOrder.lblChangeDue.Text = lblChangeDue.Text

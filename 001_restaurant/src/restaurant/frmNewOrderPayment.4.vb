@@ -115,9 +115,9 @@ Partial Public Class frmNewOrderPayment
                 End If
             Next
             Dim previousCardPayment As Object = txtCardPayment.Text
-            txtCardPayment.Text = FormatNumber(TotalTxtCardAmount, 2)
+            txtCardPayment.Text = FormatNumber(TotalTxtCardAmount, 2, TriState.True, TriState.UseDefault, TriState.False)
             If txtCardPayment.Text = "0.00" Then
-                lblAmountTender.Text = FormatNumber(Val(lblAmountTender.Text) - Val(previousCardPayment), 2)
+                lblAmountTender.Text = FormatNumber(Val(lblAmountTender.Text) - Val(previousCardPayment), 2, TriState.True, TriState.UseDefault, TriState.False)
             End If
         Catch ex As Exception
 
@@ -157,8 +157,8 @@ Partial Public Class frmNewOrderPayment
             lblAmountTender.Text = "0.00"
             lblChangeDue.Text = "0.00"
         Else
-            lblAmountTender.Text = FormatNumber(Val(lblAmountTender.Text) - Val(txtCardPayment.Text), 2)
-            lblChangeDue.Text = FormatNumber(Val(lblAmountTender.Text) - Val(lblAmountDue.Text), 2)
+            lblAmountTender.Text = FormatNumber(Val(lblAmountTender.Text) - Val(txtCardPayment.Text), 2, TriState.True, TriState.UseDefault, TriState.False)
+            lblChangeDue.Text = FormatNumber(Val(lblAmountTender.Text) - Val(lblAmountDue.Text), 2, TriState.True, TriState.UseDefault, TriState.False)
         End If
         txtCardPayment.Focus()
         txtCardPayment.Clear()
@@ -175,7 +175,7 @@ Partial Public Class frmNewOrderPayment
     Private Sub txtCardPayment_TextChanged(sender As Object, e As EventArgs) Handles txtCardPayment.TextChanged
         Try
             If Val(txtCardPayment.Text) <> 0 Then
-                lblAmountTender.Text = FormatNumber(Val(txtPayAmount.Text) + Val(txtCardPayment.Text) + Val(redeemAmount), 2)
+                lblAmountTender.Text = FormatNumber(Val(txtPayAmount.Text) + Val(txtCardPayment.Text) + Val(redeemAmount), 2, TriState.True, TriState.UseDefault, TriState.False)
             ElseIf txtCardPayment.Text = Nothing Or txtCardPayment.Text = "0" Or txtReedem.Text = Convert.ToString(0) Then
                 Exit Sub
             End If
@@ -244,11 +244,11 @@ Partial Public Class frmNewOrderPayment
                         btnAddDeliveryCharge.Text = "Remove Delivery Charge"
                     Else
                         btnAddDeliveryCharge.Text = "Add Delivery Charge"
-                        lblAmountDue.Text = FormatNumber(Val(lblAmountDue.Text) - Val(lblDeliveryCharge.Text), 2)
+                        lblAmountDue.Text = FormatNumber(Val(lblAmountDue.Text) - Val(lblDeliveryCharge.Text), 2, TriState.True, TriState.UseDefault, TriState.False)
                         If Val(lblAmountTender.Text) > 0 Then
-                            lblChangeDue.Text = FormatNumber(Val(lblAmountTender.Text) - Val(lblAmountDue.Text), 2)
+                            lblChangeDue.Text = FormatNumber(Val(lblAmountTender.Text) - Val(lblAmountDue.Text), 2, TriState.True, TriState.UseDefault, TriState.False)
                         End If
-                        lblBalanceAmt.Text = FormatNumber(lblAmountDue.Text, 2)
+                        lblBalanceAmt.Text = FormatNumber(lblAmountDue.Text, 2, TriState.True, TriState.UseDefault, TriState.False)
                         lblDeliveryCharge.Text = "0.00"
                     End If
                 Else
@@ -259,11 +259,11 @@ Partial Public Class frmNewOrderPayment
                     frmAddDeliveryCharge.ShowDialog()
                 Else
                     btnAddDeliveryCharge.Text = "Add Delivery Charge"
-                    lblAmountDue.Text = FormatNumber(Val(lblAmountDue.Text) - Val(lblDeliveryCharge.Text), 2)
+                    lblAmountDue.Text = FormatNumber(Val(lblAmountDue.Text) - Val(lblDeliveryCharge.Text), 2, TriState.True, TriState.UseDefault, TriState.False)
                     If Val(lblAmountTender.Text) > 0 Then
-                        lblChangeDue.Text = FormatNumber(Val(lblAmountTender.Text) - Val(lblAmountDue.Text), 2)
+                        lblChangeDue.Text = FormatNumber(Val(lblAmountTender.Text) - Val(lblAmountDue.Text), 2, TriState.True, TriState.UseDefault, TriState.False)
                     End If
-                    lblBalanceAmt.Text = FormatNumber(lblAmountDue.Text, 2)
+                    lblBalanceAmt.Text = FormatNumber(lblAmountDue.Text, 2, TriState.True, TriState.UseDefault, TriState.False)
                     lblDeliveryCharge.Text = "0.00"
                 End If
             End If
@@ -275,11 +275,11 @@ Partial Public Class frmNewOrderPayment
     Private Sub lblDeliveryCharge_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblDeliveryCharge.TextChanged
         Try
             If Val(lblDeliveryCharge.Text) <> 0 Then
-                lblAmountDue.Text = FormatNumber(Val(lblAmountDue.Text) + Val(lblDeliveryCharge.Text), 2)
+                lblAmountDue.Text = FormatNumber(Val(lblAmountDue.Text) + Val(lblDeliveryCharge.Text), 2, TriState.True, TriState.UseDefault, TriState.False)
                 If Val(lblAmountTender.Text) > 0 Then
-                    lblChangeDue.Text = FormatNumber(Val(lblAmountTender.Text) - Val(lblAmountDue.Text), 2)
+                    lblChangeDue.Text = FormatNumber(Val(lblAmountTender.Text) - Val(lblAmountDue.Text), 2, TriState.True, TriState.UseDefault, TriState.False)
                 End If
-                lblBalanceAmt.Text = FormatNumber(lblAmountDue.Text, 2)
+                lblBalanceAmt.Text = FormatNumber(lblAmountDue.Text, 2, TriState.True, TriState.UseDefault, TriState.False)
             End If
         Catch ex As Exception
 
@@ -327,14 +327,14 @@ Partial Public Class frmNewOrderPayment
                     txtReedem.Focus()
                     Exit Sub
                 End If
-                currentPoint = FormatNumber(lblCustoRedeemPoint.Text, 0)
-                usedPoint = FormatNumber(txtReedem.Text, 0)
-                remainingPoints = FormatNumber(Val(currentPoint) - Val(usedPoint), 0)
+                currentPoint = FormatNumber(lblCustoRedeemPoint.Text, 0, TriState.True, TriState.UseDefault, TriState.False)
+                usedPoint = FormatNumber(txtReedem.Text, 0, TriState.True, TriState.UseDefault, TriState.False)
+                remainingPoints = FormatNumber(Val(currentPoint) - Val(usedPoint), 0, TriState.True, TriState.UseDefault, TriState.False)
                 redeemAmount = GOnePoint * Val(txtReedem.Text)
                 If redeemAmount = Nothing Then
                     redeemAmount = "0.0"
                 End If
-                lblAmountTender.Text = FormatNumber(Val(txtPayAmount.Text) + Val(txtCardPayment.Text) + Val(redeemAmount), 2)
+                lblAmountTender.Text = FormatNumber(Val(txtPayAmount.Text) + Val(txtCardPayment.Text) + Val(redeemAmount), 2, TriState.True, TriState.UseDefault, TriState.False)
             ElseIf txtReedem.Text = Nothing Or txtReedem.Text = "0.00" Or txtReedem.Text = "" Or Val(txtReedem.Text) = 0 Then
                 lblAmountTender.Text = "0.00"
                 txtReedem.Text = ""

@@ -67,16 +67,16 @@ Partial Public Class frmNewOrderPayment
         If total = 0 Then BillTax = Val(lblAmountDue.Text) - Val(lblTotalAmount.Text) : Exit Sub
         BillTax = tax
         ' Total_Amt is kept without VAT: the cash screen and the discount add VatAmt to it.
-        lblTotalAmount.Text = FormatNumber(total - tax, 2)
-        lblTax.Text = FormatNumber(tax, 2)
-        lblAmountDue.Text = FormatNumber(total, 2)
+        lblTotalAmount.Text = FormatNumber(total - tax, 2, TriState.True, TriState.UseDefault, TriState.False)
+        lblTax.Text = FormatNumber(tax, 2, TriState.True, TriState.UseDefault, TriState.False)
+        lblAmountDue.Text = FormatNumber(total, 2, TriState.True, TriState.UseDefault, TriState.False)
         lblBalanceAmt.Text = lblAmountDue.Text
         Dim da As New SqlClient.SqlDataAdapter("select DelCharge from Billing where Bill_No=@BillNo", Conn)
         da.SelectCommand.Parameters.AddWithValue("@BillNo", Val(GBillNO))
         Dim dt As New DataTable
         da.Fill(dt)
         If dt.Rows.Count > 0 AndAlso Val(dt.Rows(0)(0).ToString) <> 0 Then
-            lblDeliveryCharge.Text = FormatNumber(dt.Rows(0)(0), 2)
+            lblDeliveryCharge.Text = FormatNumber(dt.Rows(0)(0), 2, TriState.True, TriState.UseDefault, TriState.False)
             btnAddDeliveryCharge.Text = "Remove Delivery Charge"
         End If
     End Sub
@@ -85,9 +85,9 @@ Partial Public Class frmNewOrderPayment
     Private Sub RecalcDue()
         Dim due As Decimal = Val(lblTotalAmount.Text) - Val(lblDiscount.Text) + Val(lblTips.Text) + Val(lblServiceCharge.Text) + Val(lblDeliveryCharge.Text)
         If Not TaxExempt Then due += BillTax
-        lblAmountDue.Text = FormatNumber(due, 2)
+        lblAmountDue.Text = FormatNumber(due, 2, TriState.True, TriState.UseDefault, TriState.False)
         lblBalanceAmt.Text = lblAmountDue.Text
-        If Val(lblAmountTender.Text) > 0 Then lblChangeDue.Text = FormatNumber(Val(lblAmountTender.Text) - due, 2)
+        If Val(lblAmountTender.Text) > 0 Then lblChangeDue.Text = FormatNumber(Val(lblAmountTender.Text) - due, 2, TriState.True, TriState.UseDefault, TriState.False)
     End Sub
 
     Private Function ManagerAllows(ByVal needed As Boolean) As Boolean
@@ -118,7 +118,7 @@ Partial Public Class frmNewOrderPayment
     Private Sub btnServiceCharge_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnServiceCharge.Click
         If btnServiceCharge.Text = "Add Service Charge" Then
             If Not ManagerAllows(IsAddServiceCharge) Then Exit Sub
-            lblServiceCharge.Text = FormatNumber(Val(lblTotalAmount.Text) * Val(GServiceCharge & "") / 100, 2)
+            lblServiceCharge.Text = FormatNumber(Val(lblTotalAmount.Text) * Val(GServiceCharge & "") / 100, 2, TriState.True, TriState.UseDefault, TriState.False)
             btnServiceCharge.Text = "Remove Service Charge"
         Else
             lblServiceCharge.Text = "0.00"
@@ -135,7 +135,7 @@ Partial Public Class frmNewOrderPayment
             btnTax.Text = "Add Tax"
         Else
             TaxExempt = False
-            lblTax.Text = FormatNumber(BillTax, 2)
+            lblTax.Text = FormatNumber(BillTax, 2, TriState.True, TriState.UseDefault, TriState.False)
             btnTax.Text = "Tax Exmpt"
         End If
         RecalcDue()
@@ -151,20 +151,21 @@ Partial Public Class frmNewOrderPayment
     End Sub
 
     ' Tenders exactly what is still due into the cash box, or the card box in use (the last card
-    ' added when none has the focus).
+    ' added when none has the focus); a card payment asks for a card first, as the keypad does.
     Private Sub btnexactAmount_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexactAmount.Click
         btnval = ""
         Dim box As TextBox = focusedbox
         If GPayType = "Card" AndAlso (box Is Nothing OrElse box Is txtPayAmount) Then box = txtCardAmount.LastOrDefault(Function(t) t IsNot Nothing)
+        If GPayType = "Card" AndAlso box Is Nothing Then Message("Please Add Card") : Exit Sub
         If GPayType <> "Cash" AndAlso box IsNot Nothing AndAlso box IsNot txtPayAmount Then
-            box.Text = FormatNumber(Val(lblAmountDue.Text) - Val(txtPayAmount.Text) - Val(redeemAmount) - (Val(txtCardPayment.Text) - Val(box.Text)), 2)
+            box.Text = FormatNumber(Val(lblAmountDue.Text) - Val(txtPayAmount.Text) - Val(redeemAmount) - (Val(txtCardPayment.Text) - Val(box.Text)), 2, TriState.True, TriState.UseDefault, TriState.False)
         Else
-            txtPayAmount.Text = FormatNumber(Val(lblAmountDue.Text) - Val(txtCardPayment.Text) - Val(redeemAmount), 2)
+            txtPayAmount.Text = FormatNumber(Val(lblAmountDue.Text) - Val(txtCardPayment.Text) - Val(redeemAmount), 2, TriState.True, TriState.UseDefault, TriState.False)
         End If
     End Sub
 
     Private Sub lblAmountTender_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblAmountTender.TextChanged
-        lblChangeDue.Text = If(Val(lblAmountTender.Text) = 0, "0.00", FormatNumber(Val(lblAmountTender.Text) - Val(lblAmountDue.Text), 2))
+        lblChangeDue.Text = If(Val(lblAmountTender.Text) = 0, "0.00", FormatNumber(Val(lblAmountTender.Text) - Val(lblAmountDue.Text), 2, TriState.True, TriState.UseDefault, TriState.False))
     End Sub
 
     Private Sub lblDiscount_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblDiscount.TextChanged, lblTips.TextChanged
@@ -176,7 +177,7 @@ Partial Public Class frmNewOrderPayment
     End Sub
 
     Private Sub txtPayAmount_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPayAmount.TextChanged
-        lblAmountTender.Text = FormatNumber(Val(txtPayAmount.Text) + Val(txtCardPayment.Text) + Val(redeemAmount), 2)
+        lblAmountTender.Text = FormatNumber(Val(txtPayAmount.Text) + Val(txtCardPayment.Text) + Val(redeemAmount), 2, TriState.True, TriState.UseDefault, TriState.False)
     End Sub
     ' Split bill (frmSplitbillOption): by head shows the share of each of txtHeadCount guests.
     Friend WithEvents btnSplitBill As New Button With {.Text = "Split Bill", .Location = New Point(5, 238), .Size = New Size(240, 40), .Font = New Font("Arial", 9.75!, FontStyle.Bold)}

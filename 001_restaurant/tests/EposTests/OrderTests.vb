@@ -143,8 +143,9 @@ Public Class OrderTests
             OnUi(Sub() Tap(Main.btnOrderBegin))
             Assert.True(PendingAnswers() = 0, "pending " & PendingAnswers() & ": " & String.Join("; ", Unanswered) & " | temp: " & String.Join(",", Db("SELECT Item FROM TempSelectedItem WHERE Bill_No = @p0", bill).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString)) & " | sent: " & String.Join(",", Db("SELECT Item FROM SelectedItem WHERE Bill_No = @p0", bill).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString)))
             Dim lines = Db("SELECT Item, Qty, Amount FROM SelectedItem WHERE Bill_No = @p0 ORDER BY Id", bill)
-            Assert.Equal(New String() {"Margherita", " - Large", "Garlic bread- (Open Food)", "Cola..Buy Any 2 Get 1 Free"}, lines.Rows.Cast(Of DataRow).Select(Function(r) r("Item").ToString).ToArray())
-            Assert.Equal(1, offerLines)
+            Assert.Equal(New String() {"Margherita", " - Large", "Garlic bread- (Open Food)", "Cola..Buy Any 2 Get 1 Free", "Cola..Buy Any 2 Get 1 Free"}, lines.Rows.Cast(Of DataRow).Select(Function(r) r("Item").ToString).ToArray())
+            Assert.Equal(3D, lines.Rows.Cast(Of DataRow).Where(Function(r) r("Item").ToString.StartsWith("Cola")).Sum(Function(r) CInt(r("Qty")) * CDec(r("Amount"))))
+            Assert.Equal(2, offerLines)
             Assert.Equal(0, CInt(DbValue("SELECT COUNT(*) FROM TempSelectedItem WHERE Bill_No = @p0", bill)))
             Assert.True(WaitPrinted("KitchenPrinter1", tickets) > tickets, "kitchen ticket printed")
             Dim b = Db("SELECT Status, Total_Amt + VatAmt AS Total, Paid_Amt FROM Billing WHERE Bill_No = @p0", bill).Rows(0)
@@ -290,6 +291,68 @@ Public Class OrderTests
         Finally
             RemoveBill(bill)
             Db("DELETE FROM tbl_ExtraKitchenItems WHERE KitchenExtras = 'H6 no onion'")
+        End Try
+    End Sub
+    ' Issue 22: Inc + on a line sent to the kitchen leaves another bill's unsent line alone, even where
+    ' that line has the Id a sent line would take, and REMOVE ITEM voids the sent line of this bill.
+    <Fact>
+    Public Sub LineActionsActOnTheBillOnScreen()
+        Reset()
+        LogIn()
+        Dim other = PendingBill()
+        Dim bill = PendingBill("I22 Water", 1, 1D, 0D)
+        Dim id = CInt(DbValue("SELECT AUTO_INCREMENT FROM information_schema.TABLES WHERE TABLE_SCHEMA = DATABASE() AND LOWER(TABLE_NAME) = 'selecteditem'"))
+        Dim free = CInt(DbValue("SELECT COUNT(*) FROM TempSelectedItem WHERE Id = @p0", id)) = 0
+        Db("INSERT INTO TempSelectedItem (Id, Bill_No, Item, Item_Code, Qty, Amount) VALUES (@p0, @p1, 'I22 Cheeseburger', 1, 1, 5)", If(free, CObj(id), Nothing), other)
+        Dim said As New List(Of String)
+        Try
+            Answer(Of frmEposMenu)(Sub(f)
+                                       Tap(f.btnSndTokitch)
+                                       f.dgViewSelectedItem.Rows(0).Selected = True
+                                       f.dgViewSelectedItem.CurrentCell = f.dgViewSelectedItem.Rows(0).Cells(1)
+                                       CallPrivate(f, "dgViewSelectedItem_CellClick", f.dgViewSelectedItem, New DataGridViewCellEventArgs(1, 0))
+                                       Answer(Of FrmMessageBox)(Sub(m)
+                                                                    said.Add(ModConn.GMessage)
+                                                                    m.Close()
+                                                                End Sub)
+                                       Tap(f.btnPlus)
+                                       Answer(Of frmMessageAlert)(Sub(m) Tap(m.btnYes))
+                                       Tap(f.btnRemove)
+                                       f.Close()
+                                   End Sub)
+            OnUi(Sub() Global.My.MyProject.Forms.frmEposMenu.ShowDialog())
+            Assert.Equal(New String() {"Item has been sent to Kitchen.Quantity Cannot be Added"}, said.ToArray())
+            Assert.Equal(1, CInt(DbValue("SELECT Qty FROM TempSelectedItem WHERE Bill_No = @p0", other)))
+            Assert.Equal(0, CInt(DbValue("SELECT COUNT(*) FROM SelectedItem WHERE Bill_No = @p0", bill)))
+            Assert.Equal("I22 Water", DbValue("SELECT Item FROM Void WHERE Bill_No = @p0", bill))
+        Finally
+            RemoveBill(bill)
+            RemoveBill(other)
+        End Try
+    End Sub
+
+    ' Issue 22: Inc + on a 6.00 line with VAT in its price keeps 1.00 VAT a unit, as the line was added.
+    <Fact>
+    Public Sub IncreasedLineKeepsTheVatInItsPrice()
+        Reset()
+        LogIn()
+        Dim bill = PendingBill("I22 Veggie Wrap", 1, 6D, 1D)
+        Dim totals As String() = Nothing
+        Try
+            Answer(Of frmEposMenu)(Sub(f)
+                                       f.dgViewSelectedItem.Rows(0).Selected = True
+                                       f.dgViewSelectedItem.CurrentCell = f.dgViewSelectedItem.Rows(0).Cells(1)
+                                       CallPrivate(f, "dgViewSelectedItem_CellClick", f.dgViewSelectedItem, New DataGridViewCellEventArgs(1, 0))
+                                       Tap(f.btnPlus)
+                                       Tap(f.btnPlus)
+                                       totals = {f.lblSubTotal.Text, f.lblTotalTax.Text, f.lblTotal.Text}
+                                       f.Close()
+                                   End Sub)
+            OnUi(Sub() Global.My.MyProject.Forms.frmEposMenu.ShowDialog())
+            Assert.Equal(New String() {"15.00", "3.00", "18.00"}, totals)
+            Assert.Equal(1D, CDec(DbValue("SELECT VatAmt FROM TempSelectedItem WHERE Bill_No = @p0", bill)))
+        Finally
+            RemoveBill(bill)
         End Try
     End Sub
 End Class

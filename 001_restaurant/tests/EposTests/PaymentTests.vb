@@ -262,4 +262,98 @@ Public Class PaymentTests
             OrderTests.RemoveBill(b)
         End Try
     End Sub
+    ' Issue 22: a bill of 1,201.25 (I22 Water 1.25 and a 1200.00 open food) refuses 5.00 and is
+    ' paid and stored in full.
+    <Fact>
+    Public Sub BillOfAThousandOrMoreIsPaidInFull()
+        Reset()
+        OrderTests.LogIn()
+        Dim b = OrderTests.PendingBill("I22 Water", 1, 1.25D, 0D, "I22 Cake- (Open Food)", 1, 1200D, 0D)
+        Dim due As String = Nothing, refused As String = Nothing, receipt As String = Nothing
+        Try
+            Pay(True, Sub(p)
+                          due = p.lblAmountDue.Text
+                          OrderTests.Tap(p.btn5)
+                          Answer(Of FrmMessageBox)(Sub(m)
+                                                       refused = ModConn.GMessage
+                                                       m.Close()
+                                                   End Sub)
+                          OrderTests.Tap(p.btnMakePayment)
+                          OrderTests.Tap(p.btnexactAmount)
+                          Answer(Of frmCompleteOrder)(Sub(c)
+                                                          receipt = c.ReceiptText(b)
+                                                          OrderTests.Tap(c.btnOk)
+                                                      End Sub)
+                          OrderTests.Tap(p.btnMakePayment)
+                      End Sub)
+            Assert.Equal("1201.25", due)
+            Assert.Equal("Pay Amount Must be Greater-than or Equal to Net Amount!!!!", refused)
+            Dim r = Bill(b)
+            Assert.Equal(New Decimal() {1201.25D, 0D, 1201.25D, 1201.25D, 0D}, New Decimal() {r("Total_Amt"), r("VatAmt"), r("Paid_Amt"), r("Cash"), r("Balance_Amt")})
+            Assert.Matches("Total \S*\s+1,?201\.25", receipt)
+        Finally
+            OrderTests.RemoveBill(b)
+        End Try
+    End Sub
+
+    ' Issue 22: a card payment's amount lands in Card, also where Exact was tapped before the card.
+    <Fact>
+    Public Sub CardPaymentIsStoredAsCard()
+        Reset()
+        Db("DELETE FROM Cards WHERE CardName = 'I22Visa'")
+        Db("INSERT INTO Cards (CardName, `Rank`) VALUES ('I22Visa', 0)")
+        Dim b = NewBill()
+        Dim said As String = Nothing
+        Try
+            Pay(False, Sub(p)
+                           Answer(Of FrmMessageBox)(Sub(m)
+                                                        said = ModConn.GMessage
+                                                        m.Close()
+                                                    End Sub)
+                           OrderTests.Tap(p.btnexactAmount)
+                           OrderTests.Tap(p.FlowCard.Controls.Cast(Of Control).First(Function(c) c.Text = "I22VISA"))
+                           OrderTests.Tap(p.btnexactAmount)
+                           Answer(Of frmCompleteOrder)(Sub(c) OrderTests.Tap(c.btnOk))
+                           OrderTests.Tap(p.btnMakePayment)
+                       End Sub)
+            Assert.Equal("Please Add Card", said)
+            Dim r = Bill(b)
+            Assert.Equal(New Object() {"Completed", "Card", 0D, 15D}, New Object() {r("Status"), r("Pay_Type"), r("Cash"), r("Card")})
+        Finally
+            OrderTests.RemoveBill(b)
+            Db("DELETE FROM Cards WHERE CardName = 'I22Visa'")
+        End Try
+    End Sub
+
+    ' Issue 22: REDEEM of a customer's 50 points at 0.10 a point takes 5.00 off; cash pays 10.00.
+    <Fact>
+    Public Sub RedeemedPointsPayPartOfTheBill()
+        Reset()
+        Db("UPDATE settings SET valueOfOnePoint = 0.10")
+        Dim b = NewBill()
+        Dim cus = CInt(DbValue("INSERT INTO Customer (Fname, DateAdded) VALUES ('I22 Points', NOW()); SELECT LAST_INSERT_ID()"))
+        Db("INSERT INTO LoyaltyPoints (CusId, AddedDate, Scheme, Point) VALUES (@p0, NOW(), 'I22', 50)", cus)
+        OnUi(Sub()
+                 ModConn.GLoadSettings()
+                 ModConn.GCusId = cus
+                 ModConn.GCusPoints = 50
+             End Sub)
+        Try
+            Pay(True, Sub(p)
+                          Answer(Of frmChangePaymentType)(Sub(c) OrderTests.Tap(c.btnRedeem))
+                          OrderTests.Tap(p.btnChangePaymentType)
+                          OrderTests.Tap(p.btnexactAmount)
+                          Answer(Of frmCompleteOrder)(Sub(c) OrderTests.Tap(c.btnOk))
+                          OrderTests.Tap(p.btnMakePayment)
+                      End Sub)
+            Dim r = Bill(b)
+            Assert.Equal(New Decimal() {15D, 10D, 5D}, New Decimal() {r("Paid_Amt"), r("Cash"), r("Reedem")})
+            Assert.Equal(50, CInt(DbValue("SELECT SUM(UsedPoint) FROM LoyaltyPoints WHERE CusId = @p0", cus)))
+        Finally
+            OrderTests.RemoveBill(b)
+            Db("DELETE FROM LoyaltyPoints WHERE CusId = @p0", cus)
+            Db("DELETE FROM Customer WHERE Id = @p0", cus)
+            OnUi(Sub() ModConn.GCusId = 0)
+        End Try
+    End Sub
 End Class
