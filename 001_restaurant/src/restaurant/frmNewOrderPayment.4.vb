@@ -334,6 +334,7 @@ Partial Public Class frmNewOrderPayment
                 If redeemAmount = Nothing Then
                     redeemAmount = "0.0"
                 End If
+                lblRedeemAmt.Text = GOnePoint & "" : lblTotalPointsAmount.Text = FormatNumber(redeemAmount, 2, TriState.True, TriState.UseDefault, TriState.False)
                 lblAmountTender.Text = FormatNumber(Val(txtPayAmount.Text) + Val(txtCardPayment.Text) + Val(redeemAmount), 2, TriState.True, TriState.UseDefault, TriState.False)
             ElseIf txtReedem.Text = Nothing Or txtReedem.Text = "0.00" Or txtReedem.Text = "" Or Val(txtReedem.Text) = 0 Then
                 lblAmountTender.Text = "0.00"
