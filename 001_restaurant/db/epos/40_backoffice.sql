@@ -34,7 +34,7 @@ CREATE PROCEDURE UpdateRestaurantSettings(
   IN p_MailServername VARCHAR(150), IN p_MailFrom VARCHAR(150), IN p_MailTo VARCHAR(255), IN p_MailPassword VARCHAR(150),
   IN p_EmailMessage VARCHAR(255), IN p_CashDraw VARCHAR(20), IN p_Logouttime VARCHAR(50), IN p_CashDrawerModelName VARCHAR(100),
   IN p_OthersCode VARCHAR(100), IN p_AutoMail TINYINT(1), IN p_AccountId VARCHAR(100), IN p_CardReference VARCHAR(100),
-  IN p_TextFilePath VARCHAR(255), IN p_valueOfOnePoint INT, IN p_ReceiptNote VARCHAR(255), IN p_NeedTable INT,
+  IN p_TextFilePath VARCHAR(255), IN p_valueOfOnePoint DECIMAL(18,2), IN p_ReceiptNote VARCHAR(255), IN p_NeedTable INT,
   IN p_SupportEmail VARCHAR(150), IN p_NeedTableaddress INT, IN p_NeedBaraddress INT, IN p_NeedClockin TINYINT(1),
   IN p_NeedKitchenReceipt TINYINT(1), IN p_DeliveryOrderMinAmt DECIMAL(18,2), IN p_DelCharge DECIMAL(18,2),
   IN p_FreeDelMiles DECIMAL(18,2), IN p_NeedDeliveryCharge INT, IN p_HappyHrsStatus TINYINT(1), IN p_HappyHrsLevel TINYINT(1),

@@ -59,7 +59,7 @@ Public Class Settings
         ByVal AccountId As String, _
         ByVal CardReference As String, _
         ByVal TextFilePath As String, _
-        ByVal valueOfOnePoint As Integer, _
+        ByVal valueOfOnePoint As Decimal, _
         ByVal ReceiptNote As String, _
         ByVal NeedTable As Integer, _
         ByVal SupportEmail As String, _
@@ -133,7 +133,7 @@ Public Class Settings
                 .Parameters.Add("@AccountId", SqlDbType.NVarChar)
                 .Parameters.Add("@CardReference", SqlDbType.NVarChar)
                 .Parameters.Add("@TextFilePath", SqlDbType.VarChar)
-                .Parameters.Add("@valueOfOnePoint", SqlDbType.Int)
+                .Parameters.Add("@valueOfOnePoint", SqlDbType.Decimal)
                 .Parameters.Add("@ReceiptNote", SqlDbType.NVarChar)
                 .Parameters.Add("@NeedTable", SqlDbType.Int)
                 .Parameters.Add("@SupportEmail", SqlDbType.NVarChar)

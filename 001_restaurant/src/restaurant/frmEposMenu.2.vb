@@ -148,7 +148,7 @@ Partial Public Class frmEposMenu
     Private Sub AddGridRows(ByVal ds As DataSet)
         If ds.Tables.Count = 0 Then Exit Sub
         For Each r As DataRow In ds.Tables(0).Rows
-            dgViewSelectedItem.Rows.Add(r("Qty"), r("item"), FormatNumber(r("rate"), 2), FormatNumber(r("total"), 2), r("item_code"), r("id"), Convert.ToBoolean(r("IsVatAdded")), r("PrinterId").ToString, r("vatamt"), r("itemno"))
+            dgViewSelectedItem.Rows.Add(r("Qty"), r("item"), FormatNumber(r("rate"), 2, TriState.True, TriState.UseDefault, TriState.False), FormatNumber(r("total"), 2, TriState.True, TriState.UseDefault, TriState.False), r("item_code"), r("id"), Convert.ToBoolean(r("IsVatAdded")), r("PrinterId").ToString, r("vatamt"), r("itemno"))
         Next
     End Sub
 

@@ -261,7 +261,7 @@ Partial Public Class frmSettings
                 DtpHHStart.Value, DtpHHEnd.Value, IIf(ckreceipt.Checked, 1, 0), Cmbport.Text, txtCustmessage.Text, IIf(chkPrint.Checked, 1, 0), _
                 IIf(chkNewOrder.Checked, 1, 0), txtCustmessage1.Text, KitchenComm, cmblblprinter.Text, txtMailServerName.Text, txtGmailId.Text, _
                 txtMailTo.Text, txtMailPassword.Text, r("EmailMessage").ToString, CashDraw, cmbxlogtimeout.Text, cmbCashDrawer.Text, txtcashothers.Text, _
-                rdbtautomail.Checked, txtAccountId.Text, txtCardReference.Text, txtTextfilePath.Text, CInt(nuLoyalty.Value), txtReceiptNote.Text, _
+                rdbtautomail.Checked, txtAccountId.Text, txtCardReference.Text, txtTextfilePath.Text, nuLoyalty.Value, txtReceiptNote.Text, _
                 IIf(chkNeedTable.Checked, 1, 0), txtSupportEmail.Text, IIf(Needtable.Checked, 1, 0), IIf(needbar.Checked, 1, 0), chkNeedClockin.Checked, _
                 chkKitchenReceipt.Checked, CDec(Val(txtDeliveryOrdMinAmt.Text)), CDec(Val(txtDeliveryCharge.Text)), CDec(Val(TxtFreeDeliverMiles.Text)), _
                 ChkNeedDelivery.Checked, radActive.Checked, radItemwise.Checked, chkAdmin.Checked, chkEpos.Checked, chkNeedGuest.Checked, chkMeal.Checked, _
