@@ -73,6 +73,7 @@ Public Class BackOfficeTests
     Public Sub AdminChangesASettingAndSeesItAfterReopening()
         Dim old = CStr(DbValue("SELECT RestaurantName FROM settings"))
         Dim seen As String = Nothing, delivery(1) As Boolean
+        Db("UPDATE settings SET valueOfOnePoint = 0.10")
         ' "Need delivery charge" (Additional Settings) is ticked over and read back, then set back.
         Dim tick = Sub(f As frmSettings, i As Integer)
                        f.TabControl1.SelectedTab = f.TabPage4
@@ -96,6 +97,7 @@ Public Class BackOfficeTests
         Assert.Equal("Cafe " & U, seen)
         Assert.Equal(Not delivery(0), delivery(1))
         Assert.Equal(old, CStr(DbValue("SELECT RestaurantName FROM settings")))
+        Assert.Equal(0.1D, CDec(DbValue("SELECT valueOfOnePoint FROM settings")))
     End Sub
 
     <Fact>
