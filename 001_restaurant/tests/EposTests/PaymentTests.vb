@@ -68,9 +68,15 @@ Public Class PaymentTests
         Db("DELETE FROM Cards WHERE CardName = 'H6Visa'")
         Db("INSERT INTO Cards (CardName, `Rank`) VALUES ('H6Visa', 0)")
         Dim b = NewBill()
-        Dim refused As String = Nothing
+        Dim refused As String = Nothing, said As String = Nothing
         Try
+            ' Exact before a card is picked is refused, so the amount can't land in Cash (issue 22).
             Pay(False, Sub(p)
+                           Answer(Of FrmMessageBox)(Sub(m)
+                                                        said = ModConn.GMessage
+                                                        m.Close()
+                                                    End Sub)
+                           OrderTests.Tap(p.btnexactAmount)
                            OrderTests.Tap(p.FlowCard.Controls.Cast(Of Control).First(Function(c) c.Text = "H6VISA"))
                            p.fpnlCardMiddle.Controls(0).Text = "10.00"
                            Answer(Of FrmMessageBox)(Sub(m)
@@ -84,7 +90,8 @@ Public Class PaymentTests
                        End Sub)
             Assert.Equal("Pay Amount Must be Greater-than or Equal to Net Amount!!!!", refused)
             Dim r = Bill(b)
-            Assert.Equal(New Object() {"Completed", "Card", "H6VISA,", 15D}, New Object() {r("Status"), r("Pay_Type"), r("Card_Type"), r("Card")})
+            Assert.Equal("Please Add Card", said)
+            Assert.Equal(New Object() {"Completed", "Card", "H6VISA,", 0D, 15D}, New Object() {r("Status"), r("Pay_Type"), r("Card_Type"), r("Cash"), r("Card")})
         Finally
             OrderTests.RemoveBill(b)
             Db("DELETE FROM Cards WHERE CardName = 'H6Visa'")
@@ -296,35 +303,6 @@ Public Class PaymentTests
             Assert.Matches("Total \S*\s+1,?201\.25", receipt)
         Finally
             OrderTests.RemoveBill(b)
-        End Try
-    End Sub
-
-    ' Issue 22: a card payment's amount lands in Card, also where Exact was tapped before the card.
-    <Fact>
-    Public Sub CardPaymentIsStoredAsCard()
-        Reset()
-        Db("DELETE FROM Cards WHERE CardName = 'I22Visa'")
-        Db("INSERT INTO Cards (CardName, `Rank`) VALUES ('I22Visa', 0)")
-        Dim b = NewBill()
-        Dim said As String = Nothing
-        Try
-            Pay(False, Sub(p)
-                           Answer(Of FrmMessageBox)(Sub(m)
-                                                        said = ModConn.GMessage
-                                                        m.Close()
-                                                    End Sub)
-                           OrderTests.Tap(p.btnexactAmount)
-                           OrderTests.Tap(p.FlowCard.Controls.Cast(Of Control).First(Function(c) c.Text = "I22VISA"))
-                           OrderTests.Tap(p.btnexactAmount)
-                           Answer(Of frmCompleteOrder)(Sub(c) OrderTests.Tap(c.btnOk))
-                           OrderTests.Tap(p.btnMakePayment)
-                       End Sub)
-            Assert.Equal("Please Add Card", said)
-            Dim r = Bill(b)
-            Assert.Equal(New Object() {"Completed", "Card", 0D, 15D}, New Object() {r("Status"), r("Pay_Type"), r("Cash"), r("Card")})
-        Finally
-            OrderTests.RemoveBill(b)
-            Db("DELETE FROM Cards WHERE CardName = 'I22Visa'")
         End Try
     End Sub
 
