@@ -449,7 +449,8 @@ Public Class BackOfficeTests
                                                               OrderTests.Tap(f.btnBrowse)
                                                               OrderTests.Tap(f.btnOk)
                                                           End Sub)
-                             ' Mono's file dialog: the file name is typed, then Open.
+                             ' Mono's file dialog: the folder is typed, then Open (it opens wherever it was last, which
+                             ' may be a folder that is gone), then the file name, then Open.
                              Answer(Function(d) d.Text = "Import Excel or CSV file",
                                     Sub(d)
                                         Dim all As New List(Of Control)
@@ -458,8 +459,10 @@ Public Class BackOfficeTests
                                                                              For Each k As Control In c.Controls : walk(k) : Next
                                                                          End Sub
                                         walk(d)
-                                        all.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
-                                        OrderTests.Tap(all.OfType(Of Button).First(Function(b) b.Text = "Open"))
+                                        For Each typed In {IO.Path.GetDirectoryName(file), file}
+                                            all.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = typed
+                                            OrderTests.Tap(all.OfType(Of Button).First(Function(b) b.Text = "Open"))
+                                        Next
                                     End Sub)
                              ReadMessage(messages)
                          End Sub)
