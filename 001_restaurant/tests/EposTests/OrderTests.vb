@@ -23,6 +23,19 @@ Public Class OrderTests
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
     End Sub
 
+    ' Adds an open-food line (for kitchen printer 1) through the order screen's OPEN FOOD dialog.
+    Public Shared Sub OpenFood(ByVal f As frmEposMenu, ByVal name As String, ByVal qty As String, ByVal rate As String)
+        Answer(Of frmOpenFood)(Sub(o)
+                                   o.txtaddproductName.Text = name
+                                   o.txtqty.Text = qty
+                                   o.txtCostRate.Text = rate
+                                   o.chkPrinter.SetItemChecked(0, True)
+                                   o.chkPrinter.SelectedIndex = 0
+                                   Tap(o.cmdaddok)
+                               End Sub)
+        Tap(f.btnOpenFood)
+    End Sub
+
     Public Shared Function Btn(ByVal parent As Control, ByVal text As String) As Button
         Return parent.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&&", "&") = text)
     End Function
@@ -119,24 +132,8 @@ Public Class OrderTests
                                                 p.Close()
                                             End Sub)
                     Tap(Btn(f.pnlProductButton, "Margherita"))
-                    Answer(Of frmOpenFood)(Sub(o)
-                                               o.txtaddproductName.Text = "Garlic bread"
-                                               o.txtqty.Text = "2"
-                                               o.txtCostRate.Text = "3.00"
-                                               o.chkPrinter.SelectedIndex = 0
-                                               o.chkPrinter.SetItemChecked(0, True)
-                                               Tap(o.cmdaddok)
-                                           End Sub)
-                    Tap(f.btnOpenFood)
-                    Answer(Of frmOpenFood)(Sub(o)
-                                               o.txtaddproductName.Text = "Soup"
-                                               o.txtqty.Text = "1"
-                                               o.txtCostRate.Text = "2.50"
-                                               o.chkPrinter.SetItemChecked(0, True)
-                                               o.chkPrinter.SelectedIndex = 0
-                                               Tap(o.cmdaddok)
-                                           End Sub)
-                    Tap(f.btnOpenFood)
+                    OpenFood(f, "Garlic bread", "2", "3.00")
+                    OpenFood(f, "Soup", "1", "2.50")
                     Answer(Of frmEposOfferProduct)(Sub(o)
                                                        Tap(Btn(o.pnlButtonsOffers, "BUY ANY 2 GET 1 FREE"))
                                                        Answer(Of frmShowOrderOfferProd)(Sub(c)

@@ -33,15 +33,7 @@ Public Class TableCustomerTests
         Answer(Of frmEposMenu)(Sub(f)
                                    bill = ModConn.GBillNO
                                    shown = f.lblOrderType.Text
-                                   Answer(Of frmOpenFood)(Sub(o)
-                                                              o.txtaddproductName.Text = "H6 Tea"
-                                                              o.txtqty.Text = "2"
-                                                              o.txtCostRate.Text = "1.50"
-                                                              o.chkPrinter.SetItemChecked(0, True)
-                                                              o.chkPrinter.SelectedIndex = 0
-                                                              OrderTests.Tap(o.cmdaddok)
-                                                          End Sub)
-                                   OrderTests.Tap(f.btnOpenFood)
+                                   OrderTests.OpenFood(f, "H6 Tea", "2", "1.50")
                                    Answer(Of frmCancellation)(Sub(c) OrderTests.Tap(c.btnSuspend))
                                    OrderTests.Tap(f.btnNext)
                                    OrderTests.Tap(f.btnExit)
