@@ -104,6 +104,8 @@ Partial Public Class frmNewOrderPayment
                         End Try
                     End If
 
+                    Objepos.AddSelectedItem(GBillNO)
+                    Objepos.UpdateBilling("UpdateBilling", GBillNO, 0, Val(lblTotalAmount.Text), Val(lblAmountTender.Text), Val(lblTax.Text), Val(lblChangeDue.Text), Val(lblDiscount.Text), Val(lblTips.Text), Val(lblServiceCharge.Text), Val(txtPayAmount.Text), Val(txtCardPayment.Text), Val(redeemAmount), GStaffcode, "Completed", lblPayType.Text, lblCardType.Text, Format(Now, "yyyy/MM/dd h:mm:ss tt"), Val(lblDeliveryCharge.Text))
                     Try
                         If GCusId > 0 Then
 
@@ -123,8 +125,6 @@ Partial Public Class frmNewOrderPayment
 
                     End Try
 
-                    Objepos.AddSelectedItem(GBillNO)
-                    Objepos.UpdateBilling("UpdateBilling", GBillNO, 0, Val(lblTotalAmount.Text), Val(lblAmountTender.Text), Val(lblTax.Text), Val(lblChangeDue.Text), Val(lblDiscount.Text), Val(lblTips.Text), Val(lblServiceCharge.Text), Val(txtPayAmount.Text), Val(txtCardPayment.Text), Val(redeemAmount), GStaffcode, "Completed", lblPayType.Text, lblCardType.Text, Format(Now, "yyyy/MM/dd h:mm:ss tt"), Val(lblDeliveryCharge.Text))
                     Me.Close()
                     frmCompleteOrder.lblAmtTender.Text = lblAmountTender.Text
                     frmCompleteOrder.lblChangeDue.Text = lblChangeDue.Text

@@ -63,11 +63,15 @@ Public Class PaymentTests
     End Sub
 
     <Fact>
-    Public Sub CardPaysAndTooSmallATenderIsRefused()
+    Public Sub CardPaysEarnsPointsAndTooSmallATenderIsRefused()
         Reset()
         Db("DELETE FROM Cards WHERE CardName = 'H6Visa'")
         Db("INSERT INTO Cards (CardName, `Rank`) VALUES ('H6Visa', 0)")
         Dim b = NewBill()
+        ' Issue 28: a customer's first bill, paid by card, earns its points ("spend 10 get 50") from its own amount.
+        Dim cus = CInt(DbValue("INSERT INTO Customer (Fname, DateAdded) VALUES ('I28 Card', NOW()); SELECT LAST_INSERT_ID()"))
+        Db("UPDATE Billing SET CusId = @p0 WHERE Bill_No = @p1; INSERT INTO Loyalty (scheme, earn, `get`) VALUES ('I28', 10, 50)", cus, b)
+        OnUi(Sub() ModConn.GCusId = cus)
         Dim refused As String = Nothing, said As String = Nothing
         Try
             ' Exact before a card is picked is refused, so the amount can't land in Cash (issue 22).
@@ -92,9 +96,12 @@ Public Class PaymentTests
             Dim r = Bill(b)
             Assert.Equal("Please Add Card", said)
             Assert.Equal(New Object() {"Completed", "Card", "H6VISA,", 0D, 15D}, New Object() {r("Status"), r("Pay_Type"), r("Card_Type"), r("Cash"), r("Card")})
+            Assert.Equal(50, CInt(DbValue("SELECT COALESCE(SUM(Point), 0) FROM LoyaltyPoints WHERE CusId = @p0", cus)))
         Finally
             OrderTests.RemoveBill(b)
             Db("DELETE FROM Cards WHERE CardName = 'H6Visa'")
+            Db("DELETE FROM LoyaltyPoints WHERE CusId = @p0; DELETE FROM Customer WHERE Id = @p0; DELETE FROM Loyalty WHERE scheme = 'I28'", cus)
+            OnUi(Sub() ModConn.GCusId = 0)
         End Try
     End Sub
 
