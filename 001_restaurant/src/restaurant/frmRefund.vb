@@ -717,14 +717,14 @@ Public Class frmRefund
         Try
             txtReasons.Clear()
             Dim ds As New DataSet
-            ' The selected bill drives everything else: its items fill the grid, and BillNo is the
+            ' The clicked bill drives everything else: its items fill the grid, and BillNo is the
             ' bill every later refund write and the receipt use.
-            ds = ObjEpos.GetRefundBillItem(DgviewBillNos.SelectedRows(0).Cells(0).Value, "GetItem")
-            DummyDs = ObjEpos.GetRefundBillItem(DgviewBillNos.SelectedRows(0).Cells(0).Value, "GetItem")
+            ds = ObjEpos.GetRefundBillItem(DgviewBillNos.Rows(e.RowIndex).Cells(0).Value, "GetItem")
+            DummyDs = ObjEpos.GetRefundBillItem(DgviewBillNos.Rows(e.RowIndex).Cells(0).Value, "GetItem")
             dgViewSelectedItem.DataSource = ds.Tables(0)
-            BillNo = DgviewBillNos.SelectedRows(0).Cells(0).Value
+            BillNo = DgviewBillNos.Rows(e.RowIndex).Cells(0).Value
             Dim dsTotal As New DataSet
-            dsTotal = ObjEpos.GetRefundBillItem(DgviewBillNos.SelectedRows(0).Cells(0).Value, "GetTotalAmt")
+            dsTotal = ObjEpos.GetRefundBillItem(DgviewBillNos.Rows(e.RowIndex).Cells(0).Value, "GetTotalAmt")
             ' Shows column 0 minus column 1 of the total row. For example, 50.00 and 12.50 show
             ' 37.50.
             lblTotal.Text = FormatNumber(Val(dsTotal.Tables(0).Rows(0).Item(0)) - Val(dsTotal.Tables(0).Rows(0).Item(1)), 2)
