@@ -9,6 +9,7 @@ Public Class frmAccessRightsSetting
             Me.CenterMe()
             ' lblJobId is a hidden label holding the job id. Val of an empty label is 0, so a new
             ' job title starts with everything cleared.
+            txtJobTitle.Enabled = (Val(lblJobId.Text) = 0)
             If Val(lblJobId.Text) <> 0 Then
                 Call LoadAccessRights()
             Else

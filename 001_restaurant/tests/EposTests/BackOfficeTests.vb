@@ -306,20 +306,23 @@ Public Class BackOfficeTests
 
     <Fact>
     Public Sub AJobTitleIsDefinedWithItsRights()
+        Dim listed As Boolean
         InBackOffice("Employee", {"Employee Access"},
                      Sub()
                          Answer(Of frmEmployeeAccess)(Sub(f)
                                                           OrderTests.Tap(f.btnAdd)
-                                                          f.btnClose.PerformClick()
+                                                          listed = f.dgJobTitles.Rows.Cast(Of DataGridViewRow).Any(Function(r) CStr(r.Cells(f.colJobtitle.Index).Value) = "Waiter" & U)
+                                                          OrderTests.Tap(f.btnClose)
                                                       End Sub)
                          Answer(Of frmAccessRightsSetting)(Sub(f)
+                                                               OrderTests.Tap(f.txtJobTitle)
                                                                f.txtJobTitle.Text = "Waiter" & U
-                                                               f.chkEpos.Checked = True
-                                                               f.btnSave.PerformClick()
+                                                               OrderTests.Tap(f.chkEpos)
+                                                               OrderTests.Tap(f.btnSave)
                                                            End Sub)
                      End Sub)
         Dim j = Db("SELECT Admin, Epos, Refund FROM JobTitle WHERE JobTitle = @p0", "Waiter" & U).Rows(0)
-        Assert.Equal({False, True, False}, {CBool(j(0)), CBool(j(1)), CBool(j(2))})
+        Assert.Equal({False, True, False, True}, {CBool(j(0)), CBool(j(1)), CBool(j(2)), listed})
         Db("DELETE FROM JobTitle WHERE JobTitle = @p0", "Waiter" & U)
     End Sub
 
