@@ -80,16 +80,16 @@ Public Class StockTests
     Private ReadOnly supplier As New Supplier
 
     ' An ingredient sold by a supplier in packs of 6 x 500 Gms. at 12.00 (one serving unit a gram).
-    Private Function MakeSuppliedItem(ByRef supplierId As Integer) As Integer
+    Private Function MakeSuppliedItem(ByRef supplierId As Integer, Optional ByVal unit As String = "Gms.") As Integer
         Dim itemId As Integer
         OnUi(Sub()
-                 stock.AddUpdateStockItem(0, tag & " Flour", "Gms.")
+                 stock.AddUpdateStockItem(0, tag & " Flour", unit)
                  supplier.addupdatesupplier(0, tag, tag & " Foods", "1 Mill Lane", "", "", "", "0123", "", "", "", "", "", "", "Cash", "", "orders@foods.example.com", "")
              End Sub)
         itemId = CInt(DbValue("SELECT id FROM stockitems WHERE item = @p0", tag & " Flour"))
         supplierId = CInt(DbValue("SELECT ID FROM Supplierdetails WHERE SupplierId = @p0", tag))
         Dim sid = supplierId
-        OnUi(Sub() supplier.AddUpdateRestaurantSupplierProduct(0, itemId, "Gms.", 500, 6, 12D, CStr(sid), 1, 0.004D))
+        OnUi(Sub() supplier.AddUpdateRestaurantSupplierProduct(0, itemId, unit, 500, 6, 12D, CStr(sid), 1, 0.004D))
         Return itemId
     End Function
 
@@ -303,8 +303,10 @@ Public Class StockTests
         OnUi(Sub()
                  stock.AddUpdateStockItem(0, tag & " Oil", "Ml.")
                  stock.AddUpdateStockUnit(0, tag)
-                 supplier.addupdatesupplier(0, tag, "AAA " & tag, "3 Dock", "", "", "", "0123", "", "", "", "", "", "", "Cash", "", "", "")
+                 supplier.addupdatesupplier(0, tag, "ZZZ " & tag, "3 Dock", "", "", "", "0123", "", "", "", "", "", "", "Cash", "", "", "")
              End Sub)
+        ' A supplier that sorts first, so that a box left at its first entry shows up.
+        Db("INSERT INTO Supplierdetails (SupplierId, SupplierName) VALUES (@p0, @p1)", tag & "A", "AAA " & tag)
         Dim itemId = CInt(DbValue("SELECT id FROM stockitems WHERE item = @p0", tag & " Oil"))
         Dim sid = CInt(DbValue("SELECT ID FROM Supplierdetails WHERE SupplierId = @p0", tag))
         Dim perGram As String = Nothing, listed As Integer
@@ -345,8 +347,51 @@ Public Class StockTests
                                                   OrderTests.Tap(d.btnSave)
                                               End Sub)
         End Sub)
-        Assert.Equal("AAA " & tag, shown)
+        Db("DELETE FROM Supplierdetails WHERE SupplierId = @p0", tag & "A")
+        Assert.Equal("ZZZ " & tag, shown)
         Assert.Equal({16D}, Db("SELECT Price FROM supplierproduct WHERE Pid = @p0", itemId).Rows.Cast(Of DataRow).Select(Function(r) CDec(r(0))).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub SupplierProductKeepsItsUnitRenamedWhenEdited()
+        Reset()
+        OnUi(Sub()
+                 stock.AddUpdateStockUnit(0, tag & " Grams")
+                 stock.AddUpdateStockUnit(0, tag & " Ml")
+             End Sub)
+        Dim supplierId As Integer, shown As String = Nothing
+        Dim itemId = MakeSuppliedItem(supplierId, tag & " Ml")
+        Try
+            FromBackOffice("Supplier", "Stock Items", Sub()
+                [On](Of FrmNewStock)(Sub(f)
+                                           Dim r = RowWith(f.dgUnit, "Unit", tag & " Ml")
+                                           f.dgUnit.CurrentCell = r.Cells("Unit")
+                                           r.Selected = True
+                                           OrderTests.Tap(f.BtnWholeEdit)
+                                           OrderTests.Tap(f.BtnWholeAbort)
+                                       End Sub)
+                [On](Of FrmNewStockUnit)(Sub(u)
+                                               OrderTests.Tap(u.txtUnit)
+                                               u.txtUnit.Text = tag & " Millilitres"
+                                               OrderTests.Tap(u.BtnUnitSave)
+                                           End Sub)
+            End Sub)
+            FromBackOffice("Supplier", "Product List", Sub()
+                [On](Of frmPurchaseList)(Sub(f)
+                                               f.CmbSupplierName.SelectedValue = supplierId
+                                               OrderTests.Tap(f.BtnEdit)
+                                               f.btnClose.PerformClick()
+                                           End Sub)
+                [On](Of frmPurchaseListDetails)(Sub(d)
+                                                      shown = d.cmbUnit.Text
+                                                      OrderTests.Tap(d.btnSave)
+                                                  End Sub)
+            End Sub)
+            Assert.Equal(tag & " Millilitres", shown)
+            Assert.Equal(tag & " Millilitres", CStr(DbValue("SELECT Unit FROM supplierproduct WHERE Pid = @p0", itemId)))
+        Finally
+            Db("DELETE FROM StockUnit WHERE unit LIKE @p0; DELETE FROM supplierproduct WHERE Pid = @p1; DELETE FROM stockitems WHERE id = @p1; DELETE FROM Supplierdetails WHERE ID = @p2", tag & " %", itemId, supplierId)
+        End Try
     End Sub
 
     <Fact>
@@ -397,7 +442,8 @@ Public Class StockTests
     <Fact>
     Public Sub InvoiceWithVatIsListedUnderItsPaymentType()
         Reset()
-        OnUi(Sub() supplier.addupdatesupplier(0, tag, "AAA " & tag, "4 Quay", "", "", "", "0123", "", "", "", "", "", "", "Cash", "", "", ""))
+        OnUi(Sub() supplier.addupdatesupplier(0, tag, "ZZZ " & tag, "4 Quay", "", "", "", "0123", "", "", "", "", "", "", "Cash", "", "", ""))
+        Db("INSERT INTO Supplierdetails (SupplierId, SupplierName) VALUES (@p0, @p1)", tag & "A", "AAA " & tag)
         Dim sid = CInt(DbValue("SELECT ID FROM Supplierdetails WHERE SupplierId = @p0", tag))
         Dim vat As String = Nothing, net As String = Nothing, reopened As String = Nothing, bank As New List(Of String), cash As New List(Of String)
         Dim invNo = CInt(Now.ToString("HHmmss"))
@@ -407,7 +453,7 @@ Public Class StockTests
                                            For Each p As String In {"Bank", "Cash"}
                                                f.cmbPaymentType.Text = p
                                                For Each r As DataGridViewRow In f.dgInvoice.Rows
-                                                   If CStr(r.Cells("Supplier").Value) = "AAA " & tag Then
+                                                   If CStr(r.Cells("Supplier").Value) = "ZZZ " & tag Then
                                                        Dim listed = If(p = "Bank", bank, cash)
                                                        listed.Add(CStr(r.Cells("InvNo").Value))
 
@@ -438,7 +484,8 @@ Public Class StockTests
                                                   d.btnAbort.PerformClick()
                                               End Sub)
         End Sub)
-        Assert.Equal("AAA " & tag, reopened)
+        Db("DELETE FROM Supplierdetails WHERE SupplierId = @p0", tag & "A")
+        Assert.Equal("ZZZ " & tag, reopened)
         Assert.Equal("20.00", vat)
         Assert.Equal("90.00", net)
         Assert.Equal({CStr(invNo)}, bank.ToArray())
