@@ -100,6 +100,8 @@ Public Class frmMenuIngredDetails
     End Sub
 
     Sub Clear()
+        cmbIncredient.SelectedIndex = -1
+        cmbProduct.SelectedIndex = -1
         txtQty.Text = ""
         txtUnit.Text = ""
         cmbIncredient.Text = ""

@@ -226,6 +226,7 @@ Public Class StockTests
         Reset()
         Dim supplierId As Integer
         Dim itemId = MakeSuppliedItem(supplierId)
+        Db("UPDATE stockitems SET item = @p0 WHERE id = @p1", "AAA " & tag, itemId)
         Db("INSERT INTO Menu (Categ_id, Product_Name, Cost_Price) VALUES (0, @p0, 5)", "AAA " & tag)
         Dim product = CInt(DbValue("SELECT product_code FROM Menu WHERE Product_Name = @p0", "AAA " & tag))
         Dim seen As New List(Of String)
@@ -243,13 +244,14 @@ Public Class StockTests
                                              f.cmdExit.PerformClick()
                                          End Sub)
                 [On](Of frmMenuIngredDetails)(Sub(d)
-                                                    d.cmbProduct.SelectedIndex = -1
-                                                    d.cmbProduct.SelectedValue = product
-                                                    d.cmbIncredient.SelectedValue = itemId
-
+                                                    ' Both named AAA, so first in their lists, picked as a user would (issue 29).
+                                                    OrderTests.Tap(d.cmbProduct)
+                                                    d.cmbProduct.SelectedIndex = 0
+                                                    OrderTests.Tap(d.cmbIncredient)
+                                                    d.cmbIncredient.SelectedIndex = 0
                                                     d.txtQty.Text = "250"
                                                     seen.Add(d.txtUnit.Text)
-                                                    d.btnSave.PerformClick()
+                                                    OrderTests.Tap(d.btnSave)
                                                 End Sub)
                 [On](Of frmMenuIngredDetails)(Sub(d)
                                                     seen.Add(d.cmbProduct.Text)
@@ -261,6 +263,7 @@ Public Class StockTests
             End Sub)
         Finally
             Db("DELETE FROM Menu WHERE product_code = @p0", product)
+            Db("DELETE FROM stockitems WHERE id = @p0", itemId)
         End Try
         Assert.Equal({"Gms.", "1.00000000", "AAA " & tag, "2.00000000", "Deleted Successfully", "0"}, seen.ToArray())
     End Sub
