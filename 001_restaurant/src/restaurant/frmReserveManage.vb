@@ -33,11 +33,11 @@ Public Class frmReserveManage
 
                         ' Cells(0) is the hidden ID column, first in the column list; user column
                         ' reordering changes display order only, not this index.
-                        objTableRes.GetArea("DeleteTableReserved", CInt(dgView.CurrentRow.Cells(0).Value), 0, 0)
+                        objTableRes.GetArea("DeleteTableReserved", CInt(dgView.Rows(e.RowIndex).Cells(0).Value), 0, 0)
                         Message("Reservation deleted successfully")
-                        ' The row is removed only if the delete call above did not throw, so the
-                        ' grid and database stay in step without reloading.
-                        dgView.Rows.RemoveAt(dgView.CurrentRow.Index)
+                        ' The row leaves the bound table (Mono's Rows.RemoveAt leaves it there) only if
+                        ' the delete call above did not throw, so the grid and database stay in step.
+                        Me.BindingContext(dgView.DataSource).RemoveAt(e.RowIndex)
 
                     Catch ex As Exception
 

@@ -518,6 +518,29 @@ Public Class BackOfficeTests
     End Sub
 
     <Fact>
+    Public Sub DeletingOneOfTwoReservationsLeavesTheOtherListed()
+        Db("INSERT INTO TableReservation (ReserveDate, ReserveTime, Table_No, Name) VALUES ('2031-01-01', '2031-01-01 20:00', 44, @p0), ('2030-01-01', '2030-01-01 19:00', 44, @p1)", "Ann" & U, "Bob" & U)
+        Dim listed As String() = Nothing, kept As String()
+        Try
+            InBackOffice("Management", {"Reservation List"},
+                         Sub() Answer(Of frmReserveManage)(Sub(f)
+                                                               Dim ann = f.dgView.GetCellDisplayRectangle(f.Delete.Index, f.dgView.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("CusName").Value) = "Ann" & U).Index, False)
+                                                               Answer(Of frmMessageAlert)(Sub(m) OrderTests.Tap(m.btnYes))
+                                                               Answer(Of FrmMessageBox)(Sub(m) OrderTests.Tap(m.btnOk))
+                                                               OrderTests.Tap(f.dgView, New Drawing.Point(ann.X + ann.Width \ 2, ann.Y + ann.Height \ 2))
+                                                               listed = f.dgView.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("CusName").Value)).ToArray()
+                                                               OrderTests.Tap(f.btnExit)
+                                                           End Sub))
+            kept = Db("SELECT Name FROM TableReservation WHERE Name IN (@p0, @p1)", "Ann" & U, "Bob" & U).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray()
+        Finally
+            Db("DELETE FROM TableReservation WHERE Name IN (@p0, @p1)", "Ann" & U, "Bob" & U)
+        End Try
+        Assert.Equal({"Bob" & U}, kept)
+        Assert.Contains("Bob" & U, listed)
+        Assert.DoesNotContain("Ann" & U, listed)
+    End Sub
+
+    <Fact>
     Public Sub SupportMailGoesToTheSupportAddress()
         Dim mail = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../../run/mail"))
         Dim messages As New List(Of String)

@@ -10,9 +10,11 @@ Public Class OrderTests
     ' Clicks a control as a user can: the test fails unless it is visible and enabled on a shown,
     ' enabled form, with its middle on the screen, inside each parent and under no control in front.
     ' Before a user's click the program has gone idle once, as after the test's last step it may not.
-    Public Shared Sub Tap(ByVal c As Control)
+    ' With `point` (a point of c, such as a grid cell's middle) that point is checked and the mouse goes
+    ' down and up there, as the window system tells the control of a user's click.
+    Public Shared Sub Tap(ByVal c As Control, Optional ByVal point As Drawing.Point? = Nothing)
         Application.RaiseIdle(EventArgs.Empty)
-        Dim f = c.FindForm(), middle = c.PointToScreen(New Drawing.Point(c.Width \ 2, c.Height \ 2)), p As Control = c
+        Dim f = c.FindForm(), middle = c.PointToScreen(If(point, New Drawing.Point(c.Width \ 2, c.Height \ 2))), p As Control = c
         Dim shown = f IsNot Nothing AndAlso f.Visible AndAlso f.Enabled AndAlso c.Visible AndAlso c.Enabled AndAlso Screen.PrimaryScreen.Bounds.Contains(middle)
         While shown AndAlso p.Parent IsNot Nothing
             Dim at = p.Parent.PointToClient(middle), inFront = p.Parent.Controls.Cast(Of Control).TakeWhile(Function(s) s IsNot p)
@@ -20,7 +22,10 @@ Public Class OrderTests
             p = p.Parent
         End While
         Assert.True(shown, "a user can't click " & c.Name & " """ & c.Text & """ on " & If(f Is Nothing, "no form", f.Name))
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+        If point Is Nothing Then GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty}) : Exit Sub
+        For Each msg In {&H201, &H202} ' WM_LBUTTONDOWN, WM_LBUTTONUP
+            GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {Message.Create(c.Handle, msg, New IntPtr(If(msg = &H201, 1, 0)), New IntPtr(point.Value.Y << 16 Or point.Value.X))})
+        Next
     End Sub
 
     ' Adds an open-food line (for kitchen printer 1) through the order screen's OPEN FOOD dialog.
