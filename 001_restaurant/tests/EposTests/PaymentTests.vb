@@ -135,10 +135,9 @@ Public Class PaymentTests
             Db("UPDATE Billing SET Status = 'Completed', Total_Amt = 13, VatAmt = 2, Bill_Date = @p1 WHERE Bill_No = @p0", b, OnUi(Function() ModConn.GReportDate))
             Answer(Of frmRefund)(Sub(f)
                                      Dim row = f.DgviewBillNos.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells(0).Value) = b)
-                                     ' A user's click on the bill: Mono raises CellClick in OnMouseDown, before the row is selected.
-                                     OrderTests.Tap(f.DgviewBillNos)
+                                     ' A user's click on the bill: Mono raises CellClick on the mouse down, before the row is selected.
                                      Dim at = f.DgviewBillNos.GetCellDisplayRectangle(0, row.Index, False)
-                                     CallPrivate(f.DgviewBillNos, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, at.X + at.Width \ 2, at.Y + at.Height \ 2, 0))
+                                     OrderTests.Tap(f.DgviewBillNos, New Drawing.Point(at.X + at.Width \ 2, at.Y + at.Height \ 2))
                                      Dim cola = f.dgViewSelectedItem.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(1).Value.ToString = "Cola")
                                      f.dgViewSelectedItem.CurrentCell = cola.Cells(1)
                                      cola.Selected = True
