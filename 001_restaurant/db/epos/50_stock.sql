@@ -130,13 +130,15 @@ DELIMITER //
 -- A unit renamed is renamed where it is used: the ingredients, their holdings, recipes and price lists.
 CREATE PROCEDURE AddUpdateStockUnit(IN id INT, IN unit VARCHAR(50))
 BEGIN
+  DECLARE vOldUnit VARCHAR(50);
   IF COALESCE(id, 0) = 0 THEN
     INSERT INTO StockUnit (unit) VALUES (unit);
   ELSE
-    UPDATE stockitems s SET s.ServingUnit = unit WHERE s.ServingUnit = (SELECT u.unit FROM StockUnit u WHERE u.id = id);
-    UPDATE StockSubItems h SET h.Unit = unit WHERE h.Unit = (SELECT u.unit FROM StockUnit u WHERE u.id = id);
-    UPDATE MenuIngredients m SET m.Unit = unit WHERE m.Unit = (SELECT u.unit FROM StockUnit u WHERE u.id = id);
-    UPDATE supplierproduct p SET p.Unit = unit WHERE p.Unit = (SELECT u.unit FROM StockUnit u WHERE u.id = id);
+    SELECT u.unit INTO vOldUnit FROM StockUnit u WHERE u.id = id;
+    UPDATE stockitems s SET s.ServingUnit = unit WHERE s.ServingUnit = vOldUnit;
+    UPDATE StockSubItems h SET h.Unit = unit WHERE h.Unit = vOldUnit;
+    UPDATE MenuIngredients m SET m.Unit = unit WHERE m.Unit = vOldUnit;
+    UPDATE supplierproduct p SET p.Unit = unit WHERE p.Unit = vOldUnit;
     UPDATE StockUnit u SET u.unit = unit WHERE u.id = id;
   END IF;
 END //
