@@ -98,9 +98,9 @@ Public Class frmOfferProduct
                 frmMessageAlert.ShowDialog()
                 If GCheckOK AndAlso objOffer.ExecuteNonQuery(lngOfferCatIdId, "DeleteOfferProduct") Then
                     ModConn.Message("Offer Product Deleted Successfully")
-                    ' Only the grid row is removed here; the product list is not reloaded from the
-                    ' database.
-                    dgOfferProducts.Rows.RemoveAt(e.RowIndex)
+                    ' Only the row is removed here (from the bound table, as Mono's Rows.RemoveAt leaves
+                    ' it there); the product list is not reloaded from the database.
+                    Me.BindingContext(dgOfferProducts.DataSource).RemoveAt(e.RowIndex)
                 End If
             End If
         Catch ex As Exception

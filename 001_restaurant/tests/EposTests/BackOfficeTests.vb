@@ -617,9 +617,12 @@ Public Class BackOfficeTests
     Public Sub OfferProductsArePickedFromTheCategoryTreeAndRemoved()
         Dim cat = DbValue("INSERT INTO Category (Catg_Name, Parent_id) VALUES (@p0, 0); SELECT LAST_INSERT_ID()", "Cat" & U)
         Dim subc = DbValue("INSERT INTO Category (Catg_Name, Parent_id) VALUES (@p0, @p1); SELECT LAST_INSERT_ID()", "Sub" & U, cat)
-        Dim product = DbValue("INSERT INTO Menu (Categ_id, Product_Name, Cost_Price) VALUES (@p0, @p1, 2); SELECT LAST_INSERT_ID()", subc, "Tea" & U)
+        Dim names = {"Tea" & U, "Coffee" & U, "Milk" & U}
+        For Each n In names
+            Db("INSERT INTO Menu (Categ_id, Product_Name, Cost_Price) VALUES (@p0, @p1, 2)", subc, n)
+        Next
         Dim offer = DbValue("INSERT INTO Offers (OfferName, OfferCategory, Buy, Offer, OfferedBy, BuyProduct) VALUES (@p0, 'MM', 2, 3, 'Amount', 'Any'); SELECT LAST_INSERT_ID()", "Offer" & U)
-        Dim added, removed As Integer
+        Dim added As Integer, listed As String() = Nothing, kept As String()
         Try
             InBackOffice("Management", {"Offer Product"},
                          Sub()
@@ -627,31 +630,36 @@ Public Class BackOfficeTests
                                                             Dim row = f.dgOffers.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("colid").Value) = CStr(offer))
                                                             f.dgOffers.CurrentCell = row.Cells("coladd")
                                                             CallPrivate(f, "dgOffers_CellClick", f.dgOffers, New DataGridViewCellEventArgs(f.dgOffers.Columns("coladd").Index, row.Index))
-                                                            added = CInt(DbValue("SELECT COUNT(*) FROM OfferProduct WHERE DisId = @p0 AND product_code = @p1", offer, product))
-                                                            CallPrivate(f, "dgOfferProducts_CellClick", f.dgOfferProducts, New DataGridViewCellEventArgs(f.dgOfferProducts.Columns("colOfferProdRemove").Index, 0))
-                                                            removed = f.dgOfferProducts.Rows.Count
+                                                            added = CInt(DbValue("SELECT COUNT(*) FROM OfferProduct WHERE DisId = @p0", offer))
+                                                            ' Remove on the middle product, answered Yes.
+                                                            Dim coffee = f.dgOfferProducts.GetCellDisplayRectangle(f.colOfferProdRemove.Index, f.dgOfferProducts.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("colOfferProdName").Value) = names(1)).Index, False)
+                                                            Answer(Of frmMessageAlert)(Sub(m) OrderTests.Tap(m.btnYes))
+                                                            Answer(Of FrmMessageBox)(Sub(m) OrderTests.Tap(m.btnOk))
+                                                            OrderTests.Tap(f.dgOfferProducts, New Drawing.Point(coffee.X + coffee.Width \ 2, coffee.Y + coffee.Height \ 2))
+                                                            listed = f.dgOfferProducts.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("colOfferProdName").Value)).ToArray()
                                                             f.cmdExit.PerformClick()
                                                         End Sub)
                              Answer(Of frmOfferProductAdd)(Sub(f)
                                                                Dim tree = CType(f.Controls.Find("trvCategory", True)(0), TreeView)
                                                                tree.SelectedNode = tree.Nodes.Find(CStr(subc), True)(0)
-                                                               Dim row = f.dgProduct.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("prodname").Value) = "Tea" & U)
-                                                               f.dgProduct.CurrentCell = row.Cells("colAdd")
-                                                               CallPrivate(f, "dgProduct_CellClick", f.dgProduct, New DataGridViewCellEventArgs(f.dgProduct.Columns("colAdd").Index, row.Index))
+                                                               For Each n In names
+                                                                   Dim row = f.dgProduct.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("prodname").Value) = n)
+                                                                   f.dgProduct.CurrentCell = row.Cells("colAdd")
+                                                                   CallPrivate(f, "dgProduct_CellClick", f.dgProduct, New DataGridViewCellEventArgs(f.dgProduct.Columns("colAdd").Index, row.Index))
+                                                               Next
                                                                f.btnOk.PerformClick()
                                                            End Sub)
-                             Answer(Of frmMessageAlert)(Sub(f) f.btnYes.PerformClick())
-                             ReadMessage(New List(Of String))
                          End Sub)
-            Assert.Equal(1, added)
-            Assert.Equal(0, removed)
-            Assert.Equal(0, CInt(DbValue("SELECT COUNT(*) FROM OfferProduct WHERE DisId = @p0", offer)))
+            kept = Db("SELECT m.Product_Name FROM OfferProduct p JOIN Menu m ON m.product_code = p.product_code WHERE p.DisId = @p0", offer).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray()
         Finally
             Db("DELETE FROM OfferProduct WHERE DisId = @p0", offer)
             Db("DELETE FROM Offers WHERE Id = @p0", offer)
-            Db("DELETE FROM Menu WHERE product_code = @p0", product)
+            Db("DELETE FROM Menu WHERE Categ_id = @p0", subc)
             Db("DELETE FROM Category WHERE Id IN (@p0, @p1)", cat, subc)
         End Try
+        Assert.Equal(3, added)
+        Assert.Equal({names(2), names(0)}, kept.OrderBy(Function(n) n).ToArray())
+        Assert.Equal(kept.OrderBy(Function(n) n).ToArray(), listed.OrderBy(Function(n) n).ToArray())
     End Sub
 
 End Class
