@@ -527,10 +527,10 @@ Public Class BackOfficeTests
         Try
             InBackOffice("Management", {"Reservation List"},
                          Sub() Answer(Of frmReserveManage)(Sub(f)
-                                                               Dim ann = f.dgView.GetCellDisplayRectangle(f.Delete.Index, f.dgView.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("CusName").Value) = "Ann" & U).Index, False)
+                                                               Dim ann = f.dgView.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("CusName").Value) = "Ann" & U).Cells(f.Delete.Index)
                                                                Answer(Of frmMessageAlert)(Sub(m) OrderTests.Tap(m.btnYes))
                                                                Answer(Of FrmMessageBox)(Sub(m) OrderTests.Tap(m.btnOk))
-                                                               OrderTests.Tap(f.dgView, New Drawing.Point(ann.X + ann.Width \ 2, ann.Y + ann.Height \ 2))
+                                                               OrderTests.Tap(ann)
                                                                listed = f.dgView.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("CusName").Value)).ToArray()
                                                                OrderTests.Tap(f.btnExit)
                                                            End Sub))
@@ -632,10 +632,10 @@ Public Class BackOfficeTests
                                                             CallPrivate(f, "dgOffers_CellClick", f.dgOffers, New DataGridViewCellEventArgs(f.dgOffers.Columns("coladd").Index, row.Index))
                                                             added = CInt(DbValue("SELECT COUNT(*) FROM OfferProduct WHERE DisId = @p0", offer))
                                                             ' Remove on the middle product, answered Yes.
-                                                            Dim coffee = f.dgOfferProducts.GetCellDisplayRectangle(f.colOfferProdRemove.Index, f.dgOfferProducts.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("colOfferProdName").Value) = names(1)).Index, False)
+                                                            Dim coffee = f.dgOfferProducts.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("colOfferProdName").Value) = names(1)).Cells("colOfferProdRemove")
                                                             Answer(Of frmMessageAlert)(Sub(m) OrderTests.Tap(m.btnYes))
                                                             Answer(Of FrmMessageBox)(Sub(m) OrderTests.Tap(m.btnOk))
-                                                            OrderTests.Tap(f.dgOfferProducts, New Drawing.Point(coffee.X + coffee.Width \ 2, coffee.Y + coffee.Height \ 2))
+                                                            OrderTests.Tap(coffee)
                                                             listed = f.dgOfferProducts.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("colOfferProdName").Value)).ToArray()
                                                             f.cmdExit.PerformClick()
                                                         End Sub)
@@ -650,7 +650,7 @@ Public Class BackOfficeTests
                                                                f.btnOk.PerformClick()
                                                            End Sub)
                          End Sub)
-            kept = Db("SELECT m.Product_Name FROM OfferProduct p JOIN Menu m ON m.product_code = p.product_code WHERE p.DisId = @p0", offer).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray()
+            kept = Db("SELECT m.Product_Name FROM OfferProduct p JOIN Menu m ON m.product_code = p.product_code WHERE p.DisId = @p0 ORDER BY m.Product_Name", offer).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray()
         Finally
             Db("DELETE FROM OfferProduct WHERE DisId = @p0", offer)
             Db("DELETE FROM Offers WHERE Id = @p0", offer)
@@ -658,8 +658,8 @@ Public Class BackOfficeTests
             Db("DELETE FROM Category WHERE Id IN (@p0, @p1)", cat, subc)
         End Try
         Assert.Equal(3, added)
-        Assert.Equal({names(2), names(0)}, kept.OrderBy(Function(n) n).ToArray())
-        Assert.Equal(kept.OrderBy(Function(n) n).ToArray(), listed.OrderBy(Function(n) n).ToArray())
+        Assert.Equal({names(2), names(0)}, kept)
+        Assert.Equal(kept, listed.OrderBy(Function(n) n).ToArray())
     End Sub
 
 End Class

@@ -28,6 +28,12 @@ Public Class OrderTests
         Next
     End Sub
 
+    ' Clicks the middle of a grid cell as a user can.
+    Public Shared Sub Tap(ByVal cell As DataGridViewCell)
+        Dim at = cell.DataGridView.GetCellDisplayRectangle(cell.ColumnIndex, cell.RowIndex, False)
+        Tap(cell.DataGridView, New Drawing.Point(at.X + at.Width \ 2, at.Y + at.Height \ 2))
+    End Sub
+
     ' Adds an open-food line (for kitchen printer 1) through the order screen's OPEN FOOD dialog.
     Public Shared Sub OpenFood(ByVal f As frmEposMenu, ByVal name As String, ByVal qty As String, ByVal rate As String)
         Answer(Of frmOpenFood)(Sub(o)

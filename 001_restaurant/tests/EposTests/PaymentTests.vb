@@ -136,8 +136,7 @@ Public Class PaymentTests
             Answer(Of frmRefund)(Sub(f)
                                      Dim row = f.DgviewBillNos.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells(0).Value) = b)
                                      ' A user's click on the bill: Mono raises CellClick on the mouse down, before the row is selected.
-                                     Dim at = f.DgviewBillNos.GetCellDisplayRectangle(0, row.Index, False)
-                                     OrderTests.Tap(f.DgviewBillNos, New Drawing.Point(at.X + at.Width \ 2, at.Y + at.Height \ 2))
+                                     OrderTests.Tap(row.Cells(0))
                                      Dim cola = f.dgViewSelectedItem.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(1).Value.ToString = "Cola")
                                      f.dgViewSelectedItem.CurrentCell = cola.Cells(1)
                                      cola.Selected = True
