@@ -67,11 +67,13 @@ Public Class BackOffice
         sqlComm.Parameters("@Bar").Value = Bar
 
         ' Conn must already exist from OpenConnection and be closed at this point, because Open on
-        ' an open connection throws. If ExecuteNonQuery throws, Close is skipped and Conn stays
-        ' open, so the next Open throws too.
+        ' an open connection throws. Conn is closed again even if ExecuteNonQuery throws.
         Conn.Open()
-        sqlComm.ExecuteNonQuery()
-        Conn.Close()
+        Try
+            sqlComm.ExecuteNonQuery()
+        Finally
+            Conn.Close()
+        End Try
 
     End Sub
 
@@ -126,10 +128,13 @@ Public Class BackOffice
 
 
         ' The same open, execute and close sequence applies as in UpdateRestaurantReceiptSettings.
-        ' An exception here leaves Conn open.
+        ' Conn is closed even if an exception occurs here.
         Conn.Open()
-        sqlComm.ExecuteNonQuery()
-        Conn.Close()
+        Try
+            sqlComm.ExecuteNonQuery()
+        Finally
+            Conn.Close()
+        End Try
 
     End Sub
     ''' <summary>
@@ -194,8 +199,11 @@ Public Class BackOffice
         sqlComm.Parameters("@ChangePrice").Value = ChangePrice
 
         Conn.Open()
-        sqlComm.ExecuteNonQuery()
-        Conn.Close()
+        Try
+            sqlComm.ExecuteNonQuery()
+        Finally
+            Conn.Close()
+        End Try
 
     End Sub
 
@@ -211,10 +219,13 @@ Public Class BackOffice
         Using SQLCmd As New SqlClient.SqlCommand("GetRestaurantReceiptSettings", Conn), da As New SqlClient.SqlDataAdapter
             SQLCmd.CommandType = CommandType.StoredProcedure
             OpenConnection()
-            da.SelectCommand = SQLCmd
-            ' Fill opens the command's connection if it is closed and leaves it as it found it.
-            da.Fill(ds)
-            CloseConnection()
+            Try
+                da.SelectCommand = SQLCmd
+                ' Fill opens the command's connection if it is closed and leaves it as it found it.
+                da.Fill(ds)
+            Finally
+                CloseConnection()
+            End Try
         End Using
         Return ds
     End Function
@@ -224,8 +235,11 @@ Public Class BackOffice
             SQLCmd.CommandType = CommandType.StoredProcedure
             OpenConnection()
             da.SelectCommand = SQLCmd
-            da.Fill(ds)
-            CloseConnection()
+            Try
+                da.Fill(ds)
+            Finally
+                CloseConnection()
+            End Try
         End Using
         Return ds
     End Function
@@ -235,8 +249,11 @@ Public Class BackOffice
             SQLCmd.CommandType = CommandType.StoredProcedure
             OpenConnection()
             da.SelectCommand = SQLCmd
-            da.Fill(ds)
-            CloseConnection()
+            Try
+                da.Fill(ds)
+            Finally
+                CloseConnection()
+            End Try
         End Using
         Return ds
     End Function
@@ -249,8 +266,11 @@ Public Class BackOffice
             ' parameters only need to be in place before Fill runs.
             Dim PrmCustomerId As New SqlParameter("@Id", SqlDbType.Int) : PrmCustomerId.Value = Id : SQLCmd.Parameters.Add(PrmCustomerId)
             da.SelectCommand = SQLCmd
-            da.Fill(ds)
-            CloseConnection()
+            Try
+                da.Fill(ds)
+            Finally
+                CloseConnection()
+            End Try
         End Using
         Return ds
     End Function
@@ -266,8 +286,11 @@ Public Class BackOffice
         sqlComm.Parameters.Add("@Id", SqlDbType.Int)
         sqlComm.Parameters("@Id").Value = Id
         Conn.Open()
-        sqlComm.ExecuteNonQuery()
-        Conn.Close()
+        Try
+            sqlComm.ExecuteNonQuery()
+        Finally
+            Conn.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' The procedure decides from Id whether to add a row or update one. The five Boolean
@@ -296,10 +319,13 @@ Public Class BackOffice
         sqlComm.Parameters("@KitchenScreen").Value = KitchenScreen
         sqlComm.Parameters("@Discount").Value = Discount
 
-        ' If ExecuteNonQuery throws, Close is skipped and Conn stays open.
+        ' Conn is closed even if ExecuteNonQuery throws.
         Conn.Open()
-        sqlComm.ExecuteNonQuery()
-        Conn.Close()
+        Try
+            sqlComm.ExecuteNonQuery()
+        Finally
+            Conn.Close()
+        End Try
     End Sub
 
     Public Function GetWebsettings() As DataSet
@@ -321,8 +347,11 @@ Public Class BackOffice
             da.SelectCommand = SQLCmd
             ' The result comes back as a DataSet in the same shape as the other Get methods, with
             ' the first result set in ds.Tables(0).
-            da.Fill(ds)
-            CloseConnection()
+            Try
+                da.Fill(ds)
+            Finally
+                CloseConnection()
+            End Try
         End Using
         Return ds
     End Function
