@@ -21,8 +21,11 @@ Public Class CategoryForm
             com.CommandText = "insert into sbt_kategori(kategori) values(@kategori)"
             com.Parameters.Add("@kategori", SqlDbType.NVarChar).Value = txt_nva_kategori.Text
             com.Connection.Open()
-            com.ExecuteNonQuery()
-            com.Connection.Close()
+            Try
+                com.ExecuteNonQuery()
+            Finally
+                com.Connection.Close()
+            End Try
             ' The reload uses the text box as its filter, so after a save only categories starting
             ' with the saved name are listed.
             sorgula()
@@ -44,8 +47,11 @@ Public Class CategoryForm
             com.CommandText = "update sbt_kategori set kategori=@kategori where kategori_id=" + dgv_tbl_malzeme.CurrentRow.Cells.Item("kategori_id").Value.ToString
             com.Parameters.Add("@kategori", SqlDbType.NVarChar).Value = txt_nva_kategori.Text
             com.Connection.Open()
-            com.ExecuteNonQuery()
-            com.Connection.Close()
+            Try
+                com.ExecuteNonQuery()
+            Finally
+                com.Connection.Close()
+            End Try
             sorgula()
             frmhrkmasasiparis.VeritabanindanResimleriGetir()
         Catch ex As Exception
@@ -71,8 +77,11 @@ Public Class CategoryForm
                 com.Connection = vtb.CreateConnection()
                 com.CommandText = "delete from sbt_kategori  where kategori_id=" + no.ToString + ""
                 com.Connection.Open()
-                com.ExecuteNonQuery()
-                com.Connection.Close()
+                Try
+                    com.ExecuteNonQuery()
+                Finally
+                    com.Connection.Close()
+                End Try
                 sorgula()
                 frmhrkmasasiparis.VeritabanindanResimleriGetir()
             End If
