@@ -20,12 +20,16 @@ Public Class ClockInOut
             Cmd.Parameters.Add("@TotalHrs", SqlDbType.Decimal).Value = 0
             Cmd.Parameters.Add("@TotalAmt", SqlDbType.Decimal).Value = 0
             If Conn.State = ConnectionState.Closed Then Conn.Open()
-            Dim da As New SqlClient.SqlDataAdapter
-            da.SelectCommand = Cmd
-            da.Fill(Ds)
+            Using da As New SqlClient.SqlDataAdapter
+                da.SelectCommand = Cmd
+                da.Fill(Ds)
+            End Using
             If Conn.State = ConnectionState.Open Then Conn.Close()
         Catch ex As Exception
 
+        Finally
+            If Conn.State <> ConnectionState.Closed Then Conn.Close()
+            If Cmd IsNot Nothing Then Cmd.Dispose()
         End Try
         Return Ds
     End Function
@@ -52,7 +56,7 @@ Public Class ClockInOut
             Cmd.ExecuteNonQuery()
             If Conn.State = ConnectionState.Open Then Conn.Close()
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
     ''' <summary>
@@ -79,6 +83,8 @@ Public Class ClockInOut
             If Conn.State = ConnectionState.Open Then Conn.Close()
         Catch ex As Exception
 
+        Finally
+            If Conn.State <> ConnectionState.Closed Then Conn.Close()
         End Try
         Return Ds
     End Function
