@@ -49,8 +49,11 @@ Public Class CourierCardForm
 
 
                 komut.Connection.Open()
-                komut.ExecuteNonQuery()
-                komut.Connection.Close()
+                Try
+                    komut.ExecuteNonQuery()
+                Finally
+                    komut.Connection.Close()
+                End Try
 
                 sorgula()
                 ' Reloads the separate courier list screen so it matches this grid after the
@@ -115,6 +118,7 @@ Public Class CourierCardForm
 
             dgv_sbt_kurye.DataSource = dt
         Catch ex As Exception
+            lbluyari.Text = ex.Message
         End Try
     End Sub
 
@@ -133,8 +137,11 @@ Public Class CourierCardForm
             komut.Parameters.AddWithValue("@kurye_id", dgv_sbt_kurye.CurrentRow.Cells("kurye_id").Value.ToString)
 
             komut.Connection.Open()
-            komut.ExecuteNonQuery()
-            komut.Connection.Close()
+            Try
+                komut.ExecuteNonQuery()
+            Finally
+                komut.Connection.Close()
+            End Try
 
             sorgula()
             frmlstkuryekartiliste.kuryedoldur()
@@ -194,8 +201,11 @@ Public Class CourierCardForm
             komut.Parameters.Add("@kuryesoyadi", SqlDbType.NVarChar).Value = txt_nva_kuryesoyadi.Text
 
             komut.Connection.Open()
-            komut.ExecuteNonQuery()
-            komut.Connection.Close()
+            Try
+                komut.ExecuteNonQuery()
+            Finally
+                komut.Connection.Close()
+            End Try
 
             ' sorgula filters on the three edit fields, so after saving, the grid lists only rows
             ' matching the values just entered.
