@@ -25,6 +25,7 @@ Public Class rpkuryedurumkurye
             dt = vtb.oku_tabloya(sql)
             dgv_siparisliste.DataSource = dt
         Catch ex As Exception
+            lbluyari.Text = ex.Message
         End Try
     End Sub
     Private Sub frmstokfisleri_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -86,6 +87,7 @@ Public Class rpkuryedurumkurye
 
     Private Sub txt_nva_kuryeadi_TextChanged(sender As Object, e As EventArgs) Handles txt_nva_kuryeadi.TextChanged
         Try
+            lbluyari.Text = ""
             sql = ""
             Dim aranan As String = "%"
             If txt_nva_kuryeadi.Text <> "" Then
@@ -98,6 +100,7 @@ Public Class rpkuryedurumkurye
             dt = vtb.oku_tabloya(sql)
             dgv_siparisliste.DataSource = dt
         Catch ex As Exception
+            lbluyari.Text = ex.Message
         End Try
     End Sub
 
@@ -125,6 +128,7 @@ Public Class rpkuryedurumkurye
             rprr.RegisterData(DS)
             rprr.Design(True)
         Catch ex As Exception
+            lbluyari.Text = ex.Message
         End Try
     End Sub
     Private Sub btntasarla_Click(sender As Object, e As EventArgs) Handles btntasarla.Click
@@ -133,6 +137,7 @@ Public Class rpkuryedurumkurye
 
     Private Sub msk_dat_makbuztarihi_TextChanged(sender As Object, e As EventArgs) Handles StartDateMask.TextChanged
         Try
+            lbluyari.Text = ""
             sql = ""
             ' The literal "  .  ." stands for an empty date box here and in btnyeni_Click, so both
             ' places must use the same text.
@@ -156,6 +161,8 @@ Public Class rpkuryedurumkurye
             dt = vtb.oku_tabloya(sql)
             dgv_siparisliste.DataSource = dt
         Catch ex As Exception
+            ' A date still being typed fails as well; only a whole date shows the error.
+            If StartDateMask.MaskCompleted Then lbluyari.Text = ex.Message
         End Try
     End Sub
 
