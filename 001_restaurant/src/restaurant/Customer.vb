@@ -8,7 +8,7 @@ Public Class Customer
 
 #Region "Insert and Update Customer Details"
     ''' <summary>
-    ''' Any exception is caught and discarded, so the caller cannot tell a failed save from a good
+    ''' Any exception is passed on to the caller, so a failed save can be told apart from a good
     ''' one.
     ''' </summary>
     Public Sub InsertCutomerInformation(ByVal Id As Integer, ByVal customerId As String, ByVal FirstName As String, ByVal LastName As String, ByVal Phone As String, ByVal Mobile As String, ByVal HouseNo As String, ByVal Street As String, ByVal CompanyName As String, ByVal City As String, ByVal State As String, ByVal Postcode As String, ByVal Emailid As String, ByVal DonotEmail As Boolean, ByVal CustomerComments As String, ByVal DeliveryDirection As String, ByVal CheckExceDelCharge As Boolean, ByVal AccountNo As String, ByVal DateAdded As Date)
@@ -48,7 +48,7 @@ Public Class Customer
             cmd.Parameters.Add("@CheckExceDelCharge", SqlDbType.Bit).Value = CheckExceDelCharge
             cmd.Parameters.Add("@AccountNo", SqlDbType.NVarChar).Value = AccountNo
             ' SQL datetime cannot hold an unset Date (Date.MinValue). Passing one throws when the
-            ' command runs, and the Catch hides the error.
+            ' command runs, and the error reaches the caller.
             cmd.Parameters.Add("@DateAdded", SqlDbType.DateTime).Value = DateAdded
 
             If Conn.State = ConnectionState.Closed Then
@@ -63,13 +63,14 @@ Public Class Customer
             End If
 
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 #End Region
 
 #Region "Get Customer Details"
     ''' <summary>
-    ''' The caller gets an empty DataSet, not Nothing, when the query fails.
+    ''' A failed query raises its exception to the caller.
     ''' </summary>
     Public Function GetCustomreDetails() As DataSet
 
@@ -97,7 +98,7 @@ Public Class Customer
                 End If
             End Using
         Catch ex As Exception
-
+            Throw
         End Try
         Return ds
     End Function
@@ -123,7 +124,7 @@ Public Class Customer
                 Conn.Close()
             End If
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 #End Region
@@ -154,6 +155,7 @@ Public Class Customer
                 Conn.Close()
             End If
         Catch ex As Exception
+            Throw
         End Try
         Return ds
 
@@ -181,6 +183,7 @@ Public Class Customer
                 Conn.Close()
             End If
         Catch ex As Exception
+            Throw
         End Try
         Return ds
     End Function
@@ -189,7 +192,7 @@ Public Class Customer
 
 #Region "Get Customer Details From Eposroom"
     ''' <summary>
-    ''' Both values are sent as NVarChar. An empty DataSet comes back on any error, as with the
+    ''' Both values are sent as NVarChar. Any error is raised to the caller, as with the
     ''' other lookups.
     ''' </summary>
     Public Function GetEposCustomerDetails(ByVal CusSearchBy As String, ByVal Search_Type As String) As DataSet
@@ -218,6 +221,7 @@ Public Class Customer
             End If
 
         Catch ex As Exception
+            Throw
         End Try
         Return dsEpos
     End Function
@@ -257,7 +261,7 @@ Public Class Customer
             cmd.Parameters.Add("@CustomerComments", SqlDbType.NVarChar).Value = CustomerComments
             ' Unlike the datetime used in InsertCutomerInformation, SmallDateTime rounds to the
             ' nearest minute and has a narrower range. A DateAdded outside that range fails, and
-            ' the Catch hides the error.
+            ' the error reaches the caller.
             cmd.Parameters.Add("@DateAdded", SqlDbType.SmallDateTime).Value = DateAdded
             cmd.Parameters.Add("@CheckExceDelCharge", SqlDbType.Bit).Value = CheckExceDelCharge
 
@@ -273,7 +277,7 @@ Public Class Customer
             End If
 
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Sub
