@@ -41,9 +41,11 @@ Public Class CustomerForm
                 Dim sqc1 As New SqlCommand
                 sqc1.Connection = vtb.CreateConnection
                 sqc1.CommandText = "delete from tbl_musteri  where musteri_id=" & musteri_id.ToString & ""
-                sqc1.Connection.Open()
-                sqc1.ExecuteNonQuery()
-                sqc1.Connection.Close()
+                Using sqc1.Connection
+                    sqc1.Connection.Open()
+                    sqc1.ExecuteNonQuery()
+                    sqc1.Connection.Close()
+                End Using
                 ' The grid is re-read with the boxes as filters, so it shows only customers
                 ' matching whatever the boxes still hold.
                 sorgula()
@@ -134,9 +136,11 @@ Public Class CustomerForm
             sqc1.Parameters.Add("@telefonu", SqlDbType.NVarChar).Value = txt_nva_telefonu.Text
             sqc1.Parameters.Add("@adres", SqlDbType.NVarChar).Value = txt_nva_adres.Text
 
-            sqc1.Connection.Open()
-            sqc1.ExecuteNonQuery()
-            sqc1.Connection.Close()
+            Using sqc1.Connection
+                sqc1.Connection.Open()
+                sqc1.ExecuteNonQuery()
+                sqc1.Connection.Close()
+            End Using
             sorgula()
             frmlstmusteriliste.musteridoldur()
         Catch ex As Exception
@@ -195,9 +199,11 @@ Public Class CustomerForm
             sqc1.Parameters.Add("@telefonu", SqlDbType.NVarChar).Value = txt_nva_telefonu.Text
             sqc1.Parameters.Add("@adres", SqlDbType.NVarChar).Value = txt_nva_adres.Text
 
-            sqc1.Connection.Open()
-            sqc1.ExecuteNonQuery()
-            sqc1.Connection.Close()
+            Using sqc1.Connection
+                sqc1.Connection.Open()
+                sqc1.ExecuteNonQuery()
+                sqc1.Connection.Close()
+            End Using
             ' The boxes still hold the saved values, so the refreshed grid narrows to exact
             ' matches of the new customer.
             sorgula()
