@@ -19,14 +19,17 @@ Public Class Discount
         cmd.Parameters.Add(New SqlParameter("@DiscountReason", Reason))
         cmd.Parameters.Add(New SqlParameter("@DiscountPercent", Percent))
         Conn.Open()
-        cmd.ExecuteNonQuery()
-        Conn.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            Conn.Close()
+        End Try
     End Sub
 #End Region
 
 #Region "DeleteDiscount"
     ''' <summary>
-    ''' Any error is caught and discarded, so a failed delete looks like a successful one.
+    ''' Any error is passed on to the caller once the connection is closed.
     ''' </summary>
     Public Sub DeleteDiscount(ByVal id As Integer)
         Try
@@ -36,9 +39,13 @@ Public Class Discount
             cmd.Connection = Conn
             cmd.Parameters.Add(New SqlParameter("@id", id))
             Conn.Open()
-            cmd.ExecuteNonQuery()
-            Conn.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                Conn.Close()
+            End Try
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 #End Region
@@ -54,10 +61,14 @@ Public Class Discount
             cmd.CommandText = "GetDiscount"
             cmd.Parameters.Add(New SqlParameter("@id", id))
             Conn.Open()
-            da.SelectCommand = cmd
-            da.Fill(ds)
-            Conn.Close()
+            Try
+                da.SelectCommand = cmd
+                da.Fill(ds)
+            Finally
+                Conn.Close()
+            End Try
         Catch ex As Exception
+            Throw
         End Try
         Return ds
     End Function
