@@ -52,8 +52,8 @@ Public Class Employee
         cmd.Parameters.Add("@BankAccNo", SqlDbType.NVarChar).Value = BankAccNo
         cmd.Parameters.Add("@BranchDetails", SqlDbType.NVarChar).Value = BranchDetails
         ' ContractedHours is text but is sent as Int, so it must hold a whole number such as "40".
-        ' A value like "37.5" fails conversion when the command runs, and the Catch discards the
-        ' save.
+        ' A value like "37.5" fails conversion when the command runs, and the save throws to the
+        ' caller.
         cmd.Parameters.Add("@ContractedHours", SqlDbType.Int).Value = ContractedHours
         cmd.Parameters.Add("@DayPerWeek", SqlDbType.Int).Value = DayPerWeek
         cmd.Parameters.Add("@RateOfPay", SqlDbType.Decimal).Value = RateOfPay
@@ -81,14 +81,18 @@ Public Class Employee
             End If
 
         Catch ex As Exception
-
+            Throw
+        Finally
+            If Conn.State = ConnectionState.Open Then
+                Conn.Close()
+            End If
         End Try
     End Sub
 #End Region
 
 #Region "Get Employee Details"
     ''' <summary>
-    ''' There is no Try here or in DeleteRestaurantEmployeeDetails, so errors reach the caller.
+    ''' Neither this nor DeleteRestaurantEmployeeDetails catches errors, so they reach the caller.
     ''' </summary>
     Public Function GetRestaurantEmployeeDetails(ByVal Id As Integer) As DataSet
         Dim ds As New DataSet
@@ -105,12 +109,15 @@ Public Class Employee
         If Conn.State = ConnectionState.Closed Then
             Conn.Open()
         End If
-        da.SelectCommand = cmd
-        ' Fill leaves the connection as it found it, so the explicit Close below is needed.
-        da.Fill(ds)
-        If Conn.State = ConnectionState.Open Then
-            Conn.Close()
-        End If
+        Try
+            da.SelectCommand = cmd
+            ' Fill leaves the connection as it found it, so the explicit Close below is needed.
+            da.Fill(ds)
+        Finally
+            If Conn.State = ConnectionState.Open Then
+                Conn.Close()
+            End If
+        End Try
 
         Return ds
     End Function
@@ -130,10 +137,13 @@ Public Class Employee
         If Conn.State = ConnectionState.Closed Then
             Conn.Open()
         End If
-        cmd.ExecuteNonQuery()
-        If Conn.State = ConnectionState.Open Then
-            Conn.Close()
-        End If
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            If Conn.State = ConnectionState.Open Then
+                Conn.Close()
+            End If
+        End Try
 
     End Sub
 #End Region
