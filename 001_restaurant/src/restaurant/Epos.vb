@@ -92,14 +92,14 @@ Public Class Epos
                 ' @Empid is always sent empty here. The EmpId argument travels as @UserName.
                 .Parameters.Add("@Empid", SqlDbType.NVarChar).Value = ""
                 .Parameters.Add("@UserName", SqlDbType.NVarChar).Value = EmpId
-                ' Key is a class field, not a local. If this call throws, the caller receives
-                ' whatever an earlier call left in it, or Nothing on the first call. A database
-                ' NULL cannot convert to String and also ends up in the Catch.
+                ' Key is a class field, not a local. If this call throws, the Catch clears it and
+                ' the caller receives Nothing. A database NULL cannot convert to String and also
+                ' ends up in the Catch.
                 Key = .ExecuteScalar
             End With
             If Conn.State = ConnectionState.Open Then Conn.Close()
         Catch ex As Exception
-
+            Key = Nothing
         End Try
         Return Key
     End Function
@@ -158,7 +158,7 @@ Public Class Epos
                 If Value = "Select" Then
                     ' ExecuteScalar gives Nothing when there are no rows, and assigning that to a
                     ' Date stores 01/01/0001. A database NULL cannot convert to Date, so it throws
-                    ' and is caught below.
+                    ' and is passed to the caller by the Catch below.
                     Reportdate = .ExecuteScalar()
                 Else
                     .ExecuteNonQuery()
@@ -166,7 +166,7 @@ Public Class Epos
             End With
             If Conn.State = ConnectionState.Open Then Conn.Close()
         Catch ex As Exception
-
+            Throw
         End Try
         ' For any Value other than "Select", the field is returned unchanged. That is the date
         ' from the last successful "Select" on this instance, or 01/01/0001 if there has been
@@ -200,18 +200,18 @@ Public Class Epos
                 ' only to fill @DateAdded.
                 .Parameters.Add("@DateAdded", SqlDbType.SmallDateTime).Value = Now
                 ' ExecuteScalar returns only the first column of the first row; extra rows are
-                ' ignored. With no rows, ID becomes Nothing. ID is a class field, so a failed call
-                ' returns the previous lookup's value.
+                ' ignored. With no rows, ID becomes Nothing. ID is a class field, and a failed call
+                ' clears it to Nothing.
                 ID = .ExecuteScalar()
             End With
             If Conn.State = ConnectionState.Open Then Conn.Close()
         Catch ex As Exception
-
+            ID = Nothing
         End Try
         Return ID
     End Function
     ''' <summary>
-    ''' Errors are caught and discarded, so the caller gets no sign of whether the write happened.
+    ''' Errors are passed on to the caller, so a failed write is visible there.
     ''' </summary>
     Public Sub AddCustomer(ByVal Id As String, ByVal Value As String, ByVal PhoneNumber As String, ByVal Fname As String, ByVal Lname As String, _
                            ByVal HouseNo As String, ByVal Address1 As String, ByVal Address2 As String, ByVal EmailId As String, ByVal City As String, _
@@ -242,7 +242,7 @@ Public Class Epos
             End With
             If Conn.State = ConnectionState.Open Then Conn.Close()
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
     ''' <summary>
@@ -273,13 +273,13 @@ Public Class Epos
                 .Parameters.Add("@City", SqlDbType.NVarChar).Value = City
                 .Parameters.Add("@Postcode", SqlDbType.NVarChar).Value = Postcode
                 .Parameters.Add("@Miles", SqlDbType.Int).Value = Miles
-                ' Point is a class field, so on failure the previous call's value is returned.
+                ' Point is a class field, and on failure it is cleared to Nothing.
                 ' This call sends no @DateAdded, unlike AddCustomer and GetCusid.
                 Point = .ExecuteScalar
             End With
             If Conn.State = ConnectionState.Open Then Conn.Close()
         Catch ex As Exception
-
+            Point = Nothing
         End Try
         Return Point
     End Function
@@ -613,6 +613,7 @@ Public Class Epos
                 If Conn.State = ConnectionState.Open Then Conn.Close()
             End With
         Catch ex As Exception
+            Throw
         End Try
     End Sub
     ''' <summary>
@@ -702,7 +703,7 @@ Public Class Epos
 
     ''' <summary>
     ''' The refund is written in a single call. Dates are rounded to the minute by SmallDateTime,
-    ''' and errors are discarded.
+    ''' and errors are passed to the caller.
     ''' </summary>
     Public Sub AddRefund(ByVal Id As Integer, ByVal GetValue As String, ByVal BillNo As Integer, ByVal BillDate As Date, ByVal Itemname As String, _
                                           ByVal Qty As Integer, ByVal Amount As Decimal, ByVal ItemCode As String, ByVal Staffcode As String, ByVal IncomeDate As Date, _
@@ -738,7 +739,7 @@ Public Class Epos
                 If Conn.State = ConnectionState.Open Then Conn.Close()
             End With
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Sub
@@ -982,6 +983,7 @@ Public Class Epos
                 If Conn.State = ConnectionState.Open Then Conn.Close()
             End With
         Catch ex As Exception
+            Throw
         End Try
 
 
