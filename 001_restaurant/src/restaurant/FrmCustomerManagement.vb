@@ -72,6 +72,7 @@ Public Class frmCustomerManagement
                 LoadCustomerDetails()
             End If
         Catch ex As Exception
+            Message(ex.Message)
 
         End Try
     End Sub
@@ -99,6 +100,7 @@ Public Class frmCustomerManagement
                 txtCUSNameSearch.Focus()
             End If
         Catch ex As Exception
+            Message(ex.Message)
 
         End Try
     End Sub
@@ -149,6 +151,7 @@ Public Class frmCustomerManagement
     End Sub
     ''EXPORt DATABASE
     Private Sub btnExport_To_Excel_Click(sender As Object, e As EventArgs) Handles btnExport_To_Excel.Click
+        Dim xlApp0 As Excel.Application = Nothing
         Try
             Dim i As Integer
             Dim j As Integer
@@ -169,7 +172,7 @@ Public Class frmCustomerManagement
                 Next
 
             Catch ex As Exception
-
+                Throw
             End Try
             Try
                 Dim dtRow As DataRow
@@ -182,10 +185,11 @@ Public Class frmCustomerManagement
                     CompDS.Tables(0).Rows.Add(dtRow)
                 Next
             Catch Co As Exception
+                Throw
             End Try
 
 
-            Dim xlApp0 As New Excel.Application
+            xlApp0 = New Excel.Application
             Dim xlWB0 As Excel.Workbook
             Dim xlWS0 As Excel.Worksheet
             xlWB0 = xlApp0.Workbooks.Add
@@ -224,8 +228,11 @@ Public Class frmCustomerManagement
                 Dim fs As IO.FileStream = IO.File.OpenWrite(DbPath0)
                 fs.Close()
             Catch ex As Exception
-                IsReadOnly0 = False
+                IsReadOnly0 = True
             End Try
+            If IsReadOnly0 = True Then
+                Throw New IOException("The export file is open in another program. Please close it and try again.")
+            End If
             ' The old file is deleted first so that SaveAs writes to a path where no file exists.
             If System.IO.File.Exists(DbPath0) = True Then
                 System.IO.File.Delete(DbPath0)
@@ -236,7 +243,11 @@ Public Class frmCustomerManagement
             xlApp0.Visible = True
             Message("Customer Details Export into Excel Successfully")
         Catch ex As Exception
-
+            If xlApp0 IsNot Nothing Then
+                xlApp0.Quit()
+                If System.Runtime.InteropServices.Marshal.IsComObject(xlApp0) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(xlApp0)
+            End If
+            Message(ex.Message)
         End Try
 
     End Sub
