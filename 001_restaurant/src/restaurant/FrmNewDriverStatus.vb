@@ -182,6 +182,8 @@ Public Class FrmNewDriverStatus
             CmbPayment.SelectedIndex = 0
             CmbPayment.Enabled = True
         End If
+        ' The payment selection above sets the end time to now, so a stored end time is put back.
+        If (Not IsDBNull(dsorderno.Tables(0).Rows(0)("End_Time"))) Then dtPickerEnd.Value = Today.Add(CDate(dsorderno.Tables(0).Rows(0)("End_Time")).TimeOfDay)
         ' Must come after the payment selection above, because CmbPayment_SelectedIndexChanged can
         ' clear the card name and tendered amount.
         TxtCardName.Text = dsorderno.Tables(0).Rows(0)("Card_Type").ToString()
@@ -412,6 +414,8 @@ Public Class FrmNewDriverStatus
 
             End If
         Catch ex As Exception
+            Message(ex.Message)
+            Exit Sub
         End Try
         ' A printout is offered only for statuses other than Completed. GCheckOK carries the
         ' answer from frmMessageAlert.
