@@ -3,13 +3,13 @@ Public Class FrmNewStock
     Dim ObjStock As New Stock
 
     Private Sub FrmNewStock_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Any load failure is swallowed with no message.
+        ' Any load failure is shown to the user in a message.
         Try
             TabControl1.SelectedTab = TabPage1
             BindUnits()
             BindItems()
         Catch ex As Exception
-
+            Message(ex.Message)
         End Try
     End Sub
 
