@@ -2,8 +2,8 @@ Imports System.Data.SqlClient
 
 Namespace Restaurant
 ''' <summary>
-''' Supplier invoices, their cash and bank payments, and bank deposits. Every method swallows
-''' errors, so reads return an empty DataSet and writes fail silently.
+''' Supplier invoices, their cash and bank payments, and bank deposits. Reads swallow errors
+''' and return an empty DataSet; the invoice and bank deposit writes pass errors to the caller.
 ''' </summary>
 Public Class InvoiceInput
     Public Function GetRestaurantInvoiceInputDetails(ByVal Id As Integer, ByVal InvoiceName As String) As DataSet
@@ -27,6 +27,8 @@ Public Class InvoiceInput
             End Using
         Catch ex As Exception
 
+        Finally
+            Conn.Close()
         End Try
         Return ds
     End Function
@@ -74,7 +76,9 @@ Public Class InvoiceInput
             com.ExecuteNonQuery()
             Conn.Close()
         Catch ex As Exception
-
+            Throw
+        Finally
+            Conn.Close()
         End Try
 
     End Sub
@@ -102,6 +106,8 @@ Public Class InvoiceInput
             End Using
         Catch ex As Exception
 
+        Finally
+            Conn.Close()
         End Try
         Return ds
     End Function
@@ -125,6 +131,8 @@ Public Class InvoiceInput
             End Using
         Catch ex As Exception
 
+        Finally
+            Conn.Close()
         End Try
         Return ds
     End Function
@@ -209,7 +217,7 @@ Public Class InvoiceInput
                 Conn.Close()
             End If
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
     ''' <summary>
