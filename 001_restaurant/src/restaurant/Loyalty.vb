@@ -2,8 +2,8 @@ Imports System.Data.SqlClient
 
 Namespace Restaurant
 ''' <summary>
-''' Loyalty scheme and points access. Unlike the other methods, loyalty and AddUpdateloyalty have no
-''' Try, so their errors reach the caller.
+''' Loyalty scheme and points access. Unlike the other methods, loyalty, AddUpdateloyalty and
+''' DeleteLoyalty let their errors reach the caller.
 ''' </summary>
 Public Class Loyalty
     Public Function loyalty(ByVal id As Integer) As DataSet
@@ -12,11 +12,14 @@ Public Class Loyalty
             com.CommandType = CommandType.StoredProcedure
             ' Opened without a state check, so Conn must be closed on entry or Open throws.
             Conn.Open()
-            com.Parameters.Add(New SqlParameter("@id", id))
-            Dim da As New SqlDataAdapter
-            da.SelectCommand = com
-            da.Fill(ds)
-            Conn.Close()
+            Try
+                com.Parameters.Add(New SqlParameter("@id", id))
+                Dim da As New SqlDataAdapter
+                da.SelectCommand = com
+                da.Fill(ds)
+            Finally
+                Conn.Close()
+            End Try
         End Using
         Return ds
     End Function
@@ -34,8 +37,11 @@ Public Class Loyalty
         com.Parameters.Add(New SqlParameter("@get", getpoints))
         ' Opened without a state check, so Conn must be closed on entry.
         Conn.Open()
-        com.ExecuteNonQuery()
-        Conn.Close()
+        Try
+            com.ExecuteNonQuery()
+        Finally
+            Conn.Close()
+        End Try
 
     End Sub
 
@@ -50,7 +56,10 @@ Public Class Loyalty
             command.ExecuteNonQuery()
             Conn.Close()
         Catch ex As Exception
-
+            If Conn.State = ConnectionState.Open Then
+                Conn.Close()
+            End If
+            Throw
         End Try
 
     End Sub
