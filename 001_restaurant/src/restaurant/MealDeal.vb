@@ -20,7 +20,7 @@ Public Class MealDeal
         Conn.Close()
     End Sub
     ''' <summary>
-    ''' Any error is swallowed, so a failed load returns an empty DataSet instead of throwing.
+    ''' Any error is passed on to the caller, so a failed load throws instead of returning an empty DataSet.
     ''' </summary>
     Public Function GetMealDealCategoryId(ByVal Id As Integer, ByVal Type As String) As DataSet
         Dim ds As New DataSet
@@ -47,14 +47,14 @@ Public Class MealDeal
                 Conn.Close()
             End If
         Catch ex As Exception
-
+            Throw
         End Try
 
         Return ds
 
     End Function
     ''' <summary>
-    ''' Errors are swallowed here and in the other writers, so the caller cannot tell whether the
+    ''' Errors are passed on here and in the other writers, so the caller can tell whether the
     ''' row changed.
     ''' </summary>
     Public Sub UpdateMealDealItem(ByVal CategoryId As Integer, ByVal MealDealCount As Decimal, ByVal CategoryType As String, ByVal AccessType As String)
@@ -79,7 +79,7 @@ Public Class MealDeal
                 Conn.Close()
             End If
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
     Public Sub MealDealDeleteItem(ByVal Id As Integer, ByVal DeleteType As String, ByVal Billno As Integer, ByVal MealOfferId As Integer)
@@ -103,7 +103,7 @@ Public Class MealDeal
                 Conn.Close()
             End If
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
     Public Sub MealDealItemReportInsert(ByVal MealId As Integer, ByVal BillNo As Integer, ByVal MealName As String, ByVal MealPrice As Decimal, _
@@ -137,7 +137,7 @@ Public Class MealDeal
                 Conn.Close()
             End If
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
