@@ -66,6 +66,9 @@ Public Class Offers
 
         Catch ex As Exception
             flag = False
+            If Conn.State = ConnectionState.Open Then
+                Conn.Close()
+            End If
             ' Callers receive a plain Exception that holds only the message. The SqlException
             ' type, error number and stack are not kept, so callers cannot catch it by type.
             Throw New Exception(ex.Message)
@@ -113,6 +116,9 @@ Public Class Offers
 
         Catch ex As Exception
             flag = False
+            If Conn.State = ConnectionState.Open Then
+                Conn.Close()
+            End If
             Throw New Exception(ex.Message)
         End Try
         Return flag
@@ -156,6 +162,9 @@ Public Class Offers
             End If
         Catch ex As Exception
             flag = False
+            If Conn.State = ConnectionState.Open Then
+                Conn.Close()
+            End If
             Throw New Exception(ex.Message)
         End Try
         Return flag
