@@ -138,6 +138,7 @@ Public Class frmlstsiparisliste
 
     Private Sub ReceiptDate1Box_TextChanged(sender As Object, e As EventArgs) Handles ReceiptDate1Box.TextChanged
         Try
+            lbluyari.Text = ""
             sql = ""
             ' "  .  ." is what an empty date box holds. Start only matches that exact day, end
             ' only runs from 01.01.1900 up to the end date, and neither adds no date filter.
@@ -164,6 +165,8 @@ Public Class frmlstsiparisliste
             dt = vtb.oku_tabloya(sql)
             dgv_siparisliste.DataSource = dt
         Catch ex As Exception
+            ' A date still being typed fails as well; only a whole date shows the error.
+            If ReceiptDate1Box.MaskCompleted Then lbluyari.Text = ex.Message
         End Try
     End Sub
 
@@ -205,6 +208,7 @@ Public Class frmlstsiparisliste
     ''' </summary>
     Private Sub ReceiptDate2Box_TextChanged(sender As Object, e As EventArgs) Handles ReceiptDate2Box.TextChanged
         Try
+            lbluyari.Text = ""
             sql = ""
             If ReceiptDate1Box.Text <> "  .  ." And ReceiptDate2Box.Text = "  .  ." Then
                 sql = " and siparistarihi='" + ReceiptDate1Box.Text + "' "
@@ -227,6 +231,7 @@ Public Class frmlstsiparisliste
             dt = vtb.oku_tabloya(sql)
             dgv_siparisliste.DataSource = dt
         Catch ex As Exception
+            If ReceiptDate2Box.MaskCompleted Then lbluyari.Text = ex.Message
         End Try
     End Sub
 
@@ -245,14 +250,19 @@ Public Class frmlstsiparisliste
                 lbluyari.Text = ""
                 Dim sqlsiparisbaslik As New SqlClient.SqlCommand
                 sqlsiparisbaslik.Connection = vtb.CreateConnection()
-                sqlsiparisbaslik.CommandText = "delete from hrk_siparisbaslik where siparisbaslik_id=@siparisbaslik_id"
+                Try
+                    sqlsiparisbaslik.CommandText = "delete from hrk_siparisbaslik where siparisbaslik_id=@siparisbaslik_id"
 
-                ' The id is read from the current row again, so the selection must not change
-                ' between the check and the delete.
-                sqlsiparisbaslik.Parameters.Add("@siparisbaslik_id", SqlDbType.Int).Value = dgv_siparisliste.CurrentRow.Cells("siparisbaslik_id").Value
-                sqlsiparisbaslik.Connection.Open()
-                sqlsiparisbaslik.ExecuteNonQuery()
-                sqlsiparisbaslik.Connection.Close()
+                    ' The id is read from the current row again, so the selection must not change
+                    ' between the check and the delete.
+                    sqlsiparisbaslik.Parameters.Add("@siparisbaslik_id", SqlDbType.Int).Value = dgv_siparisliste.CurrentRow.Cells("siparisbaslik_id").Value
+                    sqlsiparisbaslik.Connection.Open()
+                    sqlsiparisbaslik.ExecuteNonQuery()
+                Finally
+                    sqlsiparisbaslik.Connection.Close()
+                    sqlsiparisbaslik.Connection.Dispose()
+                    sqlsiparisbaslik.Dispose()
+                End Try
             End If
         Catch ex As Exception
             lbluyari.Text = ex.Message
