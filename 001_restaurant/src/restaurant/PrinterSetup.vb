@@ -7,7 +7,7 @@ Public Class PrinterSetup
 
 
     ''' <summary>
-    ''' Errors are swallowed, so callers get no signal whether the location was stored.
+    ''' Errors are passed on to the caller, so a failed save is signalled.
     ''' </summary>
     Public Sub AddUpdatePrinterlocation(ByVal id As Integer, ByVal location As String)
 
@@ -19,13 +19,14 @@ Public Class PrinterSetup
             cmd.Parameters.Add(New SqlClient.SqlParameter("@locationid", id))
             cmd.Parameters.Add(New SqlClient.SqlParameter("@LocationName", location))
 
-            ' Open on an already open connection throws InvalidOperationException. It is caught
-            ' below, so the procedure silently does not run.
+            ' Open on an already open connection throws InvalidOperationException. It is passed
+            ' on to the caller, so the procedure does not run.
             Conn.Open()
             cmd.ExecuteNonQuery()
-            Conn.Close()
         Catch ex As Exception
-
+            Throw
+        Finally
+            Conn.Close()
         End Try
     End Sub
     Public Function getlocation(ByVal id As Integer) As DataSet
@@ -36,10 +37,13 @@ Public Class PrinterSetup
             ' Here a failed Open is not caught and reaches the caller. Using disposes only the
             ' command, not Conn.
             Conn.Open()
-            Dim da As New SqlClient.SqlDataAdapter()
-            da.SelectCommand = cmd
-            da.Fill(ds)
-            Conn.Close()
+            Try
+                Dim da As New SqlClient.SqlDataAdapter()
+                da.SelectCommand = cmd
+                da.Fill(ds)
+            Finally
+                Conn.Close()
+            End Try
         End Using
         Return ds
     End Function
@@ -55,14 +59,15 @@ Public Class PrinterSetup
             cmd.Parameters.Add(New SqlClient.SqlParameter("@location", Location))
             Conn.Open()
             cmd.ExecuteNonQuery()
-            Conn.Close()
         Catch ex As Exception
-
+            Throw
+        Finally
+            Conn.Close()
         End Try
     End Sub
     ''' <summary>
-    ''' As with locations, errors are swallowed and nothing tells the caller whether the printer was
-    ''' saved.
+    ''' As with locations, errors are passed on to the caller, so a failed save of the printer is
+    ''' signalled.
     ''' </summary>
     Public Sub AddUpdateprinter(ByVal id As Integer, ByVal printername As String, ByVal printerlocation As String)
 
@@ -76,9 +81,10 @@ Public Class PrinterSetup
             cmd.Parameters.Add(New SqlClient.SqlParameter("@PrinterLocation", printerlocation))
             Conn.Open()
             cmd.ExecuteNonQuery()
-            Conn.Close()
         Catch ex As Exception
-
+            Throw
+        Finally
+            Conn.Close()
         End Try
     End Sub
     Public Sub deleteprinter(ByVal id As Integer)
@@ -91,9 +97,10 @@ Public Class PrinterSetup
             cmd.Parameters.Add(New SqlClient.SqlParameter("@id", id))
             Conn.Open()
             cmd.ExecuteNonQuery()
-            Conn.Close()
         Catch ex As Exception
-
+            Throw
+        Finally
+            Conn.Close()
         End Try
     End Sub
     Public Function GetPrinter(ByVal id As Integer) As DataSet
@@ -102,10 +109,13 @@ Public Class PrinterSetup
             cmd.CommandType = CommandType.StoredProcedure
             cmd.Parameters.Add(New SqlClient.SqlParameter("@id", id))
             Conn.Open()
-            Dim da As New SqlClient.SqlDataAdapter()
-            da.SelectCommand = cmd
-            da.Fill(ds)
-            Conn.Close()
+            Try
+                Dim da As New SqlClient.SqlDataAdapter()
+                da.SelectCommand = cmd
+                da.Fill(ds)
+            Finally
+                Conn.Close()
+            End Try
         End Using
         Return ds
     End Function
