@@ -11,15 +11,18 @@ Public Class Report
             ' Opening before the parameters are added is harmless, since only Fill needs the
             ' connection open.
             Conn.Open()
-            cmd.Parameters.Add(New SqlClient.SqlParameter("@CurrencyType", CurrencyType))
-            cmd.Parameters.Add(New SqlClient.SqlParameter("@FromDate", FromDate))
-            cmd.Parameters.Add(New SqlClient.SqlParameter("@ToDate", ToDate))
-            cmd.Parameters.Add(New SqlClient.SqlParameter("@TableName", TableName))
-            cmd.Parameters.Add(New SqlClient.SqlParameter("@StaffName", StaffName))
-            Dim da As New SqlClient.SqlDataAdapter()
-            da.SelectCommand = cmd
-            da.Fill(ds)
-            Conn.Close()
+            Try
+                cmd.Parameters.Add(New SqlClient.SqlParameter("@CurrencyType", CurrencyType))
+                cmd.Parameters.Add(New SqlClient.SqlParameter("@FromDate", FromDate))
+                cmd.Parameters.Add(New SqlClient.SqlParameter("@ToDate", ToDate))
+                cmd.Parameters.Add(New SqlClient.SqlParameter("@TableName", TableName))
+                cmd.Parameters.Add(New SqlClient.SqlParameter("@StaffName", StaffName))
+                Dim da As New SqlClient.SqlDataAdapter()
+                da.SelectCommand = cmd
+                da.Fill(ds)
+            Finally
+                Conn.Close()
+            End Try
         End Using
         Return ds
     End Function
