@@ -247,10 +247,12 @@ Public Class Settings
                 ' always closed again after the call, even if it was already open beforehand.
                 If Conn.State = ConnectionState.Closed Then Conn.Open()
                 .ExecuteNonQuery()
-                If Conn.State = ConnectionState.Open Then Conn.Close()
 
             End With
         Catch ex As Exception
+            Throw
+        Finally
+            If Conn.State = ConnectionState.Open Then Conn.Close()
         End Try
     End Sub
     ''' <summary>
@@ -277,6 +279,7 @@ Public Class Settings
             ' The command is disposed in Finally, so it is released whether Fill succeeds or
             ' throws. The shared Conn itself is never disposed here.
             If Not (scmd Is Nothing) Then scmd.Dispose()
+            If Conn.State = ConnectionState.Open Then Conn.Close()
         End Try
         Return ds
     End Function
@@ -299,6 +302,7 @@ Public Class Settings
             End With
         Finally
             If Not (scmd Is Nothing) Then scmd.Dispose()
+            If Conn.State = ConnectionState.Open Then Conn.Close()
         End Try
         Return dt
     End Function
@@ -320,6 +324,7 @@ Public Class Settings
         Finally
             ' The command is disposed whether or not the reset succeeded.
             If Not (cmdOD Is Nothing) Then cmdOD.Dispose()
+            If Conn.State = ConnectionState.Open Then Conn.Close()
         End Try
 
     End Sub
@@ -347,9 +352,12 @@ Public Class Settings
                 ' and "SelectedRank" read rows. Any other value runs nothing and returns an empty
                 ' DataSet.
                 If GetValue = "Add" Or GetValue = "Update" Or GetValue = "Delete" Or GetValue = "OldRank" Then
-                    If Conn.State = ConnectionState.Closed Then Conn.Open()
-                    .ExecuteNonQuery()
-                    If Conn.State = ConnectionState.Open Then Conn.Close()
+                    Try
+                        If Conn.State = ConnectionState.Closed Then Conn.Open()
+                        .ExecuteNonQuery()
+                    Finally
+                        If Conn.State = ConnectionState.Open Then Conn.Close()
+                    End Try
                 ElseIf GetValue = "Details" Or GetValue = "LoadCardRank" Or GetValue = "LoadCardMaxRank" Or GetValue = "SelectedRank" Then
                     ' No explicit Open is done here. SqlDataAdapter.Fill opens a closed connection
                     ' itself and closes it again when done.
@@ -360,7 +368,7 @@ Public Class Settings
             End With
 
         Catch ex As Exception
-
+            Throw
         End Try
         Return ds
     End Function
@@ -394,9 +402,12 @@ Public Class Settings
             da.SelectCommand = cmd
             da.Fill(ds)
         ElseIf GetValue = "Add" Then
-            If Conn.State = ConnectionState.Closed Then Conn.Open()
-            cmd.ExecuteNonQuery()
-            If Conn.State = ConnectionState.Open Then Conn.Close()
+            Try
+                If Conn.State = ConnectionState.Closed Then Conn.Open()
+                cmd.ExecuteNonQuery()
+            Finally
+                If Conn.State = ConnectionState.Open Then Conn.Close()
+            End Try
         End If
         Return ds
     End Function
