@@ -14,8 +14,11 @@ Public Class Stock
         ' Conn must be closed on entry, because Open on an already open connection throws
         ' InvalidOperationException. Nothing in this method catches it.
         Conn.Open()
-        cm.ExecuteNonQuery()
-        Conn.Close()
+        Try
+            cm.ExecuteNonQuery()
+        Finally
+            Conn.Close()
+        End Try
     End Sub
     Public Sub DeleteStockUnit(ByVal id As Integer)
         Dim cm As New SqlClient.SqlCommand
@@ -24,8 +27,11 @@ Public Class Stock
         cm.CommandText = "DeleteStockUnit"
         cm.Parameters.Add(New SqlClient.SqlParameter("@id", id))
         Conn.Open()
-        cm.ExecuteNonQuery()
-        Conn.Close()
+        Try
+            cm.ExecuteNonQuery()
+        Finally
+            Conn.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' Any error is caught and dropped, so a failed lookup returns an empty DataSet that looks the
@@ -48,11 +54,13 @@ Public Class Stock
             Conn.Close()
         Catch ex As Exception
 
+        Finally
+            Conn.Close()
         End Try
         Return ds
     End Function
     ''' <summary>
-    ''' Errors are caught and dropped, so this returns normally whether or not the row was written.
+    ''' Errors are passed on to the caller, and Conn is closed whether or not the row was written.
     ''' </summary>
     Public Sub AddUpdateStockItem(ByVal id As Integer, ByVal item As String, ByVal unit As String)
         Try
@@ -69,7 +77,9 @@ Public Class Stock
             cm.ExecuteNonQuery()
             Conn.Close()
         Catch ex As Exception
-
+            Throw
+        Finally
+            Conn.Close()
         End Try
     End Sub
     Public Sub DeleteStockItem(ByVal id As Integer)
@@ -79,8 +89,11 @@ Public Class Stock
         cm.Connection = Conn
         cm.Parameters.Add(New SqlClient.SqlParameter("@id", id))
         Conn.Open()
-        cm.ExecuteNonQuery()
-        Conn.Close()
+        Try
+            cm.ExecuteNonQuery()
+        Finally
+            Conn.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' DeleteSotckItems calls this same procedure with SName "StockDelete", so changes to these
@@ -108,6 +121,10 @@ Public Class Stock
             End If
         Catch ex As Exception
 
+        Finally
+            If Conn.State = ConnectionState.Open Then
+                Conn.Close()
+            End If
         End Try
         Return ds
     End Function
@@ -127,6 +144,8 @@ Public Class Stock
             Conn.Close()
         Catch ex As Exception
 
+        Finally
+            Conn.Close()
         End Try
         Return ds
     End Function
@@ -145,6 +164,8 @@ Public Class Stock
             Conn.Close()
         Catch ex As Exception
 
+        Finally
+            Conn.Close()
         End Try
         Return ds
     End Function
@@ -165,6 +186,8 @@ Public Class Stock
             Conn.Close()
         Catch ex As Exception
 
+        Finally
+            Conn.Close()
         End Try
     End Function
     ''' <summary>
@@ -192,7 +215,9 @@ Public Class Stock
             cm.ExecuteNonQuery()
             Conn.Close()
         Catch ex As Exception
-
+            Throw
+        Finally
+            Conn.Close()
         End Try
     End Sub
     ''' <summary>
@@ -215,7 +240,9 @@ Public Class Stock
             cm.ExecuteNonQuery()
             Conn.Close()
         Catch ex As Exception
-
+            Throw
+        Finally
+            Conn.Close()
         End Try
     End Sub
     Public Sub AddUpdateRestaurantMenuIncredient(ByVal Id As Integer, ByVal Product_Code As Integer, ByVal Ing_Id As Integer, ByVal Ing_Name As String, ByVal Unit As String, ByVal Qty As Integer, ByVal PerGram As Decimal, ByVal GramAmt As Decimal)
@@ -237,12 +264,14 @@ Public Class Stock
             cm.ExecuteNonQuery()
             Conn.Close()
         Catch ex As Exception
-
+            Throw
+        Finally
+            Conn.Close()
         End Try
     End Sub
     ''' <summary>
-    ''' Declared without As, so callers receive the DataSet typed as Object. There is no Try, so a
-    ''' database error reaches the caller.
+    ''' Declared without As, so callers receive the DataSet typed as Object. A database error
+    ''' reaches the caller.
     ''' </summary>
     Public Function GetStockEmail()
         Dim ds As New DataSet
@@ -255,10 +284,13 @@ Public Class Stock
         End If
         Dim da As New SqlClient.SqlDataAdapter
         da.SelectCommand = cm
-        da.Fill(ds)
-        If Conn.State = ConnectionState.Open Then
-            Conn.Close()
-        End If
+        Try
+            da.Fill(ds)
+        Finally
+            If Conn.State = ConnectionState.Open Then
+                Conn.Close()
+            End If
+        End Try
         Return ds
     End Function
     
