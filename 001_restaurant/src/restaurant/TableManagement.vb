@@ -9,8 +9,7 @@ Namespace Restaurant
 Public Class TableManagement
     '...Add And Update Restaurant Table And Table Area Details...
     Public Sub AddUpdateRestaurantTableAndArea(ByVal Id As Integer, ByVal Table_No As Integer, ByVal Capacity As Integer, ByVal AreaId As Integer, ByVal TableType As String, ByVal X As Integer, ByVal Y As Integer, ByVal ManageType As String, ByVal AreaName As String)
-        ' There is no Try here, so SQL errors reach the caller, unlike the methods that wrap their
-        ' work in Try.
+        ' SQL errors reach the caller, as in the methods that wrap their work in Try.
         Dim cmd As New SqlCommand
         cmd.Connection = Conn
         cmd.CommandType = CommandType.StoredProcedure
@@ -28,10 +27,13 @@ Public Class TableManagement
         If Conn.State = ConnectionState.Closed Then
             Conn.Open()
         End If
-        cmd.ExecuteNonQuery()
-        If Conn.State = ConnectionState.Open Then
-            Conn.Close()
-        End If
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            If Conn.State = ConnectionState.Open Then
+                Conn.Close()
+            End If
+        End Try
     End Sub
     '...Get Restaurant Area And Table Details...
     Function GetRestaurantAreaTableManagement(ByVal Id As Integer, ByVal AreaId As Integer, ByVal CatName As String) As DataSet
@@ -55,10 +57,13 @@ Public Class TableManagement
                 Conn.Open()
             End If
             da.SelectCommand = cmd
-            da.Fill(ds)
-            If Conn.State = ConnectionState.Open Then
-                Conn.Close()
-            End If
+            Try
+                da.Fill(ds)
+            Finally
+                If Conn.State = ConnectionState.Open Then
+                    Conn.Close()
+                End If
+            End Try
         End Using
         Return ds
     End Function
@@ -78,17 +83,19 @@ Public Class TableManagement
         If Conn.State = ConnectionState.Closed Then
             Conn.Open()
         End If
-        com.ExecuteNonQuery()
-        If Conn.State = ConnectionState.Open Then
-            Conn.Close()
-        End If
+        Try
+            com.ExecuteNonQuery()
+        Finally
+            If Conn.State = ConnectionState.Open Then
+                Conn.Close()
+            End If
+        End Try
     End Sub
     '... Get table number for update..
     Function GetTableNumberDetails(ByVal id As Integer) As DataSet
         Dim ds As New DataSet
         Try
-            ' On failure the empty DataSet is returned, which looks the same as an id with no
-            ' rows.
+            ' A failure is passed on to the caller.
             Dim Com As New SqlCommand
             Dim da As New SqlDataAdapter
             Com.CommandType = CommandType.StoredProcedure
@@ -104,14 +111,17 @@ Public Class TableManagement
                 Conn.Close()
             End If
         Catch ex As Exception
-
+            Throw
+        Finally
+            If Conn.State = ConnectionState.Open Then
+                Conn.Close()
+            End If
         End Try
         Return ds
     End Function
     '...Update the Table XY Position...
     Sub updateTableManagement(ByVal x As Integer, ByVal y As Integer, ByVal Id As Integer)
-        ' Saves a table's position on the floor plan. Any failure is caught silently, so a move
-        ' that was not saved is not reported.
+        ' Saves a table's position on the floor plan. Any failure is passed on to the caller.
         Try
             Dim com As New SqlCommand()
             com.CommandType = CommandType.StoredProcedure
@@ -128,6 +138,11 @@ Public Class TableManagement
                 Conn.Close()
             End If
         Catch ex As Exception
+            Throw
+        Finally
+            If Conn.State = ConnectionState.Open Then
+                Conn.Close()
+            End If
         End Try
     End Sub
     '...Load to Insert Table And Area Edit...
@@ -155,6 +170,11 @@ Public Class TableManagement
                 Conn.Close()
             End If
         Catch ex As Exception
+            Throw
+        Finally
+            If Conn.State = ConnectionState.Open Then
+                Conn.Close()
+            End If
         End Try
         Return ds
     End Function
@@ -181,12 +201,16 @@ Public Class TableManagement
                 Conn.Close()
             End If
         Catch ex As Exception
+            Throw
+        Finally
+            If Conn.State = ConnectionState.Open Then
+                Conn.Close()
+            End If
         End Try
     End Sub
     '...Get Table Status...
     Public Function GetTableStatus(ByVal orderDate As String, ByVal TableNo As Integer, ByVal billNo As Integer, ByVal Value As String, ByVal Areaid As Integer) As DataSet
-        ' Any failure returns the empty DataSet, so a failed query and a query with no rows look
-        ' the same.
+        ' Any failure is passed on to the caller.
         Dim ds As New DataSet()
         Try
             Dim com = New SqlCommand()
@@ -210,6 +234,11 @@ Public Class TableManagement
                 Conn.Close()
             End If
         Catch ex As Exception
+            Throw
+        Finally
+            If Conn.State = ConnectionState.Open Then
+                Conn.Close()
+            End If
         End Try
         Return ds
     End Function
@@ -236,11 +265,16 @@ Public Class TableManagement
                 Conn.Close()
             End If
         Catch ex As Exception
+            Throw
+        Finally
+            If Conn.State = ConnectionState.Open Then
+                Conn.Close()
+            End If
         End Try
     End Sub
     '...Get the Selected table for the perticulr bill no...
     Function LoadSelectedTableNumber(ByVal Billno As Integer, ByVal Options As String) As DataSet
-        ' The DataSet is empty on failure as well as when the procedure returns no rows.
+        ' The DataSet is empty when the procedure returns no rows; failures reach the caller.
         Dim ds As New DataSet
         Try
             Dim com As New SqlCommand
@@ -259,13 +293,17 @@ Public Class TableManagement
                 Conn.Close()
             End If
         Catch ex As Exception
+            Throw
+        Finally
+            If Conn.State = ConnectionState.Open Then
+                Conn.Close()
+            End If
         End Try
         Return ds
     End Function
     '...Add Reservation Details...
     Sub AddUpdateRestaurantReservationSettings(ByVal Id As Integer, ByVal ReservationAlert As String, ByVal ReservationRelease As String, ByVal TableReceipt As String)
-        ' There is no Try here, so errors reach the caller. The three settings are sent as VarChar
-        ' text.
+        ' Errors reach the caller. The three settings are sent as VarChar text.
         Dim cmd As New SqlCommand
         cmd.Connection = Conn
         cmd.CommandType = CommandType.StoredProcedure
@@ -275,8 +313,11 @@ Public Class TableManagement
         cmd.Parameters.Add("@ReservationRelease", SqlDbType.VarChar).Value = ReservationRelease
         cmd.Parameters.Add("@TableReceipt", SqlDbType.VarChar).Value = TableReceipt
         If Conn.State = ConnectionState.Closed Then Conn.Open()
-        cmd.ExecuteNonQuery()
-        If Conn.State = ConnectionState.Open Then Conn.Close()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            If Conn.State = ConnectionState.Open Then Conn.Close()
+        End Try
     End Sub
 End Class
 End Namespace
