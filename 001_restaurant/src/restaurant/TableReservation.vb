@@ -43,13 +43,17 @@ Public Class TableReservation
             End If
         Catch ex As Exception
 
+        Finally
+            If Conn.State = ConnectionState.Open Then
+                Conn.Close()
+            End If
         End Try
         Return DS
     End Function
     '...Add Resrvation...
     Public Sub AddReservation(ByVal Value As String, ByVal BookDate As Date, ByVal ReserveDate As Date, ByVal Time As Date, ByVal Area As Integer, ByVal Tableno As Integer, ByVal Seat As Integer, ByVal Name As String, ByVal Mobile As String, ByVal Email As String, ByVal DepAmt As Decimal, ByVal Status As String, ByVal Till As Integer, ByVal AlertTime As Date, ByVal EndTime As Date, ByVal RespStatus As Integer, ByVal Id As Integer)
-        ' Nothing is returned and failures are caught silently, so the caller cannot tell whether
-        ' the reservation was written.
+        ' Nothing is returned; failures are passed on to the caller, so an unwritten
+        ' reservation is reported as an exception.
         Try
             Dim cmd As New SqlCommand
             cmd.CommandType = CommandType.StoredProcedure
@@ -58,7 +62,7 @@ Public Class TableReservation
             cmd.Parameters.Add("@GetValue", SqlDbType.NVarChar).Value = Value
             cmd.Parameters.Add("@Id", SqlDbType.Int).Value = Id
             ' SmallDateTime covers a narrower range than Date and drops seconds. A value outside
-            ' that range makes the call fail, and the failure is ignored here.
+            ' that range makes the call fail, and the failure is passed to the caller.
             cmd.Parameters.Add("@BookDate", SqlDbType.SmallDateTime).Value = BookDate
             cmd.Parameters.Add("@ReserveDate", SqlDbType.SmallDateTime).Value = ReserveDate
             cmd.Parameters.Add("@Time", SqlDbType.SmallDateTime).Value = Time
@@ -84,7 +88,11 @@ Public Class TableReservation
                 Conn.Close()
             End If
         Catch ex As Exception
-
+            Throw
+        Finally
+            If Conn.State = ConnectionState.Open Then
+                Conn.Close()
+            End If
         End Try
     End Sub
     '...Update Reseravtion...
@@ -125,7 +133,7 @@ Public Class TableReservation
                 Conn.Close()
             End If
         Catch ex As Exception
-
+            Throw
         End Try
         Return DS
     End Function
