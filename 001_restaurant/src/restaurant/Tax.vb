@@ -16,12 +16,13 @@ Public Class Tax
                 Da.SelectCommand = com
                 Da.Fill(DS)
                 ' Closes the shared connection even if it was already open before this call. Any
-                ' exception is caught and the DataSet is returned empty.
+                ' exception is passed on to the caller.
                 If Conn.State = ConnectionState.Open Then
                     Conn.Close()
                 End If
             End Using
         Catch ex As Exception
+            Throw
         End Try
         Return DS
     End Function
