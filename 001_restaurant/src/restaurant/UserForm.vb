@@ -35,9 +35,11 @@ Public Class UserForm
             cmd.Parameters.Add("@telefon", SqlDbType.NVarChar).Value = txt_nva_telefon.Text
             cmd.Parameters.Add("@email", SqlDbType.NVarChar).Value = txt_nva_email.Text
             cmd.Parameters.Add("@adres", SqlDbType.NVarChar).Value = txt_nva_adres.Text
-            cmd.Connection.Open()
-            cmd.ExecuteNonQuery()
-            cmd.Connection.Close()
+            Using cn As SqlConnection = cmd.Connection
+                cmd.Connection.Open()
+                cmd.ExecuteNonQuery()
+                cmd.Connection.Close()
+            End Using
             ClearForm()
             sorgula()
             frmlstcariliste.caridoldur()
@@ -77,7 +79,7 @@ Public Class UserForm
             ClearForm()
 
         Catch ex As Exception
-
+            lbluyari.Text = ex.Message
         End Try
 
     End Sub
@@ -93,16 +95,22 @@ Public Class UserForm
     End Sub
 
     Private Sub btnsil_Click(sender As Object, e As EventArgs) Handles btnsil.Click
-        Dim st As New SqlCommand
-        st.Connection = vtb.CreateConnection()
-        st.CommandText = "delete from tbl_kullanici where kullanici_id=@kullanici_id"
-        st.Parameters.Add("@kullanici_id", SqlDbType.Int).Value = dgv_tbl_carikart.CurrentRow.Cells("kullanici_id").Value
-        st.Connection.Open()
-        st.ExecuteNonQuery()
-        st.Connection.Close()
-        ClearForm()
-        sorgula()
-        frmlstcariliste.caridoldur()
+        Try
+            Dim st As New SqlCommand
+            st.Connection = vtb.CreateConnection()
+            st.CommandText = "delete from tbl_kullanici where kullanici_id=@kullanici_id"
+            st.Parameters.Add("@kullanici_id", SqlDbType.Int).Value = dgv_tbl_carikart.CurrentRow.Cells("kullanici_id").Value
+            Using cn As SqlConnection = st.Connection
+                st.Connection.Open()
+                st.ExecuteNonQuery()
+                st.Connection.Close()
+            End Using
+            ClearForm()
+            sorgula()
+            frmlstcariliste.caridoldur()
+        Catch ex As Exception
+            lbluyari.Text = ex.Message
+        End Try
     End Sub
 
     Private Sub btnguncelle_Click(sender As Object, e As EventArgs) Handles btnguncelle.Click
@@ -120,9 +128,11 @@ Public Class UserForm
             cmd.Parameters.Add("@email", SqlDbType.NVarChar).Value = txt_nva_email.Text
             cmd.Parameters.Add("@adres", SqlDbType.NVarChar).Value = txt_nva_adres.Text
             cmd.Parameters.Add("@kullanici_id", SqlDbType.Int).Value = dgv_tbl_carikart.CurrentRow.Cells("kullanici_id").Value.ToString
-            cmd.Connection.Open()
-            cmd.ExecuteNonQuery()
-            cmd.Connection.Close()
+            Using cn As SqlConnection = cmd.Connection
+                cmd.Connection.Open()
+                cmd.ExecuteNonQuery()
+                cmd.Connection.Close()
+            End Using
             ClearForm()
             sorgula()
             frmlstcariliste.caridoldur()
@@ -176,7 +186,7 @@ Public Class UserForm
             End If
         Catch ex As Exception
             If ex.Message = "Nesne başvurusu bir nesnenin örneğine ayarlanmadı." Then Exit Sub
-
+            lbluyari.Text = ex.Message
         End Try
     End Sub
 End Class
