@@ -1,7 +1,7 @@
 Namespace Restaurant
 ''' <summary>
-''' Till cash records. All three methods drop any exception, so to the caller a failed save looks
-''' the same as a good one.
+''' Till cash records. LoadGrid drops any exception; the two inserts pass any exception on to the
+''' caller, so a failed save does not look the same as a good one.
 ''' </summary>
 Public Class cashInOut
     ''' <summary>
@@ -31,6 +31,8 @@ Public Class cashInOut
             If Conn.State = ConnectionState.Open Then Conn.Close()
         Catch ex As Exception
 
+        Finally
+            If Conn.State = ConnectionState.Open Then Conn.Close()
         End Try
         Return Ds
     End Function
@@ -71,7 +73,9 @@ Public Class cashInOut
             cmd.ExecuteNonQuery()
             If Conn.State = ConnectionState.Open Then Conn.Close()
         Catch ex As Exception
-
+            Throw
+        Finally
+            If Conn.State = ConnectionState.Open Then Conn.Close()
         End Try
     End Sub
     Sub InsertFloatAmount(ByVal DateValue As Date, ByVal Till As Integer, ByVal Total As Decimal, ByVal StaffCode As String, ByVal Status As String, ByVal ZStatus As String)
@@ -99,7 +103,7 @@ Public Class cashInOut
             ' failure.
             Message("Float Amount Saved")
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 End Class
