@@ -7,6 +7,7 @@ Public Class frmAccessRightsSetting
         Try
             Call Connection()
             Me.CenterMe()
+            btnSave.Enabled = True
             ' lblJobId is a hidden label holding the job id. Val of an empty label is 0, so a new
             ' job title starts with everything cleared.
             txtJobTitle.Enabled = (Val(lblJobId.Text) = 0)
@@ -23,8 +24,8 @@ Public Class frmAccessRightsSetting
         Try
             Dim ds As New DataSet
             ds = ObjBackOffice.GetRestaurantJobTitle(Val(lblJobId.Text))
-            ' Only the first row is read. If none comes back, the exception is caught and the
-            ' boxes keep their previous values.
+            ' Only the first row is read. If none comes back, the error is shown and saving is
+            ' turned off.
             txtJobTitle.Text = ds.Tables(0).Rows(0)("JobTitle")
             chkAdmin.Checked = ds.Tables(0).Rows(0)("Admin")
             chkDiscount.Checked = ds.Tables(0).Rows(0)("Discount")
@@ -32,6 +33,8 @@ Public Class frmAccessRightsSetting
             chkKitchenScreen.Checked = ds.Tables(0).Rows(0)("KitchenScreen")
             chkRefund.Checked = ds.Tables(0).Rows(0)("Refund")
         Catch ex As Exception
+            Call Message(ex.Message)
+            btnSave.Enabled = False
         End Try
     End Sub
 
@@ -74,6 +77,7 @@ Public Class frmAccessRightsSetting
             ObjBackOffice.AddUpdateRestaurantJobTitle(Val(lblJobId.Text), txtJobTitle.Text, IIf(chkAdmin.Checked = True, 1, 0), IIf(chkEpos.Checked = True, 1, 0), IIf(chkRefund.Checked = True, 1, 0), IIf(chkKitchenScreen.Checked = True, 1, 0), IIf(chkDiscount.Checked = True, 1, 0))
             Me.Close()
         Catch ex As Exception
+            Call Message(ex.Message)
         End Try
     End Sub
 
