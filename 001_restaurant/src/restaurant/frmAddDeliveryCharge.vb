@@ -14,8 +14,8 @@ Public Class frmAddDeliveryCharge
 
     Private Sub btnYes_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnYes.Click
         Try
-            ' Val gives 0 for empty or non-numeric text, so those entries are refused here.
-            If Val(txtDeliveryAmount.Text) <> 0 Then
+            ' Empty, non-numeric, zero or negative entries are refused here.
+            If IsNumeric(txtDeliveryAmount.Text) AndAlso CDbl(txtDeliveryAmount.Text) > 0 Then
                 frmNewOrderPayment.lblDeliveryCharge.Text = FormatNumber(txtDeliveryAmount.Text, 2, TriState.True, TriState.UseDefault, TriState.False)
                 frmNewOrderPayment.btnAddDeliveryCharge.Text = "Remove Delivery Charge"
                 Me.Close()
