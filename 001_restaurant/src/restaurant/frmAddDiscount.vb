@@ -87,7 +87,7 @@ Public Class frmAddDiscount
                     lblTotalAmt.Text = GTotal
                     Exit Sub
                 End If
-                lblDiscountAmt.Text = FormatNumber(lblDiscountAmt.Text, 2)
+                lblDiscountAmt.Text = FormatNumber(lblDiscountAmt.Text, 2, , , TriState.False)
                 lblTotalAmt.Text = FormatNumber(GTotal - Val(lblDiscountAmt.Text), 2)
             Else
                 lblDiscountAmt.Font = New Font("Times New Roman", 15.75!, FontStyle.Strikeout, GraphicsUnit.Point, CType(0, Byte))
@@ -95,7 +95,7 @@ Public Class frmAddDiscount
                 Value = Value & vbtn.Text
                 ' lblPercentAmt shows the money value of the percent, not the percent itself, e.g.
                 ' 10% of 21.50 = 2.15.
-                lblPercentAmt.Text = FormatNumber(GTotal / 100 * Val(Value), 2)
+                lblPercentAmt.Text = FormatNumber(GTotal / 100 * Val(Value), 2, , , TriState.False)
                 If GTotal < Val(lblPercentAmt.Text) Then
                     Message("Total amount is less than discount amount")
                     lblPercentAmt.Text = "0.00"
@@ -118,14 +118,14 @@ Public Class frmAddDiscount
                 If Val(lblDiscountAmt.Text) <> 0 Then
                     ' Both branches pass a money amount to the payment screen, because
                     ' lblPercentAmt already holds the converted value.
-                    frmNewOrderPayment.lblDiscount.Text = FormatNumber(lblDiscountAmt.Text, 2)
+                    frmNewOrderPayment.lblDiscount.Text = FormatNumber(lblDiscountAmt.Text, 2, , , TriState.False)
                 Else
                     Message("Please add discount amount")
                     Exit Sub
                 End If
             Else
                 If Val(lblPercentAmt.Text) <> 0 Then
-                    frmNewOrderPayment.lblDiscount.Text = FormatNumber(lblPercentAmt.Text, 2)
+                    frmNewOrderPayment.lblDiscount.Text = FormatNumber(lblPercentAmt.Text, 2, , , TriState.False)
                 Else
                     Message("Please add discount percentage")
                     Exit Sub
@@ -156,7 +156,7 @@ Public Class frmAddDiscount
             If radDiscountPercent.Checked = True Then
                 ' A reason's percent is applied only in percent mode, e.g. a 10 percent reason on
                 ' 21.50 gives 2.15.
-                lblPercentAmt.Text = FormatNumber(GTotal / 100 * cmbReason.SelectedValue, 2)
+                lblPercentAmt.Text = FormatNumber(GTotal / 100 * cmbReason.SelectedValue, 2, , , TriState.False)
                 lblTotalAmt.Text = FormatNumber(GTotal - Val(lblPercentAmt.Text), 2)
             End If
         Catch ex As Exception
@@ -195,7 +195,7 @@ Public Class frmAddDiscount
                 lblTotalAmt.Text = GTotal
                 Exit Sub
             End If
-            lblPercentAmt.Text = FormatNumber(GTotal / 100 * Val(lblPercentAmt.Text), 2)
+            lblPercentAmt.Text = FormatNumber(GTotal / 100 * Val(lblPercentAmt.Text), 2, , , TriState.False)
             lblTotalAmt.Text = FormatNumber(GTotal - Val(lblPercentAmt.Text), 2)
 
         End If
