@@ -173,16 +173,16 @@ Public Class frmAssignDriver
                                 ' A lone entry is replaced by an empty string.
                                 If str.IndexOf(",") <> -1 Then
                                     If ss(0) = dgOrderno.CurrentRow.Cells("Bill_No").Value Then
-                                        TempStr = str.Replace(dgOrderno.CurrentRow.Cells("Bill_No").Value & ",", "")
+                                        TempStr = JoinWithout(ss, i)
                                         LblBillNumber.Text = TempStr
                                         str = TempStr
                                     Else
-                                        TempStr = str.Replace("," & dgOrderno.CurrentRow.Cells("Bill_No").Value, "")
+                                        TempStr = JoinWithout(ss, i)
                                         LblBillNumber.Text = TempStr
                                         str = TempStr
                                     End If
                                 Else
-                                    TempStr = str.Replace(dgOrderno.CurrentRow.Cells("Bill_No").Value, "")
+                                    TempStr = JoinWithout(ss, i)
                                     LblBillNumber.Text = TempStr
                                     str = TempStr
                                 End If
@@ -308,6 +308,19 @@ Public Class frmAssignDriver
         LblTotalAmount1.Text = ""
         LblBillNumber.Text = ""
     End Sub
+    Private Function JoinWithout(ByVal parts() As String, ByVal index As Integer) As String
+        Dim kept As New System.Collections.Generic.List(Of String)(parts)
+        kept.RemoveAt(index)
+        Return String.Join(",", kept.ToArray())
+    End Function
+    Private Sub SelectDriverRow()
+        For r As Integer = 0 To dgDriverDetails.Rows.Count - 1
+            If Convert.ToString(dgDriverDetails.Rows(r).Cells("Id").Value) = driverid Then
+                dgDriverDetails.CurrentCell = dgDriverDetails.Rows(r).Cells(dgDriverDetails.Columns.GetFirstColumn(DataGridViewElementStates.Visible).Index)
+                Exit For
+            End If
+        Next
+    End Sub
     Private Sub DtpDate_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DtpDate.ValueChanged
         LoadBills(DtpDate.Value)
     End Sub
@@ -340,6 +353,7 @@ Public Class frmAssignDriver
             LblCurrency1.Text = GCurrency
             LoadBills(GReportDate)
             LoadDrivers()
+            SelectDriverRow()
             clear()
             Dim dsDriver As New DataSet
             dsDriver = ObjEpos.GetSelectedbill(driverid, "driverbill", 0)
@@ -397,6 +411,7 @@ Public Class frmAssignDriver
             LblCurrency1.Text = GCurrency
             LoadBills(GReportDate)
             LoadDrivers()
+            SelectDriverRow()
             clear()
             Dim dsDriver As New DataSet
             dsDriver = ObjEpos.GetSelectedbill(driverid, "driverbill", 0)
