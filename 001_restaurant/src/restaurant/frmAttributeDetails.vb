@@ -196,7 +196,7 @@ Public Class frmAttributeDetails
 
             ' Only the file name is sent. For "C:\pics\tea.jpg", LastIndexOf gives 7, and the
             ' 1-based Mid from 9 yields "tea.jpg".
-            ObjCategory.AddUpdateRestaurantAttributes(Val(lblAttId.Text), objFrom, Decimal.Parse(txtPrice.Text), IIf(txtImage.Text.LastIndexOf("\") = -1, "", Mid(txtImage.Text, txtImage.Text.LastIndexOf("\") + 2)), bColour, Val(pCategory), lblAttName.Text)
+            ObjCategory.AddUpdateRestaurantAttributes(Val(lblAttId.Text), objFrom, Decimal.Parse(txtPrice.Text), IIf(txtImage.Text.LastIndexOf("\") = -1, txtImage.Text, Mid(txtImage.Text, txtImage.Text.LastIndexOf("\") + 2)), bColour, Val(pCategory), lblAttName.Text)
 
 
             ' The copy runs after the save and overwrites any file of the same name in Images
@@ -206,10 +206,11 @@ Public Class frmAttributeDetails
             End If
 
             ' The close is reached only when every step succeeds, because any exception is
-            ' swallowed and the form stays open.
+            ' reported and the form stays open.
             Me.Close()
 
         Catch ex As Exception
+            Call ModConn.Message(ex.Message)
         End Try
     End Sub
 
