@@ -25,7 +25,7 @@ Public Class frmBackOfficeSettings
             _dataset = ObjBackOffice.GetRestaurantManagerPasswordSettings()
 
             ' Only a stored value of 1 ticks a box; any other value clears it. Only the first row
-            ' of the first table is read. If that row is missing, the exception is swallowed and
+            ' of the first table is read. If that row is missing, the error is shown and
             ' the remaining boxes keep their designer state.
             If _dataset.Tables(0).Rows(0)("voidPassword") = 1 Then
                 chkVoidPassword.Checked = True
@@ -127,6 +127,7 @@ Public Class frmBackOfficeSettings
                 chkProductPriceChange.Checked = False
             End If
         Catch ex As Exception
+            Message(ex.Message)
 
         End Try
     End Sub
@@ -153,6 +154,7 @@ Public Class frmBackOfficeSettings
             txtDelivery.Text = _dataset.Tables(0).Rows(0)("Delivery").ToString()
             txtBar.Text = _dataset.Tables(0).Rows(0)("Bar").ToString()
         Catch ex As Exception
+            Message(ex.Message)
 
         End Try
     End Sub
@@ -169,6 +171,7 @@ Public Class frmBackOfficeSettings
             SaveManagerPassword()
             SavePrintReceipt()
         Catch ex As Exception
+            Message(ex.Message)
 
         End Try
 
