@@ -13,6 +13,7 @@ Public Class frmCategoryDetails
         Try
             Dim ds As New DataSet
             Dim i As Integer
+            btnSave.Enabled = True
             cmbCardRank.Items.Clear()
             ds = ObjCategory.GetRestaurantCategoryDetails(0, 0, "CatRank1")
             If ds.Tables(0).Rows.Count > 0 Then
@@ -33,7 +34,8 @@ Public Class frmCategoryDetails
                 cmbCardRank.Enabled = False
             End If
         Catch ex As Exception
-
+            Message(ex.Message)
+            btnSave.Enabled = False
         End Try
     End Sub
 
@@ -115,12 +117,11 @@ Public Class frmCategoryDetails
             SelectedRank = cmbCardRank.Text
             Dim ds As New DataSet
             ' The category that already holds the chosen rank is given this category's old rank
-            ' before the save, so two categories never share a rank. This has to run before the
+            ' after the save, so two categories never share a rank. The lookup has to run before the
             ' save, while the other category can still be found by the chosen rank.
             ds = ObjCategory.GetRestaurantCategoryDetails(Val(SelectedRank), 0, "CategoryIdRank")
             If Not ds.Tables(0).Rows.Count = 0 Then
                 SelectedId = ds.Tables(0).Rows(0)("Id")
-                ObjCategory.GetRestaurantCategoryDetails1(Val(CurrentRank), SelectedId, "CategoryIdRank1")
             End If
             ' An empty description is saved as the category name.
             If TxtDescription.Text = "" Then
@@ -129,11 +130,14 @@ Public Class frmCategoryDetails
             ' Single quotes in the name are doubled before it is passed on.
             ObjCategory.AddUpdateRestaurantCategoryDetails(Val(lblCId.Text), Replace(txtCatName.Text, "'", "''"), cmbCardRank.Text _
             , 0, bColour, txtImage.Text, "", "", False, TxtDescription.Text, "", False, CmbCategory.Text, txtImage.Text)
+            If Not ds.Tables(0).Rows.Count = 0 Then
+                ObjCategory.GetRestaurantCategoryDetails1(Val(CurrentRank), SelectedId, "CategoryIdRank1")
+            End If
 
             Me.Close()
         Catch ex As Exception
             ' Any failure while saving ends here and leaves the dialog open.
-            Message("Please choose correct image path or remove path")
+            Message(ex.Message)
         End Try
 
     End Sub
