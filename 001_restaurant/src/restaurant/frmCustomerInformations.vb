@@ -131,11 +131,12 @@ Public Class frmCustomerInformations
                 ' Single quotes are doubled in every text value passed here. The Val of the hidden
                 ' label is 0 for a new customer. The date is always today's date in dd-MM-yyyy
                 ' format, even when editing.
-                .InsertCutomerInformation(Val(lblCusId.Text), txtCustomerId.Text.Replace("'", "''"), txtFirstName.Text.Replace("'", "''"), txtLastName.Text.Replace("'", "''"), txtPoneNumber.Text.Replace("'", "''"), txtMobileNumber.Text.Replace("'", "''"), txtHouseNo.Text.Replace("'", "''"), txtStreet.Text.Replace("'", "''"), "", txtTown.Text.Replace("'", "''"), txtState.Text.Replace("'", "''"), txtZipPostcode.Text.Replace("'", "''"), txtEmailId.Text.Replace("'", "''"), False, txtCustomerNotes.Text.Replace("'", "''"), rtxtDeliveryDirec.Text.Replace("'", "''"), IIf(chkExDeliveryCharge.Checked, 1, 0), "0", Format(Now.Date, "dd-MM-yyyy"))
+                .InsertCutomerInformation(Val(lblCusId.Text), txtCustomerId.Text.Replace("'", "''"), txtFirstName.Text.Replace("'", "''"), txtLastName.Text.Replace("'", "''"), txtPoneNumber.Text.Replace("'", "''"), txtMobileNumber.Text.Replace("'", "''"), txtHouseNo.Text.Replace("'", "''"), txtStreet.Text.Replace("'", "''"), "", txtTown.Text.Replace("'", "''"), txtState.Text.Replace("'", "''"), txtZipPostcode.Text.Replace("'", "''"), txtEmailId.Text.Replace("'", "''"), chkDonotEmail.Checked, txtCustomerNotes.Text.Replace("'", "''"), rtxtDeliveryDirec.Text.Replace("'", "''"), IIf(chkExDeliveryCharge.Checked, 1, 0), "0", Format(Now.Date, "dd-MM-yyyy"))
             End With
             Me.Close()
 
         Catch ex As Exception
+            ModConn.Message(ex.Message)
 
         End Try
 
@@ -181,10 +182,8 @@ Public Class frmCustomerInformations
 
             txtZipPostcode.Text = Ds.Tables(0).Rows(0)("postcode")
             txtEmailId.Text = Ds.Tables(0).Rows(0)("EmailId")
-            ' This only ever checks the box, never clears it.
-            If Ds.Tables(0).Rows(0)("DonotEmail") = True Then
-                chkDonotEmail.Checked = True
-            End If
+            ' The box is hidden: it carries the stored value back on save, so it is set both ways.
+            chkDonotEmail.Checked = Ds.Tables(0).Rows(0)("DonotEmail")
             txtCustomerNotes.Text = Ds.Tables(0).Rows(0)("customercomments")
 
             rtxtDeliveryDirec.Text = Ds.Tables(0).Rows(0)("DeliveryDirection")
