@@ -7,7 +7,7 @@ Public Class frmDailyReport
             ReportViewer1.RefreshReport()
             LoadStaff()
         Catch ex As Exception
-
+            Message(ex.Message)
         End Try
         ReportViewer1.RefreshReport()
     End Sub
@@ -44,7 +44,7 @@ Public Class frmDailyReport
             ReportViewer1.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("DailyReports_DailyBillTbl", dsdailyreport.Tables(0)))
             ReportViewer1.RefreshReport()
         Catch ex As Exception
-
+            Message(ex.Message)
         End Try
     End Sub
 
