@@ -9,6 +9,7 @@ Public Class frmEmployeeAccess
             CenterMe()
             Bind()
         Catch ex As Exception
+            Call ModConn.Message(ex.Message)
         End Try
     End Sub
 
