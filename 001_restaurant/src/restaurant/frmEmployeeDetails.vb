@@ -16,6 +16,7 @@ Public Class frmEmployeeDetails
         Try
 
             TabControl1.SelectedTab = TabPage1
+            btnSave.Enabled = True
             LoadJobTitle()
             If Val(lblEId.Text) <> 0 Then LoadEmployeeDetails() Else Clear()
 
@@ -52,7 +53,7 @@ Public Class frmEmployeeDetails
                     optMale.Checked = True
                 End If
 
-                dtDob.Value = CDate(.Item("DOB"))
+                dtDob.Value = CDate(IIf(IsDBNull(.Item("DOB")), DateAndTime.Now.Date, .Item("DOB")))
                 txtTaxCode.Text = .Item("TaxCode").ToString
                 TxtTaxAmount.Text = .Item("TaxAmount").ToString
                 txtInsuranceNo.Text = (.Item("InsuranceNo").ToString)
@@ -65,7 +66,7 @@ Public Class frmEmployeeDetails
                 txtRateofPay.Text = .Item("RateOfPay").ToString
                 cmbJobTitle.Text = .Item("JobTitle").ToString
                 txtDallasKey.Text = .Item("DallasKey").ToString
-                dtStartDate.Value = CDate(.Item("StartDate").ToString)
+                dtStartDate.Value = CDate(IIf(IsDBNull(.Item("StartDate")), DateAndTime.Now.Date, .Item("StartDate")))
                 rtxtNotes.Text = .Item("Notes").ToString
                 txtlogo.Text = CStr(IIf(IsDBNull(.Item("EmpImage")), "", .Item("EmpImage")))
                 If txtlogo.Text <> "" Then
@@ -87,7 +88,8 @@ Public Class frmEmployeeDetails
             End With
 
         Catch ex As Exception
-
+            btnSave.Enabled = False
+            ModConn.Message(ex.Message)
         End Try
 
     End Sub
@@ -315,7 +317,7 @@ Public Class frmEmployeeDetails
                 If ds5th.Tables(0).Rows.Count > 0 Then
                     ModConn.Message("Employee Passowrd already Exits,Please Enter Unique Password")
                     TabControl1.SelectedTab = TabPage2
-                    txtEmpId.Focus()
+                    txtDallasKey.Focus()
                     Exit Sub
 
                 End If
@@ -336,7 +338,7 @@ Public Class frmEmployeeDetails
                 If ds5th.Tables(0).Rows.Count > 0 Then
                     ModConn.Message("Employee Passowrd already Exits,Please Enter Unique Password")
                     TabControl1.SelectedTab = TabPage2
-                    txtEmpId.Focus()
+                    txtDallasKey.Focus()
                     Exit Sub
 
                 End If
@@ -390,7 +392,7 @@ Public Class frmEmployeeDetails
             Me.Close()
 
         Catch ex As Exception
-            ModConn.Message("Please choose correct image path or remove path")
+            ModConn.Message(ex.Message)
         End Try
     End Sub
 
