@@ -6,6 +6,7 @@ Public Class frmEmployeeList
             txtSearch.Clear()
             Call LoadEmployee()
         Catch ex As Exception
+            Call Message(ex.Message)
         End Try
     End Sub
 
@@ -62,6 +63,7 @@ Public Class frmEmployeeList
                 End If
             End If
         Catch ex As Exception
+            Call Message(ex.Message)
         End Try
     End Sub
 
@@ -73,12 +75,14 @@ Public Class frmEmployeeList
         Try
             Call LoadEmployee()
         Catch ex As Exception
+            Call Message(ex.Message)
         End Try
     End Sub
 
     Private Sub dgJobTitles_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgEmployee.CellDoubleClick
         Try
-            frmEmployeeDetails.lblEId.Text = dgEmployee.Rows(dgEmployee.CurrentRow.Index).Cells(0).Value.ToString
+            If e.RowIndex < 0 Then Exit Sub
+            frmEmployeeDetails.lblEId.Text = dgEmployee.Rows(e.RowIndex).Cells(0).Value.ToString
             frmEmployeeDetails.ShowDialog()
             Call LoadEmployee()
         Catch ex As Exception
