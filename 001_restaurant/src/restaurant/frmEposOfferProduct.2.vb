@@ -144,7 +144,7 @@ Partial Public Class frmEposOfferProduct
             End If
 
         Catch ex As Exception
-
+            Message("Unable to load offers: " & ex.Message)
         End Try
     End Sub
 
