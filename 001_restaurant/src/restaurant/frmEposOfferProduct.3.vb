@@ -68,6 +68,11 @@ Partial Public Class frmEposOfferProduct
             pnlProduct.Visible = True
             pnlProduct.Top = -3
             pnlProduct.Left = 0
+            For n As Integer = pnlProduct.Controls.Count - 1 To 0 Step -1
+                Dim oldCtl As Control = pnlProduct.Controls(n)
+                If oldCtl.BackgroundImage IsNot Nothing Then oldCtl.BackgroundImage.Dispose()
+                oldCtl.Dispose()
+            Next
             pnlProduct.Controls.Clear()
             ' ReDim takes the upper bound, so each array gets Count + 1 slots and the last one
             ' stays empty.
@@ -151,7 +156,7 @@ Partial Public Class frmEposOfferProduct
                 End If
             Next
         Catch ex As Exception
-
+            Message(ex.Message)
         End Try
     End Sub
 
