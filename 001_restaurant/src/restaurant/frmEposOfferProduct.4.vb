@@ -55,7 +55,7 @@ Partial Public Class frmEposOfferProduct
                 Text1 = Convert.ToInt32(BReader.Item(1))
             End If
             BReader.Close()
-            If Conn.State = ConnectionState.Closed Then Conn.Close()
+            If Conn.State = ConnectionState.Open Then Conn.Close()
             ' getoffname must match these built labels exactly, including spacing and the
             ' lowercase "save" in the Buy Any label.
             If getoffname = "Buy Same " & Text & " Get " & Text1 & " Free" Then
@@ -131,6 +131,7 @@ Partial Public Class frmEposOfferProduct
                 If Conn.State = ConnectionState.Closed Then Conn.Open()
                 Dim Reader1 As SqlDataReader
                 Reader1 = cmd1.ExecuteReader
+                IsProductExit = False
                 If Reader1.Read = True Then
                     If Reader1.Item("item_code") = butNewEnter.Tag.ToString.Substring(2) Then
                         ' Adds one to the stored quantity. The stored Amount is kept in Quantity
@@ -233,6 +234,7 @@ Partial Public Class frmEposOfferProduct
                 btnSubCatbtnUp.[Visible] = False
             End If
         Catch ex As Exception
+            Message(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -242,7 +244,7 @@ Partial Public Class frmEposOfferProduct
     ''' </summary>
     Public Function AddFreeOrderDetail() As Integer
         Try
-            Dim ItemCom As New SqlCommand("Insert into TempOffersSelectedItem(Bill_No,Item,Item_Code,Qty,Amount,VatAmt,Mealofferid,PrinterId,Till,StaffCode,Bill_Date) values(" & BillNo & ",'" & ProdName.Replace("'", "''") & "'," & ProdId & "," & Quanty1 & "," & ProdPrice1 & "," & VatAmount & "," & offerMealId & ",'" & FreeProPrinterId & "'," & GTillNo & "," & GStaffcode & "," & GReportDate & ")", Conn)
+            Dim ItemCom As New SqlCommand("Insert into TempOffersSelectedItem(Bill_No,Item,Item_Code,Qty,Amount,VatAmt,Mealofferid,PrinterId,Till,StaffCode,Bill_Date) values(" & BillNo & ",'" & ProdName.Replace("'", "''") & "'," & ProdId & "," & Quanty1 & "," & ProdPrice1 & "," & VatAmount & "," & offerMealId & ",'" & FreeProPrinterId & "'," & GTillNo & ",'" & GStaffcode & "','" & Format(GReportDate, "yyyy/MM/dd") & "')", Conn)
             If Conn.State = ConnectionState.Closed Then Conn.Open()
             ItemCom.ExecuteNonQuery()
             If Conn.State = ConnectionState.Open Then Conn.Close()
