@@ -141,13 +141,13 @@ Partial Public Class frmEposOfferProduct
             Quanty1 & ", " &
             ProdPrice1 & ",@StaffCode,'" &
             Format(GReportDate, "yyyy/MM/dd") & "'," &
-            VatAmount & ",@IsVATAdded,@PrinterId," & GTillNo & "," & offerMealId & ")", Conn)
+            VatAmount & ",@IsVATAdded,@PrinterId," & GTillNo & "," & offerMealId & "); SELECT SCOPE_IDENTITY()", Conn)
             sqlCmd.Parameters.AddWithValue("@Item", If(ProdName, ""))
             sqlCmd.Parameters.AddWithValue("@StaffCode", If(GStaffcode, ""))
             sqlCmd.Parameters.AddWithValue("@IsVATAdded", If(itemIsVatAdded, ""))
             sqlCmd.Parameters.AddWithValue("@PrinterId", If(itemPrintId, ""))
 			If Conn.State = ConnectionState.Closed Then Conn.Open()
-			sqlCmd.ExecuteNonQuery()
+			AddOrderDetail1 = sqlCmd.ExecuteScalar()
 			If Conn.State = ConnectionState.Open Then Conn.Close()
 		Catch ex As Exception
 		End Try
@@ -164,7 +164,7 @@ Partial Public Class frmEposOfferProduct
 			' Stores a unit price, e.g. total 25.00 over quantity 3 gives 8.33. A zero quantity
 			' throws here and the update is not reached.
 			disProPrice = FormatNumber(ProdAmount / Quanty1, 2, TriState.True, TriState.UseDefault, TriState.False)
-			If dgViewSelectedItem.Rows(dgViewSelectedItem.RowCount - 1).Cells("VatAmt").Value = "0.00" Then
+			If dgViewSelectedItem.Rows(RowIndex).Cells("VatAmt").Value = "0.00" Then
 				VatAmount = 0
 			Else
 				' VAT per unit, e.g. total 24.00, GTax 20, quantity 2 gives 2.00. Grouping is off
@@ -194,16 +194,10 @@ Partial Public Class frmEposOfferProduct
             ProdId & "," & Quanty1 & "," & ProdPrice1 & "," & _
             VatAmount & "," & offerMealId & "," & _
             "@BillDate," & _
-            "@StaffCode)", Conn)
+            "@StaffCode); SELECT SCOPE_IDENTITY()", Conn)
             sqlCmd.Parameters.AddWithValue("@Item", ProdName)
             sqlCmd.Parameters.AddWithValue("@BillDate", GReportDate)
             sqlCmd.Parameters.AddWithValue("@StaffCode", If(GStaffcode, ""))
-            If Conn.State = ConnectionState.Closed Then Conn.Open()
-            sqlCmd.ExecuteNonQuery()
-            If Conn.State = ConnectionState.Open Then Conn.Close()
-
-
-            sqlCmd = New SqlCommand("Select @@Identity from TempSelectedItem", Conn)
             If Conn.State = ConnectionState.Closed Then Conn.Open()
             iProID = sqlCmd.ExecuteScalar()
             If Conn.State = ConnectionState.Open Then Conn.Close()
@@ -213,6 +207,7 @@ Partial Public Class frmEposOfferProduct
 
 
         Catch ex As Exception
+            Throw
         End Try
 	End Function
 	''' <summary>
@@ -228,18 +223,13 @@ Partial Public Class frmEposOfferProduct
             ProdId & "," & Qty & "," & ProdPrice1 & "," & _
             VatAmount & "," & offerMealId & "," & _
             "@BillDate," & _
-            "@StaffCode)", Conn)
+            "@StaffCode); SELECT SCOPE_IDENTITY()", Conn)
             sqlCmd.Parameters.AddWithValue("@Item", ProName)
             sqlCmd.Parameters.AddWithValue("@BillDate", GReportDate)
             sqlCmd.Parameters.AddWithValue("@StaffCode", If(GStaffcode, ""))
 			If Conn.State = ConnectionState.Closed Then Conn.Open()
-			sqlCmd.ExecuteNonQuery()
+			iProID = sqlCmd.ExecuteScalar()
 			If Conn.State = ConnectionState.Open Then Conn.Close()
-
-            sqlCmd = New SqlCommand("Select @@Identity from TempSelectedItem", Conn)
-            If Conn.State = ConnectionState.Closed Then Conn.Open()
-            iProID = sqlCmd.ExecuteScalar()
-            If Conn.State = ConnectionState.Open Then Conn.Close()
 
 
             AddOrderDetail1 = iProID
