@@ -25,7 +25,11 @@ Partial Public Class frmEposOfferProduct
             End If
             ' The count is read back from the table after the update. If no row matches, the
             ' scalar is Nothing and this returns 0. Any exception also returns 0.
-            Return CInt(BuyCount.ExecuteScalar)
+            Dim Result As Integer = CInt(BuyCount.ExecuteScalar)
+            If Conn.State = ConnectionState.Open Then
+                Conn.Close()
+            End If
+            Return Result
         Catch ex As Exception
         End Try
     End Function
@@ -82,6 +86,10 @@ Partial Public Class frmEposOfferProduct
             ' grouping yields at most one row.
             Return CInt(count)
         Catch ex As Exception
+            If Conn.State = ConnectionState.Open Then
+                Conn.Close()
+            End If
+            Throw
         End Try
     End Function
 
@@ -126,7 +134,11 @@ Partial Public Class frmEposOfferProduct
             ' Close is the last step in the Try, so if any earlier step throws, the form stays
             ' open.
             Me.Close()
-        Catch
+        Catch ex As Exception
+            If Conn.State = ConnectionState.Open Then
+                Conn.Close()
+            End If
+            ModConn.Message(ex.Message)
         End Try
     End Sub
 
