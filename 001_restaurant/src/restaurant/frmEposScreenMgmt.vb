@@ -136,9 +136,8 @@ Public Class frmEposScreenMgmt
                 cmd.ExecuteNonQuery()
 
 
-                ' Rows(0) is taken as the new screen. This holds only while no other row, child
-                ' rows included, carries the same ScreenName.
-                Dim da As New SqlDataAdapter("Select ScreenId from ScreenManagement where ScreenName=@ScreenName", Conn)
+                ' Rows(0) is taken as the new screen: the newest top-level row with this ScreenName.
+                Dim da As New SqlDataAdapter("Select ScreenId from ScreenManagement where ScreenName=@ScreenName and Parent_id=0 order by ScreenId desc", Conn)
                 da.SelectCommand.Parameters.AddWithValue("@ScreenName", txtScreenName.Text)
                 Dim ds As New DataSet
                 da.Fill(ds, "ScreenManagement")
@@ -222,6 +221,7 @@ Public Class frmEposScreenMgmt
     ''' </summary>
     Sub Cleardata()
         DataGridView1.ClearSelection()
+        IsUpdate = False
         txtScreenName.Clear()
         For i As Object = 0 To chkCategory.Items.Count - 1
             chkCategory.SetItemChecked(i, False)
