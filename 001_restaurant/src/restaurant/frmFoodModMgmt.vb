@@ -17,6 +17,7 @@ Public Class frmFoodModMgmt
             ' until the user picks a row.
             dgFoodMod.ClearSelection()
         Catch ex As Exception
+            Call ModConn.Message(ex.Message)
 
         End Try
     End Sub
@@ -72,6 +73,7 @@ Public Class frmFoodModMgmt
             End If
 
         Catch ex As Exception
+            Call ModConn.Message(ex.Message)
 
         End Try
     End Sub
