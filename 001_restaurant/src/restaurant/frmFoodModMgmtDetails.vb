@@ -83,7 +83,7 @@ Public Class frmFoodModMgmtDetails
             Me.Close()
 
         Catch ex As Exception
-
+            Message(ex.Message)
         End Try
     End Sub
 
