@@ -9,7 +9,6 @@ Public Class frmImportDataBase
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
         Dim rowcount As Boolean
         Try
-            Me.Close()
             Connection()
             Dim cmd As SqlCommand
             Dim da As SqlDataAdapter
@@ -20,6 +19,7 @@ Public Class frmImportDataBase
                     txtExcelFile.Focus()
                     Exit Sub
                 End If
+                Me.Close()
                 Dim ds As New DataSet
                 da = New SqlDataAdapter("SELECT CAST([Id] AS int)as Id, CAST([CustomerId] AS nvarchar(50))as CustomerId,CAST([FirstName] AS nvarchar(50)) AS Fname, CAST([LastName] AS nvarchar(50)) AS Lname, CAST([HouseNo] AS nvarchar(25)) AS HouseNo,  CAST([Street] AS nvarchar(50)) AS Street, CAST([CompanyName] AS nvarchar(50)) AS CompanyName,CAST([phone] as nvarchar(50)) As phone, CAST([mobile] as nvarchar(50)) As mobile, CAST([city] AS nvarchar(50)) AS city," & _
                                         " CAST([State/Prov] AS nvarchar(50)) AS county,CAST([Postcode] as nvarchar(50)) as postcode,CAST([EmailId] AS nvarchar(50)) AS EmailId,CAST([DonotEmail] AS Bit) AS DonotEmail,CAST([customercomments] AS nvarchar(MAX)) AS customercomments," & _
@@ -33,9 +33,11 @@ Public Class frmImportDataBase
                     da.Fill(ds)
                 Catch ex As Exception
                     Message(ex.Message)
+                    Exit Sub
                 End Try
                 For Each dataR As DataRow In ds.Tables(0).Rows
-                    cmd = New SqlCommand("select * From Customer where Id=" & dataR.Item("Id").ToString, Conn)
+                    cmd = New SqlCommand("select * From Customer where Id=@Id", Conn)
+                    cmd.Parameters.AddWithValue("@Id", dataR.Item("Id"))
 
                     Conn.Open()
                     dr = cmd.ExecuteReader(CommandBehavior.CloseConnection)
@@ -44,6 +46,7 @@ Public Class frmImportDataBase
                     Else
                         rowcount = False
                     End If
+                    dr.Close()
                     Conn.Close()
                     If rowcount = True Then
                         If Conn.State = ConnectionState.Closed Then
@@ -75,6 +78,7 @@ Public Class frmImportDataBase
                 Next
                 Message("Customer Details Export to DataBase Successfully")
             Else
+                Me.Close()
 
                 Dim ds As New DataSet
                 da = New SqlDataAdapter("SELECT CAST([ProductId] AS int)as product_Code,CAST([CategoryId] AS int) AS categ_id, CAST([ProductName] AS nvarchar(250)) AS product_name, CAST([Price] AS numeric(18, 2)) AS Selling_price,CAST([PrinterId] AS nvarchar(MAX)) AS PrinterId FROM OPENROWSET('Microsoft.ACE.OLEDB.12.0', 'Excel 12.0;Database=" & txtExcelFile.Text.Replace("'", "''") & _
@@ -91,12 +95,15 @@ Public Class frmImportDataBase
                     Else
                         rowcount = False
                     End If
+                    dr.Close()
                     Conn.Close()
                     If rowcount = True Then
                         If Conn.State = ConnectionState.Closed Then
                             Conn.Open()
                         End If
-                        cmd = New SqlCommand("update Menu set   PrinterId='" & dtrow.Item("PrinterId").ToString.Replace("'", "''") & "',categ_id=" & dtrow.Item("categ_id").ToString & ",product_name='" & dtrow.Item("product_name").ToString.Replace("'", "''") & "',Selling_price=" & dtrow.Item("Selling_price").ToString & " where product_Code=" & dtrow.Item("product_Code").ToString, Conn)
+                        cmd = New SqlCommand("update Menu set   PrinterId='" & dtrow.Item("PrinterId").ToString.Replace("'", "''") & "',categ_id=@categ_id,product_name='" & dtrow.Item("product_name").ToString.Replace("'", "''") & "',Selling_price=@Selling_price where product_Code=" & dtrow.Item("product_Code").ToString, Conn)
+                        cmd.Parameters.AddWithValue("@categ_id", dtrow.Item("categ_id"))
+                        cmd.Parameters.AddWithValue("@Selling_price", dtrow.Item("Selling_price"))
                         cmd.ExecuteNonQuery()
                         If Conn.State = ConnectionState.Open Then
                             Conn.Close()
@@ -106,8 +113,10 @@ Public Class frmImportDataBase
                             Conn.Open()
                         End If
 
-                        cmd = New SqlCommand("insert into Menu(categ_id,product_name,Selling_price,PrinterId) values(" & dtrow.Item("categ_id").ToString & ", '" & dtrow.Item("product_name").ToString.Replace("'", "''") & "'," & dtrow.Item("Selling_price").ToString _
+                        cmd = New SqlCommand("insert into Menu(categ_id,product_name,Selling_price,PrinterId) values(@categ_id, '" & dtrow.Item("product_name").ToString.Replace("'", "''") & "',@Selling_price" _
                                             & ",'" & dtrow.Item("PrinterId").ToString.Replace("'", "''") & "')", Conn)
+                        cmd.Parameters.AddWithValue("@categ_id", dtrow.Item("categ_id"))
+                        cmd.Parameters.AddWithValue("@Selling_price", dtrow.Item("Selling_price"))
                         cmd.ExecuteNonQuery()
 
 
@@ -123,6 +132,10 @@ Public Class frmImportDataBase
 
         Catch ex As Exception
             Message(ex.ToString)
+        Finally
+            If Conn.State = ConnectionState.Open Then
+                Conn.Close()
+            End If
         End Try
     End Sub
     Sub LoadGridImportCustomer()
@@ -151,7 +164,7 @@ Public Class frmImportDataBase
             dgcus.dgCustomerView.Columns(14).Visible = False
             dgcus.dgCustomerView.Columns(15).Visible = False
         Catch ex As Exception
-
+            Message(ex.Message)
         End Try
     End Sub
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
@@ -178,9 +191,15 @@ Public Class frmImportDataBase
         Dim excelConnectionString As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & txtExcelFile.Text & ";Extended Properties=""Excel 12.0 Xml;HDR=YES"""
         _connection = Nothing
         _connection = New OleDbConnection(excelConnectionString)
-        _connection.Open()
+        Try
+            _connection.Open()
 
-        excelTable = _connection.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, New Object() {Nothing, Nothing, Nothing, "TABLE"})
+            excelTable = _connection.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, New Object() {Nothing, Nothing, Nothing, "TABLE"})
+        Catch ex As Exception
+            _connection.Close()
+            Message(ex.Message)
+            Exit Sub
+        End Try
         _connection.Close()
         ReDim excelSheets(excelTable.Rows.Count - 1)
         Dim i As Integer = 0
