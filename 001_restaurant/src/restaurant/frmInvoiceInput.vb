@@ -17,7 +17,7 @@ Public Class frmInvoiceInput
             ds = ObjInvoiceInput.GetRestaurantInvoiceInputDetails(0, cmbPaymentType.Text)
             dgInvoice.DataSource = ds.Tables(0)
         Catch ex As Exception
-
+            Message(ex.Message)
         End Try
     End Sub
 
@@ -79,7 +79,7 @@ Public Class frmInvoiceInput
             End If
 
         Catch ex As Exception
-
+            Message(ex.Message)
         End Try
     End Sub
 
