@@ -62,8 +62,8 @@ Partial Public Class frmMainEposScreen
             With uFileOpEst
                 .wFunc = FO_Func.FO_COPY
                 .fFlags = &H40
-                .pFrom = sSource
-                .pTo = sTarget
+                .pFrom = sSource & vbNullChar & vbNullChar
+                .pTo = sTarget & vbNullChar & vbNullChar
             End With
             SHFileOperation(uFileOpEst)
         Catch ex As Exception
@@ -257,7 +257,7 @@ Partial Public Class frmMainEposScreen
                 Try
                     writeRecord([record])
                 Catch ex As Exception
-
+                    ModConn.Message("Could not save the call record" & vbCr + ex.Message)
                 End Try
             End If
         End If
@@ -615,6 +615,8 @@ Partial Public Class frmMainEposScreen
                 frmloginClockinout.btnClockin.Text = "Clock Out"
                 frmloginClockinout.ShowDialog()
             Else
+                ObjClockInout.UpdateEmpStatus("UpdateEmpStatus", "", "", FormatDateTime(Now, DateFormat.GeneralDate), 1, 0, 0, 0)
+                resChanger.changeRes(ModConn.intX, ModConn.intY)
                 End
             End If
         Else
