@@ -45,14 +45,16 @@ Partial Public Class frmMainEposScreenNew
             ' Only FOF_ALLOWUNDO is set, without FOF_NOCONFIRMATION, so the shell may ask the user
             ' before overwriting.
             FileOpStr.fFlags = FO_Func.FOF_ALLOWUNDO
-            FileOpStr.pFrom = sSource
-            FileOpStr.pTo = sTarget
-            SHFileOperation(FileOpStr)
+            FileOpStr.pFrom = sSource & vbNullChar & vbNullChar
+            FileOpStr.pTo = sTarget & vbNullChar & vbNullChar
+            If SHFileOperation(FileOpStr) <> 0 Then
+                Return False
+            End If
         Catch ex As Exception
             ModConn.Message(ex.Message)
             Return False
         End Try
-        ' True means no exception was thrown; the SHFileOperation return value is not read.
+        ' True means no exception was thrown and SHFileOperation returned zero.
         Return True
     End Function
 
@@ -344,9 +346,9 @@ Partial Public Class frmMainEposScreenNew
                 header += " " & vbCrLf
                 header += "PRODUCT" & vbCrLf
 
-                Dim itemarray(ds1.Tables(0).Rows.Count - 1) As String
-                Dim btnstatus(ds1.Tables(0).Rows.Count - 1) As Boolean
-                Dim txtvalcount(ds1.Tables(0).Rows.Count - 1) As Integer
+                Dim itemarray(Printerframe.Tables(0).Rows.Count - 1) As String
+                Dim btnstatus(Printerframe.Tables(0).Rows.Count - 1) As Boolean
+                Dim txtvalcount(Printerframe.Tables(0).Rows.Count - 1) As Integer
                 For itemcount As Integer = 0 To ds1.Tables(0).Rows.Count - 1
                     Dim onname As String = ""
                     Dim forstr8 As String = ""
