@@ -15,7 +15,7 @@ Public Class frmMenuIngred
             Connection()
             LoadProd()
         Catch ex As Exception
-
+            Call Message(ex.Message)
         End Try
     End Sub
 
@@ -23,9 +23,9 @@ Public Class frmMenuIngred
         Try
             Dim ds As New DataSet
             ds = ObjCategory.GetRestaurantCategoryDetails(0, 0, "Product")
-            cmbProduct.DataSource = ds.Tables(0)
             cmbProduct.DisplayMember = "Product_Name"
             cmbProduct.ValueMember = "product_code"
+            cmbProduct.DataSource = ds.Tables(0)
             ' With no products, Rows(0) throws and the empty Catch swallows it, so the grid stays
             ' unloaded.
             cmbProduct.SelectedValue = ds.Tables(0).Rows(0).Item("product_code")
@@ -50,7 +50,7 @@ Public Class frmMenuIngred
                 txtPriceTotalGram.Text = IIf(IsDBNull(ds.Tables(1).Rows(0).Item("TotalGramamt")), 0, ds.Tables(1).Rows(0).Item("TotalGramamt"))
             End If
         Catch ex As Exception
-
+            Call Message(ex.Message)
         End Try
     End Sub
 
@@ -79,7 +79,7 @@ Public Class frmMenuIngred
                 Call Message("Deleted Successfully")
             End If
         Catch ex As Exception
-
+            Call Message(ex.Message)
         End Try
     End Sub
 
@@ -94,6 +94,7 @@ Public Class frmMenuIngred
             ' Reload after the modal dialog closes so the grid and totals show its changes.
             Call LoadIngredients()
         Catch ex As Exception
+            Call Message(ex.Message)
         End Try
     End Sub
 
