@@ -137,7 +137,7 @@ Public Class frmMenuIngredDetails
             ' The form closes only if the save call raises no exception.
             Me.Close()
         Catch ex As Exception
-
+            Message(ex.Message)
         End Try
     End Sub
 
