@@ -93,7 +93,7 @@ Public Class frmNewOrder
                 frmOrderDetail.ShowDialog()
             End If
         Catch ex As Exception
-
+            ModConn.Message(ex.Message)
         End Try
     End Sub
 
@@ -117,7 +117,7 @@ Public Class frmNewOrder
         Try
             GOrderType = "Bar"
             Me.Hide()
-            ' Works like takeaway but is governed by GNeedbaraddress. Unlike the other handlers,
+            ' Works like takeaway but is governed by GNeedbaraddress. As with takeaway,
             ' errors here are reported to the user.
             If GNeedbaraddress = False Then
                 frmOrderDetail.cmdOk_Click(sender, e)
