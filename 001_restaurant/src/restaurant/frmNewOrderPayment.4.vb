@@ -24,6 +24,7 @@ Partial Public Class frmNewOrderPayment
             End If
             Close()
         Catch ex As Exception
+            Message(ex.Message)
 
         End Try
     End Sub
@@ -190,7 +191,7 @@ Partial Public Class frmNewOrderPayment
             Dim files As String = ""
             Dim dir As String = ""
             If GFilepath = Nothing Then
-                dir = Application.StartupPath
+                dir = Application.StartupPath & IO.Path.DirectorySeparatorChar
             Else
                 dir = GFilepath
             End If
@@ -202,8 +203,8 @@ Partial Public Class frmNewOrderPayment
                     Dim reader As IO.StreamReader
                     reader = IO.File.OpenText(files)
                     Dim s As String = reader.ReadLine
-                    Dim values As String() = s.Split(",")
                     reader.Close()
+                    Dim values As String() = s.Split(",")
                     If values.Length > 1 Then
                         If Convert.ToInt32(values(0)) = 0 Then
                             frmCardResult.lblResult.Text = "Card Processing Successful." & vbNewLine & values(17).ToString & vbNewLine & "Amount Processed : " & Convert.ToDecimal(values(2))
@@ -337,7 +338,7 @@ Partial Public Class frmNewOrderPayment
                 lblRedeemAmt.Text = GOnePoint & "" : lblTotalPointsAmount.Text = FormatNumber(redeemAmount, 2, TriState.True, TriState.UseDefault, TriState.False)
                 lblAmountTender.Text = FormatNumber(Val(txtPayAmount.Text) + Val(txtCardPayment.Text) + Val(redeemAmount), 2, TriState.True, TriState.UseDefault, TriState.False)
             ElseIf txtReedem.Text = Nothing Or txtReedem.Text = "0.00" Or txtReedem.Text = "" Or Val(txtReedem.Text) = 0 Then
-                lblAmountTender.Text = "0.00"
+                lblAmountTender.Text = FormatNumber(Val(txtPayAmount.Text) + Val(txtCardPayment.Text), 2, TriState.True, TriState.UseDefault, TriState.False)
                 txtReedem.Text = ""
                 redeemAmount = "0.00"
             End If
