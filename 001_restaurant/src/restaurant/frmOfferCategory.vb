@@ -26,19 +26,21 @@ Public Class frmOfferCategory
             ds = objOfferCatLoad.GetOfferCategory(0, "OfferLoad")
             dgDiscountOffers.DataSource = ds.Tables(0)
         Catch ex As Exception
+            ModConn.Message(ex.Message)
         End Try
     End Sub
     Private Sub dgDiscountOffers_CellPainting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellPaintingEventArgs) Handles dgDiscountOffers.CellPainting
-        Dim sf As New StringFormat()
-        sf.Alignment = StringAlignment.Center
-        sf.LineAlignment = StringAlignment.Center
-        ' Row header cells have ColumnIndex -1. They show a 1-based row number, so row index 0
-        ' paints "1". Handled stops the default header painting.
-        If e.ColumnIndex < 0 AndAlso e.RowIndex >= 0 Then
-            e.PaintBackground(e.ClipBounds, True)
-            e.Graphics.DrawString((e.RowIndex + 1).ToString(), Me.Font, Brushes.Blue, e.CellBounds, sf)
-            e.Handled = True
-        End If
+        Using sf As New StringFormat()
+            sf.Alignment = StringAlignment.Center
+            sf.LineAlignment = StringAlignment.Center
+            ' Row header cells have ColumnIndex -1. They show a 1-based row number, so row index 0
+            ' paints "1". Handled stops the default header painting.
+            If e.ColumnIndex < 0 AndAlso e.RowIndex >= 0 Then
+                e.PaintBackground(e.ClipBounds, True)
+                e.Graphics.DrawString((e.RowIndex + 1).ToString(), Me.Font, Brushes.Blue, e.CellBounds, sf)
+                e.Handled = True
+            End If
+        End Using
     End Sub
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
@@ -62,6 +64,7 @@ Public Class frmOfferCategory
         Try
             ' MultiSelect is off, so at most one row can be selected.
             If dgDiscountOffers.SelectedRows.Count = 1 Then
+                OfferId = Convert.ToInt32(dgDiscountOffers.SelectedRows(0).Cells(0).Value)
                 isOfferCatAdd = False
                 objOfferCategory = New frmOfferCategoryDetails(OfferId)
                 objOfferCategory.ShowDialog()
@@ -79,6 +82,7 @@ Public Class frmOfferCategory
     Private Sub BtnDeleteWhole_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDeleteWhole.Click
         Try
             If dgDiscountOffers.SelectedRows.Count > 0 Then
+                OfferId = Convert.ToInt32(dgDiscountOffers.SelectedRows(0).Cells(0).Value)
                 frmMessageAlert.lblMessage.Text = "Are you sure to delete this Offer?"
                 frmMessageAlert.ShowDialog()
                 ' GCheckOK is read after the alert dialog closes. The delete runs only when it is
@@ -93,7 +97,7 @@ Public Class frmOfferCategory
                 ModConn.Message("Please select a row")
             End If
         Catch ex As Exception
-
+            ModConn.Message(ex.Message)
         End Try
     End Sub
 
@@ -137,9 +141,9 @@ Public Class frmOfferCategory
     Private Sub dgDiscountOffers_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgDiscountOffers.CellClick
         Try
             If dgDiscountOffers.SelectedRows.Count = 1 Then
-                ' Cells(0) is the hidden Id column, the first column added to the grid. Edit and
-                ' delete both act on this OfferId, so a row must be clicked before either is used.
-                OfferId = Convert.ToInt16(dgDiscountOffers.Rows(dgDiscountOffers.CurrentRow.Index).Cells(0).Value).ToString
+                ' Cells(0) is the hidden Id column, the first column added to the grid. A double
+                ' click edits this OfferId; Edit and Delete read the selected row themselves.
+                OfferId = Convert.ToInt32(dgDiscountOffers.Rows(dgDiscountOffers.CurrentRow.Index).Cells(0).Value)
             End If
         Catch ex As Exception
         End Try
