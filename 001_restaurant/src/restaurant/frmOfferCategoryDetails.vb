@@ -238,19 +238,25 @@ Public Class frmOfferCategoryDetails
 
                     If objOfferCategory.ExecuteNonQuery1(txtOffer.Text, Cat, X, y, Buy, OfferedBy, OfferValue, Format(dtStartDate.Value, "yyyy/MM/dd"), Format(dtEndDate.Value, "yyyy/MM/dd"), 0, "INSERT") = True Then
 
+                    Else
+                        Message("Offer could not be saved")
+                        Exit Sub
                     End If
 
                 End If
             Else
                 If objOfferCategory.ExecuteNonQuery1(txtOffer.Text, Cat, X, y, Buy, OfferedBy, OfferValue, Format(dtStartDate.Value, "yyyy/MM/dd"), Format(dtEndDate.Value, "yyyy/MM/dd"), offerCategoryId, "UPDATE") = True Then
 
+                Else
+                    Message("Offer could not be saved")
+                    Exit Sub
                 End If
 
             End If
-            ' The form closes whether the insert or update reports success or not.
+            ' The form closes once the insert or update reports success.
             Me.Close()
         Catch ex As Exception
-
+            Message(ex.Message)
         End Try
     End Sub
 
