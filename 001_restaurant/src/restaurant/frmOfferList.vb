@@ -19,7 +19,7 @@ Public Class frmOfferList
         Me.Close()
     End Sub
     ''' <summary>
-    ''' Any exception is swallowed, so a failed query leaves the grid showing its previous rows.
+    ''' A failed query leaves the grid showing its previous rows and the user is shown a message.
     ''' </summary>
     Sub LoadGrid()
         Try
@@ -29,6 +29,7 @@ Public Class frmOfferList
             ' SP_Id, SP_OfferName, Offer_Start_Date and Offer_End_Date.
             dgDiscountOffers.DataSource = dsOfferCatList.Tables(0)
         Catch ex As Exception
+            Message("Unable to load the Offers: " & ex.Message)
         End Try
     End Sub
 
@@ -96,7 +97,7 @@ Public Class frmOfferList
             End If
 
         Catch ex As Exception
-
+            Message("Unable to delete the Offer: " & ex.Message)
         End Try
     End Sub
 
