@@ -27,6 +27,7 @@ Public Class frmOfferProductAdd
             dtb = dasAllData.Tables(0)
             PopulateNodes(dtb, trvCategory.Nodes)
         Catch ex As Exception
+            ModConn.Message(ex.Message)
         End Try
     End Sub
 
@@ -197,6 +198,7 @@ Public Class frmOfferProductAdd
     End Sub
 
     Private Sub btnOk_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOk.Click
+        Dim intSaved As Integer = 0
         Try
             Dim decCatId As Object
             Dim intAttributeId As Object
@@ -224,9 +226,10 @@ Public Class frmOfferProductAdd
                 cmdOfferProduct.Parameters.AddWithValue("@CatId", decCatId)
                 cmdOfferProduct.Parameters.AddWithValue("@ProdId", ProdId)
                 cmdOfferProduct.Parameters.AddWithValue("@AttributeId", intAttributeId)
-                ' Each insert stands alone. If one fails, earlier rows stay saved and Close is
-                ' skipped, so the form stays open.
+                ' Each insert stands alone. If one fails, earlier rows stay saved and leave the
+                ' list, and Close is skipped, so the form stays open with the unsaved rows.
                 cmdOfferProduct.ExecuteNonQuery()
+                intSaved += 1
                 If Conn.State = ConnectionState.Open Then
                     Conn.Close()
                 End If
@@ -235,7 +238,13 @@ Public Class frmOfferProductAdd
 
             Close()
         Catch ex As Exception
-
+            If Conn.State = ConnectionState.Open Then
+                Conn.Close()
+            End If
+            For i As Integer = 1 To intSaved
+                dgOfferProducts.Rows.RemoveAt(0)
+            Next
+            ModConn.Message(ex.Message)
         End Try
     End Sub
 
