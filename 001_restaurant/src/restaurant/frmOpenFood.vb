@@ -66,7 +66,7 @@ Public Class frmOpenFood
             txtCostRate.Focus()
             Exit Sub
         End If
-        If chkPrinter.SelectedIndex = -1 Then
+        If chkPrinter.CheckedIndices.Count = 0 Then
             Message("Please Select the PrinterName") : Exit Sub
         End If
         ' Gross factor from the VAT percent, e.g. GTax 20 gives 1.20. Digit grouping is off so
@@ -129,8 +129,8 @@ Public Class frmOpenFood
                     txtaddrate.Text = ""
                 Else
                     txtaddrate.Text = ""
-                    ' Same gross-up as the VAT checkbox, but without rounding to 2 places.
-                    txtaddrate.Text = Val(txtCostRate.Text) * Val(FormatedGtax)
+                    ' Cost times the gross factor, rounded to 2 places.
+                    txtaddrate.Text = FormatNumber(Val(txtCostRate.Text) * Val(FormatedGtax), 2, TriState.True, TriState.UseDefault, TriState.False)
                 End If
             Else
                 txtaddrate.Text = ""
