@@ -153,7 +153,7 @@ Public Class frmOrderDetail
             ' there.
             GOrderTime = Format(Now, "yyyy/MM/dd h:mm:ss tt")
             ' The dialog closes before the menu opens. ShowDialog then blocks this handler until
-            ' the menu is closed, and any exception up to that point ends the handler without a
+            ' the menu is closed, and any exception up to that point ends the handler with a
             ' message.
             Me.Close()
             With frmEposMenu
@@ -164,6 +164,7 @@ Public Class frmOrderDetail
             frmEposMenu.pnlProductButton.Controls.Clear()
             frmEposMenu.ShowDialog()
         Catch ex As Exception
+            ModConn.Message(ex.Message)
             Exit Sub
         End Try
     End Sub
@@ -324,7 +325,7 @@ Public Class frmOrderDetail
 
             Dim ds As New DataSet
             ' GCusPoints falls back to 0 when no used-points row comes back. An exception anywhere
-            ' here leaves GCusId and the points at their earlier values.
+            ' here goes to the caller, which writes no bill.
             ds = ObjLoyality.GetLoyalityUsed("GetLoyalityUsedPoints", GCusId, 0.0)
             If ds.Tables(0).Rows.Count <> 0 Then
                 GCusPoints = ds.Tables(0).Rows(0)(0)
@@ -332,6 +333,7 @@ Public Class frmOrderDetail
                 GCusPoints = 0
             End If
         Catch ex As Exception
+            Throw
         End Try
 
     End Sub
