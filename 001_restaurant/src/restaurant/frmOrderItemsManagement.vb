@@ -52,22 +52,24 @@ Public Class frmOrderItemsManagement
                 End With
             End If
         Catch eX As Exception
+            Message(eX.Message)
         End Try
     End Sub
 
     Private Sub dgViewSelectedItem_CellPainting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellPaintingEventArgs) Handles dgViewSelectedItem.CellPainting
-        Dim sf As New StringFormat
-        sf.Alignment = StringAlignment.Center
-        sf.LineAlignment = StringAlignment.Center
-        With sender
-            ' Only the row header cells of data rows; it draws a 1-based row number and suppresses
-            ' the default painting.
-            If e.ColumnIndex < 0 AndAlso e.RowIndex >= 0 Then
-                e.PaintBackground(e.ClipBounds, True)
-                e.Graphics.DrawString((e.RowIndex + 1).ToString, Me.Font, Brushes.Blue, e.CellBounds, sf)
-                e.Handled = True
-            End If
-        End With
+        Using sf As New StringFormat
+            sf.Alignment = StringAlignment.Center
+            sf.LineAlignment = StringAlignment.Center
+            With sender
+                ' Only the row header cells of data rows; it draws a 1-based row number and
+                ' suppresses the default painting.
+                If e.ColumnIndex < 0 AndAlso e.RowIndex >= 0 Then
+                    e.PaintBackground(e.ClipBounds, True)
+                    e.Graphics.DrawString((e.RowIndex + 1).ToString, Me.Font, Brushes.Blue, e.CellBounds, sf)
+                    e.Handled = True
+                End If
+            End With
+        End Using
     End Sub
 
     Private Sub cmdDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDown.Click
