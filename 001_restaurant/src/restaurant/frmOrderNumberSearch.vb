@@ -9,13 +9,13 @@ Public Class frmOrderNumberSearch
     End Sub
 
     Private Sub txtOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtOk.Click
-        ' txtBillNo is read-only, so only the keypad fills it. Empty or non-numeric text shows
-        ' PnlError and keeps the dialog open.
+        ' txtBillNo is read-only, so only the keypad fills it. Empty or non-numeric text, or a
+        ' number above Int32.MaxValue, shows PnlError and keeps the dialog open.
         If txtBillNo.Text = "" Then
             Me.PnlError.Visible = True
             Exit Sub
         Else
-            If IsNumeric(txtBillNo.Text) = False Then
+            If IsNumeric(txtBillNo.Text) = False OrElse Val(txtBillNo.Text) > Integer.MaxValue Then
                 Me.PnlError.Visible = True
                 Exit Sub
             Else
@@ -25,8 +25,7 @@ Public Class frmOrderNumberSearch
                     _dsWebOrder = objWeborder.GetWebOrderDetails("", "", "", GOrderBillno)
                     If _dsWebOrder.Tables(0).Rows.Count <> 0 Then
                         ' FormatNumber with no decimals and no digit grouping hands
-                        ' Convert.ToInt32 plain integer text. Entries above Int32.MaxValue make it
-                        ' throw.
+                        ' Convert.ToInt32 plain integer text.
                         GOrderBillno = Convert.ToInt32(FormatNumber(txtBillNo.Text, 0, TriState.True, TriState.UseDefault, TriState.False))
                         Me.Close()
                     Else
