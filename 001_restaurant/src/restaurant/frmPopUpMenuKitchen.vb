@@ -279,10 +279,9 @@ Public Class frmPopUpMenuKitchen
         Try
             Dim SelectedButton As New Button
             SelectedButton = sender
-            ' White marks an extra not yet picked; after one click it turns blue, so a second
+            ' White marks an extra not yet picked; once its line is added it turns blue, so a second
             ' click on the same button adds nothing until the buttons are rebuilt.
             If SelectedButton.BackColor = Color.White Then
-                SelectedButton.BackColor = Color.CornflowerBlue
 
                 Dim da As SqlClient.SqlDataAdapter
                 Dim Dt As DataTable
@@ -310,10 +309,11 @@ Public Class frmPopUpMenuKitchen
                         ' price is nonzero, else 0.
                         ObjEpos.AddUpdateRestaurantSelectedItem(0, Val(GBillNO), Format(Now(), "yyyy/MM/dd h:mm:ss tt"), "-" & SelectedButton.Text, ItemCode, IIf((Val(ItemRate(SelectedButton.Name)) <> 0), 1, 0), 0, ItemRate(SelectedButton.Name), Date.Now, False, Dt.Rows(0)("Staffcode"), Dt.Rows(0)("PrinterId"), _
                         0, Dt.Rows(0)("Till"), "TempSelectedItem", 1, Dt.Rows(0)("itemno"), 0)
+                        SelectedButton.BackColor = Color.CornflowerBlue
                     End If
 
                 Catch ex As Exception
-
+                    objError.WriteToErrorLog(ex.Message, "Button_Click", "frmPopUpMenuKitchen")
                 End Try
 
                 ' The totals are recomputed only after both order lists have reloaded.
