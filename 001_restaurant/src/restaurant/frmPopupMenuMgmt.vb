@@ -88,7 +88,7 @@ Public Class frmPopupMenuMgmt
             Message("Saved sucessfully")
             LoadPopMenu()
         Catch ex As Exception
-
+            Message(ex.Message)
         End Try
     End Sub
 
@@ -125,6 +125,7 @@ Public Class frmPopupMenuMgmt
                 Me.dgIngredients.Rows.RemoveAt(dgIngredients.CurrentRow.Index)
             End If
         Catch ex As Exception
+            Message(ex.Message)
 
         End Try
     End Sub
@@ -155,7 +156,7 @@ Public Class frmPopupMenuMgmt
             End If
 
             Dim PasteCommand As New SqlClient.SqlCommand
-            PasteCommand = New SqlClient.SqlCommand("insert into popupmenu (product_code,item,Rank,rate) select @ProdCode, item,Rank,rate from popupmenu where product_code=@CopiedMenu", Conn)
+            PasteCommand = New SqlClient.SqlCommand("delete from popupmenu where product_code=@ProdCode and product_code<>@CopiedMenu; insert into popupmenu (product_code,item,Rank,rate) select @ProdCode, item,Rank,rate from popupmenu where product_code=@CopiedMenu", Conn)
             PasteCommand.Parameters.AddWithValue("@ProdCode", ProdCode)
             PasteCommand.Parameters.AddWithValue("@CopiedMenu", CopiedMenu)
             ' Conn is shared, so it is opened only when closed and is closed again straight after
@@ -176,6 +177,7 @@ Public Class frmPopupMenuMgmt
         Catch ex As Exception
             ' This closes the shared connection when the paste fails partway.
             If Conn.State = ConnectionState.Open Then Conn.Close()
+            Message(ex.Message)
 
         End Try
     End Sub
