@@ -54,7 +54,7 @@ Public Class frmPostCode
             Dim rowIndx As Object
             Dim strAddress() As Object
 
-            rowIndx = dgPostcode.SelectedRows(0).Index - 1
+            rowIndx = dgPostcode.SelectedRows(0).Index
             ' Grid rows hold records of at least ten ';'-separated fields, with the postcode at
             ' index 9.
             strAddress = dgPostcode.Rows.Item(rowIndx).Cells(0).Value.ToString.Split(";")
@@ -87,17 +87,18 @@ Public Class frmPostCode
             e.Graphics.DrawString((e.RowIndex + 1).ToString, Me.Font, Brushes.Blue, e.CellBounds, s)
             e.Handled = True
         End If
+        s.Dispose()
     End Sub
 
     Private Sub cmdVBottomBtn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdVBottomBtn.Click
-        Me.dgPostcode.FirstDisplayedScrollingRowIndex += 10
+        Me.dgPostcode.FirstDisplayedScrollingRowIndex = Math.Min(Me.dgPostcode.FirstDisplayedScrollingRowIndex + 10, Me.dgPostcode.Rows.Count - 1)
     End Sub
 
     Private Sub cmdVTopBtn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdVTopBtn.Click
         ' This only scrolls when there are more than 12 rows. A first visible index of 20 moves
         ' back 10 to 10.
         If dgPostcode.Rows.Count > 12 Then
-            If (dgPostcode.FirstDisplayedScrollingRowIndex - 5) < 1 Then
+            If (dgPostcode.FirstDisplayedScrollingRowIndex - 10) < 1 Then
                 dgPostcode.FirstDisplayedScrollingRowIndex = 0
             Else
                 dgPostcode.FirstDisplayedScrollingRowIndex -= 10
