@@ -13,14 +13,14 @@ Public Class frmPrinterManagement
     End Sub
     Sub bindlocation()
         Try
-            ' Any failure is swallowed, and the grid then keeps the rows it already had.
+            ' Any failure is reported to the user, and the grid then keeps the rows it already had.
             Dim ds As DataSet = objprintersetup.getlocation(0)
             dgPrinterLocation.DataSource = ds.Tables(0)
             ' Binding selects the first row, so the selection is cleared to make Edit and Delete
             ' wait for an explicit pick.
             dgPrinterLocation.ClearSelection()
         Catch ex As Exception
-
+            ModConn.Message("Unable to load printer locations: " & ex.Message)
         End Try
     End Sub
     Sub bindprinter()
@@ -29,7 +29,7 @@ Public Class frmPrinterManagement
             dgPrinter.DataSource = ds.Tables(0)
             dgPrinter.ClearSelection()
         Catch ex As Exception
-
+            ModConn.Message("Unable to load printers: " & ex.Message)
         End Try
     End Sub
 
