@@ -61,7 +61,7 @@ Public Class frmPrinterManagementDetails
             cmblocation.ValueMember = "LocationId"
             cmblocation.SelectedIndex = -1
         Catch ex As Exception
-
+            ModConn.Message(ex.Message)
         End Try
     End Sub
 
@@ -85,7 +85,7 @@ Public Class frmPrinterManagementDetails
             objprintersetup.AddUpdatePrinterlocation(LblLocationId.Text, txtlocation.Text)
             Me.Close()
         Catch ex As Exception
-
+            ModConn.Message(ex.Message)
         End Try
     End Sub
 
