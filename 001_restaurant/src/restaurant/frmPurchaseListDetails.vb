@@ -16,6 +16,7 @@ Public Class frmPurchaseListDetails
                 Clear()
             End If
         Catch ex As Exception
+            Message(ex.Message)
         End Try
     End Sub
     Sub LoadStockItem()
@@ -84,6 +85,11 @@ Public Class frmPurchaseListDetails
                 cmbSupplier.Focus()
                 Exit Sub
             End If
+            If cmbProduct.SelectedIndex = -1 Then
+                Message("Select the Product")
+                cmbProduct.Focus()
+                Exit Sub
+            End If
             If Trim(TxtQtyPerPiece.Text) = "" Then
                 Message("Enter the Qty / Piece of the Item")
                 TxtQtyPerPiece.Focus()
@@ -126,6 +132,7 @@ Public Class frmPurchaseListDetails
             ObjSupplier.AddUpdateRestaurantSupplierProduct(Val(lblSPId.Text), Val(cmbProduct.SelectedValue), cmbUnit.Text, Val(TxtQtyPerPiece.Text), Val(TxtPiecesPerBox.Text), Val(TxtPrice.Text), cmbSupplier.SelectedValue, Val(TxtServingUnit.Text), Val(txtPerGrams.Text))
             Me.Close()
         Catch ex As Exception
+            Message(ex.Message)
         End Try
     End Sub
 
