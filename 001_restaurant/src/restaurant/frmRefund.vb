@@ -318,16 +318,16 @@ Public Class frmRefund
                 If chipAndPinCheck = 1 Then
                     Try
                         Dim totalPrice As Object
-                        totalPrice = FormatNumber(Val(lblRefundAmt.Text), 2)
+                        totalPrice = FormatNumber(Val(lblRefundAmt.Text), 2, TriState.True, TriState.UseDefault, TriState.False)
                         Dim f As String = String.Empty
                         f = GFilepath & "T0000001.in"
                         Dim fs As StreamWriter = File.CreateText(f)
                         frmMessageAlert.lblMessage.Text = "Card holder present?"
                         frmMessageAlert.ShowDialog()
                         If GCheckOK Then
-                            fs.WriteLine("T,001,02,0000,,,,,,," & totalPrice(1) & ",0.00000,,,,,,,,,,," & GCardReference & "," & GAccountId)
+                            fs.WriteLine("T,001,02,0000,,,,,,," & totalPrice & ",0.00000,,,,,,,,,,," & GCardReference & "," & GAccountId)
                         Else
-                            fs.WriteLine("T,001,02,1000,,,,,,," & totalPrice(1) & ",0.00000,,,,,,,,,,," & GCardReference & "," & GAccountId)
+                            fs.WriteLine("T,001,02,1000,,,,,,," & totalPrice & ",0.00000,,,,,,,,,,," & GCardReference & "," & GAccountId)
                         End If
 
                         fs.Close()
@@ -415,8 +415,8 @@ Public Class frmRefund
                     timerCard.Stop()
                     Dim reader As StreamReader = File.OpenText(FileCard1)
                     Dim s As String = reader.ReadLine
-                    Dim arr As String() = s.Split(","c)
                     reader.Close()
+                    Dim arr As String() = s.Split(","c)
                     ' The first field is the result code: 0 success, 7 declined, anything else an
                     ' error. Field 17 is the text shown, and field 2 the amount on success.
                     If arr.Length > 1 Then
@@ -587,6 +587,8 @@ Public Class frmRefund
                 ev.HasMorePages = False
             End If
             myBrush.Dispose()
+            PrtFont.Dispose()
+            PrtFont2.Dispose()
 
         Catch ex As Exception
 
@@ -616,7 +618,7 @@ Public Class frmRefund
                 If ModConn.IsChipIn = True Then
                     Try
                         Dim totalPrice As Object
-                        totalPrice = FormatNumber(Val(lblRefundAmt.Text), 2)
+                        totalPrice = FormatNumber(Val(lblRefundAmt.Text), 2, TriState.True, TriState.UseDefault, TriState.False)
                         Dim f As String = String.Empty
                         f = GFilepath & "T0000001.in"
                         Dim fs As StreamWriter = File.CreateText(f)
@@ -625,10 +627,10 @@ Public Class frmRefund
                         ' Only the fourth field differs between cardholder present and not
                         ' present.
                         If GCheckOK Then
-                            fs.WriteLine("T,001,02,0000,,,,,,," & totalPrice(1) & ",0.00000,,,,,,,,,,," & GCardReference & "," & GAccountId)
+                            fs.WriteLine("T,001,02,0000,,,,,,," & totalPrice & ",0.00000,,,,,,,,,,," & GCardReference & "," & GAccountId)
                         Else
 
-                            fs.WriteLine("T,001,02,1000,,,,,,," & totalPrice(1) & ",0.00000,,,,,,,,,,," & GCardReference & "," & GAccountId)
+                            fs.WriteLine("T,001,02,1000,,,,,,," & totalPrice & ",0.00000,,,,,,,,,,," & GCardReference & "," & GAccountId)
                         End If
                         fs.Close()
                         frmCardResult.lblResult.Text = "Processing Card. Please wait...."
@@ -687,7 +689,7 @@ Public Class frmRefund
                 Message("Please select the Refund Item ")
             End If
         Catch ex As Exception
-
+            Message(ex.Message)
         End Try
     End Sub
 
