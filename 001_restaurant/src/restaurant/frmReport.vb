@@ -45,7 +45,7 @@ Public Class frmReport
         dset = objReportClass.GetRestaurantSettingsDetails("Settings")
         GReportDate = dset.Tables(0).Rows(0).Item("Report_date")
         Dim ch As Object = dset.Tables(0).Rows(0).Item("Tax")
-        If ch <> 0 Then
+        If Not IsDBNull(ch) AndAlso ch <> 0 Then
             tax = ch
         Else
             tax = 0
@@ -757,7 +757,7 @@ Public Class frmReport
                 ReportViewer1.PrintDialog()
             End If
         Catch ex As Exception
-
+            ModConn.Message(ex.ToString)
         End Try
 
     End Sub
@@ -949,7 +949,12 @@ Public Class frmReport
             Dim Att As New Net.Mail.Attachment(Path.Combine(DirectoryName, strFileName & ".xls"))
 
             mail.Attachments.Add(Att)
-            SmtpServer.Send(mail)
+            Try
+                SmtpServer.Send(mail)
+            Finally
+                mail.Dispose()
+                SmtpServer.Dispose()
+            End Try
             ModConn.Message("Mail Send to '" & GMailTo & "'")
 
 
