@@ -74,7 +74,7 @@ Public Class frmSpecialOfferProductPopup
                         cmdCatButton(i).BackgroundImage = System.Drawing.Image.FromStream(New System.IO.MemoryStream(CType(ds.Tables(0).Rows(i)("MenuImages"), Byte())))
 
 
-                        Dim ButtTx As String = ds.Tables(0).Rows(i)("Catg_Name").ToString
+                        Dim ButtTx As String = ds.Tables(0).Rows(i)("Product_name").ToString
                         If ButtTx.Contains("&") Then
                             Dim TempBuff As String() = ButtTx.Split("&")
                             Dim Buffer As String = ""
@@ -175,7 +175,7 @@ Public Class frmSpecialOfferProductPopup
                 End If
                 ' The line is saved to TempSelectedItem before the reloads below, so the main
                 ' form's lists and total include it.
-                ObjEpos.AddUpdateRestaurantSelectedItem(0, Val(GBillNO), GReportDate, frmEposMenu.dgViewSelectedItem.Rows(RowIndex).Cells(1).Value, ProductCode, frmEposMenu.dgViewSelectedItem.Rows(RowIndex).Cells(0).Value, 0, frmEposMenu.dgViewSelectedItem.Rows(RowIndex).Cells(3).Value, Date.Now, frmEposMenu.dgViewSelectedItem.Rows(RowIndex).Cells(6).Value, GStaffcode, frmEposMenu.dgViewSelectedItem.Rows(RowIndex).Cells(7).Value, 0, GTillNo, "TempSelectedItem", 0, frmEposMenu.itemno, 0)
+                ObjEpos.AddUpdateRestaurantSelectedItem(0, Val(GBillNO), GReportDate, frmEposMenu.dgViewSelectedItem.Rows(RowIndex).Cells(1).Value, clickButton.Tag, frmEposMenu.dgViewSelectedItem.Rows(RowIndex).Cells(0).Value, 0, frmEposMenu.dgViewSelectedItem.Rows(RowIndex).Cells(3).Value, Date.Now, frmEposMenu.dgViewSelectedItem.Rows(RowIndex).Cells(6).Value, GStaffcode, frmEposMenu.dgViewSelectedItem.Rows(RowIndex).Cells(7).Value, 0, GTillNo, "TempSelectedItem", 0, frmEposMenu.itemno, 0)
 
                 frmEposMenu.LoadOldOrderList()
                 frmEposMenu.LoadTempOrderList()
@@ -197,9 +197,9 @@ Public Class frmSpecialOfferProductPopup
                 frmEposMenu.newOrdCancel = False
 
             Else
-                ' The removal reads cell 5 of the main grid's selected row. With no row selected,
-                ' SelectedRows(0) throws, the catch logs it, and the button stays picked.
-                ObjEpos.AddUpdateRestaurantSelectedItem(0, frmEposMenu.dgViewSelectedItem.Rows(frmEposMenu.dgViewSelectedItem.SelectedRows(0).Index).Cells(5).Value, GReportDate, " - " & clickButton.Text, ProductCode, 0, VatPrice, 0, Date.Now, False, GStaffcode, 1, 0, GTillNo, "DeletePop", 0, frmEposMenu.itemno, 0)
+                ' The removal uses the current bill number, the line's name and the clicked
+                ' product's code, as the pick does.
+                ObjEpos.AddUpdateRestaurantSelectedItem(0, Val(GBillNO), GReportDate, " (Free) " & clickButton.Text, clickButton.Tag, 0, VatPrice, 0, Date.Now, False, GStaffcode, 1, 0, GTillNo, "DeletePop", 0, frmEposMenu.itemno, 0)
 
                 clickButton.BackColor = Color.White
                 frmEposMenu.LoadOldOrderList()
