@@ -14,6 +14,7 @@ Public Class frmStockEmail
     ''' Holds one table of marked rows for the current supplier; it is rebuilt on each send click.
     ''' </summary>
     Dim dset As New DataSet
+    Dim SendFailed As Boolean = False
 
     Private Sub frmStockEmail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
@@ -35,6 +36,7 @@ Public Class frmStockEmail
                 dgStock.ClearSelection()
             End If
         Catch ex As Exception
+            Message(ex.ToString())
         End Try
     End Sub
 
@@ -89,6 +91,7 @@ Public Class frmStockEmail
             ncount = 0
             Dim NeedStockFalse As Boolean = False
             dset.Tables.Clear()
+            SendFailed = False
             If dgStock.Rows.Count = 0 Then
                 Message("No Stock from the list")
             Else
@@ -208,10 +211,12 @@ Public Class frmStockEmail
 
                     End If
                 Next
-                ' Reached even when a send failed, because SendStockEmail reports its own errors
-                ' and does not rethrow.
-                Message("Stock mail send successfully")
-                Me.Close()
+                ' SendStockEmail reports its own errors and does not rethrow, so a failed send
+                ' is tracked in SendFailed and keeps the form open.
+                If Not SendFailed Then
+                    Message("Stock mail send successfully")
+                    Me.Close()
+                End If
             End If
         Catch ex As Exception
             Message(ex.ToString())
@@ -256,9 +261,9 @@ Public Class frmStockEmail
             dset.Tables(0).Rows.Clear()
 
             Dim now As DateTime = DateTime.Now
-            ' hh is a 12-hour value, so 2:07 AM and 2:07 PM both end in "0207". Two sends for one
-            ' supplier in the same minute get the same file name.
-            Dim Day As String = now.ToString("ddMMyyyyhhmm")
+            ' HH is a 24-hour value, and seconds and milliseconds keep two sends for one
+            ' supplier apart.
+            Dim Day As String = now.ToString("ddMMyyyyHHmmssfff")
 
             Dim OrderFolder As String = "C:\PurchaseOrder".Replace("\"c, Path.DirectorySeparatorChar)
             Directory.CreateDirectory(OrderFolder)
@@ -287,42 +292,46 @@ Public Class frmStockEmail
 
             Try
                 Dim mail As New MailMessage()
-                Dim smtp As New SmtpClient()
-                smtp.Credentials = New System.Net.NetworkCredential(CStr(GMailFrom), CStr(GMailPassword))
-                ' The mail server setting is "host" or "host:port" (587 when no port is given);
-                ' 587 and 465 use TLS.
-                Dim MailHost() As String = CStr(GMailserver).Split(":"c)
-                smtp.Port = IIf(MailHost.Length > 1, Val(MailHost(MailHost.Length - 1)), 587)
-                smtp.Host = MailHost(0)
-                smtp.EnableSsl = (smtp.Port = 587 Or smtp.Port = 465)
+                Using smtp As New SmtpClient()
+                    smtp.Credentials = New System.Net.NetworkCredential(CStr(GMailFrom), CStr(GMailPassword))
+                    ' The mail server setting is "host" or "host:port" (587 when no port is given);
+                    ' 587 and 465 use TLS.
+                    Dim MailHost() As String = CStr(GMailserver).Split(":"c)
+                    smtp.Port = IIf(MailHost.Length > 1, Val(MailHost(MailHost.Length - 1)), 587)
+                    smtp.Host = MailHost(0)
+                    smtp.EnableSsl = (smtp.Port = 587 Or smtp.Port = 465)
 
-                Dim e As New MailMessage()
-                e.From = New MailAddress(GMailFrom, "Require Purchase Items on " + Date.Now.ToString() + "", System.Text.Encoding.UTF8)
-                e.CC.Add(GMailFrom)
-                e.Subject = "Require Purchase Items On (" + Date.Now.ToString() + ")"
-                e.DeliveryNotificationOptions = DeliveryNotificationOptions.OnFailure
-                e.To.Add(SupplierMail)
-                e.Body = "This is Require Purchase Order Details On (" + Date.Now.ToString() + "), Please refer attachement file."
-                e.DeliveryNotificationOptions = DeliveryNotificationOptions.OnFailure
-                e.ReplyTo = New MailAddress(GMailFrom)
-                Dim file As New System.Net.Mail.Attachment(FileName)
-                e.Attachments.Add(file)
-                smtp.Send(e)
+                    Using e As New MailMessage()
+                        e.From = New MailAddress(GMailFrom, "Require Purchase Items on " + Date.Now.ToString() + "", System.Text.Encoding.UTF8)
+                        e.CC.Add(GMailFrom)
+                        e.Subject = "Require Purchase Items On (" + Date.Now.ToString() + ")"
+                        e.DeliveryNotificationOptions = DeliveryNotificationOptions.OnFailure
+                        e.To.Add(SupplierMail)
+                        e.Body = "This is Require Purchase Order Details On (" + Date.Now.ToString() + "), Please refer attachement file."
+                        e.DeliveryNotificationOptions = DeliveryNotificationOptions.OnFailure
+                        e.ReplyTo = New MailAddress(GMailFrom)
+                        Dim file As New System.Net.Mail.Attachment(FileName)
+                        e.Attachments.Add(file)
+                        smtp.Send(e)
+                    End Using
+                End Using
             Catch ex As Exception
                 ' Any failure from here on shows this, including an address in SupplierMail that
                 ' MailAddress cannot parse.
                 Message("Mail not send,Check Supplier email id")
+                SendFailed = True
             End Try
 
         Catch ex As Exception
             Message(ex.ToString())
+            SendFailed = True
         End Try
     End Sub
 
     Private Sub dgStock_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgStock.CellClick
         ' Columns 7 and 8 are NeedStock and Notes. They are filled through dialogs only when
         ' GNeedAdminKeyboard is set.
-        If e.ColumnIndex = 7 Then
+        If e.ColumnIndex = 7 AndAlso e.RowIndex >= 0 Then
             If GNeedAdminKeyboard Then
                 My.Forms.frmQty.Text = "Stock in Grams"
                 My.Forms.frmQty.ShowDialog()
@@ -330,7 +339,7 @@ Public Class frmStockEmail
                 ' gives "1500.00".
                 dgStock.Rows(e.RowIndex).Cells("NeedStock").Value = FormatNumber(GKeypadValue, 2, TriState.True, TriState.UseDefault, TriState.False)
             End If
-        ElseIf e.ColumnIndex = 8 Then
+        ElseIf e.ColumnIndex = 8 AndAlso e.RowIndex >= 0 Then
             If GNeedAdminKeyboard Then
                 If My.Forms.frmKeyboard.ShowDialog() = DialogResult.OK Then
                     dgStock.Rows(e.RowIndex).Cells("Notes").Value = GKeypadValue1
