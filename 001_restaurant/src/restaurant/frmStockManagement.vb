@@ -42,7 +42,7 @@ Public Class frmStockManagement
             ' selected.
             Me.cmbIngredients.SelectedValue = "0"
         Catch ex As Exception
-
+            ModConn.Message(ex.Message)
         End Try
     End Sub
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
@@ -66,7 +66,7 @@ Public Class frmStockManagement
                 LoadStocks()
             End If
         Catch ex As Exception
-
+            ModConn.Message(ex.Message)
         End Try
     End Sub
     Private Sub cmbProductList_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbIngredients.SelectedIndexChanged
