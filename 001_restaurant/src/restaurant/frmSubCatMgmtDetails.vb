@@ -68,6 +68,7 @@ Public Class frmSubCatMgmtDetails
                     End If
                 Else
                     cmbSubCategoryRank.DataSource = Nothing
+                    cmbSubCategoryRank.Items.Clear()
                     cmbSubCategoryRank.Items.Add(1)
                     cmbSubCategoryRank.SelectedItem = 1
                 End If
@@ -85,8 +86,8 @@ Public Class frmSubCatMgmtDetails
         LoadEvent = True
         cmbCategory.SelectedValue = Ds.Tables(0).Rows(0)("Parent_id")
         LoadEvent = False
-        TxtDescription.Text = Ds.Tables(0).Rows(0)("Description")
-        txtImage.Text = Ds.Tables(0).Rows(0)("Images")
+        TxtDescription.Text = Ds.Tables(0).Rows(0)("Description").ToString
+        txtImage.Text = Ds.Tables(0).Rows(0)("Images").ToString
         Dim Ds3 As New DataSet
         Ds3 = ObjCategory.GetRestaurantCategoryDetails(cmbCategory.SelectedValue, 0, "SubCatRank1")
         If Ds3.Tables(0).Rows.Count > 0 Then cmbSubCategoryRank.DataSource = Ds3.Tables(0)
@@ -162,14 +163,18 @@ L2:
             ObjCategory.AddUpdateRestaurantCategoryDetails(Val(lblSubId.Text), Replace(txtSubCatName.Text, "'", "''"), CInt(Val(cmbSubCategoryRank.Text)), cmbCategory.SelectedValue, bColour, txtImage.Text, CStr(PrintingId), "", False, TxtDescription.Text, cmbMenuOption.Text, False, cmbCategory.Text, txtImage.Text)
             If Not Val(lblSubId.Text) = 0 Then
                 ' On edit, menu rows under this sub-category get the same printer list and colour.
-                Dim com As New SqlClient.SqlCommand("Update menu set PrinterId=@PrinterId, color=@Color where Categ_id=@CategId", Conn)
-                com.Parameters.AddWithValue("@PrinterId", CStr(PrintingId))
-                com.Parameters.AddWithValue("@Color", bColour)
-                com.Parameters.AddWithValue("@CategId", Val(lblSubId.Text))
-                ' The shared connection is opened only if closed and closed again afterwards.
-                If Conn.State = ConnectionState.Closed Then Conn.Open()
-                com.ExecuteNonQuery()
-                If Conn.State = ConnectionState.Open Then Conn.Close()
+                Using com As New SqlClient.SqlCommand("Update menu set PrinterId=@PrinterId, color=@Color where Categ_id=@CategId", Conn)
+                    com.Parameters.AddWithValue("@PrinterId", CStr(PrintingId))
+                    com.Parameters.AddWithValue("@Color", bColour)
+                    com.Parameters.AddWithValue("@CategId", Val(lblSubId.Text))
+                    ' The shared connection is opened only if closed and closed again afterwards.
+                    Try
+                        If Conn.State = ConnectionState.Closed Then Conn.Open()
+                        com.ExecuteNonQuery()
+                    Finally
+                        If Conn.State = ConnectionState.Open Then Conn.Close()
+                    End Try
+                End Using
             End If
             Me.Close()
         Catch ex As Exception
