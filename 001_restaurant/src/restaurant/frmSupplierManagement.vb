@@ -39,7 +39,7 @@ Public Class frmSupplierManagement
             ' Nothing stays selected after a rebind, so edit and delete need a fresh pick.
             DGSuppliers.ClearSelection()
         Catch ex As Exception
-
+            Message("Unable to load supplier details.")
         End Try
     End Sub
 
@@ -69,8 +69,9 @@ Public Class frmSupplierManagement
         frmMessageAlert.lblMessage.Text = "Are you sure you want to delete?"
         frmMessageAlert.ShowDialog()
         If GCheckOK Then
-            Dim iRowindex As Integer = DGSuppliers.CurrentRow.Index
-            ObjCategory.DeleteRestaurantCategoryDetails(Val(DGSuppliers.Rows(iRowindex).Cells("id").Value.ToString), "Supplier")
+            For Each row As DataGridViewRow In DGSuppliers.SelectedRows
+                ObjCategory.DeleteRestaurantCategoryDetails(Val(row.Cells("id").Value.ToString), "Supplier")
+            Next
             BindSuppliers()
             Message("Deleted Successfully")
         End If
