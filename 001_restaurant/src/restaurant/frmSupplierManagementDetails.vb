@@ -11,15 +11,15 @@ Public Class frmSupplierManagementDetails
             ' lblSId is hidden and must be set before the form loads. An empty or zero value gives
             ' add mode, and any other number opens that supplier for editing.
             If Val(lblSId.Text) <> 0 Then
-                LoadSupplier()
                 isupdate = True
                 identity = CInt(Val(lblSId.Text))
+                LoadSupplier()
             Else
                 isupdate = False
                 Clear()
             End If
         Catch ex As Exception
-
+            Call ModConn.Message(ex.Message)
         End Try
 
     End Sub
@@ -136,7 +136,7 @@ Public Class frmSupplierManagementDetails
                 Me.Close()
             End If
         Catch ex As Exception
-
+            Call ModConn.Message(ex.Message)
         End Try
     End Sub
 
