@@ -46,9 +46,10 @@ Public Class frmTableManagement
         cmbArea.DataSource = Ds.Tables(0)
         cmbArea.DisplayMember = "Area-AreaId"
         cmbArea.ValueMember = "AreaId"
-        ' With no area rows, Rows(0) throws here, and the caller's Catch skips the remaining
-        ' loads.
-        cmbArea.SelectedValue = Ds.Tables(0).Rows(0)("AreaId")
+        ' With no area rows, the selection is left unset.
+        If Ds.Tables(0).Rows.Count > 0 Then
+            cmbArea.SelectedValue = Ds.Tables(0).Rows(0)("AreaId")
+        End If
 
     End Sub
     Public Sub LoadTable()
@@ -178,6 +179,7 @@ Public Class frmTableManagement
 
             End If
         Catch ex As Exception
+            ModConn.Message(ex.Message)
 
         End Try
 
@@ -190,6 +192,7 @@ Public Class frmTableManagement
             objTableManagement.AddUpdateRestaurantReservationSettings(Val(lblReserveId.Text), cmbReserveAlert.Text, cmbReserveRelive.Text, cmbTableReceipt.Text)
             Close()
         Catch ex As Exception
+            ModConn.Message(ex.Message)
 
         End Try
     End Sub
