@@ -30,7 +30,7 @@ Public Class frmTableManagementDetails
 
             End If
         Catch ex As Exception
-
+            Message(ex.Message)
         End Try
        
     End Sub
@@ -47,8 +47,8 @@ Public Class frmTableManagementDetails
     Public Sub GetArea()
         Dim ds As New DataSet
         Dim ds1 As New DataSet
-        ' Both lookups use the same id; when both return a row, the table's X and Y overwrite the
-        ' area's.
+        ' Both lookups use the same id; the table row is applied only in table mode, where its X
+        ' and Y overwrite the area's.
         ds = objTablemanagement.GetRestaurantAreaTableManagement(Val(lblTId.Text), 0, "Area")
         ds1 = objTablemanagement.GetRestaurantAreaTableManagement(Val(lblTId.Text), 0, "Table")
         If ds.Tables(0).Rows.Count > 0 Then
@@ -62,7 +62,7 @@ Public Class frmTableManagementDetails
             End If
             
         End If
-        If ds1.Tables(0).Rows.Count > 0 Then
+        If lblTName.Text = "Table" AndAlso ds1.Tables(0).Rows.Count > 0 Then
             cmbArea.SelectedValue = ds1.Tables(0).Rows(0).Item("AreaId")
             txtCapacity.Text = ds1.Tables(0).Rows(0).Item("Capacity")
             txtTableName.Text = ds1.Tables(0).Rows(0).Item("Table_No")
@@ -101,7 +101,7 @@ Public Class frmTableManagementDetails
                 ' IsNumeric accepts decimals, so Val keeps them: "2.5" gives 2.5.
                 AreaId = Val(txtArea.Text)
             ElseIf lblTName.Text = "Table" Then
-                If cmbArea.Text = "" Then
+                If cmbArea.Text = "" OrElse cmbArea.SelectedValue Is Nothing Then
                     Message(" Please select the Area")
                     cmbArea.Focus()
                     Exit Sub
@@ -143,7 +143,7 @@ Public Class frmTableManagementDetails
             objTablemanagement.AddUpdateRestaurantTableAndArea(Val(lblTId.Text), Val(txtTableName.Text), Val(txtCapacity.Text), Val(AreaId), "", Val(lblX.Text), Val(lblY.Text), lblTName.Text, txtAreaName.Text)
             Me.Close()
         Catch ex As Exception
-
+            Message(ex.Message)
         End Try
         
     End Sub
