@@ -64,7 +64,7 @@ Public Class frmTableStatus
 
             frmEposMenu.ShowDialog()
         Catch ex As Exception
-
+            Message(ex.Message)
         End Try
 
     End Sub
