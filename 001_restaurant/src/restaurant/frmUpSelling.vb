@@ -14,9 +14,11 @@ Public Class frmUpSelling
         Dim ds As New DataSet
         Dim dr As DataRow
         da.Fill(ds, "Menu")
-        Me.cmbUpSellCat.DataSource = ds.Tables(0)
+        ' The members are set before the data source, so the SelectedIndexChanged that binding
+        ' raises already reads a product code in LoadGrid.
         Me.cmbUpSellCat.DisplayMember = "Product_Name"
         Me.cmbUpSellCat.ValueMember = "product_code"
+        Me.cmbUpSellCat.DataSource = ds.Tables(0)
         ' The placeholder row below is added after binding; selecting value 0 shows it first, so
         ' the grid opens with nothing ticked.
         Me.cmbUpSellCat.SelectedIndex = 0
@@ -66,18 +68,21 @@ Public Class frmUpSelling
             End If
             If Conn.State = ConnectionState.Open Then Conn.Close()
         Catch ex As Exception
-
+            If Conn.State <> ConnectionState.Closed Then Conn.Close()
+            Message(ex.Message)
         End Try
     End Sub
 
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
         Dim dc As SqlCommand
+        Dim tr As SqlTransaction = Nothing
         Try
             If Me.cmbUpSellCat.SelectedValue <> 0 Then
                 If Conn.State = ConnectionState.Closed Then Conn.Open()
+                tr = Conn.BeginTransaction()
                 ' Saving replaces the whole link set: every old link is deleted, then one row is
                 ' inserted per ticked item.
-                dc = New SqlCommand("delete from UpSellMenu where UpSellProductId=@UpSellProductId", Conn)
+                dc = New SqlCommand("delete from UpSellMenu where UpSellProductId=@UpSellProductId", Conn, tr)
                 dc.Parameters.AddWithValue("@UpSellProductId", Me.cmbUpSellCat.SelectedValue)
                 dc.ExecuteNonQuery()
                 With Me.dgMenuItem
@@ -85,20 +90,23 @@ Public Class frmUpSelling
                         If .Rows(i).Cells("selects").Value = True Then
                             ' The insert has no column list, so its values must match the
                             ' UpSellMenu column order.
-                            dc = New SqlCommand("insert into UpSellMenu values (@UpSellProductId,@ProductId)", Conn)
+                            dc = New SqlCommand("insert into UpSellMenu values (@UpSellProductId,@ProductId)", Conn, tr)
                             dc.Parameters.AddWithValue("@UpSellProductId", Me.cmbUpSellCat.SelectedValue)
                             dc.Parameters.AddWithValue("@ProductId", .Rows(i).Cells("ProductCode").Value)
                             dc.ExecuteNonQuery()
                         End If
                     Next i
                 End With
+                tr.Commit()
                 If Conn.State = ConnectionState.Open Then Conn.Close()
                 Message("Saved Successfully")
             Else
                 Message("Please select upselling category")
             End If
         Catch ex As Exception
-
+            If tr IsNot Nothing AndAlso tr.Connection IsNot Nothing Then tr.Rollback()
+            If Conn.State <> ConnectionState.Closed Then Conn.Close()
+            Message(ex.Message)
         End Try
 
     End Sub
