@@ -114,7 +114,7 @@ Public Class frmWebAssignDriver
             Dim ds As New DataSet
             Dim ds1 As DataSet
 
-            ds = ObjEpos.GetSelectedbill(driverid, "driverbill", 0)
+            ds = ObjEpos.GetSelectedbill(driverid, "Webdriverbill", 0)
 
             dgCustomerDetails.DataSource = ds.Tables(0)
             ' Zeroed before the loop so a reload does not add to an earlier total.
@@ -123,7 +123,7 @@ Public Class frmWebAssignDriver
 
             For i = 0 To ds.Tables(0).Rows.Count - 1
                 ds1 = New DataSet
-                ds1 = ObjOldOrder.GetDetails("GetBillDetails", ds.Tables(0).Rows(i)("BillNo").ToString(), GReportDate, 0.0, 0.0, 0, GReportDate, GReportDate, "", "", 0.0, "", 0)
+                ds1 = ObjOldOrder.GetDetails("GetWebBillDetails", ds.Tables(0).Rows(i)("BillNo").ToString(), GReportDate, 0.0, 0.0, 0, GReportDate, GReportDate, "", "", 0.0, "", 0)
                 ' Assumes each bill returns at least one detail row. Example: 12.50 + 2.50 VAT +
                 ' 1.50 delivery = 16.50 added for that bill.
                 totalamt += ds1.Tables(0).Rows(0)("Total_Amt") + ds1.Tables(0).Rows(0)("VatAmt") + ds1.Tables(0).Rows(0)("DelCharge")
@@ -163,7 +163,7 @@ Public Class frmWebAssignDriver
             ' counts as no driver.
             If driverid <> Nothing Then
 
-                If dgDriverDetails.CurrentRow.Cells("Status").Value = "OnRoad" Then
+                If dgDriverDetails.CurrentRow.Cells("Status").Value = "On Road" Then
                     Message("Selected driver is not available")
                 Else
                     ' An unchecked row is assigned to the driver. A checked row goes to the Else
@@ -208,7 +208,7 @@ Public Class frmWebAssignDriver
                         dgOrderno.Rows(e.RowIndex).Cells("check").Value = False
                         Dim retval As String
                         Dim fls() As String = str.Split(",")
-                        For i = 0 To fls.Length
+                        For i = 0 To fls.Length - 1
                             If fls(i) = dgOrderno.CurrentRow.Cells("Bill_No").Value Then
                                 ' Three cases when removing a bill from str. If it is first,
                                 ' "101," is removed, so "101,102" becomes "102". If it is later,
@@ -216,11 +216,11 @@ Public Class frmWebAssignDriver
                                 ' is removed.
                                 If str.IndexOf(",") <> -1 Then
                                     If fls(0) = dgOrderno.CurrentRow.Cells("Bill_No").Value Then
-                                        retval = str.Replace(dgOrderno.CurrentRow.Cells("Bill_No").Value & ",", "")
+                                        retval = str.Substring(fls(0).Length + 1)
                                         LblBillNumber.Text = retval
                                         str = retval
                                     Else
-                                        retval = str.Replace("," & dgOrderno.CurrentRow.Cells("Bill_No").Value, "")
+                                        retval = String.Join(",", fls, 0, i) & str.Substring(String.Join(",", fls, 0, i + 1).Length)
                                         LblBillNumber.Text = retval
                                         str = retval
                                     End If
@@ -253,7 +253,11 @@ Public Class frmWebAssignDriver
                 Message("Please select the driver first...")
             End If
         Catch ex As Exception
-
+            Message(ex.Message)
+            LoadBills(DtpDate.Value)
+            Dim drivername As String = LblDrivername.Text
+            bind()
+            LblDrivername.Text = drivername
         End Try
     End Sub
     ''' <summary>
