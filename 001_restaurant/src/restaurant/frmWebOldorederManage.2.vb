@@ -10,16 +10,15 @@ Partial Public Class frmWebOldorederManage
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Shows one order's details for the row picked in dgBillno. Any exception ends the load, so
-    ''' labels not yet reached keep the previous order's values.
+    ''' Shows one order's details for the row picked in dgBillno. Any exception ends the load,
+    ''' clears the panel and shows the error message.
     ''' </summary>
     Private Sub dgBillno_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgBillno.SelectionChanged
         Try
             ' Acts only when exactly one row is selected; no selection or several selected rows
             ' leave the panel as it is.
             If dgBillno.SelectedRows.Count = 1 Then
-                ' "0 - 0" is the integer 0, so the total reads "0" until the row loads, and stays
-                ' "0" if the load stops early.
+                ' "0 - 0" is the integer 0, so the total reads "0" until the row loads.
                 lblTotalAmount.Text = 0 - 0
                 BillNos = dgBillno.CurrentRow.Cells(0).Value
                 ' A row with no bill number, such as the grid's blank new row, empties the panel
@@ -113,6 +112,7 @@ Partial Public Class frmWebOldorederManage
                     lblPaytype.BackColor = Color.GreenYellow
                     lblPaytype.Text = wds.Tables(0).Rows(0)("Pay_Type").ToString
                 Else
+                    lblPaytype.ResetBackColor()
                     lblPaytype.Text = " "
                 End If
 
@@ -221,7 +221,8 @@ Partial Public Class frmWebOldorederManage
             End If
 
         Catch ex As Exception
-
+            clearData()
+            Message(ex.Message)
         End Try
 
     End Sub
@@ -292,7 +293,7 @@ Partial Public Class frmWebOldorederManage
                 prtWebdoc.Print()
             End If
         Catch ex As Exception
-
+            Message(ex.Message)
         End Try
     End Sub
 
@@ -325,7 +326,7 @@ Partial Public Class frmWebOldorederManage
             ' Ends the item text with a line of spaces.
             strtexts = strtexts & "       " & vbCrLf
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Sub
