@@ -161,6 +161,8 @@ Public Class frmWebOrderDriverAssign
                 CmbPayment.SelectedIndex = 0
                 CmbPayment.Enabled = True
             End If
+            ' The payment selection above resets the end time, so a stored end time is put back.
+            If Not IsDBNull(ds.Tables(0).Rows(0)("End_Time")) Then dtPickerEnd.Value = Today.Add(CDate(ds.Tables(0).Rows(0)("End_Time")).TimeOfDay)
 
             TxtCardName.Text = ds.Tables(0).Rows(0)("Card_Type").ToString
             TxtAmountTendered.Text = ds.Tables(0).Rows(0)("Paid_Amt").ToString
@@ -168,6 +170,8 @@ Public Class frmWebOrderDriverAssign
             TxtDriverNotes.Text = ds.Tables(0).Rows(0)("Driver_Notes").ToString
 
             CustId = ds.Tables(0).Rows(0)("CusId").ToString
+            ' A CusId of zero has no customer to show, as in the web order screen.
+            If CustId = 0 Then Exit Sub
 
             Dim DsWebCustomerDetails As New DataSet
 
@@ -178,7 +182,9 @@ Public Class frmWebOrderDriverAssign
             lblHouse.Text = DsWebCustomerDetails.Tables(0).Rows(0)("Houseno").ToString
             txtCusAdd.Text = DsWebCustomerDetails.Tables(0).Rows(0)("street").ToString & vbCrLf & DsWebCustomerDetails.Tables(0).Rows(0)("address").ToString & vbCrLf & DsWebCustomerDetails.Tables(0).Rows(0)("city").ToString & vbCrLf & DsWebCustomerDetails.Tables(0).Rows(0)("postcode").ToString
 
-        Catch
+        Catch ex As Exception
+            Clear()
+            Message(ex.Message)
         End Try
     End Sub
     Public Sub LoadDrivers()
@@ -293,7 +299,7 @@ Public Class frmWebOrderDriverAssign
             End If
 
         Catch ex As Exception
-
+            Message(ex.Message)
         End Try
     End Sub
     Private Sub btnReAssign_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReAssign.Click
