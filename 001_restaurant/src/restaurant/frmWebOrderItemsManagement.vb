@@ -12,9 +12,10 @@ Public Class frmWebOrderItemsManagement
     End Sub
     Private Sub frmWebOrderItemsManagement_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            ' Any load failure leaves the grid empty with no message.
+            ' Any load failure shows its message; the grid may stay empty or partial.
             LoadOldOrderList(DateValue, WebBillNo)
         Catch ex As Exception
+            Message(ex.Message)
         End Try
     End Sub
 
@@ -97,6 +98,7 @@ Public Class frmWebOrderItemsManagement
 
             e.Handled = True
         End If
+        sf.Dispose()
     End Sub
 
 
