@@ -45,9 +45,12 @@ select SCOPE_IDENTITY()"
                 cmd.Parameters.Add("@toplammiktar", SqlDbType.Int).Value = txt_int_toplammiktar.Text
                 cmd.Parameters.Add("@toplamtutar", SqlDbType.Money).Value = txt_mny_toplamtutar.Text
                 cmd.Connection.Open()
-                'scope_identity() son master kısmına veri eklendiğinde eklenen kayıtların id değeri.
-                txt_int_siparisbaslik_id.Text = CInt(cmd.ExecuteScalar())
-                cmd.Connection.Close()
+                Try
+                    'scope_identity() son master kısmına veri eklendiğinde eklenen kayıtların id değeri.
+                    txt_int_siparisbaslik_id.Text = CInt(cmd.ExecuteScalar())
+                Finally
+                    cmd.Connection.Close()
+                End Try
             Else
                 'fatura kaydet id -1 değilse sadece ılgılı teabloyu update et.
                 lbluyari.Text = ""
@@ -62,8 +65,11 @@ select SCOPE_IDENTITY()"
                 cmd.Parameters.Add("@toplamtutar", SqlDbType.Money).Value = txt_mny_toplamtutar.Text
                 cmd.Parameters.Add("@siparisbaslik_id", SqlDbType.Int).Value = txt_int_siparisbaslik_id.Text
                 cmd.Connection.Open()
-                cmd.ExecuteNonQuery()
-                cmd.Connection.Close()
+                Try
+                    cmd.ExecuteNonQuery()
+                Finally
+                    cmd.Connection.Close()
+                End Try
             End If
         Catch ex As Exception
             lbluyari.Text = ex.Message
@@ -120,8 +126,11 @@ select SCOPE_IDENTITY()"
             cmd.Parameters.Add("@siparisdetay_id", SqlDbType.Int).Value = dgv_tbl_stokhareket.CurrentRow.Cells("siparisdetay_id").Value
 
             cmd.Connection.Open()
-            cmd.ExecuteNonQuery()
-            cmd.Connection.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                cmd.Connection.Close()
+            End Try
 
             frmlstsiparisliste.siparisgoster()
         Catch ex As Exception
@@ -138,7 +147,7 @@ select SCOPE_IDENTITY()"
         dr = dt.Rows(0)
         Dim toplammiktar As Decimal
         If IsDBNull(dr("ToplamMiktar")) Then
-            toplammiktar = txt_int_toplammiktar.Text
+            toplammiktar = 0
             Return toplammiktar
         Else
             For Each dr In dt.Rows
@@ -153,7 +162,7 @@ select SCOPE_IDENTITY()"
         dr = dt.Rows(0)
         Dim toplamtutar As Decimal
         If IsDBNull(dr("ToplamTutar")) Then
-            toplamtutar = txt_mny_toplamtutar.Text
+            toplamtutar = 0
             Return toplamtutar
         Else
             For Each dr In dt.Rows
@@ -295,6 +304,7 @@ select SCOPE_IDENTITY()"
         Try
             If verikontrol() = True Then
                 siparisbaslikkaydet()
+                If txt_int_siparisbaslik_id.Text = -1 Then Exit Sub
                 stokhareketekle()
                 txt_int_siparisdetay_id.Text = -1
                 siparisbaslikkaydet()
@@ -348,8 +358,11 @@ select SCOPE_IDENTITY()"
                 cmd.Parameters.Add("@siparisbaslik_id", SqlDbType.Int).Value = txt_int_siparisbaslik_id.Text
 
                 cmd.Connection.Open()
-                cmd.ExecuteNonQuery()
-                cmd.Connection.Close()
+                Try
+                    cmd.ExecuteNonQuery()
+                Finally
+                    cmd.Connection.Close()
+                End Try
                 faturaaltbasliklariguncelle()
                 txt_int_siparisdetay_id.Text = -1
             Else'kayıt güncelle
@@ -364,8 +377,11 @@ select SCOPE_IDENTITY()"
                 cmd.Parameters.Add("@siparisbaslik_id", SqlDbType.Int).Value = txt_int_siparisbaslik_id.Text
                 cmd.Parameters.Add("@siparisdetay_id", SqlDbType.Int).Value = txt_int_siparisdetay_id.Text
                 cmd.Connection.Open()
-                cmd.ExecuteNonQuery()
-                cmd.Connection.Close()
+                Try
+                    cmd.ExecuteNonQuery()
+                Finally
+                    cmd.Connection.Close()
+                End Try
                 faturaaltbasliklariguncelle()
             End If
             siparisgoster()
