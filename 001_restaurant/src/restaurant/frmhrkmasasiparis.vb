@@ -42,6 +42,9 @@ Public Class frmhrkmasasiparis
                 Dim okuyucu As SqlDataReader = komut.ExecuteReader()
                 ' The old panels are removed only after the query has run, so a search with no
                 ' matches leaves the list empty.
+                For i As Integer = FlowLayoutPanel1.Controls.Count - 1 To 0 Step -1
+                    FlowLayoutPanel1.Controls(i).Dispose()
+                Next
                 FlowLayoutPanel1.Controls.Clear()
             While okuyucu.Read()
                     Dim pnlUrun As New Panel()
@@ -173,11 +176,12 @@ Public Class frmhrkmasasiparis
             End If
 
         Catch ex As Exception
-            ' The outer catch only clears an existing message and shows no error.
+            ' The outer catch clears an existing message and then shows the error.
             If lbluyari.Text <> "" Then
                 lbluyari.Text = ""
 
             End If
+            lbluyari.Text = ex.Message
 
         End Try
     End Sub
