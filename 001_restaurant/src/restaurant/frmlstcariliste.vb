@@ -20,7 +20,7 @@ Public Class frmlstcariliste
             dt = vtb.oku_tabloya(sql)
             dgv_tbl_malzemeliste.DataSource = dt
         Catch ex As Exception
-
+            lbluyari.Text = ex.Message
         End Try
     End Sub
 
