@@ -53,6 +53,7 @@ Public Class frmnewaddloyalty
             ObjloyaltyObject.AddUpdateloyalty(Lblid.Text, txtSceme.Text, txtspend.Text, txtPoints.Text)
             Close()
         Catch ex As Exception
+            Message(ex.Message)
         End Try
     End Sub
 
