@@ -41,8 +41,11 @@ Public Class frmsbtmasa
             sqlComm.Connection = vtb.CreateConnection()
             sqlComm.CommandText = "delete from sbt_masa  where masa_id=" & masa_id.ToString & ""
             sqlComm.Connection.Open()
-            sqlComm.ExecuteNonQuery()
-            sqlComm.Connection.Close()
+            Try
+                sqlComm.ExecuteNonQuery()
+            Finally
+                sqlComm.Connection.Close()
+            End Try
             sorgula()
             frmhrkmasasiparis.VeritabanindanResimleriGetir()
             frmlstmasaliste.masadoldur()
@@ -106,8 +109,11 @@ Public Class frmsbtmasa
             ' new number.
             sqlComm.Parameters.Add("@masa_id", SqlDbType.Int).Value = dgv_tbl_malzeme.CurrentRow.Cells("masa_id").Value
             sqlComm.Connection.Open()
-            sqlComm.ExecuteNonQuery()
-            sqlComm.Connection.Close()
+            Try
+                sqlComm.ExecuteNonQuery()
+            Finally
+                sqlComm.Connection.Close()
+            End Try
             sorgula()
             frmhrkmasasiparis.VeritabanindanResimleriGetir()
             frmlstmasaliste.masadoldur()
@@ -149,8 +155,11 @@ Public Class frmsbtmasa
             ' Every new table is stored with dolubos_id 1.
             sqlcomm.Parameters.Add("@dolubos_id", SqlDbType.Int).Value = 1
             sqlcomm.Connection.Open()
-            sqlcomm.ExecuteNonQuery()
-            sqlcomm.Connection.Close()
+            Try
+                sqlcomm.ExecuteNonQuery()
+            Finally
+                sqlcomm.Connection.Close()
+            End Try
             ' Because the filter reuses the text box, after saving the grid shows only rows with
             ' the saved number.
             sorgula()
