@@ -5,8 +5,8 @@ Namespace Restaurant
 ''' </summary>
 Public Class oldOrder
     ''' <summary>
-    ''' Any failure is swallowed and the DataSet comes back empty or partly filled, so callers
-    ''' cannot tell a missing bill from a database error.
+    ''' Any failure is passed on to the caller, so an empty DataSet means no bill was found
+    ''' rather than a database error.
     ''' </summary>
     Public Function LoadSelectedBillDetails(ByVal BillNo As Integer) As DataSet
         Dim ds As New DataSet
@@ -27,12 +27,13 @@ Public Class oldOrder
                 Conn.Close()
             End If
         Catch ex As Exception
+            Throw
         End Try
         Return ds
     End Function
     ''' <summary>
     ''' dateValue is sent as text, so its format must match what GetOldOrderDetails parses. Errors
-    ''' are swallowed as in LoadSelectedBillDetails.
+    ''' reach the caller as in LoadSelectedBillDetails.
     ''' </summary>
     Public Function GetOldOrderDetails(ByVal dateValue As String, ByVal orderStatus As String, ByVal orderType As String, ByVal Billno As Integer) As DataSet
         Dim ds As New DataSet
@@ -55,11 +56,12 @@ Public Class oldOrder
                 Conn.Close()
             End If
         Catch ex As Exception
+            Throw
         End Try
         Return ds
     End Function
     ''' <summary>
-    ''' Uses the same error handling as above, so an empty DataSet can mean no match or a failure.
+    ''' Errors are swallowed here, so an empty DataSet can mean no match or a failure.
     ''' </summary>
     Public Function GetOrdersBillNo(ByVal dateValue As String, ByVal Billno As Integer) As DataSet
         Dim ds As New DataSet
@@ -109,7 +111,7 @@ Public Class oldOrder
         Return ds
     End Function
     ''' <summary>
-    ''' Errors are swallowed, so the caller gets no signal whether the cancellation was stored.
+    ''' Errors reach the caller, so a normal return means the cancellation was stored.
     ''' </summary>
     Public Sub InsertCancellation(ByVal BillNo As Integer, ByVal reason As String, ByVal dateValue As String, ByVal type As String)
         Try
@@ -119,8 +121,8 @@ Public Class oldOrder
             cmd.CommandText = "InsertCancellation"
             cmd.Connection = Conn
             ' Parameters are declared here and filled by name below. A name that does not match
-            ' exactly throws when assigned, and because that error is caught, the insert is
-            ' silently skipped.
+            ' exactly throws when assigned, and that error reaches the caller with the insert
+            ' skipped.
             cmd.Parameters.Add("@BillNo", SqlDbType.Int)
             cmd.Parameters.Add("@Reason", SqlDbType.NVarChar)
             cmd.Parameters.Add("@DateValue", SqlDbType.NVarChar)
@@ -137,6 +139,7 @@ Public Class oldOrder
                 Conn.Close()
             End If
         Catch ex As Exception
+            Throw
         End Try
     End Sub
     Public Function GetSelecteditem(ByVal BillNo As Integer, ByVal reason As String, ByVal dateValue As String, ByVal type As String) As DataSet
