@@ -9,8 +9,8 @@ Public Class reportDA
     ''' </summary>
     Public Function LoadProductSalesReport(ByVal startDate As Date, ByVal toDate As Date, ByVal vatamount1 As String, ByVal reportType As String, ByVal Till As String, ByVal Top As Integer) As DataSet
         Dim ds As New DataSet()
-        ' Any exception is swallowed here, so callers get an empty or partly filled DataSet and
-        ' cannot tell a failure from a report with no rows.
+        ' Any exception is passed on to the caller, so a failure is not mistaken for a report
+        ' with no rows.
         Try
             Using command As New SqlCommand("LoadProductSalesReport", ModConn.Conn)
                 command.CommandType = System.Data.CommandType.StoredProcedure
@@ -63,12 +63,17 @@ Public Class reportDA
                 dataAdapter.Fill(ds)
 
                 ' The Using block disposes only the command, not the shared connection, so it is
-                ' closed here. If Fill throws, this line is skipped and the connection stays open.
+                ' closed here. If Fill throws, the Finally below closes it instead.
                 If Conn.State = ConnectionState.Open Then
                     Conn.Close()
                 End If
             End Using
         Catch ex As Exception
+            Throw
+        Finally
+            If Conn.State = ConnectionState.Open Then
+                Conn.Close()
+            End If
         End Try
         Return ds
     End Function
@@ -128,7 +133,7 @@ Public Class reportDA
             ' open, so later methods skip their own Open.
             ModConn.Conn.Close()
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
