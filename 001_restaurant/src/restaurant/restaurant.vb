@@ -55,6 +55,7 @@ Public Class restaurant
             If ex.Message = "Nesne başvurusu bir nesnenin örneğine ayarlanmadı." Then
 
             End If
+            MessageBox.Show("Makbuz numarası alınamadı: " & ex.Message)
         End Try
     End Function
 
