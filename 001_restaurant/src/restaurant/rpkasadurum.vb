@@ -83,7 +83,7 @@ Public Class rpkasadurum
             report.Design(True)
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -158,7 +158,7 @@ Public Class rpkasadurum
             report.Show()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
