@@ -42,7 +42,7 @@ Public Class BackOfficeTests
     End Sub
 
     ' Employee Management -> Add: an employee with the seeded Manager title and PIN `key`.
-    Private Sub AddEmployee(ByVal empId As String, ByVal key As String, ByVal refused As List(Of String))
+    Private Sub AddEmployee(ByVal empId As String, ByVal key As String, ByVal refused As List(Of String), Optional ByVal hours As String = "")
         InBackOffice("Employee", {"Employee Management"},
                      Sub()
                          Answer(Of frmEmployeeList)(Sub(f)
@@ -60,6 +60,7 @@ Public Class BackOfficeTests
                                                            f.txtDallasKey.Text = key
                                                            f.txtRateofPay.Text = "9.50"
                                                            f.cmbDaysPerWeek.Text = "5"
+                                                           f.txtContractedHours.Text = hours
                                                            f.btnSave.PerformClick()
                                                        End Sub)
                          If refused IsNot Nothing Then
@@ -102,6 +103,11 @@ Public Class BackOfficeTests
 
     <Fact>
     Public Sub AdminAddsAnEmployeeWhoCanThenLogIn()
+        ' Contracted hours of 37.5 can't be stored (a whole number is kept): the save says so, not lost silently.
+        Dim refused As New List(Of String)
+        AddEmployee("H" & U, "6" & U, refused, "37.5")
+        Assert.Single(refused)
+        Assert.Equal(0, CInt(DbValue("SELECT COUNT(*) FROM Employeedetails WHERE EmpId = @p0", "H" & U)))
         AddEmployee("E" & U, "7" & U, Nothing)
         Dim m = Main
         Answer(Of frmUserLogin)(Sub(f)
