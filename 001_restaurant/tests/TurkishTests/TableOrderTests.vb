@@ -31,5 +31,19 @@ Public Class TableOrderTests
         Program.Ui(Sub() ana.masasiparisliste.PerformClick())
         Dim liste = Program.Open(Of frmlstsiparisliste)().dgv_siparisliste
         Assert.Contains(liste.Rows.Cast(Of DataGridViewRow)(), Function(r) r.Cells("siparisbaslik_id").Value = baslik("siparisbaslik_id"))
+
+        ' The order opened from the list (a double-click on its row): with both lines taken out, its totals are zero.
+        Program.Ui(Sub()
+                       Dim satir = liste.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells("siparisbaslik_id").Value = baslik("siparisbaslik_id")).Cells("masano")
+                       liste.CurrentCell = satir
+                       GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(liste, {New DataGridViewCellEventArgs(satir.ColumnIndex, satir.RowIndex)})
+                       Dim alinan = Program.Open(Of frmhrkalinansiparis)()
+                       For i = 1 To 2
+                           alinan.dgv_tbl_stokhareket.CurrentCell = alinan.dgv_tbl_stokhareket.Rows(0).Cells("miktar")
+                           alinan.btnsipariscikar.PerformClick()
+                       Next
+                   End Sub)
+        baslik = Program.Sql("select * from hrk_siparisbaslik where siparisbaslik_id=" & baslik("siparisbaslik_id").ToString).Rows(0)
+        Assert.Equal({0D, 0D}, {CDec(baslik("toplammiktar")), CDec(baslik("toplamtutar"))})
     End Sub
 End Class
