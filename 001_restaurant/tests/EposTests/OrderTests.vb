@@ -273,9 +273,14 @@ Public Class OrderTests
         Dim bill = PendingBill("Margherita", 1, 12D, 2D)
         Dim sp = DbValue("INSERT INTO SpecialOffers (SP_OfferName, TakeOutOffer, OrderAmount, Status) VALUES ('H6 free drink', 'Takeaway.', 10, 1); SELECT LAST_INSERT_ID()")
         Db("INSERT INTO SpecialOffersProduct (SP_Id, Sub_Id) SELECT @p0, product_code FROM Menu WHERE Product_Name = 'Cola' AND Categ_id IN (SELECT Id FROM Category WHERE Catg_Name = 'H6 Classic')", sp)
+        Dim afterRemoval As Object = Nothing
         Try
+            ' The pick is taken back with a second tap, then made again.
             Answer(Of frmEposMenu)(Sub(f)
                                        Answer(Of frmSpecialOfferProductPopup)(Sub(o)
+                                                                                  Tap(Btn(o.pnlButtons, "Cola"))
+                                                                                  Tap(Btn(o.pnlButtons, "Cola"))
+                                                                                  afterRemoval = DbValue("SELECT COUNT(*) FROM TempSelectedItem WHERE Bill_No = @p0 AND Amount = 0", bill)
                                                                                   Tap(Btn(o.pnlButtons, "Cola"))
                                                                                   Tap(o.btnAccept)
                                                                               End Sub)
@@ -285,6 +290,7 @@ Public Class OrderTests
                                    End Sub)
             OnUi(Sub() Global.My.MyProject.Forms.frmEposMenu.ShowDialog())
             Assert.Equal(0, PendingAnswers())
+            Assert.Equal(0, CInt(afterRemoval))
             Assert.Equal(" (Free) Cola", DbValue("SELECT Item FROM TempSelectedItem WHERE Bill_No = @p0 AND Amount = 0", bill))
             Assert.Equal("True", DbValue("SELECT Free_Product FROM Billing WHERE Bill_No = @p0", bill))
         Finally
