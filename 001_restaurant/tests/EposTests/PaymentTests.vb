@@ -221,10 +221,15 @@ Public Class PaymentTests
     Public Sub PreviousOrderIsFoundRecalledAndItsReceiptReprinted()
         Reset()
         Dim b = NewBill()
-        Dim recalled As Integer, receipts As Integer = Printed("ReceiptPrinter")
+        Dim recalled As Integer, receipts As Integer = Printed("ReceiptPrinter"), tooLong As Boolean
         Try
             Answer(Of frmOldOrderManagement)(Sub(o)
                                                  Answer(Of frmOrderNumberSearch)(Sub(s)
+                                                                                     ' Eleven digits are refused on the error panel first.
+                                                                                     s.txtBillNo.Text = "99999999999"
+                                                                                     OrderTests.Tap(s.txtOk)
+                                                                                     tooLong = s.PnlError.Visible
+                                                                                     OrderTests.Tap(s.btnClear)
                                                                                      s.txtBillNo.Text = CStr(b)
                                                                                      OrderTests.Tap(s.txtOk)
                                                                                  End Sub)
@@ -236,6 +241,7 @@ Public Class PaymentTests
                                                  OrderTests.Tap(o.btnRecallOrder)
                                              End Sub)
             OnUi(Sub() OrderTests.Tap(Main.btnPrevOrder))
+            Assert.True(tooLong)
             Assert.Equal(2, recalled)
             Answer(Of frmOrderReceipt)(Sub(r)
                                            r.txtBillNo.Text = CStr(b)
