@@ -132,6 +132,24 @@ Public Class BackOfficeTests
     End Sub
 
     <Fact>
+    Public Sub TheBuiltInManagerWithNoBirthDateOpensForEditing()
+        Dim seen As String() = Nothing
+        InBackOffice("Employee", {"Employee Management"},
+                     Sub()
+                         Answer(Of frmEmployeeList)(Sub(f)
+                                                        f.dgEmployee.CurrentCell = f.dgEmployee.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(f.EmpId.Index).Value) = "1001").Cells(f.EmpId.Index)
+                                                        f.cmdSaveJobTitle.PerformClick()
+                                                        f.btnClose.PerformClick()
+                                                    End Sub)
+                         Answer(Of frmEmployeeDetails)(Sub(f)
+                                                           seen = {f.cmbJobTitle.Text, f.txtDallasKey.Text, CStr(f.btnSave.Enabled)}
+                                                           f.btnAbort.PerformClick()
+                                                       End Sub)
+                     End Sub)
+        Assert.Equal({"Manager", "1234", "True"}, seen)
+    End Sub
+
+    <Fact>
     Public Sub AdminDefinesAPrinter()
         Db("INSERT INTO PrinterLocation (LocationName) VALUES (@p0)", "Bar" & U)
         Try
