@@ -387,6 +387,16 @@ Public Class BackOfficeTests
                                                                f.btnAdd.PerformClick()
                                                                f.TabControl1.SelectedTab = f.TabPage2
                                                                f.btnAdd.PerformClick()
+                                                               ' The area is edited while a table has the same Id.
+                                                               Dim id = DbValue("SELECT GREATEST((SELECT MAX(Id) FROM TableArea), (SELECT MAX(Id) FROM RestaurantTable)) + 1")
+                                                               Db("UPDATE TableArea SET Id = @p0 WHERE AreaId = @p1", id, area)
+                                                               Db("UPDATE RestaurantTable SET Id = @p0, X = 20, Y = 30 WHERE AreaId = @p1", id, area)
+                                                               f.TabControl1.SelectedTab = f.TabPage1
+                                                               f.LoadArea()
+                                                               For Each r As DataGridViewRow In f.dgGridView.Rows
+                                                                   If CInt(r.Cells("AId").Value) = CInt(id) Then f.dgGridView.CurrentCell = r.Cells("AId")
+                                                               Next
+                                                               f.cmdSaveJobTitle.PerformClick()
                                                                f.btnClose.PerformClick()
                                                            End Sub)
                              Answer(Of frmTableManagementDetails)(Sub(f)
@@ -400,9 +410,12 @@ Public Class BackOfficeTests
                                                                       f.txtCapacity.Text = "4"
                                                                       f.btnSave.PerformClick()
                                                                   End Sub)
+                             Answer(Of frmTableManagementDetails)(Sub(f) f.btnSave.PerformClick())
                          End Sub)
             Assert.Equal("Patio" & U, DbValue("SELECT AreaName FROM TableArea WHERE AreaId = @p0", area))
             Assert.Equal(4, CInt(DbValue("SELECT Capacity FROM RestaurantTable WHERE AreaId = @p0 AND Table_No = 7", area)))
+            ' The area keeps its own position.
+            Assert.Equal(New Object() {75, 5}, Db("SELECT X, Y FROM TableArea WHERE AreaId = @p0", area).Rows(0).ItemArray)
         Finally
             Db("DELETE FROM RestaurantTable WHERE AreaId = @p0", area)
             Db("DELETE FROM TableArea WHERE AreaId = @p0", area)
