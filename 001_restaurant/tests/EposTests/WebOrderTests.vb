@@ -24,7 +24,7 @@ Public Class WebOrderTests
             Db("INSERT INTO Employeedetails (EmpId, FName, SurName, JobTitle, DallasKey) VALUES ('2001', 'Dan', 'Driver', 'Driver', '7777')")
         End If
         Dim driver = DbValue("SELECT MIN(Id) FROM Employeedetails WHERE JobTitle = 'Driver'")
-        Dim listed As New List(Of Integer), searched As New List(Of Integer), saved As String = Nothing
+        Dim listed As New List(Of Integer), searched As New List(Of Integer), saved As String = Nothing, ended As TimeSpan
         Dim items As New List(Of String), currency As String = Nothing, since = Now
         Answer(Of frmWebOldorederManage)(Sub(f)
                                              For Each r As DataGridViewRow In f.dgBillno.Rows
@@ -35,6 +35,8 @@ Public Class WebOrderTests
                                              f.btnViewItems.PerformClick()
                                              f.btnSendToKitchen.PerformClick()
                                              f.btnPrint.PerformClick()
+                                             f.btnDriverAssign.PerformClick()
+                                             Db("UPDATE Web_Billing SET End_Time = @p0 WHERE Bill_No = 9101", day.AddHours(19.75))
                                              f.btnDriverAssign.PerformClick()
                                              f.btnOrderNoSearch.PerformClick()
                                              For Each r As DataGridViewRow In f.dgBillno.Rows
@@ -60,6 +62,11 @@ Public Class WebOrderTests
                                      saved = f.lblMessage.Text
                                      f.btnOk.PerformClick()
                                  End Sub)
+        ' Opened again, the delivered order shows its stored end time.
+        Answer(Of frmWebOrderDriverAssign)(Sub(f)
+                                               ended = CType(f.Controls.Find("dtPickerEnd", True)(0), DateTimePicker).Value.TimeOfDay
+                                               f.BtnExit.PerformClick()
+                                           End Sub)
         ' The order number search lists that one order.
         Answer(Of frmOrderNumberSearch)(Sub(f)
                                             For Each b In New Button() {f.btn9, f.btn1, f.btn0, f.btn2}
@@ -80,6 +87,7 @@ Public Class WebOrderTests
         Assert.True(PendingAnswers() = 0, "not opened; closed unanswered: " & String.Join("; ", Unanswered) & "; listed " & String.Join(",", listed))
         Assert.Equal(New Integer() {9101, 9102}, listed.FindAll(Function(b) b > 9100).ToArray())
         Assert.Equal("Successfully Updated!!!!", saved)
+        Assert.Equal(New TimeSpan(19, 45, 0), ended)
         Assert.Equal(New String() {"Chicken Tikka Masala x2"}, items.ToArray())
         Assert.Equal("£", currency)
         Assert.Equal(New Integer() {9102}, searched.ToArray())
