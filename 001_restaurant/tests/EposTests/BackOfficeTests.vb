@@ -304,6 +304,19 @@ Public Class BackOfficeTests
                      End Sub)
         Dim offer = Db("SELECT OfferCategory, Buy, Offer, OfferedBy, BuyProduct FROM Offers WHERE OfferName = @p0", "Offer" & U).Rows(0)
         Assert.Equal({"MM", "2.00", "5.00", "Amount", "Any"}, offer.ItemArray.Select(Function(v) CStr(v)).ToArray())
+        ' Delete on a row picked by the keyboard (no cell clicked), answered Yes.
+        InBackOffice("Management", {"Offers"},
+                     Sub()
+                         Answer(Of frmOfferCategory)(Sub(f)
+                                                         Dim r = RowWith(f.dgDiscountOffers, "ColOfferName", "Offer" & U)
+                                                         f.dgDiscountOffers.CurrentCell = r.Cells("ColOfferName")
+                                                         r.Selected = True
+                                                         f.BtnDeleteWhole.PerformClick()
+                                                         f.btnexit.PerformClick()
+                                                     End Sub)
+                         Answer(Of frmMessageAlert)(Sub(m) m.btnYes.PerformClick())
+                     End Sub)
+        Assert.True(CBool(DbValue("SELECT Deleted FROM Offers WHERE OfferName = @p0", "Offer" & U)))
         Db("DELETE FROM Offers WHERE OfferName = @p0", "Offer" & U)
     End Sub
 

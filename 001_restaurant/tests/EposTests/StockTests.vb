@@ -218,7 +218,19 @@ Public Class StockTests
         Assert.NotNull(mail)
         Assert.Contains("Require Purchase Items", mail)
         Assert.Contains("EmailPurchaseOrders", mail)
-
+        ' A supplier kept without an e-mail address: the send fails and the screen stays open.
+        Db("UPDATE Supplierdetails SET EmailAddress = '' WHERE ID = @p0", supplierId)
+        seen.Clear()
+        FromBackOffice("Supplier", "Email Stock", Sub()
+            [On](Of frmStockEmail)(Sub(f)
+                                         Fire(f, "dgStock_CellContentClick", f.dgStock, New DataGridViewCellEventArgs(0, RowWith(f.dgStock, "ItemName", tag & " Flour").Index))
+                                         f.btnSendEmail.PerformClick()
+                                         seen.Add(f.Visible.ToString)
+                                         f.btnAbort.PerformClick()
+                                     End Sub)
+            Ok(seen)
+        End Sub)
+        Assert.Equal({"Mail not send,Check Supplier email id", "True"}, seen.ToArray())
     End Sub
 
     <Fact>
