@@ -324,7 +324,7 @@ Public Class StockTests
         Db("INSERT INTO Supplierdetails (SupplierId, SupplierName) VALUES (@p0, @p1)", tag & "A", "AAA " & tag)
         Dim itemId = CInt(DbValue("SELECT id FROM stockitems WHERE item = @p0", tag & " Oil"))
         Dim sid = CInt(DbValue("SELECT ID FROM Supplierdetails WHERE SupplierId = @p0", tag))
-        Dim perGram As String = Nothing, listed As Integer
+        Dim perGram As String = Nothing, listed As Integer, refused As New List(Of String)
         FromBackOffice("Supplier", "Product List", Sub()
             [On](Of frmPurchaseList)(Sub(f)
                                            f.CmbSupplierName.SelectedValue = sid
@@ -334,17 +334,25 @@ Public Class StockTests
                                        End Sub)
             [On](Of frmPurchaseListDetails)(Sub(d)
                                                   d.cmbSupplier.SelectedValue = sid
-                                                  d.cmbProduct.SelectedValue = itemId
                                                   d.cmbUnit.SelectedIndex = d.cmbUnit.FindStringExact(tag)
                                                   ' 4 bottles of 1 litre a box for 12.00, 1000 ml to the litre.
-                                                  d.TxtQtyPerPiece.Text = "1"
-                                                  d.TxtPiecesPerBox.Text = "4"
-                                                  d.TxtPrice.Text = "12"
-                                                  d.TxtServingUnit.Text = "1000"
+                                                  Dim fill As Action = Sub()
+                                                                           d.TxtQtyPerPiece.Text = "1"
+                                                                           d.TxtPiecesPerBox.Text = "4"
+                                                                           d.TxtPrice.Text = "12"
+                                                                           d.TxtServingUnit.Text = "1000"
+                                                                       End Sub
+                                                  ' Filled in and saved before a product is picked: refused.
+                                                  fill()
+                                                  d.btnSave.PerformClick()
+                                                  d.cmbProduct.SelectedValue = itemId
+                                                  fill()
                                                   perGram = d.txtPerGrams.Text
                                                   d.btnSave.PerformClick()
                                               End Sub)
+            Ok(refused)
         End Sub)
+        Assert.Equal({"Select the Product"}, refused.ToArray())
         Assert.Equal("0.00300000", perGram)
         Assert.Equal(1, listed)
         Assert.Equal(0.003D, CDec(DbValue("SELECT PerGramAmt FROM supplierproduct WHERE Pid = @p0", itemId)))
