@@ -73,7 +73,7 @@ Partial Public Class frmNewOrderPayment
 
                             frmMessageAlert.lblMessage.Text = "Card holder present?"
                             frmMessageAlert.ShowDialog()
-                            If GCheckOK = True Then objectWriter.WriteLine("T,001,02,0000,,,,,,," & paidAmount(1) & ",0.00000,,,,,,,,,,," & GCardReference & "," & GAccountId) Else objectWriter.WriteLine("T,001,02,1000,,,,,,," & paidAmount(1) & ",0.00000,,,,,,,,,,," & GCardReference & "," & GAccountId)
+                            If GCheckOK = True Then objectWriter.WriteLine("T,001,02,0000,,,,,,," & paidAmount & ",0.00000,,,,,,,,,,," & GCardReference & "," & GAccountId) Else objectWriter.WriteLine("T,001,02,1000,,,,,,," & paidAmount & ",0.00000,,,,,,,,,,," & GCardReference & "," & GAccountId)
 
                             objectWriter.Close()
                             frmCardResult.lblResult.Text = "Processing Card. Please wait...."
