@@ -107,6 +107,9 @@ Public Class CourierOrderForm
                     bag.Open()
                     Dim dataread As SqlDataReader = kmt.ExecuteReader()
 
+                    For i As Integer = FlowLayoutPanel1.Controls.Count - 1 To 0 Step -1
+                        FlowLayoutPanel1.Controls(i).Dispose()
+                    Next
                     FlowLayoutPanel1.Controls.Clear()
 
                     While dataread.Read()
@@ -187,6 +190,9 @@ Public Class CourierOrderForm
                     bag.Open()
                     Dim dataread As SqlDataReader = kmt.ExecuteReader()
 
+                    For i As Integer = FlowLayoutPanel1.Controls.Count - 1 To 0 Step -1
+                        FlowLayoutPanel1.Controls(i).Dispose()
+                    Next
                     FlowLayoutPanel1.Controls.Clear()
 
                     While dataread.Read()
