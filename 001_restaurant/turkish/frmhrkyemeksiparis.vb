@@ -56,6 +56,9 @@ Public Class frmhrkyemeksiparis
     ''' <summary>One tile per dish (picture, name, price, "Yemek Seç"), by name prefix and category.</summary>
     Sub menugetir()
         Try
+            For i As Integer = FlowLayoutPanel1.Controls.Count - 1 To 0 Step -1
+                FlowLayoutPanel1.Controls(i).Dispose()
+            Next
             FlowLayoutPanel1.Controls.Clear()
             Dim kategori As Object = If(ddl_int_kategori_id.SelectedValue, 0)
             For Each dr As DataRow In opr1.oku("select yemek_id,yemekadi,fiyat,resim1 from view_menu where yemekadi like @p0 and (@p1=0 or kategori_id=@p1) order by yemekadi", txt_nva_yemekadi.Text & "%", kategori).Rows
