@@ -24,7 +24,6 @@ Public Class ClockInOut
                 da.SelectCommand = Cmd
                 da.Fill(Ds)
             End Using
-            If Conn.State = ConnectionState.Open Then Conn.Close()
         Catch ex As Exception
 
         Finally
@@ -80,7 +79,6 @@ Public Class ClockInOut
             Dim da As New SqlClient.SqlDataAdapter
             da.SelectCommand = Cmd
             da.Fill(Ds)
-            If Conn.State = ConnectionState.Open Then Conn.Close()
         Catch ex As Exception
 
         Finally

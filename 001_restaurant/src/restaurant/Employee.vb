@@ -75,10 +75,6 @@ Public Class Employee
             End If
             cmd.ExecuteNonQuery()
 
-            If Conn.State = ConnectionState.Open Then
-
-                Conn.Close()
-            End If
 
         Catch ex As Exception
             Throw

@@ -74,7 +74,6 @@ Public Class InvoiceInput
             ' Opened without a state check, so Conn must be closed on entry or nothing is saved.
             Conn.Open()
             com.ExecuteNonQuery()
-            Conn.Close()
         Catch ex As Exception
             Throw
         Finally

@@ -51,7 +51,6 @@ Public Class Stock
             Conn.Open()
             da.SelectCommand = cm
             da.Fill(ds)
-            Conn.Close()
         Catch ex As Exception
 
         Finally
@@ -75,7 +74,6 @@ Public Class Stock
             cm.Parameters.Add(New SqlClient.SqlParameter("@Servingunit", unit))
             Conn.Open()
             cm.ExecuteNonQuery()
-            Conn.Close()
         Catch ex As Exception
             Throw
         Finally
@@ -116,9 +114,6 @@ Public Class Stock
             End If
             da.SelectCommand = cm
             da.Fill(ds)
-            If Conn.State = ConnectionState.Open Then
-                Conn.Close()
-            End If
         Catch ex As Exception
 
         Finally
@@ -141,7 +136,6 @@ Public Class Stock
             Conn.Open()
             da.SelectCommand = cm
             da.Fill(ds)
-            Conn.Close()
         Catch ex As Exception
 
         Finally
@@ -161,7 +155,6 @@ Public Class Stock
             Conn.Open()
             da.SelectCommand = cm
             da.Fill(ds)
-            Conn.Close()
         Catch ex As Exception
 
         Finally
@@ -183,7 +176,6 @@ Public Class Stock
             ' That includes -1, which ExecuteNonQuery returns when the procedure reports no count.
             ' If an exception is caught, the function returns its default, False.
             DeleteSotckItems = cm.ExecuteNonQuery
-            Conn.Close()
         Catch ex As Exception
 
         Finally
@@ -213,7 +205,6 @@ Public Class Stock
             cm.Parameters.Add(New SqlClient.SqlParameter("@TotalStock", TotalStock))
             Conn.Open()
             cm.ExecuteNonQuery()
-            Conn.Close()
         Catch ex As Exception
             Throw
         Finally
@@ -238,7 +229,6 @@ Public Class Stock
             cm.Parameters.Add(New SqlClient.SqlParameter("@Id", Id))
             Conn.Open()
             cm.ExecuteNonQuery()
-            Conn.Close()
         Catch ex As Exception
             Throw
         Finally
@@ -262,7 +252,6 @@ Public Class Stock
             cm.Parameters.Add(New SqlClient.SqlParameter("@GramAmt", GramAmt))
             Conn.Open()
             cm.ExecuteNonQuery()
-            Conn.Close()
         Catch ex As Exception
             Throw
         Finally

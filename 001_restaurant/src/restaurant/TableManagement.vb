@@ -107,9 +107,6 @@ Public Class TableManagement
             End If
             da.SelectCommand = Com
             da.Fill(ds)
-            If Conn.State = ConnectionState.Open Then
-                Conn.Close()
-            End If
         Catch ex As Exception
             Throw
         Finally
@@ -134,9 +131,6 @@ Public Class TableManagement
                 Conn.Open()
             End If
             com.ExecuteNonQuery()
-            If Conn.State = ConnectionState.Open Then
-                Conn.Close()
-            End If
         Catch ex As Exception
             Throw
         Finally
@@ -166,9 +160,6 @@ Public Class TableManagement
             End If
             da.SelectCommand = com
             da.Fill(ds)
-            If Conn.State = ConnectionState.Open Then
-                Conn.Close()
-            End If
         Catch ex As Exception
             Throw
         Finally
@@ -197,9 +188,6 @@ Public Class TableManagement
                 Conn.Open()
             End If
             com.ExecuteNonQuery()
-            If Conn.State = ConnectionState.Open Then
-                Conn.Close()
-            End If
         Catch ex As Exception
             Throw
         Finally
@@ -230,9 +218,6 @@ Public Class TableManagement
             End If
             da.SelectCommand = com
             da.Fill(ds)
-            If Conn.State = ConnectionState.Open Then
-                Conn.Close()
-            End If
         Catch ex As Exception
             Throw
         Finally
@@ -261,9 +246,6 @@ Public Class TableManagement
                 Conn.Open()
             End If
             com.ExecuteNonQuery()
-            If Conn.State = ConnectionState.Open Then
-                Conn.Close()
-            End If
         Catch ex As Exception
             Throw
         Finally
@@ -289,9 +271,6 @@ Public Class TableManagement
             End If
             da.SelectCommand = com
             da.Fill(ds)
-            If Conn.State = ConnectionState.Open Then
-                Conn.Close()
-            End If
         Catch ex As Exception
             Throw
         Finally

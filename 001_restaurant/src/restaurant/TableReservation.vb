@@ -38,9 +38,6 @@ Public Class TableReservation
             da.SelectCommand = cmd
             ' Any failure is caught, and the DataSet comes back empty or partly filled.
             da.Fill(DS)
-            If Conn.State = ConnectionState.Open Then
-                Conn.Close()
-            End If
         Catch ex As Exception
 
         Finally
@@ -84,9 +81,6 @@ Public Class TableReservation
                 Conn.Open()
             End If
             cmd.ExecuteNonQuery()
-            If Conn.State = ConnectionState.Open Then
-                Conn.Close()
-            End If
         Catch ex As Exception
             Throw
         Finally

@@ -28,7 +28,6 @@ Public Class cashInOut
             If Conn.State = ConnectionState.Closed Then Conn.Open()
             da.SelectCommand = Cmd
             da.Fill(Ds)
-            If Conn.State = ConnectionState.Open Then Conn.Close()
         Catch ex As Exception
 
         Finally
@@ -71,7 +70,6 @@ Public Class cashInOut
             cmd.Parameters("@TotalCashInHand").Value = TotalCashInHand
             If Conn.State = ConnectionState.Closed Then Conn.Open()
             cmd.ExecuteNonQuery()
-            If Conn.State = ConnectionState.Open Then Conn.Close()
         Catch ex As Exception
             Throw
         Finally
