@@ -168,24 +168,11 @@ Public Class frmAssignDriver
                         Dim ss() As String = values.Split(",")
                         For i As Integer = 0 To ss.Length - 1
                             If ss(i) = dgOrderno.CurrentRow.Cells("Bill_No").Value Then
-                                ' Removal depends on where the bill sits in the list. From
-                                ' "12,15,20", removing 12 drops "12," and removing 15 drops ",15".
-                                ' A lone entry is replaced by an empty string.
-                                If str.IndexOf(",") <> -1 Then
-                                    If ss(0) = dgOrderno.CurrentRow.Cells("Bill_No").Value Then
-                                        TempStr = JoinWithout(ss, i)
-                                        LblBillNumber.Text = TempStr
-                                        str = TempStr
-                                    Else
-                                        TempStr = JoinWithout(ss, i)
-                                        LblBillNumber.Text = TempStr
-                                        str = TempStr
-                                    End If
-                                Else
-                                    TempStr = JoinWithout(ss, i)
-                                    LblBillNumber.Text = TempStr
-                                    str = TempStr
-                                End If
+                                ' The bill's own entry is taken out of the list, so from "12,120"
+                                ' removing 12 leaves "120". A lone entry leaves an empty string.
+                                TempStr = String.Join(",", ss.Take(i).Concat(ss.Skip(i + 1)))
+                                LblBillNumber.Text = TempStr
+                                str = TempStr
                                 ObjEpos.AddUpdateSelectedBill(CInt(dgOrderno.CurrentRow.Cells("Bill_No").Value), "", "", "", "", "", "", "", "delete", Now.Date, "", "")
                                 Dim dsBill As DataSet
                                 dsBill = ObjOldOrder.GetDetails("GetBillDetails", CInt(dgOrderno.CurrentRow.Cells("Bill_No").Value), GReportDate, 0, 0, 0, GReportDate, GReportDate, "", "", 0.0, "", 0)
@@ -308,11 +295,6 @@ Public Class frmAssignDriver
         LblTotalAmount1.Text = ""
         LblBillNumber.Text = ""
     End Sub
-    Private Function JoinWithout(ByVal parts() As String, ByVal index As Integer) As String
-        Dim kept As New System.Collections.Generic.List(Of String)(parts)
-        kept.RemoveAt(index)
-        Return String.Join(",", kept.ToArray())
-    End Function
     Private Sub SelectDriverRow()
         For r As Integer = 0 To dgDriverDetails.Rows.Count - 1
             If Convert.ToString(dgDriverDetails.Rows(r).Cells("Id").Value) = driverid Then

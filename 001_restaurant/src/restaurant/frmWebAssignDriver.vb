@@ -210,25 +210,12 @@ Public Class frmWebAssignDriver
                         Dim fls() As String = str.Split(",")
                         For i = 0 To fls.Length - 1
                             If fls(i) = dgOrderno.CurrentRow.Cells("Bill_No").Value Then
-                                ' Three cases when removing a bill from str. If it is first,
-                                ' "101," is removed, so "101,102" becomes "102". If it is later,
-                                ' ",102" is removed. If it is the only bill, the bill number alone
-                                ' is removed.
-                                If str.IndexOf(",") <> -1 Then
-                                    If fls(0) = dgOrderno.CurrentRow.Cells("Bill_No").Value Then
-                                        retval = str.Substring(fls(0).Length + 1)
-                                        LblBillNumber.Text = retval
-                                        str = retval
-                                    Else
-                                        retval = String.Join(",", fls, 0, i) & str.Substring(String.Join(",", fls, 0, i + 1).Length)
-                                        LblBillNumber.Text = retval
-                                        str = retval
-                                    End If
-                                Else
-                                    retval = str.Replace(dgOrderno.CurrentRow.Cells("Bill_No").Value, "")
-                                    LblBillNumber.Text = retval
-                                    str = retval
-                                End If
+                                ' The bill's own entry is taken out of str, so "101,102" becomes
+                                ' "102", and "10,101" without 10 keeps "101" whole. If it is the
+                                ' only bill, str becomes empty.
+                                retval = String.Join(",", fls.Take(i).Concat(fls.Skip(i + 1)))
+                                LblBillNumber.Text = retval
+                                str = retval
                                 ObjEpos.AddUpdateSelectedBill(dgOrderno.CurrentRow.Cells("Bill_No").Value, "", "", "", "", "", "", "", "Webdelete", Now.Date, "", "")
                                 Dim ds As DataSet
                                 ds = ObjOldOrder.GetDetails("GetWebBillDetails", dgOrderno.CurrentRow.Cells("Bill_No").Value, GReportDate, 0.0, 0.0, 0, GReportDate, GReportDate, "", "", 0.0, "", 0)
