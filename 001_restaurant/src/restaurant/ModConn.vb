@@ -208,6 +208,15 @@ Module ModConn
         GMessage1 = Msg
     End Sub
 
+    ''' <summary>The buttons of a panel that is about to be rebuilt, with their background images.</summary>
+    Public Sub DisposeControls(ByVal parent As Control)
+        For i As Integer = parent.Controls.Count - 1 To 0 Step -1
+            Dim ctl As Control = parent.Controls(i)
+            If ctl.BackgroundImage IsNot Nothing Then ctl.BackgroundImage.Dispose()
+            ctl.Dispose()
+        Next
+    End Sub
+
     ''' <summary>
     ''' An image file under the start-up folder (LoginImage\..., Admin images\...): read through a
     ''' FileStream, which takes the backslash paths (MONO_IOMAP) that New Bitmap(path) hands to GDI+ as they are.

@@ -68,11 +68,7 @@ Partial Public Class frmEposOfferProduct
             pnlProduct.Visible = True
             pnlProduct.Top = -3
             pnlProduct.Left = 0
-            For n As Integer = pnlProduct.Controls.Count - 1 To 0 Step -1
-                Dim oldCtl As Control = pnlProduct.Controls(n)
-                If oldCtl.BackgroundImage IsNot Nothing Then oldCtl.BackgroundImage.Dispose()
-                oldCtl.Dispose()
-            Next
+            DisposeControls(pnlProduct)
             pnlProduct.Controls.Clear()
             ' ReDim takes the upper bound, so each array gets Count + 1 slots and the last one
             ' stays empty.

@@ -54,7 +54,7 @@ Public Class frmPopUpMenu
         ReDim ItemRate(dsSubCategory.Tables(0).Rows.Count - 1)
         Row = 1
         Categrowcount = 1   ' Initialize Category count
-        DisposeButtons()
+        DisposeControls(pnlButtons)
         pnlButtons.Controls.Clear()
         For counter = 0 To dsSubCategory.Tables(0).Rows.Count - 1
             Me.cmdCatButton(counter) = New Button
@@ -130,7 +130,7 @@ Public Class frmPopUpMenu
             ReDim ItemRate(dsSubCategory.Tables(0).Rows.Count - 1)
             Row = 1
             Categrowcount = 1   ' Initialize Category count
-            DisposeButtons()
+            DisposeControls(pnlButtons)
             pnlButtons.Controls.Clear()
             For counter = 0 To dsSubCategory.Tables(0).Rows.Count - 1
                 Me.cmdCatButton(counter) = New Button
@@ -301,14 +301,6 @@ Public Class frmPopUpMenu
         Catch ex As Exception
 
         End Try
-    End Sub
-
-    Private Sub DisposeButtons()
-        For i As Integer = pnlButtons.Controls.Count - 1 To 0 Step -1
-            Dim ctl As Control = pnlButtons.Controls(i)
-            If ctl.BackgroundImage IsNot Nothing Then ctl.BackgroundImage.Dispose()
-            ctl.Dispose()
-        Next
     End Sub
 
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
