@@ -41,11 +41,12 @@ Public Class CustomerForm
                 Dim sqc1 As New SqlCommand
                 sqc1.Connection = vtb.CreateConnection
                 sqc1.CommandText = "delete from tbl_musteri  where musteri_id=" & musteri_id.ToString & ""
-                Using sqc1.Connection
-                    sqc1.Connection.Open()
+                sqc1.Connection.Open()
+                Try
                     sqc1.ExecuteNonQuery()
+                Finally
                     sqc1.Connection.Close()
-                End Using
+                End Try
                 ' The grid is re-read with the boxes as filters, so it shows only customers
                 ' matching whatever the boxes still hold.
                 sorgula()
@@ -136,11 +137,12 @@ Public Class CustomerForm
             sqc1.Parameters.Add("@telefonu", SqlDbType.NVarChar).Value = txt_nva_telefonu.Text
             sqc1.Parameters.Add("@adres", SqlDbType.NVarChar).Value = txt_nva_adres.Text
 
-            Using sqc1.Connection
-                sqc1.Connection.Open()
+            sqc1.Connection.Open()
+            Try
                 sqc1.ExecuteNonQuery()
+            Finally
                 sqc1.Connection.Close()
-            End Using
+            End Try
             sorgula()
             frmlstmusteriliste.musteridoldur()
         Catch ex As Exception
@@ -199,11 +201,12 @@ Public Class CustomerForm
             sqc1.Parameters.Add("@telefonu", SqlDbType.NVarChar).Value = txt_nva_telefonu.Text
             sqc1.Parameters.Add("@adres", SqlDbType.NVarChar).Value = txt_nva_adres.Text
 
-            Using sqc1.Connection
-                sqc1.Connection.Open()
+            sqc1.Connection.Open()
+            Try
                 sqc1.ExecuteNonQuery()
+            Finally
                 sqc1.Connection.Close()
-            End Using
+            End Try
             ' The boxes still hold the saved values, so the refreshed grid narrows to exact
             ' matches of the new customer.
             sorgula()

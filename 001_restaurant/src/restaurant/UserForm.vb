@@ -35,11 +35,12 @@ Public Class UserForm
             cmd.Parameters.Add("@telefon", SqlDbType.NVarChar).Value = txt_nva_telefon.Text
             cmd.Parameters.Add("@email", SqlDbType.NVarChar).Value = txt_nva_email.Text
             cmd.Parameters.Add("@adres", SqlDbType.NVarChar).Value = txt_nva_adres.Text
-            Using cn As SqlConnection = cmd.Connection
-                cmd.Connection.Open()
+            cmd.Connection.Open()
+            Try
                 cmd.ExecuteNonQuery()
+            Finally
                 cmd.Connection.Close()
-            End Using
+            End Try
             ClearForm()
             sorgula()
             frmlstcariliste.caridoldur()
@@ -100,11 +101,12 @@ Public Class UserForm
             st.Connection = vtb.CreateConnection()
             st.CommandText = "delete from tbl_kullanici where kullanici_id=@kullanici_id"
             st.Parameters.Add("@kullanici_id", SqlDbType.Int).Value = dgv_tbl_carikart.CurrentRow.Cells("kullanici_id").Value
-            Using cn As SqlConnection = st.Connection
-                st.Connection.Open()
+            st.Connection.Open()
+            Try
                 st.ExecuteNonQuery()
+            Finally
                 st.Connection.Close()
-            End Using
+            End Try
             ClearForm()
             sorgula()
             frmlstcariliste.caridoldur()
@@ -128,11 +130,12 @@ Public Class UserForm
             cmd.Parameters.Add("@email", SqlDbType.NVarChar).Value = txt_nva_email.Text
             cmd.Parameters.Add("@adres", SqlDbType.NVarChar).Value = txt_nva_adres.Text
             cmd.Parameters.Add("@kullanici_id", SqlDbType.Int).Value = dgv_tbl_carikart.CurrentRow.Cells("kullanici_id").Value.ToString
-            Using cn As SqlConnection = cmd.Connection
-                cmd.Connection.Open()
+            cmd.Connection.Open()
+            Try
                 cmd.ExecuteNonQuery()
+            Finally
                 cmd.Connection.Close()
-            End Using
+            End Try
             ClearForm()
             sorgula()
             frmlstcariliste.caridoldur()
