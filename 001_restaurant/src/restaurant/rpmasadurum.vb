@@ -20,6 +20,7 @@ Public Class rpmasadurum
             dt = vtb.oku_tabloya(sql)
             dgv_siparisliste.DataSource = dt
         Catch ex As Exception
+            lbluyari.Text = ex.Message
 
         End Try
     End Sub
@@ -79,7 +80,7 @@ Public Class rpmasadurum
             dt = vtb.oku_tabloya(sql)
             dgv_siparisliste.DataSource = dt
         Catch ex As Exception
-
+            lbluyari.Text = ex.Message
         End Try
     End Sub
     ''' <summary>
@@ -107,6 +108,7 @@ Public Class rpmasadurum
             ' placed on the layout.
             rpr.Design()
         Catch ex As Exception
+            lbluyari.Text = ex.Message
         End Try
 
     End Sub
