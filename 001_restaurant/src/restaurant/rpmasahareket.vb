@@ -15,6 +15,7 @@ Public Class rpmasahareket
             dt = vtb.oku_tabloya(sql)
             dgv_siparisliste.DataSource = dt
         Catch ex As Exception
+            lbluyari.Text = ex.Message
         End Try
     End Sub
     Private Sub frmstokfisleri_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -33,6 +34,7 @@ Public Class rpmasahareket
             dt = vtb.oku_tabloya(sql)
             dgv_siparisliste.DataSource = dt
         Catch ex As Exception
+            lbluyari.Text = ex.Message
         End Try
     End Sub
     Private Sub btntarih2_Click(sender As Object, e As EventArgs) Handles btntarih2.Click
@@ -97,6 +99,7 @@ Public Class rpmasahareket
             dt = vtb.oku_tabloya(sql)
             dgv_siparisliste.DataSource = dt
         Catch ex As Exception
+            lbluyari.Text = ex.Message
         End Try
     End Sub
     Function sorgula()
@@ -117,6 +120,7 @@ Public Class rpmasahareket
             rapor.RegisterData(ds)
             rapor.Design(True)
         Catch ex As Exception
+            lbluyari.Text = ex.Message
         End Try
     End Sub
     Private Sub btntasarla_Click(sender As Object, e As EventArgs) Handles btntasarla.Click
@@ -147,6 +151,7 @@ Public Class rpmasahareket
             dt = vtb.oku_tabloya(sql)
             dgv_siparisliste.DataSource = dt
         Catch ex As Exception
+            lbluyari.Text = ex.Message
         End Try
     End Sub
     Private Sub msk_dat_makbuztarihi_TextChanged(sender As Object, e As EventArgs) Handles msk_dat_makbuztarihi.TextChanged
