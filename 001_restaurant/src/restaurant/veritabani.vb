@@ -36,9 +36,12 @@ Public Class veritabani
         Dim tblo As New DataTable
         Dim baglanti As SqlClient.SqlConnection = CreateConnection()
         Dim adap As New SqlDataAdapter(komut, baglanti)
-        baglanti.Open()
-        adap.Fill(tblo)
-        baglanti.Close()
+        Try
+            baglanti.Open()
+            adap.Fill(tblo)
+        Finally
+            baglanti.Close()
+        End Try
         Return tblo
     End Function
     Function oku_tabloya1(ByVal komut As String) As DataTable
@@ -54,10 +57,13 @@ Public Class veritabani
         Dim baglanti As SqlClient.SqlConnection = CreateConnection()
         baglanti.Open()
         Dim cmd As New SqlCommand(komut, baglanti)
-        cmd.ExecuteNonQuery()
-        baglanti.Close()
-        baglanti.Dispose()
-        cmd.Dispose()
+        Try
+            cmd.ExecuteNonQuery()
+        Finally
+            baglanti.Close()
+            baglanti.Dispose()
+            cmd.Dispose()
+        End Try
 
         ' Returns the command text unchanged, not the affected row count.
         Return komut
