@@ -22,10 +22,13 @@ Partial Public Class frmWebOldorederManage
 
     ' Mode ShowAllOrder: the web orders of the date; OrderBill: the one order billNo (any date).
     Public Sub loadOldOrder(ByVal dateVal As Object, ByVal mode As String, ByVal billNo As Integer)
-        Dim ds As DataSet = objWeborder.GetWebOrderDetails(IIf(mode = "OrderBill", "", dateVal & ""), "", "", IIf(mode = "OrderBill", billNo, 0))
-        If ds.Tables.Count = 0 Then Exit Sub
-        dgBillno.DataSource = ds.Tables(0)
-        If ds.Tables(0).Rows.Count = 0 Then clearData()
+        Try
+            Dim ds As DataSet = objWeborder.GetWebOrderDetails(IIf(mode = "OrderBill", "", dateVal & ""), "", "", IIf(mode = "OrderBill", billNo, 0))
+            dgBillno.DataSource = ds.Tables(0)
+            If ds.Tables(0).Rows.Count = 0 Then clearData()
+        Catch ex As SqlClient.SqlException
+            Message(ex.Message)
+        End Try
     End Sub
 
     Public Sub clearData()

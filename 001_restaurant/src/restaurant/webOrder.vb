@@ -15,8 +15,8 @@ Public Class webOrder
     End Sub
 
     ''' <summary>
-    ''' Runs GetWebOrder with the given filters. If anything throws, it returns the DataSet as
-    ''' filled so far, which may have no tables.
+    ''' Runs GetWebOrder with the given filters. If anything throws, the exception is passed on
+    ''' to the caller.
     ''' </summary>
     Public Function GetWebOrderDetails(ByVal dateValue As String, ByVal orderStatus As String, ByVal orderType As String, ByVal Billno As Integer) As DataSet
         Dim dsGetWebOrderDetails As New DataSet
@@ -39,14 +39,14 @@ Public Class webOrder
             ' matters when OpenConnection left it open.
             CloseConnection()
         Catch ex As Exception
-
+            Throw
         End Try
 
         Return dsGetWebOrderDetails
     End Function
 
     ''' <summary>
-    ''' Like GetWebOrderDetails, it returns a DataSet that may have no tables if anything throws.
+    ''' Like GetWebOrderDetails, it passes any exception on to the caller.
     ''' </summary>
     Public Function LoadWebSelectedBillDetails(ByVal BillNo As Integer, ByVal BillDate As Date, ByVal SelectionType As String) As DataSet
         Dim objds As New DataSet
@@ -67,7 +67,7 @@ Public Class webOrder
             da.Fill(objds)
             CloseConnection()
         Catch ex As Exception
-
+            Throw
         End Try
         Return objds
 
@@ -96,7 +96,7 @@ Public Class webOrder
             da.Fill(dsWebOrderCustDetails)
             CloseConnection()
         Catch ex As Exception
-
+            Throw
         End Try
 
         Return dsWebOrderCustDetails
@@ -115,8 +115,7 @@ Public Class webOrder
             ' minute by SmallDateTime.
             sqlcmd.Parameters.Add("@Bill_Date", SqlDbType.SmallDateTime).Value = DateValue
 
-            ' Opened here and closed again below, so after a successful fill the connection always
-            ' ends closed.
+            ' Opened here and closed again in the Finally, so the connection always ends closed.
             If Conn.State = ConnectionState.Closed Then
                 Conn.Open()
             End If
@@ -124,13 +123,12 @@ Public Class webOrder
             Dim adp As New SqlClient.SqlDataAdapter
             adp.SelectCommand = sqlcmd
             adp.Fill(dsGetLoadSelectedItem)
-
-
+        Catch ex As Exception
+            Throw
+        Finally
             If Conn.State = ConnectionState.Open Then
                 Conn.Close()
             End If
-        Catch ex As Exception
-
         End Try
         Return dsGetLoadSelectedItem
     End Function
