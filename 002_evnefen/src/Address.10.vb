@@ -160,6 +160,7 @@ Partial Public Class Address
         ' Open is outside any Try, so a missing or locked database raises an exception to the
         ' caller rather than returning error text.
         cn.Open()
+        Try
 
         If Not Trim(thoroughfare) = "" Then
             ' get thoroughfare code
@@ -309,7 +310,7 @@ Partial Public Class Address
                     Catch ex As Exception
                         Return ("error An error has occured: Details: " & ex.Message)
                     End Try
-                    If (ds_aux.HasRows = False) Then
+                    If (ds_aux.Read() = False) Then
                         double_thoroughfare_name = ""
                     Else
                         double_thoroughfare_name = ds_aux(0)
@@ -335,7 +336,7 @@ Partial Public Class Address
                         Catch ex As Exception
                             Return ("error An error has occured: Details: " & ex.Message)
                         End Try
-                        If (ds_aux.HasRows = False) Then
+                        If (ds_aux.Read() = False) Then
                             double_thoroughfare_descriptor_name = ""
                         Else
                             double_thoroughfare_descriptor_name = ds_aux(0)
@@ -366,7 +367,7 @@ Partial Public Class Address
                     Catch ex As Exception
                         Return ("error An error has occured: Details: " & ex.Message)
                     End Try
-                    If (ds_aux.HasRows = False) Then
+                    If (ds_aux.Read() = False) Then
                         thoroughfare_name = ""
                     Else
                         thoroughfare_name = ds_aux(0)
@@ -388,7 +389,7 @@ Partial Public Class Address
                         Catch ex As Exception
                             Return ("error An error has occured: Details: " & ex.Message)
                         End Try
-                        If (ds_aux.HasRows = False) Then
+                        If (ds_aux.Read() = False) Then
                             thoroughfare_descriptor_name = ""
                         Else
                             thoroughfare_descriptor_name = ds_aux(0)
@@ -402,6 +403,11 @@ Partial Public Class Address
                     End If
                 End If
 
+                dependent_locality_name = ""
+                double_dependent_locality_name = ""
+                post_town_name = ""
+                local_county = ""
+                local_type = 0
                 ' Locality key "0" clears the post town and both locality names. The county lookup
                 ' below runs only for a non-zero key.
                 If Trim(locality_key) = "0" Then
@@ -417,7 +423,7 @@ Partial Public Class Address
                         Return ("error An error has occured: Details: " & ex.Message)
                     End Try
 
-                    If (ds_aux.HasRows = False) Then
+                    If (ds_aux.Read() = False) Then
                     Else
                         If Not Trim(ds_aux(1)) = "" Then
                             dependent_locality_name = ds_aux(2)
@@ -432,6 +438,11 @@ Partial Public Class Address
                         post_town_name = ds_aux(0)
 
                     End If
+                    Try
+                        If ds_aux.IsClosed = False Then ds_aux.Close()
+                    Catch ex As Exception
+
+                    End Try
 
                     ' An outward code that check_multioutward_county knows takes its county and
                     ' required flag from the returned "county;required" text, and the sector table
@@ -439,7 +450,7 @@ Partial Public Class Address
                     temp_multioutwardrode = check_multioutward_county(Trim(UCase(pcode_num)), post_town_name)
                     If Not temp_multioutwardrode = "" Then
                         multi_outward_county_split = Split(temp_multioutwardrode, ";")
-                        local_county = multi_outward_county_split(0) & ";"
+                        local_county = multi_outward_county_split(0)
                         local_required = CInt(multi_outward_county_split(1))
                         ' local_type is 1 only when required is -1, otherwise 0. It is the last
                         ' field of each record.
@@ -490,7 +501,7 @@ Partial Public Class Address
                         Return ("error An error has occured: Details: " & ex.Message)
                     End Try
 
-                    If (ds_aux.HasRows = False) Then
+                    If (ds_aux.Read() = False) Then
 
 
                     Else
@@ -532,7 +543,7 @@ after_local_county:
                         Next
                     Else
                         ' loop through first record
-                        For z = 0 To Para_comma_separate_NEW_list.Length - 1
+                        For z = 0 To Math.Max(Para_comma_separate_NEW_list.Length, Para_comma_separate_OLD_list.Length) - 1
                             ' compare against ecah record in second record
                             If z > Para_comma_separate_NEW_list.Length - 1 Then
                                 split_list_rec = (split_list_prem(Trim(Para_comma_separate_OLD_list(z))) & ";" & Trim(double_thoroughfare_name) & ";" & Trim(double_thoroughfare_descriptor_name) & ";" & Trim(thoroughfare_name) & ";" & Trim(thoroughfare_descriptor_name) & ";" & Trim(dependent_locality_name) & ";" & Trim(double_dependent_locality_name) & ";" & Trim(post_town_name) & ";" & local_county & ";" & Trim(pcode_rec) & ";" & local_type)
@@ -551,7 +562,7 @@ after_local_county:
                             address_count = address_count + 1
                         Next
                         ' Jumping past the OLD-only pass means a pair with both lists filled
-                        ' yields exactly one record per NEW entry.
+                        ' yields exactly one record per entry of the longer list.
                         GoTo first_loop_done
                     End If
 
@@ -599,7 +610,7 @@ first_loop_done:
                             address_count = address_count + 1
                         Next
                     Else
-                        For z = 0 To Para_comma_separate_NEW_list.Length - 1
+                        For z = 0 To Math.Max(Para_comma_separate_NEW_list.Length, Para_comma_separate_OLD_list.Length) - 1
                             If z > Para_comma_separate_NEW_list.Length - 1 Then
                                 split_list_rec = (split_list_prem(Trim(Para_comma_separate_OLD_list(z))) & ";" & Trim(double_thoroughfare_name) & ";" & Trim(double_thoroughfare_descriptor_name) & ";" & Trim(thoroughfare_name) & ";" & Trim(thoroughfare_descriptor_name) & ";" & Trim(dependent_locality_name) & ";" & Trim(double_dependent_locality_name) & ";" & Trim(post_town_name) & ";" & local_county & ";" & Trim(pcode_rec) & ";" & local_type)
                             ElseIf z > Para_comma_separate_OLD_list.Length - 1 Then
@@ -610,9 +621,9 @@ first_loop_done:
 
                             list1 = list1.Append(split_list_rec & "|")
                             address_count = address_count + 1
-                            ' Leaving after the last NEW entry skips the OLD-only pass for the
+                            ' Leaving after the last entry skips the OLD-only pass for the
                             ' first pair, as the GoTo in the two-part case does.
-                            If z = Para_comma_separate_NEW_list.Length - 1 Then
+                            If z = Math.Max(Para_comma_separate_NEW_list.Length, Para_comma_separate_OLD_list.Length) - 1 Then
                                 GoTo first_loop_multi_done
                             End If
                         Next
@@ -658,7 +669,7 @@ first_loop_multi_done:
                             address_count = address_count + 1
                         Next
                     Else
-                        For z = 0 To Para_comma_separate_NEW_list.Length - 1
+                        For z = 0 To Math.Max(Para_comma_separate_NEW_list.Length, Para_comma_separate_OLD_list.Length) - 1
                             If z > Para_comma_separate_NEW_list.Length - 1 Then
                                 split_list_rec = (split_list_prem(Trim(Para_comma_separate_OLD_list(z))) & ";" & Trim(double_thoroughfare_name) & ";" & Trim(double_thoroughfare_descriptor_name) & ";" & Trim(thoroughfare_name) & ";" & Trim(thoroughfare_descriptor_name) & ";" & Trim(dependent_locality_name) & ";" & Trim(double_dependent_locality_name) & ";" & Trim(post_town_name) & ";" & local_county & ";" & Trim(pcode_rec) & ";" & local_type)
                             ElseIf z > Para_comma_separate_OLD_list.Length - 1 Then
@@ -670,6 +681,7 @@ first_loop_multi_done:
                             list1 = list1.Append(split_list_rec & "|")
                             address_count = address_count + 1
                         Next
+                        GoTo second_loop_multi_done
                     End If
 
                     If Para_comma_separate_OLD_list.Length = 1 And Trim(Para_comma_separate_OLD_list(0)) = "" Then
@@ -699,17 +711,14 @@ first_loop_multi_done:
                         Next
                     End If
 
+second_loop_multi_done:
                 End If
-                ' address_count also rises once per postcode row that passed the length filter, on
-                ' top of one per record written. So it is not the number of records in the
-                ' returned list.
-                address_count = address_count + 1
 
             End If
         End While
 
-        ' Zero here means no row passed the length filter. Otherwise the trailing "|" is dropped
-        ' before returning.
+        ' Zero here means no record was written. Otherwise the trailing "|" is dropped before
+        ' returning.
         If address_count = 0 Then
             Get_address_list_postcode_premises_noorganisation = "error No addresses found"
         Else
@@ -719,11 +728,19 @@ first_loop_multi_done:
             Get_address_list_postcode_premises_noorganisation = list1.ToString
 
         End If
-        ' Errors from Close are discarded; the return value is already set by this point.
-        Try
-            cn.Close()
-        Catch ex As Exception
+        Finally
+            ' Errors from Close are discarded; the return value is already set by this point.
+            Try
+                If ds IsNot Nothing AndAlso ds.IsClosed = False Then ds.Close()
+                If ds_aux IsNot Nothing AndAlso ds_aux.IsClosed = False Then ds_aux.Close()
+            Catch ex As Exception
 
+            End Try
+            Try
+                cn.Close()
+            Catch ex As Exception
+
+            End Try
         End Try
 
     End Function
