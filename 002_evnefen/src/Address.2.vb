@@ -100,6 +100,7 @@ Partial Public Class Address
             rdr = cmd.ExecuteReader()
         Catch exi As Exception
             msg = "An error has occured: Details: " & exi.Message
+            con.Close()
             Return "error An error has occured: Details: " & exi.Message
         End Try
 
@@ -120,11 +121,13 @@ Partial Public Class Address
                 rd = cmd.ExecuteReader()
             Catch exi As Exception
                 msg = "An error has occured: Details: " & exi.Message
+                rdr.Close()
+                con.Close()
                 Return "error An error has occured: Details: " & exi.Message
             End Try
             ' A failed lookup still writes ";" so that every field keeps its position in the
             ' record.
-            If rd.HasRows = False Then
+            If rd.Read() = False Then
                 thoroughfare = ";"
             Else
                 thoroughfare = rd(0) & ";"
@@ -141,9 +144,11 @@ Partial Public Class Address
                 rd = cmd.ExecuteReader()
             Catch exi As Exception
                 msg = "An error has occured: Details: " & exi.Message
+                rdr.Close()
+                con.Close()
                 Return "error An error has occured: Details: " & exi.Message
             End Try
-            If rd.HasRows = False Then
+            If rd.Read() = False Then
                 thoroughfare_descriptor = ";"
             Else
 
@@ -167,9 +172,11 @@ Partial Public Class Address
                     rd = cmd.ExecuteReader()
                 Catch exi As Exception
                     msg = "An error has occured: Details: " & exi.Message
+                    rdr.Close()
+                    con.Close()
                     Return "error An error has occured: Details: " & exi.Message
                 End Try
-                If rd.HasRows = False Then
+                If rd.Read() = False Then
                     double_thoroughfare = ";"
                 Else
                     double_thoroughfare = rd(0) & ";"
@@ -191,9 +198,11 @@ Partial Public Class Address
                     rd = cmd.ExecuteReader()
                 Catch exi As Exception
                     msg = "An error has occured: Details: " & exi.Message
+                    rdr.Close()
+                    con.Close()
                     Return "error An error has occured: Details: " & exi.Message
                 End Try
-                If rd.HasRows = False Then
+                If rd.Read() = False Then
                     double_thoroughfare_descriptor = ";"
                 Else
                     double_thoroughfare_descriptor = rd(0) & ";"
@@ -211,9 +220,11 @@ Partial Public Class Address
                 rd = cmd.ExecuteReader()
             Catch exi As Exception
                 msg = "An error has occured: Details: " & exi.Message
+                rdr.Close()
+                con.Close()
                 Return "error An error has occured: Details: " & exi.Message
             End Try
-            If rd.HasRows = False Then
+            If rd.Read() = False Then
                 split_town = ";"
                 dependent_locality = ";"
                 double_dependent_locality = ";"
@@ -286,17 +297,20 @@ Partial Public Class Address
                     rd = cmd.ExecuteReader()
                 Catch exi As Exception
                     msg = "An error has occured: Details: " & exi.Message
+                    rdr.Close()
+                    con.Close()
                     Return "error An error has occured: Details: " & exi.Message
                 End Try
 
                 ' If no range matches, the county field is left empty and the flag is 0.
-                If rd.HasRows = False Then
+                If rd.Read() = False Then
                     sector = ";"
                     sectorid = 0
                 Else
                     sector = rd(0) & ";"
                     sectorid = rd(1)
                 End If
+                rd.Close()
 
             End If
 
@@ -316,7 +330,8 @@ Partial Public Class Address
              partial_postcode & " " & pc & ";" & _
             sectorid.ToString & ";|"
 
-            addresses_returned = vdated_count + 1
+            vdated_count = vdated_count + 1
+            addresses_returned = vdated_count
         End While
 
 
@@ -377,7 +392,7 @@ Partial Public Class Address
                 check_multioutward_county = "Shropshire;-1"
             End If
         ElseIf Trim(UCase(outcode)) = "SY22" Then
-            If post_town = "LLANGMYNECH" Then
+            If post_town = "LLANYMYNECH" Then
                 check_multioutward_county = "Shropshire;-1"
             Else
                 check_multioutward_county = "Powys;-1"
@@ -474,6 +489,7 @@ Partial Public Class Address
         Try
             rdr = cmd.ExecuteReader()
         Catch exi As Exception
+            con.Close()
             Return "error An error has occured: Details: " & exi.Message
         End Try
 
