@@ -180,7 +180,7 @@ Partial Public Class Address
                     address_count = 0
                     GoTo finish_get_address_list_town
                 End Try
-                If Not vdb_datareader2.HasRows Then
+                If Not vdb_datareader2.Read Then
                     sb = sb.Append(";")
                 Else
                     sb = sb.Append(CStr(vdb_datareader2.Item(0)) & ";")
@@ -204,7 +204,7 @@ Partial Public Class Address
                     address_count = 0
                     GoTo finish_get_address_list_town
                 End Try
-                If Not vdb_datareader2.HasRows Then
+                If Not vdb_datareader2.Read Then
                     sb = sb.Append(";")
                 Else
                     sb = sb.Append(CStr(vdb_datareader2.Item(0)) & ";")
@@ -228,7 +228,7 @@ Partial Public Class Address
                     address_count = 0
                     GoTo finish_get_address_list_town
                 End Try
-                If Not vdb_datareader2.HasRows Then
+                If Not vdb_datareader2.Read Then
                     sb = sb.Append(";")
                 Else
                     sb = sb.Append(CStr(vdb_datareader2.Item(0)) & ";")
@@ -252,7 +252,7 @@ Partial Public Class Address
                     address_count = 0
                     GoTo finish_get_address_list_town
                 End Try
-                If Not vdb_datareader2.HasRows Then
+                If Not vdb_datareader2.Read Then
                     sb = sb.Append(";")
                 Else
                     sb = sb.Append(CStr(vdb_datareader2.Item(0)) & ";")
@@ -273,7 +273,7 @@ Partial Public Class Address
                 address_count = 0
                 GoTo finish_get_address_list_town
             End Try
-            If Not vdb_datareader2.HasRows Then
+            If Not vdb_datareader2.Read Then
                 sb = sb.Append(";")
             Else
                 ' The locality fields are written in the order double dependent locality,
@@ -350,7 +350,7 @@ Partial Public Class Address
                     address_count = 0
                     GoTo finish_get_address_list_town
                 End Try
-                If Not vdb_datareader2.HasRows Then
+                If Not vdb_datareader2.Read Then
                     sb = sb.Append(";")
                 Else
                     county_string_temp = vdb_datareader2.Item(0) & ";"
@@ -385,6 +385,13 @@ Partial Public Class Address
         Catch ex As Exception
         End Try
 finish_get_address_list_town:
+        Try
+            If vdb_datareader IsNot Nothing AndAlso vdb_datareader.IsClosed = False Then
+                vdb_datareader.Close()
+            End If
+            vdb_conn.Close()
+        Catch ex As Exception
+        End Try
         Return outstring
     End Function
 
@@ -454,6 +461,7 @@ finish_get_address_list_town:
             vdb_datareader = vdb_comm.ExecuteReader
         Catch ex As Exception
             townonlycheck = "error An error has occured: Details: " & ex.Message
+            vdb_conn.Close()
             GoTo Finish
         End Try
 
@@ -462,7 +470,7 @@ finish_get_address_list_town:
             locality_temp = vdb_datareader.Item(0)
             ' Keys already present in the text built so far are not added again, so count includes
             ' only keys that were appended.
-            If InStr(sb.ToString, locality_temp) = 0 Then
+            If InStr("|" & sb.ToString, "|" & locality_temp & "|") = 0 Then
                 sb = sb.Append(vdb_datareader.Item(0) & "|")
                 count = count + 1
             End If
@@ -525,12 +533,14 @@ Finish:
             vdb_datareader = vdb_comm.ExecuteReader
         Catch ex As Exception
             opttown = "error An error has occured: Details: " & ex.Message
+            vdb_conn.Close()
             GoTo Finish
         End Try
 
         While vdb_datareader.Read
             sb = sb.Append(vdb_datareader.Item(0) & "|")
         End While
+        vdb_datareader.Close()
 
         opttown = sb.ToString
 
@@ -613,6 +623,7 @@ Finish:
             vdb_datareader = vdb_comm.ExecuteReader
         Catch ex As Exception
             opttown = "error An error has occured: Details: " & ex.Message
+            vdb_conn.Close()
             GoTo Finish
         End Try
 
@@ -629,6 +640,8 @@ Finish:
                         vdb_datareader2 = vdb_comm2.ExecuteReader
                     Catch ex As Exception
                         opttown = "error An error has occured: Details: " & ex.Message
+                        vdb_datareader.Close()
+                        vdb_conn.Close()
                         GoTo Finish
                     End Try
                     While vdb_datareader2.Read
@@ -655,6 +668,7 @@ end_read2:
                 End If
             End If
         End While
+        vdb_datareader.Close()
         opttown = sb.ToString
 
 
