@@ -52,6 +52,7 @@ Partial Public Class Address
 
         vdbconnection = New VistaDBConnection(connString)
         vdbconnection.Open()
+        Try
 
 
         vdbcmd = New VistaDBCommand("select distinct(thoroughfare_key) from thoroughfare where thoroughfare_name = @thoroughfare", vdbconnection)
@@ -91,6 +92,8 @@ Partial Public Class Address
             ' inward characters. For "M1 1" the outward part is "M1", so only stored postcodes of
             ' 5 characters, such as "M11AA", pass the length check below.
             postcode_length = postcode_split(0).Length + 3
+            ' A five- or six-character input with no space is a complete postcode.
+            If InStr(postcode, " ") = 0 AndAlso (short_pc.Length = 5 OrElse short_pc.Length = 6) Then postcode_length = short_pc.Length
 
             ' The LIKE prefix finds every stored postcode starting with the typed characters. The
             ' length check further down drops those with a longer outward code, such as "M113AB"
@@ -159,10 +162,12 @@ Partial Public Class Address
 
         Get_thoroughfare_descriptor_list_from_postcode = dependent_thoroughfare_list.ToString
 
-        Try
-            vdbconnection.Close()
-        Catch ex As Exception
+        Finally
+            Try
+                vdbconnection.Close()
+            Catch ex As Exception
 
+            End Try
         End Try
 
     End Function
@@ -202,6 +207,7 @@ Partial Public Class Address
 
         vdbconnection = New VistaDBConnection(connString)
         vdbconnection.Open()
+        Try
 
 
         vdbcmd = New VistaDBCommand("select locality_key from locality where post_town = @post_town and dependent_locality = @dependent_locality and double_dependent_locality = @double_dependent_locality", vdbconnection)
@@ -241,22 +247,25 @@ Partial Public Class Address
 
                 Do While vdbreader2.Read
 
-                    ' A name is skipped when its text followed by "|" already appears anywhere in
-                    ' the list built so far.
-                    If InStr(Trim(thoroughfare_list.ToString), vdbreader2(0) & "|") = 0 Then
+                    ' A name is skipped when it already appears as a whole entry in the list
+                    ' built so far.
+                    If InStr("|" & thoroughfare_list.ToString, "|" & vdbreader2(0) & "|") = 0 Then
                         thoroughfare_list = thoroughfare_list.Append(vdbreader2(0) & "|")
                     End If
 
                 Loop
                 vdbreader2.Close()
             Loop
+            vdbreader.Close()
         Loop
         vdbreader3.Close()
         Get_thoroughfare_list = thoroughfare_list.ToString
-        Try
-            vdbconnection.Close()
-        Catch ex As Exception
+        Finally
+            Try
+                vdbconnection.Close()
+            Catch ex As Exception
 
+            End Try
         End Try
 
     End Function
@@ -281,7 +290,7 @@ Partial Public Class Address
         Dim thoroughfare_key As Integer
         Dim locality_key As Integer
         Dim counter As Integer = 0
-        ' Up to 500 distinct names are remembered for the duplicate check.
+        ' Distinct names are remembered for the duplicate check. The array grows as needed.
         Dim results(500) As String
 
         If myaddress.check_expire_date() = 0 Then
@@ -299,6 +308,7 @@ Partial Public Class Address
 
         vdbconnection = New VistaDBConnection(connString)
         vdbconnection.Open()
+        Try
 
 
         vdbcmd = New VistaDBCommand("select locality_key from locality where post_town = @post_town", vdbconnection)
@@ -357,7 +367,7 @@ Partial Public Class Address
                                 End If
 
                                 current = current + 1
-                            Loop Until current > 499
+                            Loop Until current > UBound(results)
 
                             ' This is a case-insensitive prefix match on the trimmed filter. An
                             ' empty filter takes zero characters from the name, so every street
@@ -371,6 +381,7 @@ Partial Public Class Address
                             ' sides, finds it again. The list itself gets the untrimmed name.
                             ' Names rejected by the prefix filter are not recorded, so they are
                             ' checked again if met later.
+                            If counter > UBound(results) Then ReDim Preserve results(counter * 2)
                             results(counter) = Trim(thisthoroughfare)
                             counter = counter + 1
                             Exit While
@@ -386,10 +397,12 @@ Partial Public Class Address
         vdbreader3.Close()
         Get_thoroughfare_list_no_dependent = thoroughfare_list.ToString
 
-        Try
-            vdbconnection.Close()
-        Catch ex As Exception
+        Finally
+            Try
+                vdbconnection.Close()
+            Catch ex As Exception
 
+            End Try
         End Try
 
 
@@ -431,6 +444,7 @@ Partial Public Class Address
 
         vdbconnection = New VistaDBConnection(connString)
         vdbconnection.Open()
+        Try
 
         vdbcmd = New VistaDBCommand("select locality_key from locality where post_town = @post_town", vdbconnection)
         vdbcmd.Parameters.AddWithValue("@post_town", If(post_town, ""))
@@ -499,10 +513,12 @@ Partial Public Class Address
 
         Get_thoroughfare_descriptor_list_no_dependent = thoroughfare_list.ToString
 
-        Try
-            vdbconnection.Close()
-        Catch ex As Exception
+        Finally
+            Try
+                vdbconnection.Close()
+            Catch ex As Exception
 
+            End Try
         End Try
 
     End Function
@@ -542,6 +558,7 @@ Partial Public Class Address
 
         vdbconnection = New VistaDBConnection(connString)
         vdbconnection.Open()
+        Try
 
 
         vdbcmd = New VistaDBCommand("select locality_key from locality where post_town = @post_town and dependent_locality = @dependent_locality and double_dependent_locality = @double_dependent_locality", vdbconnection)
@@ -603,15 +620,18 @@ Partial Public Class Address
                 Loop
                 vdbreader2.Close()
             Loop
+            vdbreader.Close()
         Loop
         vdbreader3.Close()
 
         Get_thoroughfare_descriptor_list = thoroughfare_list.ToString
 
-        Try
-            vdbconnection.Close()
-        Catch ex As Exception
+        Finally
+            Try
+                vdbconnection.Close()
+            Catch ex As Exception
 
+            End Try
         End Try
 
     End Function
@@ -648,6 +668,7 @@ Partial Public Class Address
 
         vdbconnection = New VistaDBConnection(connString)
         vdbconnection.Open()
+        Try
 
         vdbcmd = New VistaDBCommand("select DISTINCT(county) from county order by county", vdbconnection)
         Try
@@ -663,10 +684,12 @@ Partial Public Class Address
 
         Get_county_list = County_list.ToString
 
-        Try
-            vdbconnection.Close()
-        Catch ex As Exception
+        Finally
+            Try
+                vdbconnection.Close()
+            Catch ex As Exception
 
+            End Try
         End Try
 
     End Function
