@@ -84,6 +84,7 @@ Partial Public Class Address
             Catch ex As Exception
                 Err_message = "error " & "An error has occured: Details: " & ex.Message
                 address_count = 0
+                cnn.Close()
                 Return Err_message
             End Try
 
@@ -91,6 +92,8 @@ Partial Public Class Address
             If Not dr_thoroughfare_data.HasRows Then
                 Err_message = "No address found"
                 address_count = 0
+                dr_thoroughfare_data.Close()
+                cnn.Close()
                 Return Err_message
             End If
             If dr_thoroughfare_data.Read() Then
@@ -108,12 +111,15 @@ Partial Public Class Address
             Catch ex As Exception
                 Err_message = "error " & "An error has occured: Details: " & ex.Message
                 address_count = 0
+                cnn.Close()
                 Return Err_message
             End Try
 
             If Not dr_thoroughfare_data.HasRows Then
                 Err_message = "No address found"
                 address_count = 0
+                dr_thoroughfare_data.Close()
+                cnn.Close()
                 Return Err_message
             End If
             If dr_thoroughfare_data.Read() Then
@@ -145,7 +151,11 @@ Partial Public Class Address
             postcode_list_array = Split(input, " ")
             cmdPostcode = New VistaDBCommand("select postcode,thoroughfare_key,thoroughfare_descriptor_key,locality_key,double_thoroughfare_key,double_thoroughfare_descriptor_key from address where postcode like @postcode " & thoroughfare_where, cnn)
             cmdPostcode.Parameters.AddWithValue("@postcode", Trim(postcode_list) & "%")
-            no_of_digits = postcode_list_array(0).Length + 3
+            If postcode_list_array.Length = 1 And postcode_list.Length > 4 Then
+                no_of_digits = postcode_list.Length
+            Else
+                no_of_digits = postcode_list_array(0).Length + 3
+            End If
         End If
 
 
@@ -154,6 +164,7 @@ Partial Public Class Address
 
         Catch ex As Exception
             Err_message = "error " & "An error has occured: Details: " & ex.Message
+            cnn.Close()
             Return Err_message
         End Try
 
@@ -181,6 +192,7 @@ Partial Public Class Address
 
                     Catch ex As Exception
                         Err_message = "error " & "An error has occured: Details: " & ex.Message
+                        cnn.Close()
                         Return Err_message
                     End Try
 
@@ -206,6 +218,7 @@ Partial Public Class Address
 
                         Catch ex As Exception
                             Err_message = "error " & "An error has occured: Details: " & ex.Message
+                            cnn.Close()
                             Return Err_message
                         End Try
 
@@ -235,6 +248,7 @@ Partial Public Class Address
 
                     Catch ex As Exception
                         Err_message = "error " & "An error has occured: Details: " & ex.Message
+                        cnn.Close()
                         Return Err_message
                     End Try
 
@@ -262,6 +276,7 @@ Partial Public Class Address
 
                         Catch ex As Exception
                             Err_message = "error " & "An error has occured: Details: " & ex.Message
+                            cnn.Close()
                             Return Err_message
                         End Try
 
@@ -291,18 +306,19 @@ Partial Public Class Address
 
                     Catch ex As Exception
                         Err_message = "error " & "An error has occured: Details: " & ex.Message
+                        cnn.Close()
                         Return Err_message
                     End Try
 
                     If dr_locality.HasRows = False Then
                     Else
                         dr_locality.Read()
-                        If Trim(dr_locality(1)) <> "" Then
+                        If Trim(dr_locality(2).ToString()) <> "" Then
                             address_list = address_list.Append(CStr(dr_locality(2)) & ";") 'double dependent locality
                         Else
                             address_list = address_list.Append(";")
                         End If
-                        If Trim(dr_locality(1)) <> "" Then
+                        If Trim(dr_locality(1).ToString()) <> "" Then
                             address_list = address_list.Append(CStr(dr_locality(1)) & ";") 'dependent locality
                         Else
                             address_list = address_list.Append(";")
@@ -310,6 +326,7 @@ Partial Public Class Address
                         address_list = address_list.Append(CStr(dr_locality(0)) & ";") 'post_town
                         post_town = dr_locality(0)
                     End If
+                    dr_locality.Close()
 
                     Sector = ""
                     District = ""
@@ -352,6 +369,7 @@ Partial Public Class Address
 
                         Catch ex As Exception
                             Err_message = "error " & "An error has occured: Details: " & ex.Message
+                            cnn.Close()
                             Return Err_message
                         End Try
 
