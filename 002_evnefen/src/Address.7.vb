@@ -107,6 +107,7 @@ Partial Public Class Address
         ConnectionString = "Data Source=" + path + ";password=YOUR_DATABASE_PASSWORD;Open Mode=SharedReadOnly;"
         connection = New VistaDB.Provider.VistaDBConnection(ConnectionString)
         connection.Open()
+        Try
         If Trim(town) = "" Then
             Get_address_premisis_list = "error A Post Town must be provides to get a list of premises"
             address_count = 0
@@ -169,9 +170,11 @@ Partial Public Class Address
                         street_key = ""
                         Get_address_premisis_list = "error No matching street found"
                         address_count = 0
+                        reader_street_type.Close()
                         Continue While
                     End If
                     ' The key is kept as a ready SQL fragment to append to the address query.
+                    reader_street_type.Read()
                     street_key = " and thoroughfare_key = " & reader_street_type(0)
                     Try
                         If Not reader_street_type.IsClosed Then
@@ -222,6 +225,9 @@ Partial Public Class Address
                 If Trim(street_key) = "" Then
                     sqlCommand = New VistaDB.Provider.VistaDBCommand("select postcode, premises, thoroughfare_key, thoroughfare_descriptor_key, double_thoroughfare_key, double_thoroughfare_descriptor_key from address where locality_key = " & Trim(localon), connection)
                 End If
+                If vdbReader IsNot Nothing AndAlso Not vdbReader.IsClosed Then
+                    vdbReader.Close()
+                End If
                 Try
                     vdbReader = sqlCommand.ExecuteReader
                 Catch ex As Exception
@@ -234,7 +240,6 @@ Partial Public Class Address
                 If Not vdbReader.HasRows Then
                     Continue While
                 End If
-                address_count = 0
                 While vdbReader.Read
 
                     pcc1 = vdbReader(0)
@@ -308,9 +313,10 @@ Partial Public Class Address
                             address_count = 0
                             Exit Function
                         End Try
-                        ' When no county row is found, m_county and re_1 keep the values set for
-                        ' the previous row.
-                        If Not reader_street_type.HasRows Then
+                        ' When no county row is found, m_county and re_1 are cleared.
+                        If Not reader_street_type.Read() Then
+                            m_county = ""
+                            re_1 = 0
                         Else
                             m_county = reader_street_type(0)
                             i_check_multi = reader_street_type(1)
@@ -407,7 +413,7 @@ Partial Public Class Address
                             Exit Function
                         End Try
                         ' With no matching thoroughfare row, myst keeps its previous value.
-                        If reader_street.HasRows Then
+                        If reader_street.Read() Then
                             myst = reader_street(0)
                         End If
                         Try
@@ -470,8 +476,9 @@ Partial Public Class Address
                         ' Pairing rules. An empty first list gives one record per second-list
                         ' entry, formatted by split_list_prem with no "/". An empty second list
                         ' gives "entry/" for each first-list entry. When both are non-empty there
-                        ' is one record per first-list entry, "first/second" where a second entry
-                        ' exists at that position and "first/" where it does not. Both empty gives
+                        ' is one record per entry of the longer list, "first/second" where both
+                        ' have an entry at that position, "first/" where only the first does and
+                        ' the second entry alone where only the second does. Both empty gives
                         ' nothing.
                         If arraylo3.Length = 1 And Trim(arraylo3(0)) = "" Then
                             GoTo ly
@@ -484,7 +491,7 @@ Partial Public Class Address
                                 address_count = address_count + 1
                             Next
                         Else
-                            For itct = 0 To arraylo3.Length - 1
+                            For itct = 0 To Math.Max(arraylo3.Length, fullpremfin2.Length) - 1
                                 If itct > arraylo3.Length - 1 Then
                                     str_args = split_list_prem(Trim(fullpremfin2(itct))) & ";" & Trim(str_street) & ";" & Trim(street_d) & ";" & Trim(myst) & ";" & Trim(mydes) & ";" & Trim(double_dependent_locality) & ";" & Trim(dependent_locality) & ";" & Trim(town) & ";" & m_county & ";" & Trim(pcc1) & ";" & re_1
                                 ElseIf itct > fullpremfin2.Length - 1 Then
@@ -549,7 +556,7 @@ Lok:                If allpremarry.Length = 4 Then
                             Next
 
                         Else
-                            For itct = 0 To arraylo3.Length - 1
+                            For itct = 0 To Math.Max(arraylo3.Length, fullpremfin2.Length) - 1
                                 If itct > arraylo3.Length - 1 Then
                                     str_args = split_list_prem(Trim(fullpremfin2(itct))) & ";" & Trim(str_street) & ";" & Trim(street_d) & ";" & Trim(myst) & ";" & Trim(mydes) & ";" & Trim(double_dependent_locality) & ";" & Trim(dependent_locality) & ";" & Trim(town) & ";" & m_county & ";" & Trim(pcc1) & ";" & re_1
                                 ElseIf itct > fullpremfin2.Length - 1 Then
@@ -559,7 +566,7 @@ Lok:                If allpremarry.Length = 4 Then
                                 End If
                                 buld = buld.Append(str_args & "|")
                                 address_count = address_count + 1
-                                If itct = arraylo3.Length - 1 Then
+                                If itct = Math.Max(arraylo3.Length, fullpremfin2.Length) - 1 Then
                                     ' Leaving at the last entry jumps past lu, so the first pair
                                     ' is not emitted a second time as a second-list-only list.
                                     GoTo lv
@@ -616,7 +623,7 @@ lv:
 
 
                         Else
-                            For itct = 0 To arraylo3.Length - 1
+                            For itct = 0 To Math.Max(arraylo3.Length, fullpremfin2.Length) - 1
                                 If itct > arraylo3.Length - 1 Then
                                     str_args = split_list_prem(Trim(fullpremfin2(itct))) & ";" & Trim(str_street) & ";" & Trim(street_d) & ";" & Trim(myst) & ";" & Trim(mydes) & ";" & Trim(double_dependent_locality) & ";" & Trim(dependent_locality) & ";" & Trim(town) & ";" & m_county & ";" & Trim(pcc1) & ";" & re_1
                                 ElseIf itct > fullpremfin2.Length - 1 Then
@@ -627,6 +634,7 @@ lv:
                                 buld = buld.Append(str_args & "|")
                                 address_count = address_count + 1
                             Next
+                            Continue While
 
                         End If
 
@@ -666,6 +674,12 @@ lw:                     If fullpremfin2.Length = 1 And Trim(fullpremfin2(0)) = "
 
                 End While
             End While
+            Try
+                If Not reader.IsClosed Then
+                    reader.Close()
+                End If
+            Catch ex As Exception
+            End Try
         Else
 
             ' Single-locality search. Here a failing street or address query skips the locality,
@@ -704,8 +718,10 @@ lw:                     If fullpremfin2.Length = 1 And Trim(fullpremfin2(0)) = "
                     End Try
                     If Not reader_street_type.HasRows Then
                         street_key = ""
+                        reader_street_type.Close()
                         Continue While
                     End If
+                    reader_street_type.Read()
                     street_key = " and thoroughfare_key = " & reader_street_type(0)
                     Try
                         If Not reader_street_type.IsClosed Then
@@ -817,6 +833,8 @@ lw:                     If fullpremfin2.Length = 1 And Trim(fullpremfin2(0)) = "
                             Exit While
                         End Try
                         If Not reader_street_type.HasRows Then
+                            m_county = ""
+                            re_1 = 0
                         Else
                             m_county = reader_street_type(0)
                             i_check_multi = reader_street_type(1)
@@ -957,7 +975,7 @@ lw:                     If fullpremfin2.Length = 1 And Trim(fullpremfin2(0)) = "
                         Else
 
 
-                            For itct = 0 To arraylo3.Length - 1
+                            For itct = 0 To Math.Max(arraylo3.Length, fullpremfin2.Length) - 1
                                 If itct > arraylo3.Length - 1 Then
                                     str_args = split_list_prem(Trim(fullpremfin2(itct))) & ";" & Trim(str_street) & ";" & Trim(street_d) & ";" & Trim(myst) & ";" & Trim(mydes) & ";" & Trim(double_dependent_locality) & ";" & Trim(dependent_locality) & ";" & Trim(town) & ";" & m_county & ";" & Trim(pcc1) & ";" & re_1
                                 ElseIf itct > fullpremfin2.Length - 1 Then
@@ -1021,7 +1039,7 @@ Lokp:               If allpremarry.Length = 4 Then
                         Else
 
 
-                            For itct = 0 To arraylo3.Length - 1
+                            For itct = 0 To Math.Max(arraylo3.Length, fullpremfin2.Length) - 1
                                 If itct > arraylo3.Length - 1 Then
                                     str_args = split_list_prem(Trim(fullpremfin2(itct))) & ";" & Trim(str_street) & ";" & Trim(street_d) & ";" & Trim(myst) & ";" & Trim(mydes) & ";" & Trim(double_dependent_locality) & ";" & Trim(dependent_locality) & ";" & Trim(town) & ";" & m_county & ";" & Trim(pcc1) & ";" & re_1
                                 ElseIf itct > fullpremfin2.Length - 1 Then
@@ -1031,7 +1049,7 @@ Lokp:               If allpremarry.Length = 4 Then
                                 End If
                                 buld = buld.Append(str_args & "|")
                                 address_count = address_count + 1
-                                If itct = arraylo3.Length - 1 Then
+                                If itct = Math.Max(arraylo3.Length, fullpremfin2.Length) - 1 Then
                                     GoTo lyacp
                                 End If
                             Next
@@ -1077,7 +1095,7 @@ lyacp:
                             Next
 
                         Else
-                            For itct = 0 To arraylo3.Length - 1
+                            For itct = 0 To Math.Max(arraylo3.Length, fullpremfin2.Length) - 1
                                 If itct > arraylo3.Length - 1 Then
                                     str_args = split_list_prem(Trim(fullpremfin2(itct))) & ";" & Trim(str_street) & ";" & Trim(street_d) & ";" & Trim(myst) & ";" & Trim(mydes) & ";" & Trim(double_dependent_locality) & ";" & Trim(dependent_locality) & ";" & Trim(town) & ";" & m_county & ";" & Trim(pcc1) & ";" & re_1
                                 ElseIf itct > fullpremfin2.Length - 1 Then
@@ -1088,6 +1106,7 @@ lyacp:
                                 buld = buld.Append(str_args & "|")
                                 address_count = address_count + 1
                             Next
+                            Continue While
 
                         End If
 
@@ -1141,10 +1160,12 @@ lup2:                   If fullpremfin2.Length = 1 And Trim(fullpremfin2(0)) = "
         End Try
         ' The result is set before the connection is closed, so a failing close cannot change it.
         Get_address_premisis_list = buld.ToString
+        Finally
         Try
             connection.Close()
 
         Catch ex As Exception
+        End Try
         End Try
 
 
