@@ -58,6 +58,7 @@ Partial Public Class Address
         If Trim(town) = "" Then
             Get_address_premisis_list_noorganisation = "error A Post Town must be provides to get a list of premises"
             Me.address_count = 0
+            connection.Close()
             Exit Function
         End If
         If Not Trim(townonly) = "" Then
@@ -78,11 +79,13 @@ Partial Public Class Address
             Catch exp As Exception
                 Get_address_premisis_list_noorganisation = "error An error has occured: Details: " + exp.Message
                 Me.address_count = 0
+                connection.Close()
                 Exit Function
             End Try
             If Not (townreader.HasRows) Then
                 Get_address_premisis_list_noorganisation = "error No matching town found"
                 Me.address_count = 0
+                connection.Close()
                 Exit Function
             End If
             While townreader.Read()
@@ -108,6 +111,7 @@ Partial Public Class Address
                     Catch exp As Exception
                         Get_address_premisis_list_noorganisation = "error An error has occured: Details: " + exp.Message
                         Me.address_count = 0
+                        connection.Close()
                         Exit Function
                     End Try
                     ' In town-only mode, a street name missing from the thoroughfare table ends
@@ -117,6 +121,8 @@ Partial Public Class Address
                         thoroughfare_key = ""
                         Get_address_premisis_list_noorganisation = "error No matching street found"
                         Me.address_count = 0
+                        new_reader.Close()
+                        connection.Close()
                         Exit Function
                     End If
                     ' thoroughfare_key and thoroughfare_desc_key hold SQL filter fragments such as
@@ -140,6 +146,7 @@ Partial Public Class Address
                         Catch exp As Exception
                             Get_address_premisis_list_noorganisation = "error An error has occured: Details: " + exp.Message
                             Me.address_count = 0
+                            connection.Close()
                             Exit Function
                         End Try
                         ' An unknown descriptor is not an error: its filter is dropped and every
@@ -176,13 +183,13 @@ Partial Public Class Address
                 Catch exp As Exception
                     Get_address_premisis_list_noorganisation = "error An error has occured: Details: " + exp.Message
                     Me.address_count = 0
+                    connection.Close()
                     Exit Function
                 End Try
                 ' A locality with no address rows adds nothing, and the loop moves on to the next
                 ' locality.
                 If Not (reader.HasRows) Then
                 Else
-                    Me.address_count = 0
                     While reader.Read()
                         postcode = CType(reader.Item(0), String)
                         premisis = CType(reader.Item(1), String)
@@ -253,9 +260,12 @@ Partial Public Class Address
                             Catch exp As Exception
                                 Get_address_premisis_list_noorganisation = "error An error has occured: Details: " + exp.Message
                                 Me.address_count = 0
+                                connection.Close()
                                 Exit Function
                             End Try
                             If Not (new_reader.HasRows) Then
+                                multi_county = ""
+                                [property] = 0
                             Else
                                 multi_county = CStr(new_reader.Item(0))
                                 isreqd = CType(new_reader.Item(1), Integer)
@@ -284,6 +294,7 @@ Partial Public Class Address
                             Catch exp As Exception
                                 Get_address_premisis_list_noorganisation = "error An error has occured: Details: " + exp.Message
                                 Me.address_count = 0
+                                connection.Close()
                                 Exit Function
                             End Try
                             If (ReaderThoroughfare.HasRows) Then
@@ -306,6 +317,7 @@ Partial Public Class Address
                                 Catch exp As Exception
                                     Get_address_premisis_list_noorganisation = "error An error has occured: Details: " + exp.Message
                                     Me.address_count = 0
+                                    connection.Close()
                                     Exit Function
                                 End Try
                                 If (ReaderThoroughfare.HasRows) Then
@@ -330,6 +342,7 @@ Partial Public Class Address
                             Catch exp As Exception
                                 Get_address_premisis_list_noorganisation = "error An error has occured: Details: " + exp.Message
                                 Me.address_count = 0
+                                connection.Close()
                                 Exit Function
                             End Try
                             If (ReaderThoroughfare.HasRows) Then
@@ -351,6 +364,7 @@ Partial Public Class Address
                             Catch exp As Exception
                                 Get_address_premisis_list_noorganisation = "error An error has occured: Details: " + exp.Message
                                 Me.address_count = 0
+                                connection.Close()
                                 Exit Function
                             End Try
                             If (ReaderThoroughfare.HasRows) Then
@@ -402,12 +416,12 @@ Partial Public Class Address
                                     Me.address_count = Me.address_count + 1
                                 Next
                             Else
-                                ' Both lists are non-empty, so this emits one record per
-                                ' first-list entry. An entry with a partner at the same index in
+                                ' Both lists are non-empty, so this emits one record per entry
+                                ' of the longer list. An entry with a partner at the same index in
                                 ' the second list gets "/" plus split_list_prem of that partner;
                                 ' the rest get a bare "/". Second-list entries beyond the first
-                                ' list's length are not emitted by this loop.
-                                For i = 0 To split_list.Length - 1
+                                ' list's length get split_list_prem of the entry alone.
+                                For i = 0 To Math.Max(split_list.Length, split_list_double.Length) - 1
                                     If i > split_list.Length - 1 Then
                                         full_premisis_primary = ("" + split_list_prem(Trim(split_list_double(i))) + ";" + Trim(double_street) + ";" + Trim(double_street_desc) + ";" + Trim(streetlist) + ";" + Trim(streetlist_double) + ";" + Trim(double_dependent_locality) + ";" + Trim(dependent_locality) + ";" + Trim(town) + ";" + multi_county + ";" + Trim(postcode) + ";" + CStr([property]))
                                     ElseIf i > split_list_double.Length - 1 Then
@@ -449,7 +463,7 @@ Partial Public Class Address
                                     Me.address_count = Me.address_count + 1
                                 Next
                             Else
-                                For i = 0 To split_list.Length - 1
+                                For i = 0 To Math.Max(split_list.Length, split_list_double.Length) - 1
                                     If i > split_list.Length - 1 Then
                                         full_premisis_primary = ("" + split_list_prem(Trim(split_list_double(i))) + ";" + Trim(double_street) + ";" + Trim(double_street_desc) + ";" + Trim(streetlist) + ";" + Trim(streetlist_double) + ";" + Trim(double_dependent_locality) + ";" + Trim(dependent_locality) + ";" + Trim(town) + ";" + multi_county + ";" + Trim(postcode) + ";" + CStr([property]))
                                     ElseIf i > split_list_double.Length - 1 Then
@@ -459,7 +473,7 @@ Partial Public Class Address
                                     End If
                                     return_list = return_list.Append(full_premisis_primary + "|")
                                     Me.address_count = Me.address_count + 1
-                                    If i = split_list.Length - 1 Then
+                                    If i = Math.Max(split_list.Length, split_list_double.Length) - 1 Then
                                         Exit For
                                     End If
 
@@ -509,7 +523,7 @@ Partial Public Class Address
                                         Me.address_count = Me.address_count + 1
                                     Next
                                 Else
-                                    For i = 0 To split_list_double.Length - 1
+                                    For i = split_list.Length To split_list_double.Length - 1
                                         If i > split_list.Length - 1 Then
                                             full_premisis_primary = ("" + split_list_prem(Trim(split_list_double(i))) + ";" + Trim(double_street) + ";" + Trim(double_street_desc) + ";" + Trim(streetlist) + ";" + Trim(streetlist_double) + ";" + Trim(double_dependent_locality) + ";" + Trim(dependent_locality) + ";" + Trim(town) + ";" + multi_county + ";" + Trim(postcode) + ";" + CStr([property]))
                                         ElseIf i > split_list_double.Length - 1 Then
@@ -525,7 +539,9 @@ Partial Public Class Address
                         End If
                     End While
                 End If
+                reader.Close()
             End While
+            townreader.Close()
         Else
             ' In this branch, query failures skip to the next locality, and lookup failures inside
             ' the row loop leave that locality's row loop. Records already built are kept and no
@@ -535,11 +551,13 @@ Partial Public Class Address
             Catch exp As Exception
                 Get_address_premisis_list_noorganisation = "error An error has occured: Details: " + exp.Message
                 Me.address_count = 0
+                connection.Close()
                 Exit Function
             End Try
             If Not (reader2.HasRows) Then
                 Get_address_premisis_list_noorganisation = "error No matching town found"
                 Me.address_count = 0
+                connection.Close()
                 Exit Function
             End If
             While reader2.Read()
@@ -561,6 +579,7 @@ Partial Public Class Address
                     ' rather than an error.
                     If Not (new_reader.HasRows) Then
                         thoroughfare_key = ""
+                        new_reader.Close()
                         Continue While
                     End If
                     thoroughfare_key = " and thoroughfare_key = " & new_reader.Item(0)
@@ -658,6 +677,8 @@ Partial Public Class Address
                                 Exit While
                             End Try
                             If Not (new_reader.HasRows) Then
+                                multi_county = ""
+                                [property] = 0
                             Else
                                 multi_county = CStr(new_reader.Item(0))
                                 isreqd = CType(new_reader.Item(1), Integer)
@@ -769,7 +790,7 @@ Partial Public Class Address
                                     Me.address_count = Me.address_count + 1
                                 Next
                             Else
-                                For i = 0 To split_list.Length - 1
+                                For i = 0 To Math.Max(split_list.Length, split_list_double.Length) - 1
                                     If i > split_list.Length - 1 Then
                                         full_premisis_primary = ("" + split_list_prem(Trim(split_list_double(i))) + ";" + Trim(double_street) + ";" + Trim(double_street_desc) + ";" + Trim(streetlist) + ";" + Trim(streetlist_double) + ";" + Trim(double_dependent_locality) + ";" + Trim(dependent_locality) + ";" + Trim(town) + ";" + multi_county + ";" + Trim(postcode) + ";" + CStr([property]))
                                     ElseIf i > split_list_double.Length - 1 Then
@@ -806,7 +827,7 @@ Partial Public Class Address
                                     Me.address_count = Me.address_count + 1
                                 Next
                             Else
-                                For i = 0 To split_list.Length - 1
+                                For i = 0 To Math.Max(split_list.Length, split_list_double.Length) - 1
                                     If i > split_list.Length - 1 Then
                                         full_premisis_primary = ("" + split_list_prem(Trim(split_list_double(i))) + ";" + Trim(double_street) + ";" + Trim(double_street_desc) + ";" + Trim(streetlist) + ";" + Trim(streetlist_double) + ";" + Trim(double_dependent_locality) + ";" + Trim(dependent_locality) + ";" + Trim(town) + ";" + multi_county + ";" + Trim(postcode) + ";" + CStr([property]))
                                     ElseIf i > split_list_double.Length - 1 Then
@@ -816,7 +837,7 @@ Partial Public Class Address
                                     End If
                                     return_list = return_list.Append(full_premisis_primary + "|")
                                     Me.address_count = Me.address_count + 1
-                                    If i = split_list.Length - 1 Then
+                                    If i = Math.Max(split_list.Length, split_list_double.Length) - 1 Then
                                         Exit For
                                     End If
 
@@ -866,7 +887,7 @@ Partial Public Class Address
                                         Me.address_count = Me.address_count + 1
                                     Next
                                 Else
-                                    For i = 0 To split_list_double.Length - 1
+                                    For i = split_list.Length To split_list_double.Length - 1
                                         If i > split_list.Length - 1 Then
                                             full_premisis_primary = ("" + split_list_prem(Trim(split_list_double(i))) + ";" + Trim(double_street) + ";" + Trim(double_street_desc) + ";" + Trim(streetlist) + ";" + Trim(streetlist_double) + ";" + Trim(double_dependent_locality) + ";" + Trim(dependent_locality) + ";" + Trim(town) + ";" + multi_county + ";" + Trim(postcode) + ";" + CStr([property]))
                                         ElseIf i > split_list_double.Length - 1 Then
