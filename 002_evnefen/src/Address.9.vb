@@ -121,6 +121,7 @@ Partial Public Class Address
             vdbconnect = "Data Source=" & db & ";password=" & "YOUR_DB_PASSWORD" & ";Open Mode=SharedReadOnly;"
             Con = New VistaDBConnection(vdbconnect)
             Con.Open()
+            Try
 
 
             Dim len_pc As Integer           'length of postcode
@@ -299,6 +300,7 @@ Partial Public Class Address
                         If Dataread3.HasRows = False Then
                             s_thor = ""
                         Else
+                            Dataread3.Read()
                             s_thor = Dataread3.Item(0)
                         End If
 
@@ -327,6 +329,7 @@ Partial Public Class Address
                                 If Dataread3.HasRows = False Then
                                     s_thordes = ""
                                 Else
+                                    Dataread3.Read()
                                     s_thordes = Dataread3.Item(0)
                                 End If
 
@@ -359,6 +362,7 @@ Partial Public Class Address
                         If Dataread3.HasRows = False Then
                             thor = ""
                         Else
+                            Dataread3.Read()
                             thor = Dataread3.Item(0)
                         End If
 
@@ -387,6 +391,7 @@ Partial Public Class Address
                                 If Dataread3.HasRows = False Then
                                     thor_des = ""
                                 Else
+                                    Dataread3.Read()
                                     thor_des = Dataread3.Item(0)
                                 End If
 
@@ -404,6 +409,11 @@ Partial Public Class Address
 
                 'locality checks
 
+                county = ""
+                m_match = 0
+                double_dependent_locality = ""
+                dep_locality = ""
+                s_concat = ""
                 If Trim(locality_key) = "0" Then
                     double_dependent_locality = ""
                     dep_locality = ""
@@ -420,10 +430,10 @@ Partial Public Class Address
                     End Try
 
 
-                        ' When no locality row is found, the locality, town, county and m_match
-                        ' values from the previous address row stay in place.
+                        ' When no locality row is found, the locality and town stay blank.
                         If Dataread3.HasRows = False Then
                         Else
+                            Dataread3.Read()
 
                             ' The double dependent locality is kept only when the dependent
                             ' locality (column 1) is non-blank, so it never appears on its own.
@@ -442,6 +452,11 @@ Partial Public Class Address
                             s_concat = Dataread3.Item(0)
 
                         End If
+                        Try
+                            If Dataread3.IsClosed = False Then Dataread3.Close()
+                        Catch ex As Exception
+
+                        End Try
 
                         'multioutward district check
 
@@ -452,10 +467,10 @@ Partial Public Class Address
                         ' and takes precedence over the sector lookup.
                         If temp1 <> "" Then
                             a1 = Split(temp1, ";")
-                            ' On this path the county keeps a trailing ";". The record built later
-                            ' therefore holds one more field than when the county comes from the
-                            ' sector lookup.
-                            county = a1(0) & ";"
+                            ' On this path only the county part is kept, so the record built later
+                            ' holds the same fields as when the county comes from the sector
+                            ' lookup.
+                            county = a1(0)
                             required = a1(1)
 
                             ' A required value of -1 sets m_match to 1, the last field of each
@@ -515,11 +530,12 @@ Partial Public Class Address
                             End Try
 
 
-                            ' When no county row matches, county, required and m_match keep
-                            ' whatever the previous address row left in them.
+                            ' When no county row matches, county is left blank and m_match is
+                            ' left at 0.
                             If Dataread3.HasRows = False Then
 
                             Else
+                                Dataread3.Read()
                                 county = Dataread3.Item(0)
                                 required = Dataread3.Item(1)
                                 If required = -1 Then
@@ -581,7 +597,7 @@ Partial Public Class Address
 
                         Next
                     Else
-                        For i = 0 To (strunion1.Length - 1)
+                        For i = 0 To (Math.Max(strunion1.Length, strunion2.Length) - 1)
 
                             If i > (strunion1.Length - 1) Then
                                 sout = split_list_prem(Trim(strunion2(i))) & ";" & Trim(s_thor) & ";" & Trim(s_thordes) & ";" & Trim(thor) & ";" & Trim(thor_des) & ";" & Trim(double_dependent_locality) & ";" & Trim(dep_locality) & ";" & Trim(s_concat) & ";" & county & ";" & Trim(pcont) & ";" & m_match
@@ -640,7 +656,7 @@ Partial Public Class Address
                         Next
                     Else
 
-                        For i = 0 To (strunion1.Length - 1)
+                        For i = 0 To (Math.Max(strunion1.Length, strunion2.Length) - 1)
                             If i > (strunion1.Length - 1) Then
                                 sout = split_list_prem(Trim(strunion2(i))) & ";" & Trim(s_thor) & ";" & Trim(s_thordes) & ";" & Trim(thor) & ";" & Trim(thor_des) & ";" & Trim(double_dependent_locality) & ";" & Trim(dep_locality) & ";" & Trim(s_concat) & ";" & county & ";" & Trim(pcont) & ";" & m_match
                             ElseIf i > (strunion2.Length - 1) Then
@@ -653,10 +669,6 @@ Partial Public Class Address
                             objstr = objstr.Append(sout & "|")
 
                             address_count = address_count + 1
-
-                            If i = (strunion1.Length - 1) Then
-                                Exit For
-                            End If
                         Next
                     End If
                     If strunion2.Length = 1 And Trim(strunion2(0)) = "" Then
@@ -717,7 +729,7 @@ Partial Public Class Address
 
                         Next
                     Else
-                        For i = 0 To (strunion2.Length - 1)
+                        For i = sect_pao.Length To (strunion2.Length - 1)
                             If i > (sect_pao.Length - 1) Then
                                 sout = split_list_prem(Trim(strunion2(i))) & ";" & Trim(s_thor) & ";" & Trim(s_thordes) & ";" & Trim(thor) & ";" & Trim(thor_des) & ";" & Trim(double_dependent_locality) & ";" & Trim(dep_locality) & ";" & Trim(s_concat) & ";" & county & ";" & Trim(pcont) & ";" & m_match
                             ElseIf i > (strunion2.Length - 1) Then
@@ -735,8 +747,6 @@ Partial Public Class Address
 
                 End If
 
-                address_count = address_count + 1
-
             End While
 
             ' The final result is decided here from the count, which replaces any message set
@@ -751,14 +761,17 @@ Partial Public Class Address
             End If
 
 
-            'close the open connection after the address list has been retrieved
-            Try
-                ' Errors on close are ignored so that the list built above is still returned.
-                Con.Close()
-            Catch ex As Exception
+            Finally
+                'close the open connection after the address list has been retrieved
+                Try
+                    ' Errors on close are ignored so that the list built above is still returned.
+                    If Dataread3 IsNot Nothing AndAlso Dataread3.IsClosed = False Then Dataread3.Close()
+                    If Dataread4 IsNot Nothing AndAlso Dataread4.IsClosed = False Then Dataread4.Close()
+                    Con.Close()
+                Catch ex As Exception
 
+                End Try
             End Try
-
 
         'get a list of addresses according to postcode
         Return res_list
