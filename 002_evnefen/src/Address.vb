@@ -4,6 +4,7 @@ Imports Microsoft.VisualBasic.Compatibility
 Partial Public Class Address
     Public Declare Auto Function RegQueryValueEx Lib "advapi32.dll" (ByVal hKey As IntPtr, ByVal lpValueName As String, ByVal lpReserved As Int32, ByRef lpType As Int32, ByVal lpData As System.Text.StringBuilder, ByRef lpcbData As Int32) As Int32
     Public Declare Auto Function RegOpenKeyEx Lib "advapi32.dll" (ByVal hKey As IntPtr, ByVal lpSubKey As String, ByVal ulOptions As Int32, ByVal samDesired As Int32, ByRef phkResult As Int32) As Int32
+    Private Declare Auto Function RegCloseKey Lib "advapi32.dll" (ByVal hKey As IntPtr) As Int32
 
     ''' <summary>
     ''' These GUIDs fix the COM identity; changing them breaks clients already registered against
@@ -88,6 +89,11 @@ Partial Public Class Address
             ' Returns 1 only when the failure message contains "Error 567"; any other query
             ' failure returns 0.
             If InStr(ex.Message, "Error 567") Then check_db = 1 Else check_db = 0
+            Try
+                conn.Close()
+            Catch ex2 As Exception
+
+            End Try
             Exit Function
         End Try
 
@@ -574,6 +580,8 @@ Partial Public Class Address
 
         End If
 
+
+        If lngKeyVal <> 0 Then RegCloseKey(objKeyPtr)
 
         lookup_path = propstring
 
