@@ -97,6 +97,7 @@ Partial Public Class Address
             reader = command.ExecuteReader()
         Catch ex As Exception
             results = "error An error has occured: Details: " & ex.Message
+            connector.Close()
             GoTo skiptoend
         End Try
 
@@ -111,6 +112,7 @@ Partial Public Class Address
 
             End Try
             command.Dispose()
+            connector.Close()
 
 
             GoTo skiptoend
