@@ -623,7 +623,7 @@ lv:
 
 
                         Else
-                            For itct = 0 To Math.Max(arraylo3.Length, fullpremfin2.Length) - 1
+                            For itct = 0 To arraylo3.Length - 1
                                 If itct > arraylo3.Length - 1 Then
                                     str_args = split_list_prem(Trim(fullpremfin2(itct))) & ";" & Trim(str_street) & ";" & Trim(street_d) & ";" & Trim(myst) & ";" & Trim(mydes) & ";" & Trim(double_dependent_locality) & ";" & Trim(dependent_locality) & ";" & Trim(town) & ";" & m_county & ";" & Trim(pcc1) & ";" & re_1
                                 ElseIf itct > fullpremfin2.Length - 1 Then
@@ -634,7 +634,6 @@ lv:
                                 buld = buld.Append(str_args & "|")
                                 address_count = address_count + 1
                             Next
-                            Continue While
 
                         End If
 
@@ -654,7 +653,7 @@ lw:                     If fullpremfin2.Length = 1 And Trim(fullpremfin2(0)) = "
 
                         Else
 
-                            For itct = 0 To fullpremfin2.Length - 1
+                            For itct = arraylo3.Length To fullpremfin2.Length - 1
                                 If itct > arraylo3.Length - 1 Then
                                     str_args = split_list_prem(Trim(fullpremfin2(itct))) & ";" & Trim(str_street) & ";" & Trim(street_d) & ";" & Trim(myst) & ";" & Trim(mydes) & ";" & Trim(double_dependent_locality) & ";" & Trim(dependent_locality) & ";" & Trim(town) & ";" & m_county & ";" & Trim(pcc1) & ";" & re_1
                                 ElseIf itct > fullpremfin2.Length - 1 Then
@@ -1095,7 +1094,7 @@ lyacp:
                             Next
 
                         Else
-                            For itct = 0 To Math.Max(arraylo3.Length, fullpremfin2.Length) - 1
+                            For itct = 0 To arraylo3.Length - 1
                                 If itct > arraylo3.Length - 1 Then
                                     str_args = split_list_prem(Trim(fullpremfin2(itct))) & ";" & Trim(str_street) & ";" & Trim(street_d) & ";" & Trim(myst) & ";" & Trim(mydes) & ";" & Trim(double_dependent_locality) & ";" & Trim(dependent_locality) & ";" & Trim(town) & ";" & m_county & ";" & Trim(pcc1) & ";" & re_1
                                 ElseIf itct > fullpremfin2.Length - 1 Then
@@ -1106,7 +1105,6 @@ lyacp:
                                 buld = buld.Append(str_args & "|")
                                 address_count = address_count + 1
                             Next
-                            Continue While
 
                         End If
 
@@ -1123,7 +1121,7 @@ lup2:                   If fullpremfin2.Length = 1 And Trim(fullpremfin2(0)) = "
 
                         Else
 
-                            For itct = 0 To fullpremfin2.Length - 1
+                            For itct = arraylo3.Length To fullpremfin2.Length - 1
                                 If itct > arraylo3.Length - 1 Then
                                     str_args = split_list_prem(Trim(fullpremfin2(itct))) & ";" & Trim(str_street) & ";" & Trim(street_d) & ";" & Trim(myst) & ";" & Trim(mydes) & ";" & Trim(double_dependent_locality) & ";" & Trim(dependent_locality) & ";" & Trim(town) & ";" & m_county & ";" & Trim(pcc1) & ";" & re_1
                                 ElseIf itct > fullpremfin2.Length - 1 Then
