@@ -1,7 +1,7 @@
 Imports System.Collections.Generic
 Imports System.Linq
 
-' Issues 11 and 12 (the back office), from the EPOS's start: the owner (password 9999) logs in, clicks
+' The back office, from the EPOS's start: the owner (password 9999) logs in, clicks
 ' buttons of the admin screen and works the forms they open; what is saved is read back.
 Public Class BackOfficeTests
 

@@ -1,9 +1,9 @@
 Imports System.Collections.Generic
 Imports System.Linq
 
-' Issue 7 (taking an order), from the EPOS's main screen, logged in as the seeded employee
-' 1001 / PIN 1234, on a small menu each test adds and removes: category "H6 Pizzas", sub-category
-' "H6 Classic", Margherita 12.00 (VAT in it, attribute Size: Large +2.00) and Cola 1.50 (in the
+' Taking an order, from the EPOS's main screen, logged in as the seeded employee
+' 1001 / PIN 1234, on a small menu each test adds and removes: category "Test Pizzas", sub-category
+' "Test Classic", Margherita 12.00 (VAT in it, attribute Size: Large +2.00) and Cola 1.50 (in the
 ' offer "Buy Any 2 Get 1 Free"), kitchen printer 1 = the CUPS queue KitchenPrinter1.
 Public Class OrderTests
 
@@ -70,11 +70,11 @@ Public Class OrderTests
 
     Public Shared Sub SeedMenu()
         RemoveMenu()
-        Dim cat = DbValue("INSERT INTO Category (Catg_Name, Parent_id, `Rank`) VALUES ('H6 Pizzas', 0, 99); SELECT LAST_INSERT_ID()")
-        Dim subc = DbValue("INSERT INTO Category (Catg_Name, Parent_id) VALUES ('H6 Classic', @p0); SELECT LAST_INSERT_ID()", cat)
+        Dim cat = DbValue("INSERT INTO Category (Catg_Name, Parent_id, `Rank`) VALUES ('Test Pizzas', 0, 99); SELECT LAST_INSERT_ID()")
+        Dim subc = DbValue("INSERT INTO Category (Catg_Name, Parent_id) VALUES ('Test Classic', @p0); SELECT LAST_INSERT_ID()", cat)
         Dim pizza = DbValue("INSERT INTO Menu (Categ_id, Product_Name, Cost_Price, IsVATAdded, PrinterId) VALUES (@p0, 'Margherita', 12.00, 1, ',1'); SELECT LAST_INSERT_ID()", subc)
         Dim cola = DbValue("INSERT INTO Menu (Categ_id, Product_Name, Cost_Price, IsVATAdded, PrinterId) VALUES (@p0, 'Cola', 1.50, 0, ',1'); SELECT LAST_INSERT_ID()", subc)
-        Dim att = DbValue("INSERT INTO Attribute (AttributeName) VALUES ('H6 Size'); SELECT LAST_INSERT_ID()")
+        Dim att = DbValue("INSERT INTO Attribute (AttributeName) VALUES ('Test Size'); SELECT LAST_INSERT_ID()")
         Dim large = DbValue("INSERT INTO SubAttribute (AttId, AttName, Price) VALUES (@p0, 'Large', 2.00); SELECT LAST_INSERT_ID()", att)
         Db("INSERT INTO MenuAttribute (Prod_Id, Attribute_Id, Sub_AttributeId) VALUES (@p0, @p1, @p2)", pizza, att, large)
         Dim offer = DbValue("INSERT INTO Offers (OfferName, BuyProduct, Buy, OfferCategory, Offer, OfferedBy, StartDate, EndDate) VALUES ('Buy Any 2 Get 1 Free', 'Any', 2, 'BG', 1, 'Number', NOW() - INTERVAL 1 DAY, NOW() + INTERVAL 1 DAY); SELECT LAST_INSERT_ID()")
@@ -84,11 +84,11 @@ Public Class OrderTests
     Public Shared Sub RemoveMenu()
         Db("DELETE FROM OfferProduct WHERE DisId IN (SELECT Id FROM Offers WHERE OfferName = 'Buy Any 2 Get 1 Free')")
         Db("DELETE FROM Offers WHERE OfferName = 'Buy Any 2 Get 1 Free'")
-        Db("DELETE FROM MenuAttribute WHERE Attribute_Id IN (SELECT Id FROM Attribute WHERE AttributeName = 'H6 Size')")
-        Db("DELETE FROM SubAttribute WHERE AttId IN (SELECT Id FROM Attribute WHERE AttributeName = 'H6 Size')")
-        Db("DELETE FROM Attribute WHERE AttributeName = 'H6 Size'")
-        Db("DELETE FROM Menu WHERE Categ_id IN (SELECT Id FROM Category WHERE Catg_Name = 'H6 Classic')")
-        Db("DELETE FROM Category WHERE Catg_Name IN ('H6 Classic', 'H6 Pizzas')")
+        Db("DELETE FROM MenuAttribute WHERE Attribute_Id IN (SELECT Id FROM Attribute WHERE AttributeName = 'Test Size')")
+        Db("DELETE FROM SubAttribute WHERE AttId IN (SELECT Id FROM Attribute WHERE AttributeName = 'Test Size')")
+        Db("DELETE FROM Attribute WHERE AttributeName = 'Test Size'")
+        Db("DELETE FROM Menu WHERE Categ_id IN (SELECT Id FROM Category WHERE Catg_Name = 'Test Classic')")
+        Db("DELETE FROM Category WHERE Catg_Name IN ('Test Classic', 'Test Pizzas')")
     End Sub
 
     Public Shared Sub RemoveBill(ByVal bill As Object)
@@ -135,10 +135,10 @@ Public Class OrderTests
             Answer(Of frmEposMenu)(
                 Sub(f)
                     bill = ModConn.GBillNO
-                    Tap(Btn(f.pnlButtonsCategory, "H6 Pizzas"))
-                    Tap(Btn(f.pnlSubButtons, "H6 Classic"))
+                    Tap(Btn(f.pnlButtonsCategory, "Test Pizzas"))
+                    Tap(Btn(f.pnlSubButtons, "Test Classic"))
                     Answer(Of frmPopUpMenu)(Sub(p)
-                                                Tap(Btn(p.pnlButtons, "H6 Size"))
+                                                Tap(Btn(p.pnlButtons, "Test Size"))
                                                 Tap(Btn(p.pnlButtons, "Large"))
                                                 p.Close()
                                             End Sub)
@@ -271,8 +271,8 @@ Public Class OrderTests
         LogIn()
         SeedMenu()
         Dim bill = PendingBill("Margherita", 1, 12D, 2D)
-        Dim sp = DbValue("INSERT INTO SpecialOffers (SP_OfferName, TakeOutOffer, OrderAmount, Status) VALUES ('H6 free drink', 'Takeaway.', 10, 1); SELECT LAST_INSERT_ID()")
-        Db("INSERT INTO SpecialOffersProduct (SP_Id, Sub_Id) SELECT @p0, product_code FROM Menu WHERE Product_Name = 'Cola' AND Categ_id IN (SELECT Id FROM Category WHERE Catg_Name = 'H6 Classic')", sp)
+        Dim sp = DbValue("INSERT INTO SpecialOffers (SP_OfferName, TakeOutOffer, OrderAmount, Status) VALUES ('Test free drink', 'Takeaway.', 10, 1); SELECT LAST_INSERT_ID()")
+        Db("INSERT INTO SpecialOffersProduct (SP_Id, Sub_Id) SELECT @p0, product_code FROM Menu WHERE Product_Name = 'Cola' AND Categ_id IN (SELECT Id FROM Category WHERE Catg_Name = 'Test Classic')", sp)
         Dim afterRemoval As Object = Nothing
         Try
             ' The pick is taken back with a second tap, then made again.
@@ -305,14 +305,14 @@ Public Class OrderTests
         Reset()
         LogIn()
         Dim bill = PendingBill("Margherita", 1, 12D, 2D, "Cola", 1, 1.5D, 0D)
-        Db("DELETE FROM tbl_ExtraKitchenItems WHERE KitchenExtras = 'H6 no onion'")
-        Db("INSERT INTO tbl_ExtraKitchenItems (KitchenExtras, Price) VALUES ('H6 no onion', 0)")
+        Db("DELETE FROM tbl_ExtraKitchenItems WHERE KitchenExtras = 'Test no onion'")
+        Db("INSERT INTO tbl_ExtraKitchenItems (KitchenExtras, Price) VALUES ('Test no onion', 0)")
         Dim items As String() = Nothing
         Try
             Answer(Of frmEposMenu)(Sub(f)
                                        f.dgViewSelectedItem.Rows(0).Selected = True
                                        Answer(Of frmPopUpMenuKitchen)(Sub(k)
-                                                                          Tap(Btn(k.pnlButtons, "H6 no onion"))
+                                                                          Tap(Btn(k.pnlButtons, "Test no onion"))
                                                                           k.Close()
                                                                       End Sub)
                                        Tap(f.btnKitchenNotes)
@@ -320,23 +320,23 @@ Public Class OrderTests
                                        f.Close()
                                    End Sub)
             OnUi(Sub() Global.My.MyProject.Forms.frmEposMenu.ShowDialog())
-            Assert.Equal(New String() {"Margherita", "-H6 no onion", "Cola"}, items)
+            Assert.Equal(New String() {"Margherita", "-Test no onion", "Cola"}, items)
         Finally
             RemoveBill(bill)
-            Db("DELETE FROM tbl_ExtraKitchenItems WHERE KitchenExtras = 'H6 no onion'")
+            Db("DELETE FROM tbl_ExtraKitchenItems WHERE KitchenExtras = 'Test no onion'")
         End Try
     End Sub
-    ' Issue 22: Inc + on a line sent to the kitchen leaves another bill's unsent line alone, even where
+    ' Inc + on a line sent to the kitchen leaves another bill's unsent line alone, even where
     ' that line has the Id a sent line would take, and REMOVE ITEM voids the sent line of this bill.
     <Fact>
     Public Sub LineActionsActOnTheBillOnScreen()
         Reset()
         LogIn()
         Dim other = PendingBill()
-        Dim bill = PendingBill("I22 Water", 1, 1D, 0D)
+        Dim bill = PendingBill("Test Water", 1, 1D, 0D)
         Dim id = CInt(DbValue("SELECT AUTO_INCREMENT FROM information_schema.TABLES WHERE TABLE_SCHEMA = DATABASE() AND LOWER(TABLE_NAME) = 'selecteditem'"))
         Dim free = CInt(DbValue("SELECT COUNT(*) FROM TempSelectedItem WHERE Id = @p0", id)) = 0
-        Db("INSERT INTO TempSelectedItem (Id, Bill_No, Item, Item_Code, Qty, Amount) VALUES (@p0, @p1, 'I22 Cheeseburger', 1, 1, 5)", If(free, CObj(id), Nothing), other)
+        Db("INSERT INTO TempSelectedItem (Id, Bill_No, Item, Item_Code, Qty, Amount) VALUES (@p0, @p1, 'Test Cheeseburger', 1, 1, 5)", If(free, CObj(id), Nothing), other)
         Dim said As New List(Of String)
         Try
             Answer(Of frmEposMenu)(Sub(f)
@@ -357,19 +357,19 @@ Public Class OrderTests
             Assert.Equal(New String() {"Item has been sent to Kitchen.Quantity Cannot be Added"}, said.ToArray())
             Assert.Equal(1, CInt(DbValue("SELECT Qty FROM TempSelectedItem WHERE Bill_No = @p0", other)))
             Assert.Equal(0, CInt(DbValue("SELECT COUNT(*) FROM SelectedItem WHERE Bill_No = @p0", bill)))
-            Assert.Equal("I22 Water", DbValue("SELECT Item FROM Void WHERE Bill_No = @p0", bill))
+            Assert.Equal("Test Water", DbValue("SELECT Item FROM Void WHERE Bill_No = @p0", bill))
         Finally
             RemoveBill(bill)
             RemoveBill(other)
         End Try
     End Sub
 
-    ' Issue 22: Inc + on a 6.00 line with VAT in its price keeps 1.00 VAT a unit, as the line was added.
+    ' Inc + on a 6.00 line with VAT in its price keeps 1.00 VAT a unit, as the line was added.
     <Fact>
     Public Sub IncreasedLineKeepsTheVatInItsPrice()
         Reset()
         LogIn()
-        Dim bill = PendingBill("I22 Veggie Wrap", 1, 6D, 1D)
+        Dim bill = PendingBill("Test Veggie Wrap", 1, 6D, 1D)
         Dim totals As String() = Nothing
         Try
             Answer(Of frmEposMenu)(Sub(f)

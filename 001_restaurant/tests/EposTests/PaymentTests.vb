@@ -1,7 +1,7 @@
 Imports System.Collections.Generic
 Imports System.Linq
 
-' Issue 8 (payment, receipts, refunds, cash, the day's orders), from the EPOS's main screen,
+' Payment, receipts, refunds, cash and the day's orders, from the EPOS's main screen,
 ' logged in as 1001 / 1234. A pending takeaway bill of the till holds a 12.00 Margherita (2.00 VAT
 ' in it) and two colas at 1.50: 15.00 to pay. The receipt printer is the CUPS queue ReceiptPrinter.
 Public Class PaymentTests
@@ -65,23 +65,23 @@ Public Class PaymentTests
     <Fact>
     Public Sub CardPaysEarnsPointsAndTooSmallATenderIsRefused()
         Reset()
-        Db("DELETE FROM Cards WHERE CardName = 'H6Visa'")
-        Db("INSERT INTO Cards (CardName, `Rank`) VALUES ('H6Visa', 0)")
+        Db("DELETE FROM Cards WHERE CardName = 'TestVisa'")
+        Db("INSERT INTO Cards (CardName, `Rank`) VALUES ('TestVisa', 0)")
         Dim b = NewBill()
-        ' Issue 28: a customer's first bill, paid by card, earns its points ("spend 10 get 50") from its own amount.
-        Dim cus = CInt(DbValue("INSERT INTO Customer (Fname, DateAdded) VALUES ('I28 Card', NOW()); SELECT LAST_INSERT_ID()"))
-        Db("UPDATE Billing SET CusId = @p0 WHERE Bill_No = @p1; INSERT INTO Loyalty (scheme, earn, `get`) VALUES ('I28', 10, 50)", cus, b)
+        ' A customer's first bill, paid by card, earns its points ("spend 10 get 50") from its own amount.
+        Dim cus = CInt(DbValue("INSERT INTO Customer (Fname, DateAdded) VALUES ('Test Card', NOW()); SELECT LAST_INSERT_ID()"))
+        Db("UPDATE Billing SET CusId = @p0 WHERE Bill_No = @p1; INSERT INTO Loyalty (scheme, earn, `get`) VALUES ('Spend10', 10, 50)", cus, b)
         OnUi(Sub() ModConn.GCusId = cus)
         Dim refused As String = Nothing, said As String = Nothing
         Try
-            ' Exact before a card is picked is refused, so the amount can't land in Cash (issue 22).
+            ' Exact before a card is picked is refused, so the amount can't land in Cash.
             Pay(False, Sub(p)
                            Answer(Of FrmMessageBox)(Sub(m)
                                                         said = ModConn.GMessage
                                                         m.Close()
                                                     End Sub)
                            OrderTests.Tap(p.btnexactAmount)
-                           OrderTests.Tap(p.FlowCard.Controls.Cast(Of Control).First(Function(c) c.Text = "H6VISA"))
+                           OrderTests.Tap(p.FlowCard.Controls.Cast(Of Control).First(Function(c) c.Text = "TESTVISA"))
                            p.fpnlCardMiddle.Controls(0).Text = "10.00"
                            Answer(Of FrmMessageBox)(Sub(m)
                                                         refused = ModConn.GMessage
@@ -95,12 +95,12 @@ Public Class PaymentTests
             Assert.Equal("Pay Amount Must be Greater-than or Equal to Net Amount!!!!", refused)
             Dim r = Bill(b)
             Assert.Equal("Please Add Card", said)
-            Assert.Equal(New Object() {"Completed", "Card", "H6VISA,", 0D, 15D}, New Object() {r("Status"), r("Pay_Type"), r("Card_Type"), r("Cash"), r("Card")})
+            Assert.Equal(New Object() {"Completed", "Card", "TESTVISA,", 0D, 15D}, New Object() {r("Status"), r("Pay_Type"), r("Card_Type"), r("Cash"), r("Card")})
             Assert.Equal(50, CInt(DbValue("SELECT COALESCE(SUM(Point), 0) FROM LoyaltyPoints WHERE CusId = @p0", cus)))
         Finally
             OrderTests.RemoveBill(b)
-            Db("DELETE FROM Cards WHERE CardName = 'H6Visa'")
-            Db("DELETE FROM LoyaltyPoints WHERE CusId = @p0; DELETE FROM Customer WHERE Id = @p0; DELETE FROM Loyalty WHERE scheme = 'I28'", cus)
+            Db("DELETE FROM Cards WHERE CardName = 'TestVisa'")
+            Db("DELETE FROM LoyaltyPoints WHERE CusId = @p0; DELETE FROM Customer WHERE Id = @p0; DELETE FROM Loyalty WHERE scheme = 'Spend10'", cus)
             OnUi(Sub() ModConn.GCusId = 0)
         End Try
     End Sub
@@ -168,7 +168,7 @@ Public Class PaymentTests
         Reset()
         OrderTests.LogIn()
         Dim till = OnUi(Function() ModConn.GTillNo)
-        Db("DELETE FROM cashout WHERE reason = 'H6 milk'")
+        Db("DELETE FROM cashout WHERE reason = 'Test milk'")
         Dim floats = CInt(DbValue("SELECT COUNT(*) FROM FloatDetails"))
         Try
             Answer(Of frmCashInout)(Sub(f)
@@ -177,18 +177,18 @@ Public Class PaymentTests
                                         OrderTests.Tap(f.btnFloatAmtSave)
                                         OrderTests.Tap(f.btnOpenCashout)
                                         f.txtCashout.Text = "20"
-                                        f.txtreason.Text = "H6 milk"
+                                        f.txtreason.Text = "Test milk"
                                         Answer(Of FrmMessageBox)(Sub(m) m.Close())
                                         OrderTests.Tap(f.btnSave)
                                         f.Close()
                                     End Sub)
             Dim since = Now
             OnUi(Sub() OrderTests.Tap(Main.btnCashout))
-            Assert.Contains("Reason: H6 milk", PrintedText("ReceiptPrinter", since, "H6 milk"))
+            Assert.Contains("Reason: Test milk", PrintedText("ReceiptPrinter", since, "Test milk"))
             Assert.Equal(floats + 1, CInt(DbValue("SELECT COUNT(*) FROM FloatDetails")))
-            Assert.Equal(20D, CDec(DbValue("SELECT cashout FROM cashout WHERE reason = 'H6 milk' AND till = @p0", till)))
+            Assert.Equal(20D, CDec(DbValue("SELECT cashout FROM cashout WHERE reason = 'Test milk' AND till = @p0", till)))
         Finally
-            Db("DELETE FROM cashout WHERE reason = 'H6 milk'")
+            Db("DELETE FROM cashout WHERE reason = 'Test milk'")
             Db("DELETE FROM FloatDetails WHERE Float_Amount = 50")
         End Try
     End Sub
@@ -285,13 +285,13 @@ Public Class PaymentTests
             OrderTests.RemoveBill(b)
         End Try
     End Sub
-    ' Issue 22: a bill of 1,201.25 (I22 Water 1.25 and a 1200.00 open food) refuses 5.00 and is
+    ' A bill of 1,201.25 (Test Water 1.25 and a 1200.00 open food) refuses 5.00 and is
     ' paid and stored in full.
     <Fact>
     Public Sub BillOfAThousandOrMoreIsPaidInFull()
         Reset()
         OrderTests.LogIn()
-        Dim b = OrderTests.PendingBill("I22 Water", 1, 1.25D, 0D, "I22 Cake- (Open Food)", 1, 1200D, 0D)
+        Dim b = OrderTests.PendingBill("Test Water", 1, 1.25D, 0D, "Test Cake- (Open Food)", 1, 1200D, 0D)
         Dim due As String = Nothing, refused As String = Nothing, receipt As String = Nothing
         Try
             Pay(True, Sub(p)
@@ -319,14 +319,14 @@ Public Class PaymentTests
         End Try
     End Sub
 
-    ' Issue 22: REDEEM of a customer's 50 points at 0.10 a point takes 5.00 off; cash pays 10.00.
+    ' REDEEM of a customer's 50 points at 0.10 a point takes 5.00 off; cash pays 10.00.
     <Fact>
     Public Sub RedeemedPointsPayPartOfTheBill()
         Reset()
         Db("UPDATE settings SET valueOfOnePoint = 0.10")
         Dim b = NewBill()
-        Dim cus = CInt(DbValue("INSERT INTO Customer (Fname, DateAdded) VALUES ('I22 Points', NOW()); SELECT LAST_INSERT_ID()"))
-        Db("INSERT INTO LoyaltyPoints (CusId, AddedDate, Scheme, Point) VALUES (@p0, NOW(), 'I22', 50)", cus)
+        Dim cus = CInt(DbValue("INSERT INTO Customer (Fname, DateAdded) VALUES ('Test Points', NOW()); SELECT LAST_INSERT_ID()"))
+        Db("INSERT INTO LoyaltyPoints (CusId, AddedDate, Scheme, Point) VALUES (@p0, NOW(), 'Test', 50)", cus)
         OnUi(Sub()
                  ModConn.GLoadSettings()
                  ModConn.GCusId = cus

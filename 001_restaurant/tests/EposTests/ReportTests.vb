@@ -15,22 +15,22 @@ Public Class ReportDay
     Public Sub New()
         Dispose()
         A = CInt(DbValue("SELECT COALESCE(MAX(Bill_No), 0) + 1 FROM Billing"))
-        Db("INSERT INTO Category (Catg_Name, Parent_id) VALUES ('H9 Cat', 0)")
-        Db("INSERT INTO Category (Catg_Name, Parent_id) SELECT 'H9 Sub', MAX(Id) FROM Category WHERE Catg_Name = 'H9 Cat'")
-        Db("INSERT INTO Menu (Categ_id, Product_Name, Cost_Price) SELECT MAX(Id), 'H9 Pizza', 6 FROM Category WHERE Catg_Name = 'H9 Sub'")
-        Db("INSERT INTO Customer (CustomerId, Fname, Lname) VALUES ('H9', 'Hnine', 'Test')")
-        Customer = CInt(DbValue("SELECT MAX(Id) FROM Customer WHERE CustomerId = 'H9'"))
-        Dim pizza = CInt(DbValue("SELECT MAX(product_code) FROM Menu WHERE Product_Name = 'H9 Pizza'"))
+        Db("INSERT INTO Category (Catg_Name, Parent_id) VALUES ('Test Cat', 0)")
+        Db("INSERT INTO Category (Catg_Name, Parent_id) SELECT 'Test Sub', MAX(Id) FROM Category WHERE Catg_Name = 'Test Cat'")
+        Db("INSERT INTO Menu (Categ_id, Product_Name, Cost_Price) SELECT MAX(Id), 'Test Pizza', 6 FROM Category WHERE Catg_Name = 'Test Sub'")
+        Db("INSERT INTO Customer (CustomerId, Fname, Lname) VALUES ('TEST', 'Hannah', 'Test')")
+        Customer = CInt(DbValue("SELECT MAX(Id) FROM Customer WHERE CustomerId = 'TEST'"))
+        Dim pizza = CInt(DbValue("SELECT MAX(product_code) FROM Menu WHERE Product_Name = 'Test Pizza'"))
         Db("INSERT INTO Billing (Bill_No, Bill_Date, OrderType, Staff_Code, StaffName, Status, Till, Total_Amt, VatAmt, Tips, Cash, Balance_Amt, Pay_Type, XStatus, ZStatus, Start_Time, End_Time) " &
-           "VALUES (@p1, @p0, 'Takeaway', '1001', 'H9 Staff', 'Completed', 1, 13, 2, 1.5, 20, 3.5, 'Cash', 'Completed', 'Completed', @p0, @p0)", Day, A)
+           "VALUES (@p1, @p0, 'Takeaway', '1001', 'Test Staff', 'Completed', 1, 13, 2, 1.5, 20, 3.5, 'Cash', 'Completed', 'Completed', @p0, @p0)", Day, A)
         Db("INSERT INTO Billing (Bill_No, Bill_Date, OrderType, CusId, Staff_Code, StaffName, Status, Till, Total_Amt, VatAmt, Card, Pay_Type, RefundAmount, Driver_Id, XStatus, ZStatus, Start_Time, End_Time) " &
-           "VALUES (@p4, @p0, 'Delivery', @p1, '1001', 'H9 Staff', 'Refunded', 1, 5, 1, 6, 'Card', 6, 1, 'Completed', 'Completed', @p2, @p3)", Day, Customer, Day.AddHours(18), Day.AddHours(18.5), A + 1)
+           "VALUES (@p4, @p0, 'Delivery', @p1, '1001', 'Test Staff', 'Refunded', 1, 5, 1, 6, 'Card', 6, 1, 'Completed', 'Completed', @p2, @p3)", Day, Customer, Day.AddHours(18), Day.AddHours(18.5), A + 1)
         Db("INSERT INTO Billing (Bill_No, Bill_Date, OrderType, Staff_Code, Status, Till, Total_Amt, VatAmt, Reason, XStatus, ZStatus) " &
-           "VALUES (@p1, @p0, 'Takeaway', '1001', 'Cancellation', 1, 4, 0.8, 'H9 test', 'Completed', 'Completed')", Day, A + 2)
-        Db("INSERT INTO SelectedItem (Bill_No, Bill_Date, Item, Item_Code, Qty, Amount, VatAmt, Income_Date, Till) VALUES (@p2, @p0, 'H9 Pizza', @p1, 2, 6, 1, @p0, 1), (@p2, @p0, 'H9 Open', 11111, 1, 3, 0, @p0, 1)", Day, pizza, A)
-        Db("INSERT INTO Void (Bill_No, Bill_Date, Item, Qty, Amount, Staff_Code, Till, Income_Date, XStatus, ZStatus) VALUES (@p1, @p0, 'H9 Cola', 1, 1.5, '1001', 1, @p0, 'Completed', 'Completed')", Day, A)
+           "VALUES (@p1, @p0, 'Takeaway', '1001', 'Cancellation', 1, 4, 0.8, 'Test reason', 'Completed', 'Completed')", Day, A + 2)
+        Db("INSERT INTO SelectedItem (Bill_No, Bill_Date, Item, Item_Code, Qty, Amount, VatAmt, Income_Date, Till) VALUES (@p2, @p0, 'Test Pizza', @p1, 2, 6, 1, @p0, 1), (@p2, @p0, 'Test Open', 11111, 1, 3, 0, @p0, 1)", Day, pizza, A)
+        Db("INSERT INTO Void (Bill_No, Bill_Date, Item, Qty, Amount, Staff_Code, Till, Income_Date, XStatus, ZStatus) VALUES (@p1, @p0, 'Test Cola', 1, 1.5, '1001', 1, @p0, 'Completed', 'Completed')", Day, A)
         Db("INSERT INTO Refund (Bill_No, Bill_Date, Item, Qty, Amount, Item_Code, Staff_Code, Income_Date, Till, Pay_Type, Status, XStatus, ZStatus) " &
-           "VALUES (@p2, @p0, 'H9 Pizza( Refunded )', 1, 6, @p1, '1001', @p0, 1, 'Card', 'Refunded', 'Completed', 'Completed')", Day, CStr(pizza), A + 1)
+           "VALUES (@p2, @p0, 'Test Pizza( Refunded )', 1, 6, @p1, '1001', @p0, 1, 'Card', 'Refunded', 'Completed', 'Completed')", Day, CStr(pizza), A + 1)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -39,13 +39,13 @@ Public Class ReportDay
                 Db("DELETE FROM " & t & " WHERE Bill_No BETWEEN @p0 AND @p1", A, A + 2)
             Next
         End If
-        Db("DELETE FROM Menu WHERE Product_Name = 'H9 Pizza'")
-        Db("DELETE FROM Category WHERE Catg_Name IN ('H9 Cat', 'H9 Sub')")
-        Db("DELETE FROM Customer WHERE CustomerId = 'H9'")
+        Db("DELETE FROM Menu WHERE Product_Name = 'Test Pizza'")
+        Db("DELETE FROM Category WHERE Catg_Name IN ('Test Cat', 'Test Sub')")
+        Db("DELETE FROM Customer WHERE CustomerId = 'TEST'")
     End Sub
 End Class
 
-' Issue 14 (reports): each report of the back office's report screen over the day above, the X
+' Reports: each report of the back office's report screen over the day above, the X
 ' report from the till, the Z report (mailed, then closing the day) and the quick report.
 Public Class ReportTests
     Implements IClassFixture(Of ReportDay)
@@ -70,21 +70,21 @@ Public Class ReportTests
     End Function
 
     <Theory>
-    <InlineData("Total Sales of Product", "TotalProductSalesDataset_TotalProductsTbl", "Item", "H9 Pizza", "Total", "12.00")>
-    <InlineData("Total Sales of Product", "TotalProductSalesDataset_TotalProductsTbl", "Item", "H9 Open", "ExVatTotal", "3.00")>
-    <InlineData("Top Sales", "TopSalesProductDataset_TopSalesTbl", "Item", "H9 Pizza", "qtys", "2")>
-    <InlineData("Worst Sales", "TopSalesProductDataset_TopSalesTbl", "Item", "H9 Open", "qtys", "1")>
-    <InlineData("Cancellation", "CancelReportDataset_CancelTbl", "Reason", "H9 test", "Total_Amt", "4.80")>
-    <InlineData("Void", "VoidReportDataset_VoidTbl", "item", "H9 Cola", "Amount", "1.50")>
+    <InlineData("Total Sales of Product", "TotalProductSalesDataset_TotalProductsTbl", "Item", "Test Pizza", "Total", "12.00")>
+    <InlineData("Total Sales of Product", "TotalProductSalesDataset_TotalProductsTbl", "Item", "Test Open", "ExVatTotal", "3.00")>
+    <InlineData("Top Sales", "TopSalesProductDataset_TopSalesTbl", "Item", "Test Pizza", "qtys", "2")>
+    <InlineData("Worst Sales", "TopSalesProductDataset_TopSalesTbl", "Item", "Test Open", "qtys", "1")>
+    <InlineData("Cancellation", "CancelReportDataset_CancelTbl", "Reason", "Test reason", "Total_Amt", "4.80")>
+    <InlineData("Void", "VoidReportDataset_VoidTbl", "item", "Test Cola", "Amount", "1.50")>
     <InlineData("Tips", "TipsReportDataset_TipsTbl", "Tips", "1.50", "total_amt", "15.00")>
-    <InlineData("Category Report", "CategoryReportDataset_CategoryTbl", "ItemName", "H9 Pizza", "SubCategory", "H9 Sub")>
-    <InlineData("Open Food", "OpenFoodReportDataset_OpenFoodTbl", "Item", "H9 Open", "Total", "3.00")>
-    <InlineData("Refund", "RefundReportDataset_RefundTbl", "item", "H9 Pizza( Refunded )", "Amount", "6.00")>
+    <InlineData("Category Report", "CategoryReportDataset_CategoryTbl", "ItemName", "Test Pizza", "SubCategory", "Test Sub")>
+    <InlineData("Open Food", "OpenFoodReportDataset_OpenFoodTbl", "Item", "Test Open", "Total", "3.00")>
+    <InlineData("Refund", "RefundReportDataset_RefundTbl", "item", "Test Pizza( Refunded )", "Amount", "6.00")>
     <InlineData("Total Sales by Staff", "TotalSalesbyStaffReportDataset_SalesbyStaffTbl", "Staff_Code", "1001", "Total", "16.50")>
     <InlineData("Driver Status", "DriverStatusReportDataset_DriverStatusTbl", "TotalMins", "30", "Total_Amt", "6.00")>
     <InlineData("Financial", "FinancialStatusReportDataset9_FinancialStatusTbl0", "Bills", "2", "Total", "16.50")>
     <InlineData("Financial", "FinancialStatusReportDataset9_FinancialStatusTbl4", "Cancelled", "1", "RefundAmount", "6.00")>
-    <InlineData("Customer", "CustomerReportDataset_CustomerTbl", "Name", "Hnine Test", "Orders", "1")>
+    <InlineData("Customer", "CustomerReportDataset_CustomerTbl", "Name", "Hannah Test", "Orders", "1")>
     Public Sub ReportShowsTheDaysFigures(ByVal mode As String, ByVal source As String, ByVal keyColumn As String, ByVal key As String, ByVal column As String, ByVal expected As String)
         Reset()
         Dim rows = Report(mode, source)

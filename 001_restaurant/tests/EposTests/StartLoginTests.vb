@@ -1,7 +1,7 @@
 Imports System.Collections.Generic
 
-' Issue 6 (start, login, clock in/out, the way into the back office) and issue 5 (the shared
-' dialogs), from the EPOS's start, on the seeded database: employee 1001 / PIN 1234 (job title
+' Start, login, clock in/out, the way into the back office and the shared dialogs,
+' from the EPOS's start, on the seeded database: employee 1001 / PIN 1234 (job title
 ' with both the Admin and the Epos right), owner password 9999.
 Public Class StartLoginTests
 
@@ -224,7 +224,7 @@ Public Class StartLoginTests
     End Sub
 End Class
 
-' Issue 4: every EPOS form builds its controls (InitializeComponent reads its .resx through
+' Every EPOS form builds its controls (InitializeComponent reads its .resx through
 ' ComponentResourceManager) without a missing resource.
 Public Class FormResourceTests
     <Fact>

@@ -1,7 +1,7 @@
 Imports System.IO
 Imports System.Reflection
 
-' Issue 13 (back office: stock, suppliers, purchasing, invoices, recipes), from the EPOS's start:
+' Back office: stock, suppliers, purchasing, invoices, recipes, from the EPOS's start:
 ' employee 1001 logs into the back office and opens each screen through its admin button.
 Friend Module BackOfficeDriver
     ''' <summary>Logs into the back office, clicks the admin button Item of Section and logs out again;
@@ -75,7 +75,7 @@ Friend Module BackOfficeDriver
 End Module
 
 Public Class StockTests
-    Private ReadOnly tag As String = "H9" & Now.ToString("HHmmssfff")
+    Private ReadOnly tag As String = "ST" & Now.ToString("HHmmssfff")
     Private ReadOnly stock As New Stock
     Private ReadOnly supplier As New Supplier
 
@@ -256,7 +256,7 @@ Public Class StockTests
                                              f.cmdExit.PerformClick()
                                          End Sub)
                 [On](Of frmMenuIngredDetails)(Sub(d)
-                                                    ' Both named AAA, so first in their lists, picked as a user would (issue 29).
+                                                    ' Both named AAA, so first in their lists, picked as a user would.
                                                     OrderTests.Tap(d.cmbProduct)
                                                     d.cmbProduct.SelectedIndex = 0
                                                     OrderTests.Tap(d.cmbIncredient)

@@ -2,7 +2,7 @@ Imports System.Collections.Generic
 Imports System.Net.Sockets
 Imports System.Text
 
-' Issue 9 (tables, reservations, customers, caller ID), from the EPOS's main screen, logged in as
+' Tables, reservations, customers and caller ID, from the EPOS's main screen, logged in as
 ' the seeded employee 1001 / PIN 1234.
 Public Class TableCustomerTests
 
@@ -33,7 +33,7 @@ Public Class TableCustomerTests
         Answer(Of frmEposMenu)(Sub(f)
                                    bill = ModConn.GBillNO
                                    shown = f.lblOrderType.Text
-                                   OrderTests.OpenFood(f, "H6 Tea", "2", "1.50")
+                                   OrderTests.OpenFood(f, "Test Tea", "2", "1.50")
                                    Answer(Of frmCancellation)(Sub(c) OrderTests.Tap(c.btnSuspend))
                                    OrderTests.Tap(f.btnNext)
                                    OrderTests.Tap(f.btnExit)

@@ -1,6 +1,6 @@
 Imports System.Collections.Generic
 
-' Issue 10 (web orders, drivers, card settings), from the EPOS's main screen, logged in as the
+' Web orders, drivers and card settings, from the EPOS's main screen, logged in as the
 ' seeded employee 1001. Web orders come from outside: the test places its own in the database.
 Public Class WebOrderTests
 
