@@ -1,4 +1,4 @@
--- Core of the EPOS (issues 6 and 11's reads): the restaurant settings row and the settings the till
+-- Core of the EPOS, also read by the back office: the restaurant settings row and the settings the till
 -- reads at start, job titles and their rights, employees, clock in/out, the back office's buttons and
 -- the printers, with the procedures that start, login and clock-in call, written from what the
 -- callers send and read. Parameters are named p_<caller's name> (the stand-in matches @Name to p_Name).

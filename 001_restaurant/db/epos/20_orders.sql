@@ -1,4 +1,4 @@
--- Orders (issues 7 and 8): the menu data the order screen shows (categories, sub-categories,
+-- Orders and payment: the menu data the order screen shows (categories, sub-categories,
 -- products, attributes, kitchen extras, meal deals, offers), the bills and their lines, the offer
 -- work tables, payments, refunds, cancellations, voids, no-sales, cash in/out and float, cards and
 -- discount reasons, with the procedures the till calls, written from what the callers send and read.

@@ -1,4 +1,4 @@
--- Tables, reservations, customers, loyalty, caller ID (issue 9) and web orders, drivers (issue 10):
+-- Tables, reservations, customers, loyalty and caller ID, and web orders and drivers:
 -- the floor plan (areas, tables), table bills, reservations, customers and their loyalty points,
 -- recorded calls, the web order bills and lines (filled from outside: nothing seeded), the driver
 -- status rows and the driver bill lists, with the procedures the EPOS calls, written from what the

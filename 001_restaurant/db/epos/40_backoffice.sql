@@ -1,4 +1,4 @@
--- Back office (issues 11 and 12): the procedures behind the admin screen's forms (restaurant and
+-- Back office: the procedures behind the admin screen's forms (restaurant and
 -- back-office settings, staff and job titles, hours, printers and their locations, areas and tables,
 -- the menu: categories, sub-categories, products, attributes, pop-up menus, food modifications, meal
 -- deals, multi-buy and special offers), written from what the callers send and read.

@@ -1,4 +1,4 @@
--- Back office (issue 13): stock units and items, stock holdings and their locations, menu recipes,
+-- Back office stock: stock units and items, stock holdings and their locations, menu recipes,
 -- suppliers and their price lists, purchase orders, supplier invoices and bank deposits, with the
 -- procedures the stock, supplier and invoice screens call (Stock.vb, Supplier.vb, InvoiceInput.vb).
 -- Parameters carry the callers' names (without @); table columns are always written with their

@@ -1,4 +1,4 @@
--- Reports (issue 14): the X/Z report records and the procedures of the report screen (reportDA.vb,
+-- Reports: the X/Z report records and the procedures of the report screen (reportDA.vb,
 -- Report.vb), computing their figures from the bills, their lines, refunds, voids, cancellations,
 -- no-sales, cash in/out and floats (20_orders.sql).
 -- Sales are bills with Status Completed or Refunded; Billing.Total_Amt is without VAT (VatAmt beside
