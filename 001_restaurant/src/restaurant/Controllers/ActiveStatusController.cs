@@ -21,8 +21,7 @@ namespace Restaurant.Controllers
 
         public ActionResult Index()
         {
-            var activeInfo = _db.Actives.ToList();
-            ViewBag.activedatasource = activeInfo.ToList();
+            ViewBag.activedatasource = _db.Actives.ToList();
             return View();
         }
         public ActionResult Insert([FromBody] CRUDModel<Active> value)

@@ -21,8 +21,7 @@ namespace Restaurant.Controllers
 
         public ActionResult Index()
         {
-            var brandInfo = _db.Brands.ToList();
-            ViewBag.branddatasource = brandInfo.ToList();
+            ViewBag.branddatasource = _db.Brands.ToList();
             return View();
         }
         public ActionResult Insert([FromBody] CRUDModel<Brand> value)

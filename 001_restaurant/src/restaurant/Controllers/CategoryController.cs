@@ -21,8 +21,7 @@ namespace Restaurant.Controllers
 
         public ActionResult Index()
         {
-            var catInfo = _db.Catergories.ToList();
-            ViewBag.categorydatasource = catInfo.ToList();
+            ViewBag.categorydatasource = _db.Catergories.ToList();
             return View();
         }
         public ActionResult Insert([FromBody] CRUDModel<Category> value)

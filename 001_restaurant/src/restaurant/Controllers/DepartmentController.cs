@@ -21,8 +21,7 @@ namespace Restaurant.Controllers
 
         public ActionResult Index()
         {
-            var depInfo = _db.Departments.ToList();
-            ViewBag.departmentdatasource = depInfo.ToList();
+            ViewBag.departmentdatasource = _db.Departments.ToList();
             return View();
         }
         public ActionResult Insert([FromBody] CRUDModel<Department> value)

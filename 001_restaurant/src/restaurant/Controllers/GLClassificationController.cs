@@ -21,8 +21,7 @@ namespace Restaurant.Controllers
 
         public ActionResult Index()
         {
-            var classInfo = _db.GlClassifications.ToList();
-            ViewBag.glclassificationdatasource = classInfo.ToList();
+            ViewBag.glclassificationdatasource = _db.GlClassifications.ToList();
             return View();
         }
         public ActionResult Insert([FromBody] CRUDModel<GlClassification> value)

@@ -21,8 +21,7 @@ namespace Restaurant.Controllers
 
         public ActionResult Index()
         {
-            var itemInfo = _db.GlItems.ToList();
-            ViewBag.glitemdatasource = itemInfo.ToList();
+            ViewBag.glitemdatasource = _db.GlItems.ToList();
             return View();
         }
         public ActionResult Insert([FromBody] CRUDModel<GlItem> value)

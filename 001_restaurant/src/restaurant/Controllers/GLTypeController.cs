@@ -18,8 +18,7 @@ namespace Restaurant.Controllers
 
         public ActionResult Index()
         {
-            var logger = _db.GlTypes.ToList();
-            ViewBag.gltypedatasource = logger.ToList();
+            ViewBag.gltypedatasource = _db.GlTypes.ToList();
 
             return View();
         }

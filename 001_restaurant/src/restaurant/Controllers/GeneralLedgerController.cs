@@ -21,8 +21,7 @@ namespace Restaurant.Controllers
 
         public ActionResult Index()
         {
-            var catInfo = _db.GlAccounts.ToList();
-            ViewBag.generalledgerdatasource = catInfo.ToList();
+            ViewBag.generalledgerdatasource = _db.GlAccounts.ToList();
             return View();
         }
         public ActionResult Insert([FromBody] CRUDModel<GlAccount> value)

@@ -23,8 +23,7 @@ namespace Restaurant.Controllers
         public ActionResult Index()
         {
 
-            List<Pos> Poses= _db.Poses.ToList();
-            ViewBag.posdatasource = Poses.ToList();
+            ViewBag.posdatasource = _db.Poses.ToList();
 
             return View();
         }

@@ -23,8 +23,7 @@ namespace Restaurant.Controllers
         public ActionResult Index()
         {
 
-            List<Product> Products= _db.Products.ToList();
-            ViewBag.productdatasource = Products.ToList();
+            ViewBag.productdatasource = _db.Products.ToList();
 
             return View();
         }

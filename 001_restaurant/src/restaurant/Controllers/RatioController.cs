@@ -23,8 +23,7 @@ namespace Restaurant.Controllers
         public ActionResult Index()
         {
 
-            List<Ratio> Ratios= _db.Ratios.ToList();
-            ViewBag.ratiodatasource = Ratios.ToList();
+            ViewBag.ratiodatasource = _db.Ratios.ToList();
 
             return View();
         }

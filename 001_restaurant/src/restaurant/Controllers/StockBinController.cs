@@ -23,8 +23,7 @@ namespace Restaurant.Controllers
         public ActionResult Index()
         {
 
-            List<StockBin> StockBins= _db.StockBins.ToList();
-            ViewBag.stocvkbindatasource = StockBins.ToList();
+            ViewBag.stocvkbindatasource = _db.StockBins.ToList();
 
             return View();
         }

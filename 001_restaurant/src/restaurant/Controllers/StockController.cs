@@ -20,8 +20,7 @@ namespace Restaurant.Controllers
 
         public ActionResult Index()
         {
-            var UserList = _db.Stocks.ToList();
-            ViewBag.stockdatasource = UserList.ToList();
+            ViewBag.stockdatasource = _db.Stocks.ToList();
 
             var Brands = _db.Brands.ToList();
             List<object> brands = new List<object>();

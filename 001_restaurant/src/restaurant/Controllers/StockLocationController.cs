@@ -20,8 +20,7 @@ namespace Restaurant.Controllers
 
         public ActionResult Index()
         {
-            var UserList = _db.StockLocations.ToList();
-            ViewBag.stocklocationdatasource = UserList.ToList();
+            ViewBag.stocklocationdatasource = _db.StockLocations.ToList();
             return View();
         }
 

@@ -20,8 +20,7 @@ namespace Restaurant.Controllers
 
         public ActionResult Index()
         {
-            var UserList = _db.SubCategories.ToList();
-            ViewBag.subcategorydatasource = UserList.ToList();
+            ViewBag.subcategorydatasource = _db.SubCategories.ToList();
             return View();
         }
 
