@@ -29,7 +29,6 @@ namespace Restaurant.Controllers
 
             var item = value.Value;
             item.GlAccountName = item.GlAccountNameOne + "-" + item.GlAccountNameTwo + "-" + item.GlAccountNameThree;
-            value.Value.GlAccountName = item.GlAccountName;
             _db.GlAccounts.Add(value.Value);
             _db.SaveChanges();
             return Json(value.Value);
