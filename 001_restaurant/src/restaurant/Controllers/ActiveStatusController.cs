@@ -33,11 +33,11 @@ namespace Restaurant.Controllers
 
         public ActionResult Update([FromBody]CRUDModel<Active> value)
         {
-            var ord = value.Value;
-            Active val = _db.Actives.FirstOrDefault(rt => rt.ActiveId == ord.ActiveId);
-            val.ActiveId = ord.ActiveId;
-            val.ActiveName = ord.ActiveName;
-            val.ActiveDescription = ord.ActiveDescription;
+            var active = value.Value;
+            Active val = _db.Actives.FirstOrDefault(rt => rt.ActiveId == active.ActiveId);
+            val.ActiveId = active.ActiveId;
+            val.ActiveName = active.ActiveName;
+            val.ActiveDescription = active.ActiveDescription;
             _db.Actives.Update(val);
             _db.SaveChanges();
             return Json(value.Value);

@@ -32,11 +32,11 @@ namespace Restaurant.Controllers
         }
         public ActionResult Update([FromBody]CRUDModel<Brand> value)
         {
-            var ord = value.Value;
-            Brand val = _db.Brands.FirstOrDefault(rt => rt.BrandId == ord.BrandId);
-            val.BrandId = ord.BrandId;
-            val.BrandName = ord.BrandName;
-            val.BrandDescription = ord.BrandDescription;
+            var brand = value.Value;
+            Brand val = _db.Brands.FirstOrDefault(rt => rt.BrandId == brand.BrandId);
+            val.BrandId = brand.BrandId;
+            val.BrandName = brand.BrandName;
+            val.BrandDescription = brand.BrandDescription;
             _db.Brands.Update(val);
             _db.SaveChanges();
             return Json(value.Value);

@@ -32,11 +32,11 @@ namespace Restaurant.Controllers
         }
         public ActionResult Update([FromBody]CRUDModel<Category> value)
         {
-            var ord = value.Value;
-            Category val = _db.Catergories.FirstOrDefault(rt => rt.CategoryId == ord.CategoryId);
-            val.CategoryId = ord.CategoryId;
-            val.CategoryName = ord.CategoryName;
-            val.CategoryDescription = ord.CategoryDescription;
+            var category = value.Value;
+            Category val = _db.Catergories.FirstOrDefault(rt => rt.CategoryId == category.CategoryId);
+            val.CategoryId = category.CategoryId;
+            val.CategoryName = category.CategoryName;
+            val.CategoryDescription = category.CategoryDescription;
             _db.Catergories.Update(val);
             _db.SaveChanges();
             return Json(value.Value);

@@ -32,11 +32,11 @@ namespace Restaurant.Controllers
         }
         public ActionResult Update([FromBody]CRUDModel<Department> value)
         {
-            var ord = value.Value;
-            Department val = _db.Departments.FirstOrDefault(rt => rt.DepartmentId == ord.DepartmentId);
-            val.DepartmentId = ord.DepartmentId;
-            val.DepartmentName = ord.DepartmentName;
-            val.DepartmentDescription = ord.DepartmentDescription;
+            var department = value.Value;
+            Department val = _db.Departments.FirstOrDefault(rt => rt.DepartmentId == department.DepartmentId);
+            val.DepartmentId = department.DepartmentId;
+            val.DepartmentName = department.DepartmentName;
+            val.DepartmentDescription = department.DepartmentDescription;
             _db.Departments.Update(val);
             _db.SaveChanges();
             return Json(value.Value);

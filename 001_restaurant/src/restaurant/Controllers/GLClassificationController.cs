@@ -32,9 +32,9 @@ namespace Restaurant.Controllers
         }
         public ActionResult Update([FromBody]CRUDModel<GlClassification> value)
         {
-            var ord = value.Value;
-            GlClassification val = _db.GlClassifications.FirstOrDefault(rt => rt.GlClassificationId == ord.GlClassificationId);
-            val.GlClassificationName = ord.GlClassificationName;
+            var classification = value.Value;
+            GlClassification val = _db.GlClassifications.FirstOrDefault(rt => rt.GlClassificationId == classification.GlClassificationId);
+            val.GlClassificationName = classification.GlClassificationName;
             _db.GlClassifications.Update(val);
             _db.SaveChanges();
             return Json(value.Value);

@@ -33,10 +33,10 @@ namespace Restaurant.Controllers
 
         public ActionResult Update([FromBody]CRUDModel<GlItem> value)
         {
-            var ord = value.Value;
-            GlItem val = _db.GlItems.FirstOrDefault(rt => rt.GlItemId == ord.GlItemId);
-            val.GlItemId = ord.GlItemId;
-            val.GlItemName = ord.GlItemName;
+            var glItem = value.Value;
+            GlItem val = _db.GlItems.FirstOrDefault(rt => rt.GlItemId == glItem.GlItemId);
+            val.GlItemId = glItem.GlItemId;
+            val.GlItemName = glItem.GlItemName;
             _db.GlItems.Update(val);
             _db.SaveChanges();
             return Json(value.Value);

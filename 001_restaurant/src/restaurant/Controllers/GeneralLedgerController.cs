@@ -35,13 +35,13 @@ namespace Restaurant.Controllers
         }
         public ActionResult Update([FromBody]CRUDModel<GlAccount> value)
         {
-            var ord = value.Value;
-            GlAccount val = _db.GlAccounts.FirstOrDefault(rt => rt.GlAccountId == ord.GlAccountId);
-            val.GlAccountId = ord.GlAccountId;
-            val.GlAccountNameOne = ord.GlAccountNameOne;
-            val.GlAccountNameTwo = ord.GlAccountNameTwo;
-            val.GlAccountNameThree = ord.GlAccountNameThree;
-            val.GlAccountName = ord.GlAccountNameOne + "-" + ord.GlAccountNameTwo + "-" + ord.GlAccountNameThree;
+            var account = value.Value;
+            GlAccount val = _db.GlAccounts.FirstOrDefault(rt => rt.GlAccountId == account.GlAccountId);
+            val.GlAccountId = account.GlAccountId;
+            val.GlAccountNameOne = account.GlAccountNameOne;
+            val.GlAccountNameTwo = account.GlAccountNameTwo;
+            val.GlAccountNameThree = account.GlAccountNameThree;
+            val.GlAccountName = account.GlAccountNameOne + "-" + account.GlAccountNameTwo + "-" + account.GlAccountNameThree;
             _db.GlAccounts.Update(val);
             _db.SaveChanges();
             return Json(val);
