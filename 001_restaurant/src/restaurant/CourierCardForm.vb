@@ -25,14 +25,14 @@ Public Class CourierCardForm
     Private Sub btnsil_Click(sender As Object, e As EventArgs) Handles btnsil.Click
 
         Try
-            Dim ksyadi As Integer
+            Dim kurye_id As Integer
 
             ' This throws when no row is current or the id cell is empty, and the Catch shows the
             ' message in lbluyari.
-            ksyadi = dgv_sbt_kurye.CurrentRow.Cells("kurye_id").Value
+            kurye_id = dgv_sbt_kurye.CurrentRow.Cells("kurye_id").Value
 
             Dim komut1 As String
-            komut1 = "select * from hrk_siparisbaslikkurye where kurye_id=" & ksyadi.ToString & ""
+            komut1 = "select * from hrk_siparisbaslikkurye where kurye_id=" & kurye_id.ToString & ""
             dt = vtb.oku_tabloya(komut1)
 
             ' Couriers that appear on any row of hrk_siparisbaslikkurye are kept. Only couriers
@@ -41,11 +41,11 @@ Public Class CourierCardForm
                 lbluyari.Text = "Kurye İşlem Görmüş"
             Else
                 lbluyari.Text = ""
-                ksyadi = dgv_sbt_kurye.CurrentRow.Cells("kurye_id").Value
+                kurye_id = dgv_sbt_kurye.CurrentRow.Cells("kurye_id").Value
                 Dim komut As New SqlCommand
                 komut.Connection = vtb.CreateConnection()
 
-                komut.CommandText = "delete from sbt_kurye  where kurye_id=" & ksyadi.ToString & ""
+                komut.CommandText = "delete from sbt_kurye  where kurye_id=" & kurye_id.ToString & ""
 
 
                 komut.Connection.Open()
