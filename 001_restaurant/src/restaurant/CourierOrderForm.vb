@@ -68,9 +68,9 @@ Public Class CourierOrderForm
         Dim i As Int32 = 0
 
         Try
-            Dim text55 As String
-            text55 = "select MAX(CONVERT(int,siparisno)) AS siparisno from hrk_siparisbaslikkurye"
-            dt = vtb.oku_tabloya(text55)
+            Dim sorgu As String
+            sorgu = "select MAX(CONVERT(int,siparisno)) AS siparisno from hrk_siparisbaslikkurye"
+            dt = vtb.oku_tabloya(sorgu)
             dr = dt.Rows(0)
             If String.IsNullOrEmpty(dr("siparisno").ToString()) Then
 
