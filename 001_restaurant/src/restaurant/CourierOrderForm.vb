@@ -278,8 +278,8 @@ select SCOPE_IDENTITY()"
 
                 commandobag.Connection.Open()
 
-                Dim count As Integer = commandobag.ExecuteScalar
-                txt_int_siparis_id.Text = count
+                Dim siparisbaslik_id As Integer = commandobag.ExecuteScalar
+                txt_int_siparis_id.Text = siparisbaslik_id
                 commandobag.Connection.Close()
 
             Else
