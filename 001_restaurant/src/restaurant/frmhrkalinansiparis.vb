@@ -276,19 +276,19 @@ select SCOPE_IDENTITY()"
     ''' int, or the query fails.
     ''' </summary>
     Function faturanoolustur()
-        Dim masaid As Integer = 0
+        Dim siparisno As Integer = 0
         Try
             Dim sql As String = "select MAX(CONVERT(int,siparisno)) AS siparisno from hrk_siparisbaslik"
             dt = vtb.oku_tabloya(sql)
             dr = dt.Rows(0)
             If String.IsNullOrEmpty(dr("siparisno").ToString) Then
-                masaid += 1
+                siparisno += 1
             Else
                 For Each satir As DataRow In dt.Rows
-                    masaid = CInt(satir("siparisno")) + 1
+                    siparisno = CInt(satir("siparisno")) + 1
                 Next
             End If
-            Return masaid
+            Return siparisno
         Catch ex As Exception
             lbluyari.Text = ex.Message.ToString
             If ex.Message = "Nesne başvurusu bir nesnenin örneğine ayarlanmadı." Then
