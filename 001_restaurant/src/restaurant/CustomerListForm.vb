@@ -47,18 +47,18 @@ Public Class frmlstmusteriliste
 
     Private Sub txtara_TextChanged(sender As Object, e As EventArgs) Handles txtara.TextChanged
         Try
-            Dim adres As String = ""
+            Dim kriter As String = ""
             Dim yuzde As Char = "%"c
             If txtara.Text <> "" Then
-                adres = adres + " and " & "telefonu" & " like '" & txtara.Text.Replace("'", "''") & yuzde & "'"
+                kriter = kriter + " and " & "telefonu" & " like '" & txtara.Text.Replace("'", "''") & yuzde & "'"
             End If
             If txtara.Text <> "" Then
-                adres = adres + " or " & "adi" & " like '" & txtara.Text.Replace("'", "''") & yuzde & "'"
+                kriter = kriter + " or " & "adi" & " like '" & txtara.Text.Replace("'", "''") & yuzde & "'"
             End If
             If txtara.Text <> "" Then
-                adres = adres + " or " & "soyadi" & " like '" & txtara.Text.Replace("'", "''") & yuzde & "'"
+                kriter = kriter + " or " & "soyadi" & " like '" & txtara.Text.Replace("'", "''") & yuzde & "'"
             End If
-            Dim sql = "select musteri_id,adi,soyadi,telefonu,adres from tbl_musteri where 1=1" & adres
+            Dim sql = "select musteri_id,adi,soyadi,telefonu,adres from tbl_musteri where 1=1" & kriter
             dt = vtb.oku_tabloya(sql)
             dgv_tbl_masaliste.DataSource = dt
 
