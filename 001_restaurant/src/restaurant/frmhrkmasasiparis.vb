@@ -87,21 +87,21 @@ Public Class frmhrkmasasiparis
                         pnlUrun.BackColor = Color.PaleGreen
                         pnlUrun.ForeColor = Color.Black
                     End If
-                    Dim btnDuzenle5 As New Button()
-                    btnDuzenle5.Text = "Masa Seç"
-                    btnDuzenle5.Top = 200
-                    btnDuzenle5.Left = 60
+                    Dim btnMasaSec As New Button()
+                    btnMasaSec.Text = "Masa Seç"
+                    btnMasaSec.Top = 200
+                    btnMasaSec.Left = 60
 
                     ' The table id is stored as text here and turned back into a number with CInt
                     ' when the button is clicked.
-                    btnDuzenle5.Tag = okuyucu("masa_id").ToString()
-                    btnDuzenle5.TextAlign = ContentAlignment.MiddleCenter
-                    AddHandler btnDuzenle5.Click, AddressOf SepeteEkle
+                    btnMasaSec.Tag = okuyucu("masa_id").ToString()
+                    btnMasaSec.TextAlign = ContentAlignment.MiddleCenter
+                    AddHandler btnMasaSec.Click, AddressOf SepeteEkle
                     pnlUrun.Controls.Add(lblMasaadi)
                     pnlUrun.Controls.Add(lblMasano)
 
                     pnlUrun.Controls.Add(lbldurumu)
-                    pnlUrun.Controls.Add(btnDuzenle5)
+                    pnlUrun.Controls.Add(btnMasaSec)
 
                     FlowLayoutPanel1.Controls.Add(pnlUrun)
 
