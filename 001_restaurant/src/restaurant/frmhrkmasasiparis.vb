@@ -117,10 +117,10 @@ Public Class frmhrkmasasiparis
     Private Sub SepeteEkle(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         Dim btn = DirectCast(sender, Button)
-        Dim Varis_id As Integer = CInt(btn.Tag)
+        Dim masa_id As Integer = CInt(btn.Tag)
         ' The id is written into the shared default instance before Show, so choosing another
         ' table reuses that same order form with the new id.
-        frmhrkyemeksiparis.txt_nva_masa_id.Text = Varis_id.ToString()
+        frmhrkyemeksiparis.txt_nva_masa_id.Text = masa_id.ToString()
         frmhrkyemeksiparis.Show()
 
 
