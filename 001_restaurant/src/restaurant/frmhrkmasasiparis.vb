@@ -243,10 +243,10 @@ Public Class frmhrkmasasiparis
         Me.Invoke(Sub()
                       For Each frm As Form In Application.OpenForms
                           If TypeOf frm Is CourierOrderForm Then
-                              Dim dost As CourierOrderForm
-                              dost = frm
-                              dost.txt_nva_telefonu.Text = numara
-                              dost.Activate()
+                              Dim kuryeForm As CourierOrderForm
+                              kuryeForm = frm
+                              kuryeForm.txt_nva_telefonu.Text = numara
+                              kuryeForm.Activate()
                           End If
 
 
