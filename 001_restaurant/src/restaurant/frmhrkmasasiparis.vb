@@ -143,9 +143,8 @@ Public Class frmhrkmasasiparis
             If hrkid = 0 Then
 
             Else
-                Dim hrk_id = hrkid
 
-                sql = "set dateformat dmy select siparisbaslik_id from hrk_siparisdetay where siparisbaslik_id=" & hrk_id.ToString & ""
+                sql = "set dateformat dmy select siparisbaslik_id from hrk_siparisdetay where siparisbaslik_id=" & hrkid.ToString & ""
                 dt = vtb.oku_tabloya(sql)
 
                 ' A header is deleted only when no detail rows refer to it.
@@ -160,7 +159,7 @@ Public Class frmhrkmasasiparis
                         Dim cmd3 As SqlCommand = New SqlCommand
                     cmd3.Connection = vtb.CreateConnection()
                     cmd3.CommandText = "delete from hrk_siparisbaslik where siparisbaslik_id=@siparisbaslik_id"
-                    cmd3.Parameters.Add("@siparisbaslik_id", SqlDbType.Int).Value = hrk_id
+                    cmd3.Parameters.Add("@siparisbaslik_id", SqlDbType.Int).Value = hrkid
                     cmd3.Connection.Open()
                         cmd3.ExecuteNonQuery()
                         cmd3.Connection.Close()
@@ -193,9 +192,8 @@ Public Class frmhrkmasasiparis
             If hrkid = 0 Then
 
             Else
-                Dim hrk_id = hrkid
 
-                sql = "set dateformat dmy select siparisbaslik_id from hrk_siparisdetay where siparisbaslik_id=" & hrk_id.ToString & ""
+                sql = "set dateformat dmy select siparisbaslik_id from hrk_siparisdetay where siparisbaslik_id=" & hrkid.ToString & ""
                 dt = vtb.oku_tabloya(sql)
 
                 lbluyari2.Text = ""
@@ -208,7 +206,7 @@ Public Class frmhrkmasasiparis
                     ' This sets dolubos_id to 2 on the header and then reloads the list.
                     cmd.CommandText = "update  hrk_siparisbaslik set dolubos_id=2  where siparisbaslik_id=@siparisbaslik_id"
 
-                    cmd.Parameters.Add("@siparisbaslik_id", SqlDbType.Int).Value = hrk_id
+                    cmd.Parameters.Add("@siparisbaslik_id", SqlDbType.Int).Value = hrkid
                     cmd.Connection.Open()
                     cmd.ExecuteNonQuery()
                     cmd.Connection.Close()
