@@ -121,11 +121,11 @@ Public Class rpkuryedurumyemek
             Dim da As New SqlClient.SqlDataAdapter(sorgula, vtb.CreateConnection())
             Dim ds As New DataSet()
             da.Fill(ds)
-            Dim rprtkarpaka As New FastReport.Report
+            Dim rapor As New FastReport.Report
             ' The data must be registered before Load or Design so the report can bind to the
             ' query's table.
-            rprtkarpaka.RegisterData(ds)
-            rprtkarpaka.Design(True)
+            rapor.RegisterData(ds)
+            rapor.Design(True)
         Catch ex As Exception
         End Try
     End Sub
@@ -139,12 +139,12 @@ Public Class rpkuryedurumyemek
             Dim da As New SqlClient.SqlDataAdapter(sorgula, vtb.CreateConnection())
             Dim ds As New DataSet()
             da.Fill(ds)
-            Dim rprtkarpaka As New FastReport.Report
-            rprtkarpaka.RegisterData(ds)
-            rprtkarpaka.Load(My.Settings.ReportFolder & "kuryeyemeksiparissayisi.frx")
+            Dim rapor As New FastReport.Report
+            rapor.RegisterData(ds)
+            rapor.Load(My.Settings.ReportFolder & "kuryeyemeksiparissayisi.frx")
             ' Lets the report fill its registered data itself when it runs.
-            rprtkarpaka.AutoFillDataSet = True
-            rprtkarpaka.Show()
+            rapor.AutoFillDataSet = True
+            rapor.Show()
         Catch ex As Exception
             lbluyari.Text = ex.Message
         End Try
