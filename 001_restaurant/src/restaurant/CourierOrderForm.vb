@@ -602,8 +602,7 @@ select SCOPE_IDENTITY()"
 
             commandobag.Parameters.Add("@miktar", SqlDbType.Int).Value = txt_int_miktar.Text
             commandobag.Parameters.Add("@birimfiyat", SqlDbType.Money).Value = bf
-            Dim td As Decimal = bf * CDec(txt_int_miktar.Text)
-            commandobag.Parameters.Add("@tutar", SqlDbType.Money).Value = td
+            commandobag.Parameters.Add("@tutar", SqlDbType.Money).Value = bf * CDec(txt_int_miktar.Text)
             commandobag.Parameters.Add("@aciklama", SqlDbType.NVarChar).Value = txt_nva_aciklama.Text
             commandobag.Parameters.Add("@siparisdetay_id", SqlDbType.Int).Value = txt_int_stokhareket_id.Text
 
