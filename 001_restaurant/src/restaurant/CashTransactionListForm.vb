@@ -146,7 +146,7 @@ Public Class frmlstkasaliste
             ' ExecuteNonQuery needs an open connection, unlike Fill, so it is opened and closed
             ' here.
             komut.Connection.Open()
-            Dim sonuc As Integer = komut.ExecuteNonQuery()
+            komut.ExecuteNonQuery()
             komut.Connection.Close()
         Catch ex As Exception
             lbluyari.Text = ex.Message
