@@ -92,7 +92,7 @@ select SCOPE_IDENTITY()"
                     txt_int_siparisbaslik_id.Text = satir("siparisbaslik_id").ToString
                     ' Setting the dish id fires txt_int_yemek_id_TextChanged, which overwrites the
                     ' dish name and unit price with the menu values. The line's stored price is
-                    ' written after it at 586, so keep 586 after this line.
+                    ' written below it, so keep the txt_mny_birimfiyat line after this one.
                     txt_int_yemek_id.Text = satir("yemek_id")
                     txt_nva_yemekadi.Text = satir("yemekadi")
                     txt_int_miktar.Text = satir("miktar")
