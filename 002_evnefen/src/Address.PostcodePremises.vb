@@ -37,7 +37,7 @@ Partial Public Class Address
         Dim double_dependent_locality As String 'fourth line
         Dim postown As String           'fifth line
         Dim county As String            'sixth line         - this can also be ZZ99 for m/c users
-        Dim WYV, WRY As String          'area and district parts of the outward code
+        Dim sector, district As String  'area and district parts of the outward code
         Dim required As Integer         'indicates whether a line is required  for the address. if -1 then it is
         Dim i, t As Integer             'loop indices
         Dim temp As String              'temp string
@@ -63,8 +63,8 @@ Partial Public Class Address
         double_dependent_locality = ""
         thor = ""
         thor_des = ""
-        WYV = ""
-        WRY = ""
+        sector = ""
+        district = ""
         county = ""
         ' Reset first, so the licence and lookup failures before the address query leave the count
         ' at zero.
@@ -482,32 +482,32 @@ Partial Public Class Address
                             End If
 
                         Else
-                            ' Splits the outward code into area letters (WYV) and district (WRY)
+                            ' Splits the outward code into its area letters (sector) and its district
                             ' by length. "B1" gives "B"/"1", "AB12" gives "AB"/"12", "B12" gives
                             ' "B"/"12" because its second character is a digit, and "AB1" gives
                             ' "AB"/"1".
                             If Trim(temp).Length = 2 Then
 
-                                WYV = Mid(temp, 1, 1)
-                                WRY = Mid(temp, 2, 1)
+                                sector = Mid(temp, 1, 1)
+                                district = Mid(temp, 2, 1)
                             ElseIf Trim(temp).Length = 4 Then
-                                WYV = Mid(temp, 1, 2)
-                                WRY = Mid(temp, 3, 2)
+                                sector = Mid(temp, 1, 2)
+                                district = Mid(temp, 3, 2)
                             ElseIf Trim(temp).Length = 3 Then
                                 If IsNumeric(Mid(temp, 2, 1)) = True Then
-                                    WYV = Mid(temp, 1, 1)
-                                    WRY = Mid(temp, 2, 2)
+                                    sector = Mid(temp, 1, 1)
+                                    district = Mid(temp, 2, 2)
                                 Else
-                                    WYV = Mid(temp, 1, 2)
-                                    WRY = Mid(temp, 3, 1)
+                                    sector = Mid(temp, 1, 2)
+                                    district = Mid(temp, 3, 1)
                                 End If
                             End If
 
                             ' A district ending in a letter is cut back to its digits so that CInt
                             ' can read it, e.g. "EC1A" splits to "EC"/"1A" and becomes district 1.
-                            If WRY.Length = 2 Then
-                                If IsNumeric(Mid(WRY, 2, 1)) = False Then
-                                    WRY = Mid(WRY, 1, WRY.Length - 1)
+                            If district.Length = 2 Then
+                                If IsNumeric(Mid(district, 2, 1)) = False Then
+                                    district = Mid(district, 1, district.Length - 1)
 
                                 End If
 
@@ -517,12 +517,12 @@ Partial Public Class Address
                             ' range, e.g. area "AB", district 12 matches a row with From 10 and To
                             ' 15.
                             Cmdt1 = New VistaDBCommand("select county, required from county where Sector = @sector and From <= @district and To >= @district", Con)
-                            Cmdt1.Parameters.AddWithValue("@sector", Trim(WYV))
+                            Cmdt1.Parameters.AddWithValue("@sector", Trim(sector))
 
                             Try
                                 ' CInt sits inside the Try, so a district that still isn't numeric
                                 ' ends the call with an error string instead of an exception.
-                                Cmdt1.Parameters.AddWithValue("@district", CInt(WRY))
+                                Cmdt1.Parameters.AddWithValue("@district", CInt(district))
                                 Dataread3 = Cmdt1.ExecuteReader
                             Catch ex As Exception
                                 res_list = "error An error has occured: Details: " & ex.Message
