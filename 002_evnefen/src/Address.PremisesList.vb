@@ -39,8 +39,8 @@ Partial Public Class Address
         Dim itct As Integer
         Dim pcc1 As String
         Dim q_pcc As String
-        Dim q_1 As String
-        Dim q_2 As String
+        Dim sector As String
+        Dim district As String
         Dim m_county As String
         Dim str_street As String
         Dim street_d As String
@@ -53,8 +53,8 @@ Partial Public Class Address
         ' Every early error return also sets address_count back to 0.
         address_count = 0
         str_args = ""
-        q_1 = ""
-        q_2 = ""
+        sector = ""
+        district = ""
         m_county = ""
         str_street = ""
         street_d = ""
@@ -271,41 +271,41 @@ Partial Public Class Address
                             re_1 = 0
                         End If
                     Else
-                        ' The outward code is split into a letter sector q_1 and a district q_2.
+                        ' The outward code is split into its letters, sector, and its district.
                         ' "A1" gives "A" and "1"; "AB12" gives "AB" and "12"; "A12" gives "A" and
                         ' "12"; "AB1" gives "AB" and "1". A three-character code counts as having
                         ' a one-letter sector when its second character is a digit. Other lengths
-                        ' keep q_1 and q_2 from the previous row, which are empty for the first
+                        ' keep sector and district from the previous row, which are empty for the first
                         ' row.
                         If Trim(q_pcc).Length = 2 Then
-                            q_1 = Mid(q_pcc, 1, 1)
-                            q_2 = Mid(q_pcc, 2, 1)
+                            sector = Mid(q_pcc, 1, 1)
+                            district = Mid(q_pcc, 2, 1)
                         ElseIf Trim(q_pcc).Length = 4 Then
-                            q_1 = Mid(q_pcc, 1, 2)
-                            q_2 = Mid(q_pcc, 3, 2)
+                            sector = Mid(q_pcc, 1, 2)
+                            district = Mid(q_pcc, 3, 2)
                         ElseIf Trim(q_pcc).Length = 3 Then
                             If IsNumeric(Mid(q_pcc, 2, 1)) Then
-                                q_1 = Mid(q_pcc, 1, 1)
-                                q_2 = Mid(q_pcc, 2, 2)
+                                sector = Mid(q_pcc, 1, 1)
+                                district = Mid(q_pcc, 2, 2)
                             Else
-                                q_1 = Mid(q_pcc, 1, 2)
-                                q_2 = Mid(q_pcc, 3, 1)
+                                sector = Mid(q_pcc, 1, 2)
+                                district = Mid(q_pcc, 3, 1)
                             End If
                         End If
 
-                        ' A trailing letter on the district is dropped so that q_2 is a number.
+                        ' A trailing letter on the district is dropped so that district is a number.
                         ' "1C" from "AB1C" becomes "1", and so does "1B" from "A1B".
-                        If q_2.Length = 2 Then
-                            If IsNumeric(Mid(q_2, 2, 1)) = False Then
-                                q_2 = Mid(q_2, 1, q_2.Length - 1)
+                        If district.Length = 2 Then
+                            If IsNumeric(Mid(district, 2, 1)) = False Then
+                                district = Mid(district, 1, district.Length - 1)
                             End If
                         End If
 
 
-                        ' q_2 goes into the SQL unquoted and is compared as a number against the
-                        ' From and To range, so it must be all digits. q_1 is matched as quoted
+                        ' district goes into the SQL unquoted and is compared as a number against the
+                        ' From and To range, so it must be all digits. sector is matched as quoted
                         ' text.
-                        sqlCommand = New VistaDB.Provider.VistaDBCommand("select county, required from county where Sector = '" & Trim(q_1) & "' and From <= " & q_2 & " and To >= " & q_2, connection)
+                        sqlCommand = New VistaDB.Provider.VistaDBCommand("select county, required from county where Sector = '" & Trim(sector) & "' and From <= " & district & " and To >= " & district, connection)
                         Try
                             reader_street_type = sqlCommand.ExecuteReader
                         Catch ex As Exception
@@ -801,31 +801,31 @@ lw:                     If fullpremfin2.Length = 1 And Trim(fullpremfin2(0)) = "
                         End If
                     Else
                         If Trim(q_pcc).Length = 2 Then
-                            q_1 = Mid(q_pcc, 1, 1)
-                            q_2 = Mid(q_pcc, 2, 1)
+                            sector = Mid(q_pcc, 1, 1)
+                            district = Mid(q_pcc, 2, 1)
                         ElseIf Trim(q_pcc).Length = 4 Then
-                            q_1 = Mid(q_pcc, 1, 2)
-                            q_2 = Mid(q_pcc, 3, 2)
+                            sector = Mid(q_pcc, 1, 2)
+                            district = Mid(q_pcc, 3, 2)
                         ElseIf Trim(q_pcc).Length = 3 Then
                             If IsNumeric(Mid(q_pcc, 2, 1)) Then
-                                q_1 = Mid(q_pcc, 1, 1)
-                                q_2 = Mid(q_pcc, 2, 2)
+                                sector = Mid(q_pcc, 1, 1)
+                                district = Mid(q_pcc, 2, 2)
                             Else
-                                q_1 = Mid(q_pcc, 1, 2)
-                                q_2 = Mid(q_pcc, 3, 1)
+                                sector = Mid(q_pcc, 1, 2)
+                                district = Mid(q_pcc, 3, 1)
                             End If
                         End If
 
-                        If q_2.Length = 2 Then
-                            If IsNumeric(Mid(q_2, 2, 1)) = False Then
-                                q_2 = Mid(q_2, 1, q_2.Length - 1)
+                        If district.Length = 2 Then
+                            If IsNumeric(Mid(district, 2, 1)) = False Then
+                                district = Mid(district, 1, district.Length - 1)
                             End If
                         End If
 
 
                         ' If the county query fails, Exit While stops reading this locality's
                         ' address rows.
-                        sqlCommand = New VistaDB.Provider.VistaDBCommand("select county, required from county where Sector = '" & Trim(q_1) & "' and From <= " & q_2 & " and To >= " & q_2, connection)
+                        sqlCommand = New VistaDB.Provider.VistaDBCommand("select county, required from county where Sector = '" & Trim(sector) & "' and From <= " & district & " and To >= " & district, connection)
                         Try
                             reader_street_type = sqlCommand.ExecuteReader
                         Catch ex As Exception
