@@ -256,9 +256,9 @@ Partial Public Class Address
             county = check_multioutward_county(Trim(UCase(partial_postcode)), split_town)
             If county <> "" Then
                 ' The override comes back as "county;flag", and the flag goes into sectorid.
-                Dim ch_ty() As String = Split(county, ";")
-                sector = ch_ty(0) & ";"
-                sectorid = ch_ty(1)
+                Dim multi_outward_county_split() As String = Split(county, ";")
+                sector = multi_outward_county_split(0) & ";"
+                sectorid = multi_outward_county_split(1)
             Else
 
                 ' The outward code is split into its leading letters and its district. "M1" gives

@@ -462,16 +462,16 @@ Partial Public Class Address
 
                         temp1 = check_multioutward_county(Trim(UCase(temp)), s_concat)
 
-                        Dim a1() As String
+                        Dim multi_outward_county_split() As String
                         ' A result from check_multioutward_county has the form "county;required"
                         ' and takes precedence over the sector lookup.
                         If temp1 <> "" Then
-                            a1 = Split(temp1, ";")
+                            multi_outward_county_split = Split(temp1, ";")
                             ' On this path only the county part is kept, so the record built later
                             ' holds the same fields as when the county comes from the sector
                             ' lookup.
-                            county = a1(0)
-                            required = a1(1)
+                            county = multi_outward_county_split(0)
+                            required = multi_outward_county_split(1)
 
                             ' A required value of -1 sets m_match to 1, the last field of each
                             ' record, which tells the caller to show the county line.
