@@ -173,12 +173,12 @@ Public Class frmlstkuryeislemliste
         ' Rows with no id value are ignored, for example the grid's blank new-entry row.
         If Not (dgv_siparisliste.CurrentRow.Cells("siparisbaslik_id").Value Is Nothing Or IsDBNull(dgv_siparisliste.CurrentRow.Cells("siparisbaslik_id").Value)) Then
             Try
-                Dim sa As Integer = dgv_siparisliste.CurrentRow.Cells("siparisbaslik_id").Value
-                sql = "select * from hrk_siparisbaslikkurye where siparisbaslik_id=" + sa.ToString
+                Dim siparisbaslik_id As Integer = dgv_siparisliste.CurrentRow.Cells("siparisbaslik_id").Value
+                sql = "select * from hrk_siparisbaslikkurye where siparisbaslik_id=" + siparisbaslik_id.ToString
                 dt = vtb.oku_tabloya(sql)
                 dr = dt.Rows.Item(0)
                 If dt.Rows.Count > 0 Then
-                    CourierOrderForm.txt_int_siparis_id.Text = sa
+                    CourierOrderForm.txt_int_siparis_id.Text = siparisbaslik_id
                     CourierOrderForm.txt_int_kurye_id.Text = dr.Item("kurye_id")
                     CourierOrderForm.txt_int_musteri_id.Text = dr.Item("musteri_id")
                     Me.Close()
@@ -294,8 +294,8 @@ Public Class frmlstkuryeislemliste
     Public Sub siparissil()
         Try
             ' With no current row this throws, and the catch shows the message in lbluyari.
-            Dim sa As Integer = dgv_siparisliste.CurrentRow.Cells("siparisbaslik_id").Value
-            sql = "set dateformat dmy select siparisbaslik_id from hrk_siparisdetaykurye where siparisbaslik_id=" + sa.ToString + ""
+            Dim siparisbaslik_id As Integer = dgv_siparisliste.CurrentRow.Cells("siparisbaslik_id").Value
+            sql = "set dateformat dmy select siparisbaslik_id from hrk_siparisdetaykurye where siparisbaslik_id=" + siparisbaslik_id.ToString + ""
             dt = vtb.oku_tabloya(sql)
             If dt.Rows.Count > 0 Then
                 lbluyari.Text = "Sipariş detay bölümünde İşlem Görmüş"
