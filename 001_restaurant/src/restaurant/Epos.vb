@@ -1019,8 +1019,8 @@ Public Class Epos
         End Try
 
     End Sub
-    ' The driver's bill list (TempselectedBill / Web_TempselectedBill, frmAssignDriver and frmWebAssignDriver;
-    ' added by H7): GetSelectedbill reads it (driverbill, checkstatus, "" and their Web forms), AddUpdateSelectedBill
+    ' The driver's bill list (TempselectedBill / Web_TempselectedBill, frmAssignDriver and frmWebAssignDriver):
+    ' GetSelectedbill reads it (driverbill, checkstatus, "" and their Web forms), AddUpdateSelectedBill
     ' adds or deletes a bill (add, delete, Webadd, Webdelete), updateSelectedbill moves it on (updatetempbilldetail,
     ' updatecheckout, updatetempbilling, updatetempbill, temptoselected and their Web forms).
     Public Function GetSelectedbill(ByVal DriverId As String, ByVal GetValue As String, ByVal BillNo As Integer) As DataSet

@@ -257,7 +257,7 @@ Public Class oldOrder
         End Try
         Return ds
     End Function
-    ' Driver assignment (frmAssignDriver, frmWebAssignDriver; added by H7). GetDriverBills reads through
+    ' Driver assignment (frmAssignDriver, frmWebAssignDriver). GetDriverBills reads through
     ' GetDriverStatus in GetDetails' shape; the others write or read the driver-status rows of a bill or of
     ' a comma list of bills (AddUpdateDriverStatus, GetValue add/Update/Webadd/WebUpdate,
     ' Updatedriverstatus/WebUpdatedriverstatus, GetStartTime/WebGetStartTime).
