@@ -180,15 +180,15 @@ Public Class frmCashInout
             Dim font As New Font("Lucida Console", 10.25, FontStyle.Regular, GraphicsUnit.Point)
             Dim fontHead As New Font("Lucida Console", 12.25, FontStyle.Bold, GraphicsUnit.Point)
             Dim brush As New SolidBrush(Color.Black)
-            Dim width As Single = 0
+            Dim linesPerPage As Single = 0
             Dim height As Single = 0
             Dim level As Integer = 0
             Dim left As Single = 3.0
             Dim top As Single = 5.0
             Dim lineOut As String = Nothing
-            ' Despite its name this is the number of lines that fit on the page. For example, a
-            ' margin 900 units tall with a 15-unit line gives 60.
-            width = ev.MarginBounds.Height / font.GetHeight(ev.Graphics)
+            ' The number of lines that fit on the page. For example, a margin 900 units tall with
+            ' a 15-unit line gives 60.
+            linesPerPage = ev.MarginBounds.Height / font.GetHeight(ev.Graphics)
 
 
             ' Determine the size, in pixels, the text will occupy when drawn with 
@@ -199,7 +199,7 @@ Public Class frmCashInout
             lineOut = myReader.ReadLine
             ' In VB an empty string equals Nothing, so a blank line ends this page's loop. Because
             ' "" IsNot Nothing, HasMorePages is then set and printing continues on a new page.
-            While level < width And Not lineOut = Nothing
+            While level < linesPerPage And Not lineOut = Nothing
                 If Trim(lineOut) = "PRODUCT" Then
                     lineOut = myReader.ReadLine
                     ' HeaderPrints is only ever set to True and never reset, so once a PRODUCT
@@ -260,7 +260,7 @@ Public Class frmCashInout
                 ' Each drawn segment already advanced level, so this extra step leaves one empty
                 ' row after every source line.
                 level += 1
-                If level < width Then lineOut = myReader.ReadLine
+                If level < linesPerPage Then lineOut = myReader.ReadLine
 
             End While
 
