@@ -344,18 +344,18 @@ Public Class frmAdminmain
         If Conn.State = ConnectionState.Closed Then
             Conn.Open()
         End If
-        Dim cmd111 As New SqlCommand("select currency_set from settings", Conn)
-        Dim dcurrency As SqlDataReader = cmd111.ExecuteReader
+        Dim cmdCurrency As New SqlCommand("select currency_set from settings", Conn)
+        Dim dcurrency As SqlDataReader = cmdCurrency.ExecuteReader
         ' If settings has no rows, GCurrency keeps its previous value.
         If dcurrency.Read Then
             GCurrency = dcurrency.Item(0)
         End If
         dcurrency.Close()
 
-        Dim objCmd1143 As New SqlCommand("Select weekstart from businessdetails", Conn)
+        Dim cmdWeekStart As New SqlCommand("Select weekstart from businessdetails", Conn)
         ' ExecuteScalar takes the first column of the first row, and returns Nothing when
         ' businessdetails is empty.
-        GWeekStartDay = objCmd1143.ExecuteScalar
+        GWeekStartDay = cmdWeekStart.ExecuteScalar
 
 
         ' The connection is closed here because SqlDataAdapter.Fill opens a closed connection
@@ -363,12 +363,12 @@ Public Class frmAdminmain
         If Conn.State = ConnectionState.Open Then
             Conn.Close()
         End If
-        Dim sb1 As New SqlDataAdapter("Select Report_date from settings", Conn)
-        Dim dr1 As New DataSet()
-        sb1.Fill(dr1, "Settings")
+        Dim daReportDate As New SqlDataAdapter("Select Report_date from settings", Conn)
+        Dim dsReportDate As New DataSet()
+        daReportDate.Fill(dsReportDate, "Settings")
         ' At least one settings row is required here; an empty table throws before the Home
         ' section is loaded.
-        GReportDate = dr1.Tables(0).Rows(0).Item("Report_date")
+        GReportDate = dsReportDate.Tables(0).Rows(0).Item("Report_date")
         ' Called directly so the Home section's buttons are shown as soon as the form opens.
         SettingsToolStripMenuItem_Click(sender, e)
     End Sub
