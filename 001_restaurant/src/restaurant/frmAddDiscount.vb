@@ -4,7 +4,7 @@ Public Class frmAddDiscount
     Dim Result As Double
     Dim GTotal As Decimal
     Dim ObjEpos As New Epos
-    Dim IsBoolean As Boolean
+    Dim IsPreset As Boolean
     ''' <summary>
     ''' Holds the percent digits keyed so far. It starts as 0, and &amp; turns it into text, so
     ''' keying 1 then 5 gives "015", which Val reads as 15. Every clearing path sets it back to 0.
@@ -68,8 +68,8 @@ Public Class frmAddDiscount
             Dim vbtn As Button = CType(sender, Button)
             ' A preset button sets this flag, so the next digit key starts the percent display
             ' from 0.00 instead of building on the preset result.
-            If IsBoolean = True Then
-                IsBoolean = False
+            If IsPreset = True Then
+                IsPreset = False
                 lblPercentAmt.Text = "0.00"
             End If
             If radDiscountAmt.Checked = True Then
@@ -168,7 +168,7 @@ Public Class frmAddDiscount
         Dim vbtn As Button = CType(sender, Button)
         ' A preset replaces any keyed value instead of adding to it.
         Value = 0
-        IsBoolean = True
+        IsPreset = True
         lblDiscountAmt.Text = "0.00"
         lblPercentAmt.Text = "0.00"
         If radDiscountAmt.Checked = True Then
