@@ -264,7 +264,7 @@ Public Class BackOffice
             OpenConnection()
             ' The parameter is added after OpenConnection. That order is allowed, because
             ' parameters only need to be in place before Fill runs.
-            Dim PrmCustomerId As New SqlParameter("@Id", SqlDbType.Int) : PrmCustomerId.Value = Id : SQLCmd.Parameters.Add(PrmCustomerId)
+            Dim PrmJobId As New SqlParameter("@Id", SqlDbType.Int) : PrmJobId.Value = Id : SQLCmd.Parameters.Add(PrmJobId)
             da.SelectCommand = SQLCmd
             Try
                 da.Fill(ds)

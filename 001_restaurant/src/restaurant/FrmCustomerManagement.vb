@@ -279,12 +279,12 @@ Public Class frmCustomerManagement
     End Sub
 
     Private Sub txtCUSNameSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCUSNameSearch.Click
-        Dim Button1 As TextBox
-        Button1 = CType(sender, TextBox)
+        Dim txtBox As TextBox
+        txtBox = CType(sender, TextBox)
         ' The on-screen keyboard replaces the text only when it closes with OK.
         If GNeedAdminKeyboard = True Then
             If frmKeyboard.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                Button1.Text = GKeypadValue1
+                txtBox.Text = GKeypadValue1
             End If
         End If
 

@@ -47,9 +47,9 @@ Public Class TableManagement
             Dim sqparamId As New SqlParameter("@Id", SqlDbType.Int)
             sqparamId.Value = Id
             cmd.Parameters.Add(sqparamId)
-            Dim sqCatIdparam As New SqlParameter("@AreaId", SqlDbType.Int)
-            sqCatIdparam.Value = AreaId
-            cmd.Parameters.Add(sqCatIdparam)
+            Dim sqAreaIdparam As New SqlParameter("@AreaId", SqlDbType.Int)
+            sqAreaIdparam.Value = AreaId
+            cmd.Parameters.Add(sqAreaIdparam)
             Dim SqParamCatName As New SqlParameter("@CatName", SqlDbType.VarChar)
             SqParamCatName.Value = CatName
             cmd.Parameters.Add(SqParamCatName)

@@ -48,11 +48,11 @@ Public Class frmCustomerGetDirection
             Dim strArr = txtAddress.Text.ToString.Split(",")
             Dim strStreet = txtCusAddress.Text.ToString.Split(vbCrLf)
             Dim strPostal = txtPostCode.Text
-            Dim strCoutry = txtCusPostcode.Text
+            Dim strCusPostcode = txtCusPostcode.Text
             ' Only the two postcodes go into the query, e.g. "q=AB1 2CD to EF3 4GH"; the customer
             ' address and city are checked above but not sent.
             objString.Append(strPostal + " to ")
-            objString.Append(strCoutry)
+            objString.Append(strCusPostcode)
             WebBrowser1.Navigate(objString.ToString())
         Catch ex As Exception
             Message(ex.Message.ToString)
