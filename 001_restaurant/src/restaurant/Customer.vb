@@ -130,7 +130,7 @@ Public Class Customer
 #End Region
 
 #Region "Load Customer Details By Customer Id And Category Name"
-    Public Function LoadRestaurantCustomerDetails(ByVal customId As Integer, ByVal customStr As String) As DataSet
+    Public Function LoadRestaurantCustomerDetails(ByVal CustomerId As Integer, ByVal CategName As String) As DataSet
 
         Dim cmd As New SqlCommand
         Dim ds As New DataSet
@@ -143,8 +143,8 @@ Public Class Customer
             ' The SqlParameter(name, value) constructor infers the type from the value, so Integer
             ' becomes Int and String becomes NVarChar. A Nothing string is sent as an omitted
             ' parameter.
-            cmd.Parameters.Add(New SqlParameter("@CustomerId", customId))
-            cmd.Parameters.Add(New SqlParameter("@CategName", customStr))
+            cmd.Parameters.Add(New SqlParameter("@CustomerId", CustomerId))
+            cmd.Parameters.Add(New SqlParameter("@CategName", CategName))
 
             If Conn.State = ConnectionState.Closed Then
                 Conn.Open()

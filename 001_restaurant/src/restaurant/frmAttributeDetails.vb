@@ -145,7 +145,7 @@ Public Class frmAttributeDetails
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Try
 
-            Dim objFrom As Object
+            Dim objName As Object
             ' The colour is re-read from the box so a new record saves white ("-1") even if no
             ' colour was picked.
             bColour = txtColor.BackColor.ToArgb
@@ -157,7 +157,7 @@ Public Class frmAttributeDetails
                     Exit Sub
                 End If
                 ' Single quotes are doubled, the SQL literal escape: Chef's becomes Chef''s.
-                objFrom = Replace(txtCatName.Text, "'", "''")
+                objName = Replace(txtCatName.Text, "'", "''")
             ElseIf lblAttName.Text = "AttributeValue" Then
                 If (txtProdName.Text = "") Then
                     Call ModConn.Message(" Enter the Attribute Product Name")
@@ -184,7 +184,7 @@ Public Class frmAttributeDetails
                     Exit Sub
                 End If
 
-                objFrom = Replace(txtProdName.Text, "'", "''")
+                objName = Replace(txtProdName.Text, "'", "''")
             End If
 
             Dim pCategory As Object = 0
@@ -196,7 +196,7 @@ Public Class frmAttributeDetails
 
             ' Only the file name is sent. For "C:\pics\tea.jpg", LastIndexOf gives 7, and the
             ' 1-based Mid from 9 yields "tea.jpg".
-            ObjCategory.AddUpdateRestaurantAttributes(Val(lblAttId.Text), objFrom, Decimal.Parse(txtPrice.Text), IIf(txtImage.Text.LastIndexOf("\") = -1, txtImage.Text, Mid(txtImage.Text, txtImage.Text.LastIndexOf("\") + 2)), bColour, Val(pCategory), lblAttName.Text)
+            ObjCategory.AddUpdateRestaurantAttributes(Val(lblAttId.Text), objName, Decimal.Parse(txtPrice.Text), IIf(txtImage.Text.LastIndexOf("\") = -1, txtImage.Text, Mid(txtImage.Text, txtImage.Text.LastIndexOf("\") + 2)), bColour, Val(pCategory), lblAttName.Text)
 
 
             ' The copy runs after the save and overwrites any file of the same name in Images
