@@ -367,7 +367,7 @@ Public Class frmCustomerFindManagement
                                             "")
 
                 If Not IsDBNull(dgSearchCustomer.CurrentRow.Cells("DateAdded").Value) Then
-                    txtDateAdded.Text = Format(dgSearchCustomer.CurrentRow.Cells("DateAdded").Value, "dd/MM/yyyy").ToString
+                    txtDateAdded.Text = Format(dgSearchCustomer.CurrentRow.Cells("DateAdded").Value, "dd/MM/yyyy")
                 Else
                     txtDateAdded.Text = ""
                 End If
@@ -385,7 +385,7 @@ Public Class frmCustomerFindManagement
                 ds = objInsertCutomer.GetEposCustomerDetails(LblId.Text.ToString, "LASTORDERDATE")
                 If ds.Tables(0).Rows.Count <> 0 Then
                     If Not IsDBNull(ds.Tables(0).Rows(0).Item("Bill_Date")) Then
-                        txtLastOrder.Text = Format(ds.Tables(0).Rows(0).Item("Bill_Date"), "dd/MM/yyyy").ToString
+                        txtLastOrder.Text = Format(ds.Tables(0).Rows(0).Item("Bill_Date"), "dd/MM/yyyy")
                     Else
                         txtLastOrder.Text = ""
                     End If

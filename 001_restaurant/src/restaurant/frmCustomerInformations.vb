@@ -191,7 +191,7 @@ Public Class frmCustomerInformations
                 chkExDeliveryCharge.Checked = True
             End If
             If Not IsDBNull(Ds.Tables(0).Rows(0)("DateAdded")) Then
-                txtDateAdded.Text = Format(Ds.Tables(0).Rows(0)("DateAdded"), "dd/MM/yyyy").ToString
+                txtDateAdded.Text = Format(Ds.Tables(0).Rows(0)("DateAdded"), "dd/MM/yyyy")
             Else
                 txtDateAdded.Text = ""
             End If
@@ -213,7 +213,7 @@ Public Class frmCustomerInformations
 
             If DsAccno.Tables(3).Rows.Count <> 0 Then
                 If Not IsDBNull(DsAccno.Tables(3).Rows(0)("Bill_date")) Then
-                    txtLastOrder.Text = Format(DsAccno.Tables(3).Rows(0)("Bill_date"), "dd/MM/yyyy").ToString
+                    txtLastOrder.Text = Format(DsAccno.Tables(3).Rows(0)("Bill_date"), "dd/MM/yyyy")
                 Else
                     txtLastOrder.Text = ""
                 End If

@@ -23,15 +23,14 @@ Public Class reportDA
                 Dim parameter1 As New SqlParameter("@startDate", SqlDbType.SmallDateTime)
                 Dim parameter2 As New SqlParameter("@toDate", SqlDbType.SmallDateTime)
 
-                ' Every branch assigns the same values, because Convert.ToDateTime returns a Date
-                ' unchanged.
+                ' Every branch assigns the same values.
                 If reportType = "QuickSalesReport" Then
                     parameter1.Value = startDate
                     parameter2.Value = toDate
                 ElseIf reportType = "LoadStaff1" Then
 
-                    parameter1.Value = Convert.ToDateTime(startDate)
-                    parameter2.Value = Convert.ToDateTime(toDate)
+                    parameter1.Value = startDate
+                    parameter2.Value = toDate
                 Else
 
                     parameter1.Value = startDate
