@@ -11,8 +11,7 @@ Public Class BackOffice
     ''' earlier Conn is not closed here, so call CloseConnection first if one is still open.
     ''' </summary>
     Public Sub OpenConnection()
-        Dim ConStr As String = My.Settings.DatabaseConnString
-        Conn = New System.Data.SqlClient.SqlConnection(ConStr)
+        Conn = New System.Data.SqlClient.SqlConnection(My.Settings.DatabaseConnString)
         Conn.Open()
     End Sub
 

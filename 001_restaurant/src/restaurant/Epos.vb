@@ -11,8 +11,7 @@ Public Class Epos
     ''' A bad string or an unreachable server throws to the caller.
     ''' </summary>
     Public Sub OpenConnection()
-        Dim ConnString As String = My.Settings.DatabaseConnString
-        Conn = New SqlClient.SqlConnection(ConnString)
+        Conn = New SqlClient.SqlConnection(My.Settings.DatabaseConnString)
         Conn.Open()
     End Sub
     ''' <summary>

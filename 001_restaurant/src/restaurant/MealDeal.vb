@@ -11,8 +11,7 @@ Public Class MealDeal
     ''' open. The other methods open it only when it is closed.
     ''' </summary>
     Public Sub OpenConnection()
-        Dim con As String = My.Settings.DatabaseConnString
-        Conn = New SqlConnection(con)
+        Conn = New SqlConnection(My.Settings.DatabaseConnString)
         Conn.Open()
 
     End Sub

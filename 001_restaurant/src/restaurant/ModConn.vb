@@ -94,8 +94,7 @@ Module ModConn
 
     Public Sub Connection()
         Try
-            Dim ConnectionString As String = My.Settings.DatabaseConnString
-            Conn = New SqlConnection(ConnectionString)
+            Conn = New SqlConnection(My.Settings.DatabaseConnString)
         Catch ex As Exception
             DatabaseConnection()
         End Try
@@ -189,8 +188,7 @@ Module ModConn
         Dim Connection As SqlConnection
 
         Try
-            Dim ConnectionString As String = My.Settings.DatabaseConnString
-            Connection = New SqlConnection(ConnectionString)
+            Connection = New SqlConnection(My.Settings.DatabaseConnString)
 
         Catch ex As Exception
 

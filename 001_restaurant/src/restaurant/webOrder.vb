@@ -6,8 +6,7 @@ Public Class webOrder
     ''' Opens the shared connection that every loader below uses.
     ''' </summary>
     Public Sub OpenConnection()
-        Dim strConnString As String = My.Settings.DatabaseConnString
-        Conn = New SqlClient.SqlConnection(strConnString)
+        Conn = New SqlClient.SqlConnection(My.Settings.DatabaseConnString)
         Conn.Open()
     End Sub
     Public Sub CloseConnection()
