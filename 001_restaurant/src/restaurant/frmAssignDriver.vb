@@ -164,8 +164,7 @@ Public Class frmAssignDriver
                         dgCustomerDetails.DataSource = dsCustomers.Tables(0)
                     Else
                         dgOrderno.Rows(e.RowIndex).Cells("check").Value = False
-                        Dim values As String = str
-                        Dim ss() As String = values.Split(",")
+                        Dim ss() As String = str.Split(",")
                         For i As Integer = 0 To ss.Length - 1
                             If ss(i) = dgOrderno.CurrentRow.Cells("Bill_No").Value Then
                                 ' The bill's own entry is taken out of the list, so from "12,120"
@@ -544,8 +543,7 @@ Public Class frmAssignDriver
         Dim ctlText As TextBox
         ctlText = sender
         If GNeedEposKeyboard = True Then
-            Dim result As DialogResult = frmKeyboard.ShowDialog()
-            If result = Windows.Forms.DialogResult.OK Then
+            If frmKeyboard.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 ' The keyboard result replaces the notes rather than adding to them.
                 ctlText.Text = CStr(ModConn.GKeypadValue1)
             End If

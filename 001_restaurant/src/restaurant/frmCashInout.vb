@@ -151,10 +151,8 @@ Public Class frmCashInout
             Next
 
 
-            Dim x
-            x = str & str1
             ' PrintPage reads the receipt text from myReader, so it must be set before Print().
-            myReader = New StringReader(x)
+            myReader = New StringReader(str & str1)
             prtdoc.PrinterSettings.PrinterName = GPrinterName
             prtdoc.Print()
             ' The "Update" query runs only after Print() returns; if printing throws, the catch

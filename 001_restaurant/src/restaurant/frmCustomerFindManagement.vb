@@ -199,8 +199,7 @@ Public Class frmCustomerFindManagement
 
             If txtEmailId.Text <> "" Then
                 txtEmailId.Text = txtEmailId.Text.ToLower
-                Dim boolResult As Boolean = EmailAddressCheck(txtEmailId.Text)
-                If boolResult = False Then
+                If EmailAddressCheck(txtEmailId.Text) = False Then
                     Message("Invalid Customer Mail-Id")
                     txtEmailId.Focus()
                     Exit Sub
