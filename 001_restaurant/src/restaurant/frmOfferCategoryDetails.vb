@@ -40,12 +40,12 @@ Public Class frmOfferCategoryDetails
         Try
 
             cmbOfferType.SelectedIndex = 0
-            Dim z8 As Object
-            z8 = cmbOfferType.Text
+            Dim OfferName As Object
+            OfferName = cmbOfferType.Text
             ' Every capital X and Y in the type text is replaced. With X = 3 and Y = 10, "Buy Any
             ' X Save Y%" gives "Buy Any 3 Save 10%".
-            z8 = z8.ToString.Replace("X", nuXvalue.Value)
-            txtOffer.Text = z8.ToString.Replace("Y", nuYvalue.Value)
+            OfferName = OfferName.ToString.Replace("X", nuXvalue.Value)
+            txtOffer.Text = OfferName.ToString.Replace("Y", nuYvalue.Value)
             ' The name is built before this reset, so it shows the values held at that moment.
             nuXvalue.Value = 0
             nuYvalue.Value = 0
@@ -283,20 +283,20 @@ Public Class frmOfferCategoryDetails
 
         ' A zero value leaves the previous name in place instead of writing a 0 into it.
         If nuXvalue.Value <> 0 Then
-            Dim z8 As Object
-            z8 = cmbOfferType.Text
-            z8 = z8.ToString.Replace("X", nuXvalue.Value)
-            txtOffer.Text = z8.ToString.Replace("Y", nuYvalue.Value)
+            Dim OfferName As Object
+            OfferName = cmbOfferType.Text
+            OfferName = OfferName.ToString.Replace("X", nuXvalue.Value)
+            txtOffer.Text = OfferName.ToString.Replace("Y", nuYvalue.Value)
         End If
 
     End Sub
     Private Sub nuYvalue_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles nuYvalue.ValueChanged
 
         If nuYvalue.Value <> 0 Then
-            Dim z8 As Object
-            z8 = cmbOfferType.Text
-            z8 = z8.ToString.Replace("X", nuXvalue.Value)
-            txtOffer.Text = z8.ToString.Replace("Y", nuYvalue.Value)
+            Dim OfferName As Object
+            OfferName = cmbOfferType.Text
+            OfferName = OfferName.ToString.Replace("X", nuXvalue.Value)
+            txtOffer.Text = OfferName.ToString.Replace("Y", nuYvalue.Value)
         End If
 
     End Sub
