@@ -169,7 +169,7 @@ Public Class frmSpecialOfferList
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Dim TOffer As String = ""
-        Dim SPiddd
+        Dim SavedSPId
         Dim Command As SqlClient.SqlCommand
         ' Service types are saved as one dot-terminated string. For example, Dine-In plus Bar
         ' gives "Table.Bar.", and LoadSpecialOffers looks for each word inside it.
@@ -251,10 +251,10 @@ Public Class frmSpecialOfferList
         End If
         ' Both dates go through a "yyyy/MM/dd" string and back, which drops the time of day: 24/07
         ' 14:30 is saved as 24/07 00:00.
-        SPiddd = objOfferCategory.AddUpdateRestaurantSpecialOffersList(Val(lblSPId.Text), txtOfferName.Text, TOffer, txtAmtOver.Text, txtDisAmount.Text, ProductCategoryId, Val(cmbSubCategory.SelectedValue), Pvalue, IIf(radOn.Checked = True, 1, 0), DiscountType, 0, DateTime.Parse(Format(OfferStartDate.Value, "yyyy/MM/dd")), DateTime.Parse(Format(OfferEndDate.Value, "yyyy/MM/dd")))
+        SavedSPId = objOfferCategory.AddUpdateRestaurantSpecialOffersList(Val(lblSPId.Text), txtOfferName.Text, TOffer, txtAmtOver.Text, txtDisAmount.Text, ProductCategoryId, Val(cmbSubCategory.SelectedValue), Pvalue, IIf(radOn.Checked = True, 1, 0), DiscountType, 0, DateTime.Parse(Format(OfferStartDate.Value, "yyyy/MM/dd")), DateTime.Parse(Format(OfferEndDate.Value, "yyyy/MM/dd")))
         ' For a new offer, the product rows above were inserted with offer id 0. This call passes
         ' the id returned by the save.
-        objOfferCategory.AddUpdateRestaurantSpecialOffersProduct(SPiddd, 0, 0, False, "Update")
+        objOfferCategory.AddUpdateRestaurantSpecialOffersProduct(SavedSPId, 0, 0, False, "Update")
         Me.Close()
     End Sub
 
