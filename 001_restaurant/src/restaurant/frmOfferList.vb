@@ -137,7 +137,7 @@ Public Class frmOfferList
         End Try
     End Sub
 
-    Private Sub frmOfferCategory_LocationChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.LocationChanged
+    Private Sub frmOfferList_LocationChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.LocationChanged
         ' Every move recentres the form, so it cannot be dragged elsewhere.
         Me.CenterToScreen()
     End Sub

@@ -16,7 +16,7 @@ Public Class frmPopupMenuMgmt
     End Sub
 
     'Form Onload Event
-    Private Sub frmMenuIngred_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmPopupMenuMgmt_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Connection()
             LoadProd()

@@ -4,7 +4,7 @@ Public Class frmTableSwitch
     Private Sub frmTableSwitch_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         cmbToTable.SelectedIndex = -1
     End Sub
-    Private Sub frmTableStatus_LocationChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.LocationChanged
+    Private Sub frmTableSwitch_LocationChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.LocationChanged
         Me.CenterToScreen()
     End Sub
     Private Sub btnSwitch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSwitch.Click
