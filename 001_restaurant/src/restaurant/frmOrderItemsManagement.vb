@@ -76,11 +76,11 @@ Public Class frmOrderItemsManagement
         Try
             If dgViewSelectedItem.Rows.Count > 5 Then
                 ' Steps five rows back toward the top; any result below 1 snaps to row 0.
-                If CType(dgViewSelectedItem.FirstDisplayedScrollingRowIndex, Integer) - 5 < 1 Then
+                If dgViewSelectedItem.FirstDisplayedScrollingRowIndex - 5 < 1 Then
                     dgViewSelectedItem.FirstDisplayedScrollingRowIndex = 0
                 Else
                     dgViewSelectedItem.FirstDisplayedScrollingRowIndex _
-               = CType(dgViewSelectedItem.FirstDisplayedScrollingRowIndex, Integer) - 5
+               = dgViewSelectedItem.FirstDisplayedScrollingRowIndex - 5
                 End If
             End If
 
@@ -101,7 +101,7 @@ Public Class frmOrderItemsManagement
             ' Steps five rows forward; an index past the last row throws, and the Catch leaves the
             ' view where it was.
             dgViewSelectedItem.FirstDisplayedScrollingRowIndex _
-                    = CType(dgViewSelectedItem.FirstDisplayedScrollingRowIndex, Integer) + 5
+                    = dgViewSelectedItem.FirstDisplayedScrollingRowIndex + 5
 
         Catch
         End Try
