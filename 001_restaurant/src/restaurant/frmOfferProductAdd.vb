@@ -22,8 +22,7 @@ Public Class frmOfferProductAdd
             Dim dasAllData As New DataSet
             Dim dtb As New DataTable
             ' Parent id 0 asks for the top level of the category tree.
-            Dim idnum As Object = 0
-            dasAllData = objOffer.GetOfferCategory(CInt(idnum), "LoadCategory")
+            dasAllData = objOffer.GetOfferCategory(0, "LoadCategory")
             dtb = dasAllData.Tables(0)
             PopulateNodes(dtb, trvCategory.Nodes)
         Catch ex As Exception
@@ -79,11 +78,9 @@ Public Class frmOfferProductAdd
     Private Sub trvCategory_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles trvCategory.AfterSelect
         Try
             Dim das As New DataSet
-            Dim varnodeid As Object
-            varnodeid = e.Node.Name
             ' The node Name holds the category Id set in PopulateNodes, so CInt reads it back as
             ' the parent id.
-            das = objOffer.GetOfferCategory(CInt(varnodeid), "LoadProduct1")
+            das = objOffer.GetOfferCategory(CInt(e.Node.Name), "LoadProduct1")
             dgProduct.DataSource = das.Tables(0)
         Catch ex As Exception
         End Try
