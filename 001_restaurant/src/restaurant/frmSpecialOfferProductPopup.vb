@@ -186,7 +186,7 @@ Public Class frmSpecialOfferProductPopup
                     Conn.Open()
                 End If
 
-                ' Besides flagging the bill, this also zeroes its Discount. The removal at 306
+                ' Besides flagging the bill, this also zeroes its Discount. The removal below
                 ' does not restore it.
                 cmd = New SqlClient.SqlCommand("Update Billing Set Free_Product='" & "True" & "',Discount='" & "0.00" & "' Where bill_no=@BillNo", Conn)
                 cmd.Parameters.AddWithValue("@BillNo", GBillNO)
