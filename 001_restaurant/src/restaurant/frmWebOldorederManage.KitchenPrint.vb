@@ -22,7 +22,7 @@ Partial Public Class frmWebOldorederManage
         Try
 
             Dim I As Object
-            Dim ab As String = ""
+            Dim strHeader As String = ""
             Dim aa As String = ""
             Dim Ordertype As Object = ""
             Dim varDateTime As Object = ""
@@ -62,17 +62,17 @@ Partial Public Class frmWebOldorederManage
 
                 ' This header is shared by every printer's ticket and is put in front of each one
                 ' at print time.
-                ab &= "Date     : " & Now.Date & Chr(13) + Chr(10)
-                ab &= "Order No  : " & WebBillNo & Chr(13) + Chr(10)
-                ab &= "Order Type: " & Ordertype & Chr(13) + Chr(10)
-                ab &= "DateTime  : " & varDateTime & Chr(13) + Chr(10)
+                strHeader &= "Date     : " & Now.Date & Chr(13) + Chr(10)
+                strHeader &= "Order No  : " & WebBillNo & Chr(13) + Chr(10)
+                strHeader &= "Order Type: " & Ordertype & Chr(13) + Chr(10)
+                strHeader &= "DateTime  : " & varDateTime & Chr(13) + Chr(10)
 
-                ab &= " Item Name & Qty."
+                strHeader &= " Item Name & Qty."
                 ' Blank ticket lines hold a space because VB treats an empty string as equal to
                 ' Nothing, so the print loop would stop at the first truly empty line.
-                ab &= " " & Chr(13) + Chr(10)
-                ab &= " " & Chr(13) + Chr(10)
-                ab &= "PRODUCT" & Chr(13) + Chr(10)
+                strHeader &= " " & Chr(13) + Chr(10)
+                strHeader &= " " & Chr(13) + Chr(10)
+                strHeader &= "PRODUCT" & Chr(13) + Chr(10)
 
                 ' These arrays are indexed by the item's printer position in arrPrinter, not by
                 ' item row.
@@ -195,27 +195,27 @@ Partial Public Class frmWebOldorederManage
                     Dim arrPrinter1 As String() = dsselected1.Tables(0).Rows(R1).Item("PrinterId").ToString.Split(","c)
 
                     Try
-                        Dim a1 As Integer, b1 As Object
+                        Dim intPrinterId As Integer, PrinterIndex As Object
                         ' The loop starts at index 1, so the text before the first comma is never
                         ' used as a printer. For example, ",2,3" sends the item to printers 2 and
                         ' 3.
                         For x As Integer = 1 To arrPrinter1.Length - 1
 
-                            a1 = System.Convert.ToInt16(arrPrinter1(x))
+                            intPrinterId = System.Convert.ToInt16(arrPrinter1(x))
 
                             ' Array.IndexOf compares boxed values with Equals, so the printer id
                             ' column must hold Integer values to match. An unknown id gives -1,
                             ' and the inner Catch then drops that item's remaining printers while
                             ' other items go on.
-                            b1 = Array.IndexOf(CType(arrPrinter, Array), CObj(a1))
+                            PrinterIndex = Array.IndexOf(CType(arrPrinter, Array), CObj(intPrinterId))
 
-                            intCount(b1) = intCount(b1) + 1
+                            intCount(PrinterIndex) = intCount(PrinterIndex) + 1
 
-                            strCopy(b1) = strCopy(b1) & strQtyItem & Chr(13) + Chr(10)
+                            strCopy(PrinterIndex) = strCopy(PrinterIndex) & strQtyItem & Chr(13) + Chr(10)
 
-                            blnselected(CInt(b1)) = True
+                            blnselected(CInt(PrinterIndex)) = True
 
-                            strCopy(b1) = strCopy(b1) & "..................." & Chr(13) + Chr(10)
+                            strCopy(PrinterIndex) = strCopy(PrinterIndex) & "..................." & Chr(13) + Chr(10)
                         Next
                     Catch ex As Exception
 
@@ -224,7 +224,7 @@ Partial Public Class frmWebOldorederManage
 
                 For I = 0 To strCopy.Length - 1
                     If blnselected(I) = True Then
-                        strCopy(I) = ab & strCopy(I) & " " & Chr(13) + Chr(10) & " " & Chr(13) + Chr(10) & " " & Chr(13) + Chr(10) & " " & Chr(13) + Chr(10)
+                        strCopy(I) = strHeader & strCopy(I) & " " & Chr(13) + Chr(10) & " " & Chr(13) + Chr(10) & " " & Chr(13) + Chr(10) & " " & Chr(13) + Chr(10)
                         ' PrintDocument.Print raises PrintPage before it returns, so myReader can
                         ' be replaced for the next printer once this call ends.
                         myReader = New System.IO.StringReader(strCopy(I))
