@@ -25,11 +25,11 @@ Public Class frmStockEmail
             If dsetStock.Tables(0).Rows.Count <> 0 Then
                 dgStock.ClearSelection()
                 dgStock.DataSource = dsetStock.Tables(0)
-                Dim CellStyle As DataGridViewButtonColumn = dgStock.Columns("ItemSelect")
+                Dim ItemSelectColumn As DataGridViewButtonColumn = dgStock.Columns("ItemSelect")
                 ' Flat, as Mono's button cells refuse Popup.
-                CellStyle.FlatStyle = FlatStyle.Flat
-                CellStyle.DefaultCellStyle.ForeColor = Color.Navy
-                CellStyle.DefaultCellStyle.BackColor = Color.Yellow
+                ItemSelectColumn.FlatStyle = FlatStyle.Flat
+                ItemSelectColumn.DefaultCellStyle.ForeColor = Color.Navy
+                ItemSelectColumn.DefaultCellStyle.BackColor = Color.Yellow
                 dgStock.ClearSelection()
             Else
                 dgStock.DataSource = Nothing
@@ -66,15 +66,15 @@ Public Class frmStockEmail
         If e.ColumnIndex = 0 Then
             If dgStock.Rows(e.RowIndex).Cells("ItemSelect").Value = "Select" Then
                 dgStock.Rows(e.RowIndex).Cells("ItemSelect").Value = "DeSelect"
-                Dim CellStyle As DataGridViewButtonCell = dgStock.Rows(e.RowIndex).Cells("ItemSelect")
-                CellStyle.FlatStyle = FlatStyle.Flat
-                CellStyle.Style.BackColor = Color.Green
+                Dim ItemSelectCell As DataGridViewButtonCell = dgStock.Rows(e.RowIndex).Cells("ItemSelect")
+                ItemSelectCell.FlatStyle = FlatStyle.Flat
+                ItemSelectCell.Style.BackColor = Color.Green
                 dgStock.ClearSelection()
             Else
                 dgStock.Rows(e.RowIndex).Cells("ItemSelect").Value = "Select"
-                Dim CellStyle As DataGridViewButtonCell = dgStock.Rows(e.RowIndex).Cells("ItemSelect")
-                CellStyle.FlatStyle = FlatStyle.Flat
-                CellStyle.Style.BackColor = Color.Yellow
+                Dim ItemSelectCell As DataGridViewButtonCell = dgStock.Rows(e.RowIndex).Cells("ItemSelect")
+                ItemSelectCell.FlatStyle = FlatStyle.Flat
+                ItemSelectCell.Style.BackColor = Color.Yellow
                 dgStock.ClearSelection()
             End If
         End If
@@ -263,12 +263,12 @@ Public Class frmStockEmail
             Dim now As DateTime = DateTime.Now
             ' HH is a 24-hour value, and seconds and milliseconds keep two sends for one
             ' supplier apart.
-            Dim Day As String = now.ToString("ddMMyyyyHHmmssfff")
+            Dim FileStamp As String = now.ToString("ddMMyyyyHHmmssfff")
 
             Dim OrderFolder As String = "C:\PurchaseOrder".Replace("\"c, Path.DirectorySeparatorChar)
             Directory.CreateDirectory(OrderFolder)
 
-            Dim FileName As String = Path.Combine(OrderFolder, "EmailPurchaseOrders" & SupplierNames & "-" & Day & ".xls")
+            Dim FileName As String = Path.Combine(OrderFolder, "EmailPurchaseOrders" & SupplierNames & "-" & FileStamp & ".xls")
 
             Dim IsFTrue As Boolean = False
             Try
@@ -301,18 +301,18 @@ Public Class frmStockEmail
                     smtp.Host = MailHost(0)
                     smtp.EnableSsl = (smtp.Port = 587 Or smtp.Port = 465)
 
-                    Using e As New MailMessage()
-                        e.From = New MailAddress(GMailFrom, "Require Purchase Items on " + Date.Now.ToString() + "", System.Text.Encoding.UTF8)
-                        e.CC.Add(GMailFrom)
-                        e.Subject = "Require Purchase Items On (" + Date.Now.ToString() + ")"
-                        e.DeliveryNotificationOptions = DeliveryNotificationOptions.OnFailure
-                        e.To.Add(SupplierMail)
-                        e.Body = "This is Require Purchase Order Details On (" + Date.Now.ToString() + "), Please refer attachement file."
-                        e.DeliveryNotificationOptions = DeliveryNotificationOptions.OnFailure
-                        e.ReplyTo = New MailAddress(GMailFrom)
+                    Using StockMail As New MailMessage()
+                        StockMail.From = New MailAddress(GMailFrom, "Require Purchase Items on " + Date.Now.ToString() + "", System.Text.Encoding.UTF8)
+                        StockMail.CC.Add(GMailFrom)
+                        StockMail.Subject = "Require Purchase Items On (" + Date.Now.ToString() + ")"
+                        StockMail.DeliveryNotificationOptions = DeliveryNotificationOptions.OnFailure
+                        StockMail.To.Add(SupplierMail)
+                        StockMail.Body = "This is Require Purchase Order Details On (" + Date.Now.ToString() + "), Please refer attachement file."
+                        StockMail.DeliveryNotificationOptions = DeliveryNotificationOptions.OnFailure
+                        StockMail.ReplyTo = New MailAddress(GMailFrom)
                         Dim file As New System.Net.Mail.Attachment(FileName)
-                        e.Attachments.Add(file)
-                        smtp.Send(e)
+                        StockMail.Attachments.Add(file)
+                        smtp.Send(StockMail)
                     End Using
                 End Using
             Catch ex As Exception
