@@ -150,8 +150,7 @@ Partial Public Class frmWebOldorederManage
                         ' The same lookup serves customer, staff and driver. The caller puts the
                         ' wanted id in one position and zero in the other two.
                         CusDs = objWeborder.GetWebOrderCustomerDetails(Cusid, 0, 0)
-                        Dim CusName = CusDs.Tables(0).Rows(0)("Fname") & " " & CusDs.Tables(0).Rows(0)("Lname")
-                        lblCustomName.Text = CusName
+                        lblCustomName.Text = CusDs.Tables(0).Rows(0)("Fname") & " " & CusDs.Tables(0).Rows(0)("Lname")
                         lblPhoneno.Text = CusDs.Tables(0).Rows(0)("phone").ToString
                         lblEmailId.Text = CusDs.Tables(0).Rows(0)("EmailId").ToString
                         lblCustomAddress.Text = CusDs.Tables(0).Rows(0)("Address").ToString
@@ -166,15 +165,13 @@ Partial Public Class frmWebOldorederManage
                     pnlCustomerDetails.Visible = False
                 End If
                 Dim stffDs As New DataSet
-                Dim StffName
                 Dim StfCode
 
                 StfCode = wds.Tables(0).Rows(0)("Staff_Code")
                 ' A Staff_Code of zero means no staff member and leaves the name blank.
                 If StfCode <> 0 Then
                     stffDs = objWeborder.GetWebOrderCustomerDetails(0, StfCode, 0)
-                    StffName = stffDs.Tables(0).Rows(0)("FName").ToString & " " & stffDs.Tables(0).Rows(0)("SurName").ToString
-                    lblStaffName.Text = StffName
+                    lblStaffName.Text = stffDs.Tables(0).Rows(0)("FName").ToString & " " & stffDs.Tables(0).Rows(0)("SurName").ToString
                 Else
                     lblStaffName.Text = ""
                 End If
@@ -189,7 +186,6 @@ Partial Public Class frmWebOldorederManage
                 ElseIf lblOrderType.Text = "Delivery" Then
                     pnlTableNo.Visible = False
                     pnlDriverName.Visible = True
-                    Dim DisName
                     Dim Dis_id
 
                     Dis_id = wds.Tables(0).Rows(0)("Driver_Id")
@@ -197,8 +193,7 @@ Partial Public Class frmWebOldorederManage
                     ' ids.
                     If Not IsDBNull(Dis_id) Then
                         DrverDs = objWeborder.GetWebOrderCustomerDetails(0, 0, Dis_id)
-                        DisName = DrverDs.Tables(0).Rows(0)("FName").ToString & " " & DrverDs.Tables(0).Rows(0)("SurName").ToString
-                        lblDriverName.Text = DisName
+                        lblDriverName.Text = DrverDs.Tables(0).Rows(0)("FName").ToString & " " & DrverDs.Tables(0).Rows(0)("SurName").ToString
                     Else
                         lblDriverName.Text = ""
 
@@ -283,10 +278,9 @@ Partial Public Class frmWebOldorederManage
 
                 LoadWebFooter()
 
-                Dim stringToParse As String = strtexts
                 ' A new reader is made for every print, so reading starts at the top of the text
                 ' just built.
-                myReader = New StringReader(stringToParse)
+                myReader = New StringReader(strtexts)
 
                 ' Call Print on the PrintDocument object.
                 ' The PrintPage Event is raised for each page.
