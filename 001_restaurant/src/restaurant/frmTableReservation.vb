@@ -181,7 +181,6 @@ Public Class frmTableReservation
             Dim dsdbPrn As New DataSet
             dsdbPrn = objTableRes.GetArea("GetReceipt", 0, 0, 0)
             Dim i As Object
-            Dim cbPrintText As Object
 
             ' An empty result gives empty arrays and prints nothing.
             Dim ReservedDate(dsdbPrn.Tables(0).Rows.Count - 1), ReservedFor(dsdbPrn.Tables(0).Rows.Count - 1), reservedfortime(dsdbPrn.Tables(0).Rows.Count - 1), AreaName(dsdbPrn.Tables(0).Rows.Count - 1), Tablenumber(dsdbPrn.Tables(0).Rows.Count - 1), CustomerName(dsdbPrn.Tables(0).Rows.Count - 1), PhoneNo(dsdbPrn.Tables(0).Rows.Count - 1), Depositamount(dsdbPrn.Tables(0).Rows.Count - 1), Status(dsdbPrn.Tables(0).Rows.Count - 1), SeatNo(dsdbPrn.Tables(0).Rows.Count - 1), BookedSystem(dsdbPrn.Tables(0).Rows.Count - 1)
@@ -223,10 +222,9 @@ Public Class frmTableReservation
                 Str = Str & Space(2) & "Status :" & Space(2) & Status(i) & vbCrLf
                 Str = Str & Space(1) & "------------------------" & vbCrLf
                 Str = Str & Space(4) & "Thanking You " & vbCrLf
-                cbPrintText = Str
                 ' PrintPage reads from myReader, so it must be set before Print. Print runs
                 ' synchronously, which lets the next row reuse it.
-                myReader = New StringReader(cbPrintText)
+                myReader = New StringReader(Str)
                 prtDoc.PrinterSettings.PrinterName = GPrinterName
                 prtDoc.Print()
             Next
