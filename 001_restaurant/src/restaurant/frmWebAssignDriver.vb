@@ -207,13 +207,13 @@ Public Class frmWebAssignDriver
                     Else
                         dgOrderno.Rows(e.RowIndex).Cells("check").Value = False
                         Dim retval As String
-                        Dim fls() As String = str.Split(",")
-                        For i = 0 To fls.Length - 1
-                            If fls(i) = dgOrderno.CurrentRow.Cells("Bill_No").Value Then
+                        Dim Bills() As String = str.Split(",")
+                        For i = 0 To Bills.Length - 1
+                            If Bills(i) = dgOrderno.CurrentRow.Cells("Bill_No").Value Then
                                 ' The bill's own entry is taken out of str, so "101,102" becomes
                                 ' "102", and "10,101" without 10 keeps "101" whole. If it is the
                                 ' only bill, str becomes empty.
-                                retval = String.Join(",", fls.Take(i).Concat(fls.Skip(i + 1)))
+                                retval = String.Join(",", Bills.Take(i).Concat(Bills.Skip(i + 1)))
                                 LblBillNumber.Text = retval
                                 str = retval
                                 ObjEpos.AddUpdateSelectedBill(dgOrderno.CurrentRow.Cells("Bill_No").Value, "", "", "", "", "", "", "", "Webdelete", Now.Date, "", "")
@@ -589,19 +589,19 @@ Public Class frmWebAssignDriver
     Public Sub dgCustomerDetails_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgCustomerDetails.CellContentClick
         Try
             Dim Index As Integer
-            Dim test1
+            Dim CellValue
             GWebBill = True
             Index = dgCustomerDetails.CurrentCell.ColumnIndex
 
-            test1 = dgCustomerDetails.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
+            CellValue = dgCustomerDetails.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
             ' Only a Pending value opens payment; other payment values do nothing.
-            If test1 = "Pending" Then
+            If CellValue = "Pending" Then
 
-                Dim ds18 As New DataSet
-                ds18 = ObjOldOrder.GetDetails("GetWebBillDetails", dgCustomerDetails.CurrentRow.Cells("BillNo").Value, GReportDate, 0.0, 0.0, 0, GReportDate, GReportDate, "", "", 0.0, "", 0)
-                If ds18.Tables(0).Rows.Count <> 0 Then
+                Dim dsPayBill As New DataSet
+                dsPayBill = ObjOldOrder.GetDetails("GetWebBillDetails", dgCustomerDetails.CurrentRow.Cells("BillNo").Value, GReportDate, 0.0, 0.0, 0, GReportDate, GReportDate, "", "", 0.0, "", 0)
+                If dsPayBill.Tables(0).Rows.Count <> 0 Then
                     ' A bill already Completed is not offered for payment again.
-                    If ds18.Tables(0).Rows(0)("status").ToString() = "Completed" Then
+                    If dsPayBill.Tables(0).Rows(0)("status").ToString() = "Completed" Then
                         Message("Already Paid...")
                         Return
                     Else
@@ -610,15 +610,15 @@ Public Class frmWebAssignDriver
                         ' These globals are set before the payment form opens.
                         GPayType = "Cash"
                         GBillNO = dgCustomerDetails.CurrentRow.Cells("BillNo").Value
-                        GCusId = ds18.Tables(0).Rows(0)("Cusid").ToString()
+                        GCusId = dsPayBill.Tables(0).Rows(0)("Cusid").ToString()
 
-                        frmNewOrderPayment.lblOrderNo.Text = ds18.Tables(0).Rows(0)("Bill_No").ToString()
+                        frmNewOrderPayment.lblOrderNo.Text = dsPayBill.Tables(0).Rows(0)("Bill_No").ToString()
                         frmNewOrderPayment.lblOrderType.Text = "Delivery"
                         frmNewOrderPayment.lblPayType.Text = "Cash"
                         frmNewOrderPayment.lblCardType.Visible = False
                         frmNewOrderPayment.pnlRedeem.Visible = False
-                        frmNewOrderPayment.lblTotalAmount.Text = ds18.Tables(0).Rows(0)("Total_Amt").ToString()
-                        frmNewOrderPayment.lblTax.Text = ds18.Tables(0).Rows(0)("VatAmt").ToString()
+                        frmNewOrderPayment.lblTotalAmount.Text = dsPayBill.Tables(0).Rows(0)("Total_Amt").ToString()
+                        frmNewOrderPayment.lblTax.Text = dsPayBill.Tables(0).Rows(0)("VatAmt").ToString()
 
 
                         frmNewOrderPayment.pnlCash.Visible = True
@@ -626,8 +626,8 @@ Public Class frmWebAssignDriver
 
                         ' Val reads the leading number with "." as the decimal mark and gives 0
                         ' for text it can't read. For example, "16.5" shows as 16.50.
-                        frmNewOrderPayment.lblBalanceAmt.Text = FormatNumber(Val(ds18.Tables(0).Rows(0)("Total_Amt").ToString()), 2)
-                        frmNewOrderPayment.lblAmountDue.Text = FormatNumber(Val(ds18.Tables(0).Rows(0)("Total_Amt").ToString()), 2)
+                        frmNewOrderPayment.lblBalanceAmt.Text = FormatNumber(Val(dsPayBill.Tables(0).Rows(0)("Total_Amt").ToString()), 2)
+                        frmNewOrderPayment.lblAmountDue.Text = FormatNumber(Val(dsPayBill.Tables(0).Rows(0)("Total_Amt").ToString()), 2)
 
                         frmNewOrderPayment.lblChangeDue.Text = "0.00"
                         frmNewOrderPayment.txtCardPayment.Text = "0.00"
@@ -666,11 +666,11 @@ Public Class frmWebAssignDriver
                     Message("Please Add items,there is no items")
                 End If
 
-            ElseIf test1 = "Map" Then
-                Dim ds6 As New DataSet
-                ds6 = ObjOldOrder.GetDetails("GetWebBillDetails", dgCustomerDetails.CurrentRow.Cells("BillNo").Value, GReportDate, 0.0, 0.0, 0, GReportDate, GReportDate, "", "", 0.0, "", 0)
-                If ds6.Tables(0).Rows.Count <> 0 Then
-                    Dim postcode = ds6.Tables(0).Rows(0)("postcode").ToString()
+            ElseIf CellValue = "Map" Then
+                Dim dsMapBill As New DataSet
+                dsMapBill = ObjOldOrder.GetDetails("GetWebBillDetails", dgCustomerDetails.CurrentRow.Cells("BillNo").Value, GReportDate, 0.0, 0.0, 0, GReportDate, GReportDate, "", "", 0.0, "", 0)
+                If dsMapBill.Tables(0).Rows.Count <> 0 Then
+                    Dim postcode = dsMapBill.Tables(0).Rows(0)("postcode").ToString()
                     My.Settings.AssignDriver = True
                     ' The postcode must be set before the two handlers run, so the route is ready
                     ' when the form opens.
@@ -680,7 +680,7 @@ Public Class frmWebAssignDriver
 
                     frmCustomerGetDirection.ShowDialog()
                 End If
-            ElseIf test1 = "Receipt" Then
+            ElseIf CellValue = "Receipt" Then
                 GWebBill = True
 
                 Dim dsBill As New DataSet
