@@ -219,7 +219,7 @@ Public Class frmWebAssignDriver
                                 ObjEpos.AddUpdateSelectedBill(dgOrderno.CurrentRow.Cells("Bill_No").Value, "", "", "", "", "", "", "", "Webdelete", Now.Date, "", "")
                                 Dim ds As DataSet
                                 ds = ObjOldOrder.GetDetails("GetWebBillDetails", dgOrderno.CurrentRow.Cells("Bill_No").Value, GReportDate, 0.0, 0.0, 0, GReportDate, GReportDate, "", "", 0.0, "", 0)
-                                ' Takes back exactly what 1165 added for this bill.
+                                ' Takes back exactly what assigning the bill added for it.
                                 totalamt -= ds.Tables(0).Rows(0)("Total_Amt") + ds.Tables(0).Rows(0)("VatAmt") + ds.Tables(0).Rows(0)("DelCharge")
                                 LblTotalAmount1.Text = totalamt.ToString
                                 Dim ds1 As DataSet
