@@ -274,14 +274,14 @@ Public Class frmRefund
                             ' Quantity must fit in 3 characters and the amount in 7. Otherwise
                             ' Space gets a negative count and throws, and the whole receipt is
                             ' dropped by the Catch.
-                            card &= Space(2) + Mid(lname, ((k - 1) * 15) + 1, 15) & Space(spaces) & " " & quantity & Space(3 - CStr(quantity).Length) & " " & Space(7 - cashamount.Length) & cashamount & CrLf
+                            card &= Space(2) + Mid(lname, ((k - 1) * 15) + 1, 15) & Space(spaces) & " " & quantity & Space(3 - quantity.Length) & " " & Space(7 - cashamount.Length) & cashamount & CrLf
                         Else
                             card &= Space(2) + Mid(lname, ((k - 1) * 15) + 1, 15) & CrLf
                         End If
                     Next
                 Else
                     spaces = IIf((15 - (lname.Length)) < 0, 0, (15 - (lname.Length)))
-                    card &= Space(2) + Mid(lname, 1, 15) & Space(spaces) & " " & quantity & Space(3 - CStr(quantity).Length) & " " & Space(7 - cashamount.Length) & cashamount & CrLf
+                    card &= Space(2) + Mid(lname, 1, 15) & Space(spaces) & " " & quantity & Space(3 - quantity.Length) & " " & Space(7 - cashamount.Length) & cashamount & CrLf
                 End If
 
             Next i
