@@ -285,11 +285,11 @@ Public Class frmRefund
                 End If
 
             Next i
-            Dim totdr As Object = msg & card & "------------------------------" & CrLf & Space(2) & "Total Amount =" & Space(3) & GCurrency & Space(3) & totAmt & CrLf & Space(2) & "Refund Amount =" & Space(2) & GCurrency & Space(3) & refund & CrLf & "------------------------------" & CrLf & Space(6) & "Thank you for visiting"
+            Dim strReceipt As Object = msg & card & "------------------------------" & CrLf & Space(2) & "Total Amount =" & Space(3) & GCurrency & Space(3) & totAmt & CrLf & Space(2) & "Refund Amount =" & Space(2) & GCurrency & Space(3) & refund & CrLf & "------------------------------" & CrLf & Space(6) & "Thank you for visiting"
             ' Prints two copies. PrintPage consumes myReader, so each copy needs a fresh
             ' StringReader over the same text.
             For l = 0 To 1
-                myReader = New StringReader(totdr)
+                myReader = New StringReader(strReceipt)
                 prtDoc.PrinterSettings.PrinterName = GPrinterName
                 prtDoc.Print()
             Next
