@@ -99,9 +99,7 @@ Public Class frmReport
 
                 dset2 = objReportClass.GetRestaurantSettingsDetails("LoadTills")
 
-                Dim n As Object
-                n = dset2.Tables(0).Rows(0).Item("NoofTills")
-                Dim GTillNo1 As Integer = n
+                Dim GTillNo1 As Integer = dset2.Tables(0).Rows(0).Item("NoofTills")
                 ' The list holds "Server" followed by tills 1 to NoofTills. For example, NoofTills
                 ' = 3 gives All, Server, 1, 2, 3.
                 For i As Integer = 0 To GTillNo1
@@ -200,9 +198,7 @@ Public Class frmReport
                 cmbTill.Items.Clear()
                 cmbTill.Items.Add("ALL")
                 dset2 = objReportClass.GetRestaurantSettingsDetails("LoadTills")
-                Dim n As Object
-                n = dset2.Tables(0).Rows(0).Item("NoofTills")
-                Dim GTillNo1 As Integer = n
+                Dim GTillNo1 As Integer = dset2.Tables(0).Rows(0).Item("NoofTills")
                 For i As Integer = 0 To GTillNo1
                     If i = 0 Then
                         cmbTill.Items.Add("Server")
@@ -245,9 +241,7 @@ Public Class frmReport
                 cmbTill.Items.Clear()
                 cmbTill.Items.Add("ALL")
                 dset2 = objReportClass.GetRestaurantSettingsDetails("LoadTills")
-                Dim n As Object
-                n = dset2.Tables(0).Rows(0).Item("NoofTills")
-                Dim GTillNo1 As Integer = n
+                Dim GTillNo1 As Integer = dset2.Tables(0).Rows(0).Item("NoofTills")
                 For i As Integer = 0 To GTillNo1
                     If i = 0 Then
                         cmbTill.Items.Add("Server")
@@ -302,9 +296,7 @@ Public Class frmReport
 
                     dset2 = objReportClass.GetRestaurantSettingsDetails("LoadTills")
 
-                    Dim n As Object
-                    n = dset2.Tables(0).Rows(0).Item("NoofTills")
-                    Dim GTillNo1 As Integer = n
+                    Dim GTillNo1 As Integer = dset2.Tables(0).Rows(0).Item("NoofTills")
                     For i As Integer = 0 To GTillNo1
                         If i = 0 Then
                             cmbTill.Items.Add("Server")
@@ -499,9 +491,7 @@ Public Class frmReport
                         ' The ALL entry added in Load has EmpId 0. Choosing it passes 0 so that
                         ' every staff member is included.
                         If cmbStaffcode.SelectedValue = "0" Then
-                            Dim o As Object
-                            o = cmbStaffcode.SelectedValue
-                            dset = objReportClass.LoadProductSalesReport(d1, d2, o, "Tips Report", CurrencySymbol, 0)
+                            dset = objReportClass.LoadProductSalesReport(d1, d2, cmbStaffcode.SelectedValue, "Tips Report", CurrencySymbol, 0)
                         Else
                             ' A typed staff code that matches no list entry leaves the text
                             ' non-empty and SelectedValue Nothing, and that Nothing is passed as
@@ -511,9 +501,7 @@ Public Class frmReport
                                 cmbStaffcode.Focus()
                                 Exit Sub
                             Else
-                                Dim staffcode As Object
-                                staffcode = cmbStaffcode.SelectedValue
-                                dset = objReportClass.LoadProductSalesReport(d1, d2, staffcode, "Tips Report", CurrencySymbol, 0)
+                                dset = objReportClass.LoadProductSalesReport(d1, d2, cmbStaffcode.SelectedValue, "Tips Report", CurrencySymbol, 0)
                             End If
 
                         End If
