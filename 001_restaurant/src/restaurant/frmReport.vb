@@ -613,20 +613,18 @@ Public Class frmReport
                         ' every view adds a row.
                         objReportClass.InsertXReportViewDetails(GStaffcode, a2, b, "X", False, GTillNo, Gtax)
 
-                        Dim CS As Object
-                        CS = CurrencySymbol
                         Dim dset3 As New DataSet
                         Dim GTill1 As Integer
                         ' ALL and Server pass their label together with GTillNo. A numbered till
                         ' passes its text, and Val turns it into the till number. For example, "3"
                         ' gives 3.
                         If cmbTill.Text = "ALL" Or cmbTill.Text = "Server" Then
-                            dset3 = objReportClass.GetRestaurantXReportDetails(GStaffcode, Now, CS, IIf(cmbTill.Text = "ALL", "ALL", "Server"), IIf(GEposReport, "True", "False"), GTillNo, Gtax)
+                            dset3 = objReportClass.GetRestaurantXReportDetails(GStaffcode, Now, CurrencySymbol, IIf(cmbTill.Text = "ALL", "ALL", "Server"), IIf(GEposReport, "True", "False"), GTillNo, Gtax)
                         Else
                             If cmbTill.Text <> "All" And cmbTill.Text <> "Server" Then
                                 GTill1 = Val(cmbTill.Text)
                             End If
-                            dset3 = objReportClass.GetRestaurantXReportDetails(GStaffcode, Now, CS, IIf(cmbTill.Text <> "ALL" And cmbTill.Text <> "Server", cmbTill.Text, 0), IIf(GEposReport, "True", "False"), GTill1, Gtax)
+                            dset3 = objReportClass.GetRestaurantXReportDetails(GStaffcode, Now, CurrencySymbol, IIf(cmbTill.Text <> "ALL" And cmbTill.Text <> "Server", cmbTill.Text, 0), IIf(GEposReport, "True", "False"), GTill1, Gtax)
                         End If
                         dset3.DataSetName = "XReportDataset"
                         ReportViewer1.LocalReport.ReportEmbeddedResource = "Restaurant.rptXReportReport.rdlc"
@@ -681,9 +679,6 @@ Public Class frmReport
                         ' whatever till is selected.
                         objReportClass.InsertXReportViewDetails(GStaffcode, a2, b, "Z", False, GTillNo, Gtax)
 
-                        Dim CS As Object
-
-                        CS = CurrencySymbol
 
                         Dim dset3 As New DataSet
                         Dim GTill1 As Integer
@@ -695,7 +690,7 @@ Public Class frmReport
                         Else
                             GTill1 = Convert.ToInt32(cmbTill.Text)
                         End If
-                        dset3 = objReportClass.GetRestaurantZReportDetails(GStaffcode, Now, CS, IIf(GEposReport, "True", "False"), GTill1, Gtax, "ZReport")
+                        dset3 = objReportClass.GetRestaurantZReportDetails(GStaffcode, Now, CurrencySymbol, IIf(GEposReport, "True", "False"), GTill1, Gtax, "ZReport")
 
                         dset3.DataSetName = "ZReportDataset"
                         ReportViewer1.LocalReport.ReportEmbeddedResource = "Restaurant.rptZReportReport.rdlc"
