@@ -252,14 +252,14 @@ Public Class frmReport
 
                 cmbTill.SelectedItem = "ALL"
                 dset2 = objReportClass.GetRestaurantSettingsDetails("LoadManagerPassword")
-                Dim d As Object
-                d = dset2.Tables(0).Rows(0).Item("AutoPrintXReport")
+                Dim AutoPrint As Object
+                AutoPrint = dset2.Tables(0).Rows(0).Item("AutoPrintXReport")
 
                 ' AutoPrintXReport = 1 builds the report and then calls cmdPrint_Click. For an X
                 ' report that opens the print dialog rather than printing directly. Under
                 ' GEposReport the form then closes straight away.
                 If GEposReport Then
-                    If d = 1 Then
+                    If AutoPrint = 1 Then
                         cmdOk_Click(sender, e)
                         cmdPrint_Click(sender, e)
                         Me.Close()
@@ -270,7 +270,7 @@ Public Class frmReport
                         End If
                     End If
                 Else
-                    If d = 1 Then
+                    If AutoPrint = 1 Then
                         cmdOk_Click(sender, e)
                         cmdPrint_Click(sender, e)
                     Else
@@ -307,15 +307,15 @@ Public Class frmReport
 
                     cmbTill.SelectedItem = "ALL"
                     dset2 = objReportClass.GetRestaurantSettingsDetails("LoadManagerPassword")
-                    Dim d As Object
-                    d = dset2.Tables(0).Rows(0).Item("AutoPrintZReport")
+                    Dim AutoPrint As Object
+                    AutoPrint = dset2.Tables(0).Rows(0).Item("AutoPrintZReport")
 
                     ' With GEposReport and AutoPrintZReport = 1, the report is built and
                     ' cmdPrint_Click then runs Clear at once, without any print dialog. Outside
                     ' GEposReport, both branches only show the report, so the setting has no
                     ' effect there.
                     If GEposReport Then
-                        If d = 1 Then
+                        If AutoPrint = 1 Then
                             cmdOk_Click(sender, e)
                             cmdPrint_Click(sender, e)
                         Else
@@ -325,7 +325,7 @@ Public Class frmReport
                             End If
                         End If
                     Else
-                        If d = 1 Then
+                        If AutoPrint = 1 Then
                             cmdOk_Click(sender, e)
                         Else
                             cmdOk_Click(sender, e)
@@ -526,29 +526,29 @@ Public Class frmReport
                         ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("RefundReportDataset_RefundTbl", dset.Tables(0)))
 
                     Case "Total Sales by Staff"
-                        Dim t As Object
+                        Dim StaffId As Object
                         If (cmbStaffcode.SelectedIndex >= 0) Then
-                            t = cmbStaffcode.SelectedValue
+                            StaffId = cmbStaffcode.SelectedValue
                         Else
-                            t = ""
+                            StaffId = ""
                         End If
-                        dset = objReportClass.LoadProductSalesReport(d1, d2, t, "Total Sales by Staff", CurrencySymbol, dtop)
+                        dset = objReportClass.LoadProductSalesReport(d1, d2, StaffId, "Total Sales by Staff", CurrencySymbol, dtop)
                         dset.DataSetName = "TotalSalesbyStaffReportDataset"
                         ReportViewer1.LocalReport.ReportEmbeddedResource = "Restaurant.rptTotalSalesbyStaffReport.rdlc"
                         ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("TotalSalesbyStaffReportDataset_SalesbyStaffTbl", dset.Tables(0)))
                     Case "Driver Status"
-                        Dim p As Object
+                        Dim PayType As Object
                         Dim q As String
-                        Dim r As Object
-                        p = cmbPayType.SelectedItem
+                        Dim DriverId As Object
+                        PayType = cmbPayType.SelectedItem
                         q = cmbDriverName.Text
-                        r = cmbDriverName.SelectedValue
+                        DriverId = cmbDriverName.SelectedValue
                         ' The driver ALL entry has Id 0. It is replaced by the text "ALL" before
                         ' the query.
-                        If r = 0 Then
-                            r = "ALL"
+                        If DriverId = 0 Then
+                            DriverId = "ALL"
                         End If
-                        dset = objReportClass.LoadProductSalesReport(d1, d2, r, "Driver Status Report", p, dtop)
+                        dset = objReportClass.LoadProductSalesReport(d1, d2, DriverId, "Driver Status Report", PayType, dtop)
                         dset.DataSetName = "DriverStatusReportDataset"
                         ReportViewer1.LocalReport.ReportEmbeddedResource = "Restaurant.rptDriverStatusReport.rdlc"
                         ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DriverStatusReportDataset_DriverStatusTbl", dset.Tables(0)))
@@ -585,19 +585,19 @@ Public Class frmReport
                         Dim dset2 As New DataSet
 
                         dset2 = objReportClass.GetRestaurantXZReportViewDetails(GTillNo, "XReport")
-                        Dim d As Object
+                        Dim LastTime As Object
                         If dset2.Tables(0).Rows.Count > 0 Then
-                            d = dset2.Tables(0).Rows(0).Item("Time")
+                            LastTime = dset2.Tables(0).Rows(0).Item("Time")
                         End If
-                        Dim b
-                        b = DateTime.Now.ToString
+                        Dim NowTime
+                        NowTime = DateTime.Now.ToString
                         Dim a = Format(Now, "HH:mm:ss")
-                        Dim a2 As Object
+                        Dim TimeRange As Object
 
-                        If d <> Nothing Then
-                            a2 = d & " - " & b
+                        If LastTime <> Nothing Then
+                            TimeRange = LastTime & " - " & NowTime
                         Else
-                            a2 = b
+                            TimeRange = NowTime
                         End If
                         ' GXStaffCode is only filled when it is still empty, so the first staff
                         ' code set stays for later builds.
@@ -611,7 +611,7 @@ Public Class frmReport
 
                         ' As with the Z report, each build writes an X record for GTillNo, so
                         ' every view adds a row.
-                        objReportClass.InsertXReportViewDetails(GStaffcode, a2, b, "X", False, GTillNo, Gtax)
+                        objReportClass.InsertXReportViewDetails(GStaffcode, TimeRange, NowTime, "X", False, GTillNo, Gtax)
 
                         Dim dset3 As New DataSet
                         Dim GTill1 As Integer
@@ -654,17 +654,17 @@ Public Class frmReport
                         ' record exists.
                         dset2 = objReportClass.GetRestaurantXZReportViewDetails(GTillNo, "ZReport")
 
-                        Dim d As Object
+                        Dim LastTime As Object
                         If dset2.Tables(0).Rows.Count > 0 Then
-                            d = dset2.Tables(0).Rows(0).Item("Time")
+                            LastTime = dset2.Tables(0).Rows(0).Item("Time")
                         End If
-                        Dim b
-                        b = DateTime.Now.ToString
-                        Dim a2
-                        If d <> Nothing Then
-                            a2 = d & " - " & b
+                        Dim NowTime
+                        NowTime = DateTime.Now.ToString
+                        Dim TimeRange
+                        If LastTime <> Nothing Then
+                            TimeRange = LastTime & " - " & NowTime
                         Else
-                            a2 = b
+                            TimeRange = NowTime
                         End If
                         If GXStaffCode = Nothing Then
                             GXStaffCode = GStaffcode
@@ -677,7 +677,7 @@ Public Class frmReport
                         ' A new Z record is written every time this report is built, including the
                         ' automatic build from Load. It always uses GStaffcode and GTillNo,
                         ' whatever till is selected.
-                        objReportClass.InsertXReportViewDetails(GStaffcode, a2, b, "Z", False, GTillNo, Gtax)
+                        objReportClass.InsertXReportViewDetails(GStaffcode, TimeRange, NowTime, "Z", False, GTillNo, Gtax)
 
 
                         Dim dset3 As New DataSet
