@@ -44,9 +44,9 @@ Public Class frmReport
         ModConn.Connection()
         dset = objReportClass.GetRestaurantSettingsDetails("Settings")
         GReportDate = dset.Tables(0).Rows(0).Item("Report_date")
-        Dim ch As Object = dset.Tables(0).Rows(0).Item("Tax")
-        If Not IsDBNull(ch) AndAlso ch <> 0 Then
-            tax = ch
+        Dim TaxSetting As Object = dset.Tables(0).Rows(0).Item("Tax")
+        If Not IsDBNull(TaxSetting) AndAlso TaxSetting <> 0 Then
+            tax = TaxSetting
         Else
             tax = 0
         End If
