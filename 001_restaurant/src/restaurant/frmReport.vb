@@ -412,14 +412,12 @@ Public Class frmReport
             Dim dset As New DataSet
             Dim dtFrom As Date = Date.Parse(dtpDateFrom.Value.ToString).ToString("yyyy/MM/dd")
             Dim dtTo As Date = Date.Parse(dtpDateTo.Value.ToString).ToString("yyyy/MM/dd")
-            Dim strString As Object
-            strString = lnkCus.Tag
             ' ALL passes the literal "ALL". A letter is passed with a trailing %, for example
             ' "B%".
             If lnkCus.Tag = "ALL" Then
                 dset = objReportClass.LoadProductSalesReport(dtFrom, dtTo, 0, "Customer Report", "ALL", 0)
             Else
-                dset = objReportClass.LoadProductSalesReport(dtFrom, dtTo, 0, "Customer Report", strString & "%", 0)
+                dset = objReportClass.LoadProductSalesReport(dtFrom, dtTo, 0, "Customer Report", lnkCus.Tag & "%", 0)
             End If
             dset.DataSetName = "CustomerReportDataset"
             ReportViewer1.LocalReport.ReportEmbeddedResource = "Restaurant.rptCustomerReportDetail.rdlc"
