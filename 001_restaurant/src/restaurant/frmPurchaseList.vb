@@ -12,12 +12,12 @@ Public Class frmPurchaseList
         End Try
     End Sub
     Sub LoadSupplier()
-        Dim DsProduct As New DataSet
-        DsProduct = ObjSupplier.GetRestaurantSupplierDetails(0, "Sup", "Supplier")
+        Dim DsSupplier As New DataSet
+        DsSupplier = ObjSupplier.GetRestaurantSupplierDetails(0, "Sup", "Supplier")
         ' With no suppliers the combo is left unbound, so SelectedValue stays empty for the list
         ' query.
-        If DsProduct.Tables(0).Rows.Count > 0 Then
-            CmbSupplierName.DataSource = DsProduct.Tables(0)
+        If DsSupplier.Tables(0).Rows.Count > 0 Then
+            CmbSupplierName.DataSource = DsSupplier.Tables(0)
             CmbSupplierName.DisplayMember = "SupplierName"
             CmbSupplierName.ValueMember = "ID"
         End If
