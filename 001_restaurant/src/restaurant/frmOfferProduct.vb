@@ -92,11 +92,11 @@ Public Class frmOfferProduct
         Try
             If dgOfferProducts.Columns(e.ColumnIndex).Name = "colOfferProdRemove" Then
                 Dim Cmd As New SqlClient.SqlCommand
-                Dim lngOfferCatIdId As Object = dgOfferProducts.Rows(e.RowIndex).Cells("colOfferProdId").Value
+                Dim OfferProdId As Object = dgOfferProducts.Rows(e.RowIndex).Cells("colOfferProdId").Value
                 frmMessageAlert.lblMessage.Text = "Are you sure to delete this Offer Product?"
 
                 frmMessageAlert.ShowDialog()
-                If GCheckOK AndAlso objOffer.ExecuteNonQuery(lngOfferCatIdId, "DeleteOfferProduct") Then
+                If GCheckOK AndAlso objOffer.ExecuteNonQuery(OfferProdId, "DeleteOfferProduct") Then
                     ModConn.Message("Offer Product Deleted Successfully")
                     ' Only the row is removed here (from the bound table, as Mono's Rows.RemoveAt leaves
                     ' it there); the product list is not reloaded from the database.
