@@ -19,14 +19,14 @@ Public Class frmUpdateIngredients
             If Conn.State = ConnectionState.Closed Then Conn.Open()
 
             Dim Rs As SqlCommand = New SqlCommand("Select item,id from stockItems", Conn)
-            Dim da = Rs.ExecuteReader
+            Dim reader = Rs.ExecuteReader
 
             cmbIngName.Items.Clear()
             Dim i = 0
-            While da.Read
-                cmbIngName.Items.Add(da(0))
+            While reader.Read
+                cmbIngName.Items.Add(reader(0))
                 ReDim Preserve ItemId(i)
-                ItemId(i) = da(1).ToString
+                ItemId(i) = reader(1).ToString
                 i += 1
             End While
             If Conn.State = ConnectionState.Open Then Conn.Close()
@@ -45,7 +45,7 @@ Public Class frmUpdateIngredients
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
         Try
 
-            Dim strr As SqlCommand
+            Dim cmdPurchase As SqlCommand
 
             If Conn.State = ConnectionState.Closed Then Conn.Open()
             If cmbIngName.Text = "" Then
@@ -74,33 +74,33 @@ Public Class frmUpdateIngredients
                 Dim qty
                 Dim cm = New SqlCommand("Select unit from stockitems where id=@id", Conn)
                 cm.Parameters.AddWithValue("@id", ItemId(cmbIngName.SelectedIndex))
-                Dim st = cm.ExecuteScalar
+                Dim StockUnit = cm.ExecuteScalar
 
                 ' Converts the purchased total into the item's stock unit. For 3 boxes of "5 Kgs.
                 ' X 4" against stock kept in Gms., 5 * 4 * 3 * 1000 = 60000 is added.
-                If (unit = "Kgs." Or unit = "Ltrs.") And (st = "Gms." Or st = "Ml.") Then
+                If (unit = "Kgs." Or unit = "Ltrs.") And (StockUnit = "Gms." Or StockUnit = "Ml.") Then
 
                     qty = vol * volbox * Val(txtQty.Text) * 1000
 
 
-                ElseIf (st = "Kgs." Or st = "Ltrs.") And (unit = "Gms." Or unit = "Ml.") Then
+                ElseIf (StockUnit = "Kgs." Or StockUnit = "Ltrs.") And (unit = "Gms." Or unit = "Ml.") Then
 
                     qty = vol * volbox * Val(txtQty.Text) / 1000
 
                 Else
                     qty = vol * volbox * Val(txtQty.Text)
                 End If
-                strr = New SqlCommand("insert into PurchaseOrd(pur_Date,Ing_Name,Supplier_id,Unit,volume,volperbox,Qty) values(@purDate,@ingName,@suppId,@unit,@vol,@volBox,@qty)", Conn)
-                strr.Parameters.AddWithValue("@purDate", Format(DtpikerAdd.Value, "yyyy/MM/dd"))
-                strr.Parameters.AddWithValue("@ingName", cmbIngName.Text)
-                strr.Parameters.AddWithValue("@suppId", SuppId.Item(cmbSuppId.SelectedIndex))
-                strr.Parameters.AddWithValue("@unit", unit)
-                strr.Parameters.AddWithValue("@vol", vol)
-                strr.Parameters.AddWithValue("@volBox", volbox)
+                cmdPurchase = New SqlCommand("insert into PurchaseOrd(pur_Date,Ing_Name,Supplier_id,Unit,volume,volperbox,Qty) values(@purDate,@ingName,@suppId,@unit,@vol,@volBox,@qty)", Conn)
+                cmdPurchase.Parameters.AddWithValue("@purDate", Format(DtpikerAdd.Value, "yyyy/MM/dd"))
+                cmdPurchase.Parameters.AddWithValue("@ingName", cmbIngName.Text)
+                cmdPurchase.Parameters.AddWithValue("@suppId", SuppId.Item(cmbSuppId.SelectedIndex))
+                cmdPurchase.Parameters.AddWithValue("@unit", unit)
+                cmdPurchase.Parameters.AddWithValue("@vol", vol)
+                cmdPurchase.Parameters.AddWithValue("@volBox", volbox)
                 ' The purchase row keeps the box count as typed, while CurrentStock gets the
                 ' converted total.
-                strr.Parameters.AddWithValue("@qty", txtQty.Text)
-                strr.ExecuteNonQuery()
+                cmdPurchase.Parameters.AddWithValue("@qty", txtQty.Text)
+                cmdPurchase.ExecuteNonQuery()
 
                 Dim com As New SqlCommand("update stockitems set CurrentStock=@qty + CurrentStock where id=@id", Conn)
                 com.Parameters.AddWithValue("@qty", qty)
