@@ -91,9 +91,9 @@ Public Class frmOpenFood
         For Each i In chkPrinter.CheckedIndices
             PrintingId &= "," & PrintersId(i)
         Next
-        Dim STr As Object = txtaddproductName.Text
-        STr &= "- (Open Food)"
-        ObjEpos.AddUpdateRestaurantSelectedItem(0, Val(GBillNO), GReportDate, STr, "11111", Val(txtqty.Text), VatPrice, CDec(txtaddrate.Text), Now(), IsVat, GStaffcode, PrintingId, 0, GTillNo, "TempSelectedItem", 0)
+        Dim ItemName As Object = txtaddproductName.Text
+        ItemName &= "- (Open Food)"
+        ObjEpos.AddUpdateRestaurantSelectedItem(0, Val(GBillNO), GReportDate, ItemName, "11111", Val(txtqty.Text), VatPrice, CDec(txtaddrate.Text), Now(), IsVat, GStaffcode, PrintingId, 0, GTillNo, "TempSelectedItem", 0)
         ' Reload the order lists and totals so that the new item shows at once.
         frmEposMenu.LoadOldOrderList()
         frmEposMenu.LoadTempOrderList()
