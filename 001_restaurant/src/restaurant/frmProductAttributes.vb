@@ -2,7 +2,7 @@ Imports System.Data
 Namespace Restaurant
 Public Class frmProductAttributes
     Dim ObjCategory As New Category
-    Dim CheckIndices
+    Dim SubAttributeId
     Dim ChkId As New ArrayList
     Public GProductCode = 0
     
@@ -79,19 +79,19 @@ Public Class frmProductAttributes
                 Dim ds As New DataSet
                 ds = ObjCategory.GetRestaurantCategoryDetails(Val(frmMenuManagementDetails.lblMenuId.Text), CInt(Val(cmbAttributes.SelectedValue)), "SubMenuAttribute")
                 For i = 0 To ds.Tables(0).Rows.Count - 1
-                    CheckIndices = ds.Tables(0).Rows(i).Item("Sub_AttributeId").ToString
+                    SubAttributeId = ds.Tables(0).Rows(i).Item("Sub_AttributeId").ToString
                     ' Compared as strings: "5" matches "5".
-                    If ChkId.IndexOf(CheckIndices) >= 0 Then
-                        ChkSubAttributeList.SetItemChecked(ChkId.IndexOf(CheckIndices), True)
+                    If ChkId.IndexOf(SubAttributeId) >= 0 Then
+                        ChkSubAttributeList.SetItemChecked(ChkId.IndexOf(SubAttributeId), True)
                     End If
                 Next
             ElseIf frmMenuManagementDetails.lblMenuId.Text = 0 Then
                 Dim ds As New DataSet
                 ds = ObjCategory.GetRestaurantCategoryDetails(GProductCode, CInt(Val(cmbAttributes.SelectedValue)), "SubMenuAttribute")
                 For i = 0 To ds.Tables(0).Rows.Count - 1
-                    CheckIndices = ds.Tables(0).Rows(i).Item("Sub_AttributeId").ToString
-                    If ChkId.IndexOf(CheckIndices) >= 0 Then
-                        ChkSubAttributeList.SetItemChecked(ChkId.IndexOf(CheckIndices), True)
+                    SubAttributeId = ds.Tables(0).Rows(i).Item("Sub_AttributeId").ToString
+                    If ChkId.IndexOf(SubAttributeId) >= 0 Then
+                        ChkSubAttributeList.SetItemChecked(ChkId.IndexOf(SubAttributeId), True)
                     End If
                 Next
             End If
