@@ -197,16 +197,16 @@ Public Class frmOfferProductAdd
     Private Sub btnOk_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOk.Click
         Dim intSaved As Integer = 0
         Try
-            Dim decCatId As Object
+            Dim intCatId As Object
             Dim intAttributeId As Object
             Dim ProdId As Object
-            Dim intDept_id As Object
+            Dim intOfferId As Object
             For Each dgvrow As DataGridViewRow In dgOfferProducts.Rows
                 ' Every row is saved under ModConn.OfferCatId, so it must hold the target offer
                 ' before OK is pressed.
-                intDept_id = ModConn.OfferCatId
+                intOfferId = ModConn.OfferCatId
                 Dim cmdOfferProduct As New SqlCommand
-                decCatId = Convert.ToInt32(dgvrow.Cells("colOfferCatid").Value)
+                intCatId = Convert.ToInt32(dgvrow.Cells("colOfferCatid").Value)
                 ProdId = Convert.ToInt32(dgvrow.Cells("colOfferProdId").Value)
                 intAttributeId = Convert.ToInt32(dgvrow.Cells("colOfferAttributeId").Value)
 
@@ -219,8 +219,8 @@ Public Class frmOfferProductAdd
 
                 cmdOfferProduct = New SqlCommand("insert into OfferProduct(DisId,CatId,product_code,AttributeId)" & _
                 "values(@DisId,@CatId,@ProdId,@AttributeId) ", Conn)
-                cmdOfferProduct.Parameters.AddWithValue("@DisId", intDept_id)
-                cmdOfferProduct.Parameters.AddWithValue("@CatId", decCatId)
+                cmdOfferProduct.Parameters.AddWithValue("@DisId", intOfferId)
+                cmdOfferProduct.Parameters.AddWithValue("@CatId", intCatId)
                 cmdOfferProduct.Parameters.AddWithValue("@ProdId", ProdId)
                 cmdOfferProduct.Parameters.AddWithValue("@AttributeId", intAttributeId)
                 ' Each insert stands alone. If one fails, earlier rows stay saved and leave the
