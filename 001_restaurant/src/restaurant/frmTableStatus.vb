@@ -18,15 +18,15 @@ Public Class frmTableStatus
         ' GStartNew is true only while the guest-seat dialog is open and is cleared once
         ' ShowDialog returns.
         GStartNew = True
-        Dim Timeds As New DataSet
+        Dim dsTable As New DataSet
 
-        Timeds = objTablemanagement.GetRestaurantAreaTableManagement(GTableNo, GAreaID, "GetTable")
-        frmGuestSeatno.lblArea.Text = Timeds.Tables(0).Rows(0).Item(3)
-        frmGuestSeatno.lblTableno.Text = Timeds.Tables(0).Rows(0).Item(1)
-        frmGuestSeatno.lblTotalCap.Text = Timeds.Tables(0).Rows(0).Item(2)
+        dsTable = objTablemanagement.GetRestaurantAreaTableManagement(GTableNo, GAreaID, "GetTable")
+        frmGuestSeatno.lblArea.Text = dsTable.Tables(0).Rows(0).Item(3)
+        frmGuestSeatno.lblTableno.Text = dsTable.Tables(0).Rows(0).Item(1)
+        frmGuestSeatno.lblTotalCap.Text = dsTable.Tables(0).Rows(0).Item(2)
         ' Free seats are capacity minus seats in use, e.g. 6 - 4 = 2. The figure goes negative if
         ' more are seated than the capacity.
-        frmGuestSeatno.lblAvlSeat.Text = Val(Timeds.Tables(0).Rows(0).Item(2)) - Val(Used)
+        frmGuestSeatno.lblAvlSeat.Text = Val(dsTable.Tables(0).Rows(0).Item(2)) - Val(Used)
         frmGuestSeatno.lblUsed.Text = Used
         frmGuestSeatno.ShowDialog()
 
