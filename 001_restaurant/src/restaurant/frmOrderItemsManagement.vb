@@ -7,10 +7,10 @@ Public Class frmOrderItemsManagement
     Dim DateValue As Date
     Dim BillNo As Integer
     Dim ObjOldOrder As New oldOrder
-    Public Sub New(ByVal date1 As Date, ByVal WebBillNo1 As Integer)
+    Public Sub New(ByVal date1 As Date, ByVal BillNo1 As Integer)
         InitializeComponent()
         DateValue = date1
-        BillNo = WebBillNo1
+        BillNo = BillNo1
     End Sub
 
     Private Sub frmOrderItemsManagement_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
