@@ -61,7 +61,7 @@ Partial Public Class frmMainEposScreen
             Dim uFileOpEst As SHFILEOPSTRUCT
             With uFileOpEst
                 .wFunc = FO_Func.FO_COPY
-                .fFlags = &H40
+                .fFlags = FO_Func.FOF_ALLOWUNDO
                 .pFrom = sSource & vbNullChar & vbNullChar
                 .pTo = sTarget & vbNullChar & vbNullChar
             End With
