@@ -203,7 +203,7 @@ Public Class frmEmployeeDetails
                     ModConn.Conn.Open()
                 End If
                 Dim da5th As New SqlDataAdapter("Select * from Employeedetails where EmpId=@EmpId and id <>" & Val(lblEId.Text) & "", Conn)
-                da5th.SelectCommand.Parameters.AddWithValue("@EmpId", txtEmpId.Text.ToString)
+                da5th.SelectCommand.Parameters.AddWithValue("@EmpId", txtEmpId.Text)
 
                 Dim ds5th As New DataSet
                 da5th.Fill(ds5th)

@@ -45,8 +45,8 @@ Partial Public Class frmEposOfferProduct
             ' If the offer has no row, Text and Text1 stay 0, so the labels compared below read
             ' "Buy Same 0 Get 0 Free" and so on.
             Bcmd = New SqlCommand("Select Buy,Offer from Offers where Id=" & selectedOfferCategoryId, Conn)
-            Dim Text As Object = CType(0, Object)
-            Dim Text1 As Object = CType(0, Object)
+            Dim Text As Object = 0
+            Dim Text1 As Object = 0
             Dim BReader As SqlDataReader
             If Conn.State = ConnectionState.Closed Then Conn.Open()
             BReader = Bcmd.ExecuteReader
@@ -63,7 +63,7 @@ Partial Public Class frmEposOfferProduct
                 If Conn.State = ConnectionState.Closed Then Conn.Open()
                 ' ExecuteScalar gives the product code of the first row already held for this
                 ' offer.
-                Dim Ctext1 As Object = CType(C1cmd.ExecuteScalar, Object)
+                Dim Ctext1 As Object = C1cmd.ExecuteScalar
                 If Conn.State = ConnectionState.Open Then Conn.Close()
                 ' With nothing held yet, any product may start a Buy Same offer. After that, only
                 ' the same product code is accepted.
@@ -76,7 +76,7 @@ Partial Public Class frmEposOfferProduct
             ElseIf getoffname = "Buy Same " & Text & " for @ " & Text1 & "" Then
                 Dim C1cmd As New SqlCommand("Select Product_code from TemporderOffer where offerId=" & selectedOfferCategoryId, Conn)
                 If Conn.State = ConnectionState.Closed Then Conn.Open()
-                Dim Ctext1 As Object = CType(C1cmd.ExecuteScalar, Object)
+                Dim Ctext1 As Object = C1cmd.ExecuteScalar
                 If Conn.State = ConnectionState.Open Then Conn.Close()
                 If Ctext1 <> Nothing Then
                     If Ctext1 <> butNewEnter.Tag.ToString.Substring(2) Then
@@ -87,7 +87,7 @@ Partial Public Class frmEposOfferProduct
             ElseIf getoffname = "Buy Same " & Text & " Save " & Text1 & "% on Last Items" Then
                 Dim C1cmd As New SqlCommand("Select Product_code from TemporderOffer where offerId=" & selectedOfferCategoryId, Conn)
                 If Conn.State = ConnectionState.Closed Then Conn.Open()
-                Dim Ctext1 As Object = CType(C1cmd.ExecuteScalar, Object)
+                Dim Ctext1 As Object = C1cmd.ExecuteScalar
                 If Conn.State = ConnectionState.Open Then Conn.Close()
                 If Ctext1 <> Nothing Then
                     If Ctext1 <> butNewEnter.Tag.ToString.Substring(2) Then
@@ -98,7 +98,7 @@ Partial Public Class frmEposOfferProduct
             ElseIf getoffname = "Buy Any " & Text & " save " & Text1 & "% on Last Items" Then
                 Dim C1cmd As New SqlCommand("Select Product_code from TemporderOffer where offerId=" & selectedOfferCategoryId, Conn)
                 If Conn.State = ConnectionState.Closed Then Conn.Open()
-                Dim Ctext1 As Object = CType(C1cmd.ExecuteScalar, Object)
+                Dim Ctext1 As Object = C1cmd.ExecuteScalar
                 If Conn.State = ConnectionState.Open Then Conn.Close()
                 If Ctext1 <> Nothing Then
                     ' Buy Any works the other way round: a product equal to the code already held
@@ -167,7 +167,7 @@ Partial Public Class frmEposOfferProduct
             ' Reloads the grid so the row indices and cell values read in the loop below include
             ' this write.
             LoadTempOrderList()
-            Dim pcon As Object = CType(0, Object)
+            Dim pcon As Object = 0
             Dim PMds As New DataSet
             Dim PADC As New SqlDataAdapter("select * from Menu where Product_code=" & butNewEnter.Tag.ToString.Substring(2) & "", Conn)
             Dim datasetcombo As New DataSet
@@ -180,9 +180,9 @@ Partial Public Class frmEposOfferProduct
                 proAdpcon.Fill(PMds)
                 pcon = PMds.Tables(0).Rows.Count
                 If pcon > 0 Then
-                    Dim Vcon As Object = CType(0, Object)
-                    Dim type As Object = CType(0, Object)
-                    Dim modif_Id As Object = CType(0, Object)
+                    Dim Vcon As Object = 0
+                    Dim type As Object = 0
+                    Dim modif_Id As Object = 0
                     Dim itemchk As Boolean = False
                     If dgViewSelectedItem.Rows.Count > 0 Then
                         Dim m As Integer
