@@ -311,7 +311,6 @@ Public Class frmEposScreenMgmt
                     Dim CatgID1 As Object = dataCategoryGrid.Rows(k).Cells(0).Value.ToString
                     Dim Rank1 As Object = dataCategoryGrid.Rows(k).Cells(3).Value.ToString
                     Dim Rank2 As Object = dataCategoryGrid.Rows(t).Cells(3).Value.ToString
-                    Dim CatgID2 As Object = dataCategoryGrid.Rows(t).Cells(3).Value.ToString
                     Dim CatgID As Object = dataCategoryGrid.Rows(t).Cells(0).Value.ToString
                     Dim cmd As New SqlCommand
                     cmd = New SqlCommand("update ScreenManagement set Rank=@Rank where ScreenId =@ScreenId", Conn)
@@ -325,7 +324,7 @@ Public Class frmEposScreenMgmt
                         Conn.Close()
                     End If
                     cmd = New SqlCommand("update ScreenManagement set Rank=@Rank where ScreenId =@ScreenId", Conn)
-                    cmd.Parameters.AddWithValue("@Rank", CatgID2)
+                    cmd.Parameters.AddWithValue("@Rank", Rank2)
                     cmd.Parameters.AddWithValue("@ScreenId", CatgID1)
                     If Conn.State = ConnectionState.Closed Then
                         Conn.Open()
@@ -371,7 +370,6 @@ Public Class frmEposScreenMgmt
                     Dim CatgID1 As Object = dataCategoryGrid.Rows(k).Cells(0).Value.ToString
                     Dim Rank1 As Object = dataCategoryGrid.Rows(k).Cells(3).Value.ToString
                     Dim Rank2 As Object = dataCategoryGrid.Rows(t).Cells(3).Value.ToString
-                    Dim CatgID2 As Object = dataCategoryGrid.Rows(t).Cells(3).Value.ToString
                     Dim CatgID As Object = dataCategoryGrid.Rows(t).Cells(0).Value.ToString
                     Dim cmd As New SqlCommand
                     cmd = New SqlCommand("update ScreenManagement set Rank=@Rank where ScreenId =@ScreenId", Conn)
@@ -385,7 +383,7 @@ Public Class frmEposScreenMgmt
                         Conn.Close()
                     End If
                     cmd = New SqlCommand("update ScreenManagement set Rank=@Rank where ScreenId =@ScreenId", Conn)
-                    cmd.Parameters.AddWithValue("@Rank", CatgID2)
+                    cmd.Parameters.AddWithValue("@Rank", Rank2)
                     cmd.Parameters.AddWithValue("@ScreenId", CatgID1)
                     If Conn.State = ConnectionState.Closed Then
                         Conn.Open()

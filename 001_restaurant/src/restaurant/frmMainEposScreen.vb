@@ -201,8 +201,7 @@ Partial Public Class frmMainEposScreen
 
     End Sub
     Private Sub DataReceivedEventHandler() Handles UdpReceiver.DataReceived
-        Dim sDataText = UdpReceiver.sReceivedMessage
-        DataHandler(sDataText)
+        DataHandler(UdpReceiver.sReceivedMessage)
     End Sub
     ''' <summary>
     ''' Mode 0, and any value other than 1, sends "F". Mode 1 sends "?". The command goes to the UDP

@@ -212,10 +212,8 @@ Partial Public Class frmMainEposScreenNew
     ''' </summary>
     Private Sub frmMainEposScreen_Load(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
-            Dim iX = System.Windows.Forms.Screen.PrimaryScreen.Bounds.Width
-            Dim iY = System.Windows.Forms.Screen.PrimaryScreen.Bounds.Height
-            intX = iX
-            intY = iY
+            intX = System.Windows.Forms.Screen.PrimaryScreen.Bounds.Width
+            intY = System.Windows.Forms.Screen.PrimaryScreen.Bounds.Height
             Me.StartPosition = FormStartPosition.CenterScreen
 
             If My.Settings.DatabaseConnString = "" Then

@@ -241,8 +241,7 @@ Public Class frmloginClockinout
         Dim txt As TextBox
         txt = DirectCast(sender, TextBox)
         If GNeedEposKeyboard = True Then
-            Dim a As DialogResult = frmKeyboard.ShowDialog()
-            If (a = Windows.Forms.DialogResult.OK) Then
+            If (frmKeyboard.ShowDialog() = Windows.Forms.DialogResult.OK) Then
                 txt.Text = GKeypadValue1
             End If
         End If
