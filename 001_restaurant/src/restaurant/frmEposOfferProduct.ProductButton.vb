@@ -42,23 +42,23 @@ Partial Public Class frmEposOfferProduct
             Dim Qty1 As Decimal = 0.0
             Dim PriceQty As Decimal = 0.0
             Dim Bcmd As SqlCommand
-            ' If the offer has no row, Text and Text1 stay 0, so the labels compared below read
+            ' If the offer has no row, buyValue and offerValue stay 0, so the labels compared below read
             ' "Buy Same 0 Get 0 Free" and so on.
             Bcmd = New SqlCommand("Select Buy,Offer from Offers where Id=" & selectedOfferCategoryId, Conn)
-            Dim Text As Object = 0
-            Dim Text1 As Object = 0
+            Dim buyValue As Object = 0
+            Dim offerValue As Object = 0
             Dim BReader As SqlDataReader
             If Conn.State = ConnectionState.Closed Then Conn.Open()
             BReader = Bcmd.ExecuteReader
             If BReader.Read = True Then
-                Text = BReader.Item(0)
-                Text1 = Convert.ToInt32(BReader.Item(1))
+                buyValue = BReader.Item(0)
+                offerValue = Convert.ToInt32(BReader.Item(1))
             End If
             BReader.Close()
             If Conn.State = ConnectionState.Open Then Conn.Close()
             ' getoffname must match these built labels exactly, including spacing and the
             ' lowercase "save" in the Buy Any label.
-            If getoffname = "Buy Same " & Text & " Get " & Text1 & " Free" Then
+            If getoffname = "Buy Same " & buyValue & " Get " & offerValue & " Free" Then
                 Dim C1cmd As New SqlCommand("Select Product_code from TemporderOffer where offerId=" & selectedOfferCategoryId, Conn)
                 If Conn.State = ConnectionState.Closed Then Conn.Open()
                 ' ExecuteScalar gives the product code of the first row already held for this
@@ -73,7 +73,7 @@ Partial Public Class frmEposOfferProduct
                         Exit Sub
                     End If
                 End If
-            ElseIf getoffname = "Buy Same " & Text & " for @ " & Text1 & "" Then
+            ElseIf getoffname = "Buy Same " & buyValue & " for @ " & offerValue & "" Then
                 Dim C1cmd As New SqlCommand("Select Product_code from TemporderOffer where offerId=" & selectedOfferCategoryId, Conn)
                 If Conn.State = ConnectionState.Closed Then Conn.Open()
                 Dim Ctext1 As Object = C1cmd.ExecuteScalar
@@ -84,7 +84,7 @@ Partial Public Class frmEposOfferProduct
                         Exit Sub
                     End If
                 End If
-            ElseIf getoffname = "Buy Same " & Text & " Save " & Text1 & "% on Last Items" Then
+            ElseIf getoffname = "Buy Same " & buyValue & " Save " & offerValue & "% on Last Items" Then
                 Dim C1cmd As New SqlCommand("Select Product_code from TemporderOffer where offerId=" & selectedOfferCategoryId, Conn)
                 If Conn.State = ConnectionState.Closed Then Conn.Open()
                 Dim Ctext1 As Object = C1cmd.ExecuteScalar
@@ -95,7 +95,7 @@ Partial Public Class frmEposOfferProduct
                         Exit Sub
                     End If
                 End If
-            ElseIf getoffname = "Buy Any " & Text & " save " & Text1 & "% on Last Items" Then
+            ElseIf getoffname = "Buy Any " & buyValue & " save " & offerValue & "% on Last Items" Then
                 Dim C1cmd As New SqlCommand("Select Product_code from TemporderOffer where offerId=" & selectedOfferCategoryId, Conn)
                 If Conn.State = ConnectionState.Closed Then Conn.Open()
                 Dim Ctext1 As Object = C1cmd.ExecuteScalar
@@ -167,7 +167,7 @@ Partial Public Class frmEposOfferProduct
             ' Reloads the grid so the row indices and cell values read in the loop below include
             ' this write.
             LoadTempOrderList()
-            Dim pcon As Object = 0
+            Dim offerProductCount As Object = 0
             Dim PMds As New DataSet
             Dim PADC As New SqlDataAdapter("select * from Menu where Product_code=" & butNewEnter.Tag.ToString.Substring(2) & "", Conn)
             Dim datasetcombo As New DataSet
@@ -178,11 +178,11 @@ Partial Public Class frmEposOfferProduct
                 ' offerproduct.
                 Dim proAdpcon As New SqlDataAdapter("select p.Product_Code,p.Product_Name,p.Cost_Price from Menu p,offerproduct op where  p.Product_code=op.Product_Code and op.disid=" & productId & " and op.Product_Code=" & butNewEnter.Tag.ToString.Substring(2) & " ", Conn)
                 proAdpcon.Fill(PMds)
-                pcon = PMds.Tables(0).Rows.Count
-                If pcon > 0 Then
-                    Dim Vcon As Object = 0
-                    Dim type As Object = 0
-                    Dim modif_Id As Object = 0
+                offerProductCount = PMds.Tables(0).Rows.Count
+                If offerProductCount > 0 Then
+                    Dim rowIndex As Object = 0
+                    Dim lineId As Object = 0
+                    Dim lineQty As Object = 0
                     Dim itemchk As Boolean = False
                     If dgViewSelectedItem.Rows.Count > 0 Then
                         Dim m As Integer
@@ -202,12 +202,12 @@ Partial Public Class frmEposOfferProduct
                                     ' productOffer, together with their Cells(0) value and row
                                     ' index.
                                     itemchk = True
-                                    type = dgViewSelectedItem.Rows(m).Cells(5).Value
-                                    modif_Id = dgViewSelectedItem.Rows(m).Cells(0).Value
-                                    Vcon = dgViewSelectedItem.Rows(m).Index
+                                    lineId = dgViewSelectedItem.Rows(m).Cells(5).Value
+                                    lineQty = dgViewSelectedItem.Rows(m).Cells(0).Value
+                                    rowIndex = dgViewSelectedItem.Rows(m).Index
                                     reader2.Close()
                                     If itemchk = True Then
-                                        productOffer(drF, CType(type, Integer), CType(modif_Id, Integer), CType(Vcon, Integer))
+                                        productOffer(drF, CType(lineId, Integer), CType(lineQty, Integer), CType(rowIndex, Integer))
                                         itemchk = False
                                     End If
                                 End If
