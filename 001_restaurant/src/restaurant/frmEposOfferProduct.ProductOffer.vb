@@ -116,8 +116,8 @@ Partial Public Class frmEposOfferProduct
                     ' N0 rounds the ratio to a whole number rather than truncating, so 5 items on
                     ' a deal of 3 give 1.67, formatted as "2". One dialog per deal, as in the
                     ' discount offers below.
-                    Dim Minval As String = tempOffCounter.ToString("N0")
-                    For i As Integer = 0 To CInt(Minval) - 1
+                    Dim dealCountText As String = tempOffCounter.ToString("N0")
+                    For i As Integer = 0 To CInt(dealCountText) - 1
                         Dim FBOffProduct As New DataSet
                         FBOffProduct = GetTempOrderOfferRecord("Any")
                         Dim minpri As Decimal = 0
@@ -273,29 +273,29 @@ Partial Public Class frmEposOfferProduct
                         Next
                     Next
                 ElseIf getbuyprod = "Same" Then
-                    Dim OfferComm As Integer = 0
+                    Dim remainder As Integer = 0
                     If Buycount > getbuy + getoff Then
                         ' The remainder stays 0 when Buycount does not exceed one deal.
-                        OfferComm = Buycount Mod Convert.ToInt32(getbuy + getoff)
+                        remainder = Buycount Mod Convert.ToInt32(getbuy + getoff)
                     End If
                     ' '/' divides as floating point, and storing into an Integer rounds to nearest
                     ' with ties to even, not down. With a deal of 3, Buycount 7 gives 2.33 and so
                     ' 2, and Buycount 8 gives 2.67 and so 3. With a deal of 2, Buycount 5 gives 2
                     ' and Buycount 7 gives 4.
-                    Dim OfferIPr As Integer = Buycount / Convert.ToInt32(getbuy + getoff)
-                    If Buycount >= getbuy And OfferComm = 0 Then
-                        If OfferIPr > 0 Then
+                    Dim dealCount As Integer = Buycount / Convert.ToInt32(getbuy + getoff)
+                    If Buycount >= getbuy And remainder = 0 Then
+                        If dealCount > 0 Then
                             If getoffcat = "BG" Then
                                 ' BG keeps only the paid units on this row, and AddProduct then
                                 ' runs with isOfferBG set. Otherwise the row holds paid plus free
                                 ' units.
-                                dgViewSelectedItem.Rows(rowIndex).Cells("Qty1").Value = getbuy * OfferIPr
+                                dgViewSelectedItem.Rows(rowIndex).Cells("Qty1").Value = getbuy * dealCount
                             Else
-                                dgViewSelectedItem.Rows(rowIndex).Cells("Qty1").Value = (getbuy + getoff) * OfferIPr
+                                dgViewSelectedItem.Rows(rowIndex).Cells("Qty1").Value = (getbuy + getoff) * dealCount
                             End If
                             ' Only the paid units are charged, so buy 2 get 1 at 3.00 with two
                             ' deals gives 2 × 3.00 × 2 = 12.00.
-                            dgViewSelectedItem.Rows(rowIndex).Cells("TotalAmount").Value = (getbuy * CDec(dgViewSelectedItem.Rows(rowIndex).Cells("Rate1").Value.ToString)) * OfferIPr
+                            dgViewSelectedItem.Rows(rowIndex).Cells("TotalAmount").Value = (getbuy * CDec(dgViewSelectedItem.Rows(rowIndex).Cells("Rate1").Value.ToString)) * dealCount
                         Else
                             dgViewSelectedItem.Rows(rowIndex).Cells("Qty1").Value = getbuy + getoff
                             dgViewSelectedItem.Rows(rowIndex).Cells("TotalAmount").Value = getbuy * CDec(dgViewSelectedItem.Rows(rowIndex).Cells("Rate1").Value)
@@ -306,26 +306,26 @@ Partial Public Class frmEposOfferProduct
                             AddProduct()
                             isOfferBG = False
                         End If
-                    ElseIf OfferComm > 0 Then
+                    ElseIf remainder > 0 Then
                         ' A remainder that reaches the paid count makes one more deal; a smaller
                         ' one goes on a new row at list price. For buy 2 get 1 with Buycount 7,
-                        ' the remainder is 1 and OfferIPr is 2. This row then holds 6 items
+                        ' the remainder is 1 and dealCount is 2. This row then holds 6 items
                         ' charged as 4, and a new row holds 1.
-                        If OfferComm >= getbuy Then
-                            OfferIPr = OfferIPr + 1
+                        If remainder >= getbuy Then
+                            dealCount = dealCount + 1
                         Else
                             With dgViewSelectedItem
                                 .RowCount += 1
                                 .Rows(.RowCount - 1).Cells("ProductName").Value = drow("ProdName").ToString()
                                 .Rows(.RowCount - 1).Cells("ItemCode").Value = drow("ProdId")
-                                .Rows(.RowCount - 1).Cells("Qty1").Value = OfferComm
+                                .Rows(.RowCount - 1).Cells("Qty1").Value = remainder
                                 .Rows(.RowCount - 1).Cells("Rate1").Value = drow("Price")
                                 .Rows(.RowCount - 1).Cells("TotalAmount").Value = .Rows(.RowCount - 1).Cells("Qty1").Value * .Rows(.RowCount - 1).Cells("Rate1").Value
                             End With
                             AddProduct()
                         End If
-                        dgViewSelectedItem.Rows(rowIndex).Cells("Qty1").Value = (getbuy + getoff) * OfferIPr
-                        dgViewSelectedItem.Rows(rowIndex).Cells("TotalAmount").Value = (getbuy * OfferIPr) * Convert.ToDecimal(dgViewSelectedItem.Rows(rowIndex).Cells("Rate1").Value.ToString)
+                        dgViewSelectedItem.Rows(rowIndex).Cells("Qty1").Value = (getbuy + getoff) * dealCount
+                        dgViewSelectedItem.Rows(rowIndex).Cells("TotalAmount").Value = (getbuy * dealCount) * Convert.ToDecimal(dgViewSelectedItem.Rows(rowIndex).Cells("Rate1").Value.ToString)
                         UpdateProduct(rowIndex)
                     End If
 
@@ -346,11 +346,11 @@ Partial Public Class frmEposOfferProduct
             ElseIf OfferCat = "D" Then 'Discount Offer on Any 
                 If getbuyprod = "Any" And getbuy <= Buycount Then
                     Dim SelectOfferQty As Integer = Convert.ToInt32(getbuy)
-                    Dim orderoffcount As Decimal = getoff
+                    Dim offerValue As Decimal = getoff
                     ' One dialog pass runs for each whole deal in Buycount, rounded by N0, and the
                     ' loop runs i times.
-                    Dim Minval As String = CDec(Buycount / SelectOfferQty).ToString("N0")
-                    Dim i As Integer = Convert.ToInt32(Minval)
+                    Dim dealCountText As String = CDec(Buycount / SelectOfferQty).ToString("N0")
+                    Dim i As Integer = Convert.ToInt32(dealCountText)
                     For i1 As Integer = 0 To i - 1
                         Dim FBOffProduct As DataSet
                         FBOffProduct = GetTempOrderOfferRecord("Any")
@@ -385,12 +385,12 @@ Partial Public Class frmEposOfferProduct
                                         ' digit grouping, so no separators enter that text. This
                                         ' path keeps 3 decimals and the one below keeps 2. A price
                                         ' of 10.00 at 20 percent gives 8.000 a unit.
-                                        disProPrice = FormatNumber(ProdPrice1 - ((ProdPrice1 / 100) * orderoffcount), 3, TriState.True, TriState.UseDefault, TriState.False)
+                                        disProPrice = FormatNumber(ProdPrice1 - ((ProdPrice1 / 100) * offerValue), 3, TriState.True, TriState.UseDefault, TriState.False)
                                         _DiscPrice = Quanty1 * disProPrice
                                         ProdAmount = _DiscPrice
                                     Else
-                                        _DiscPrice = ProdPrice1 - ((ProdPrice1 / 100) * orderoffcount)
-                                        disProPrice = FormatNumber((ProdPrice1 - ((ProdPrice1 / 100) * orderoffcount)), 2, TriState.True, TriState.UseDefault, TriState.False)
+                                        _DiscPrice = ProdPrice1 - ((ProdPrice1 / 100) * offerValue)
+                                        disProPrice = FormatNumber((ProdPrice1 - ((ProdPrice1 / 100) * offerValue)), 2, TriState.True, TriState.UseDefault, TriState.False)
                                         ProdAmount = Quanty1 * _DiscPrice
                                     End If
                                 Else
@@ -398,20 +398,20 @@ Partial Public Class frmEposOfferProduct
                                     ' second is discounted; passes past 2 change nothing. At 10.00
                                     ' and 50 percent, ProdAmount is 10.00 + 5.00 = 15.00, and with
                                     ' Quanty1 2 the unit price is 7.50.
-                                    Dim dqty As Object
+                                    Dim firstUnitPrice As Object
 
                                     For iqty As Integer = 1 To SelectOfferQty
                                         If iqty = 1 Then
-                                            dqty = _Price
+                                            firstUnitPrice = _Price
                                         End If
                                         If iqty = 2 Then
-                                            _DiscPrice = ProdPrice1 - ((ProdPrice1 / 100) * orderoffcount)
-                                            disProPrice = FormatNumber((ProdPrice1 - ((ProdPrice1 / 100) * orderoffcount)), 2, TriState.True, TriState.UseDefault, TriState.False)
+                                            _DiscPrice = ProdPrice1 - ((ProdPrice1 / 100) * offerValue)
+                                            disProPrice = FormatNumber((ProdPrice1 - ((ProdPrice1 / 100) * offerValue)), 2, TriState.True, TriState.UseDefault, TriState.False)
 
                                             ProdAmount = _DiscPrice
                                         End If
                                     Next
-                                    ProdAmount = _DiscPrice + dqty
+                                    ProdAmount = _DiscPrice + firstUnitPrice
                                     disProPrice = ProdAmount / Quanty1
                                 End If
                             Else
@@ -420,11 +420,11 @@ Partial Public Class frmEposOfferProduct
                                 ' rows takes 1.00 from each. Otherwise the whole amount comes off
                                 ' this row and disProPrice is per unit.
                                 If objShowOrder.SelectedRows.Count = SelectOfferQty Then
-                                    _DiscPrice = orderoffcount / SelectOfferQty
+                                    _DiscPrice = offerValue / SelectOfferQty
                                     ProdAmount = (Quanty1 * ProdPrice1) - _DiscPrice
                                     disProPrice = ProdAmount
                                 Else
-                                    ProdAmount = (Quanty1 * ProdPrice1) - (orderoffcount)
+                                    ProdAmount = (Quanty1 * ProdPrice1) - (offerValue)
                                     disProPrice = ProdAmount / Quanty1
                                 End If
 
@@ -471,9 +471,9 @@ Partial Public Class frmEposOfferProduct
                     btnMealName.Text = "-No Offers Select-"
                 ElseIf getbuyprod = "Second" And getbuy <= Buycount Then
                     Dim SelectOfferQty As Integer = Convert.ToInt32(getbuy)
-                    Dim orderoffcount As Decimal = getoff
-                    Dim Minval As String = CDec(Buycount / SelectOfferQty).ToString("N0")
-                    Dim i As Integer = Convert.ToInt32(Minval)
+                    Dim offerValue As Decimal = getoff
+                    Dim dealCountText As String = CDec(Buycount / SelectOfferQty).ToString("N0")
+                    Dim i As Integer = Convert.ToInt32(dealCountText)
                     For i1 As Integer = 0 To i - 1
                         Dim FBOffProduct As DataSet
                         FBOffProduct = GetTempOrderOfferRecord("Second")
@@ -501,7 +501,7 @@ Partial Public Class frmEposOfferProduct
                             ' a percentage rate changes the price here.
                             If dgOffRow >= 1 Then 'discont is applied only on second product
                                 If OfferedBy = "%" Then
-                                    _DiscPrice = ProdPrice1 - ((ProdPrice1 / 100) * orderoffcount)
+                                    _DiscPrice = ProdPrice1 - ((ProdPrice1 / 100) * offerValue)
                                     ProdAmount = Quanty1 * _DiscPrice
                                     disProPrice = _DiscPrice
                                 End If
@@ -546,8 +546,8 @@ Partial Public Class frmEposOfferProduct
                     pnlProduct.Controls.Clear()
                     btnMealName.Text = "-No Offers Select-"
                 ElseIf getbuyprod = "Same" Then
-                    Dim OfferComm As Integer = Buycount Mod Convert.ToInt32(getbuy)
-                    Dim OfferIPr As Integer = Buycount / Convert.ToInt32(getbuy)
+                    Dim remainder As Integer = Buycount Mod Convert.ToInt32(getbuy)
+                    Dim dealCount As Integer = Buycount / Convert.ToInt32(getbuy)
                     If OfferedBy = "%" Then
                         ' Handles percentage only. The first pass takes one unit off this row and
                         ' reprices the rest at the full rate, and the last pass calls AddProduct1.
@@ -589,9 +589,9 @@ Partial Public Class frmEposOfferProduct
             ElseIf OfferCat = "MM" Then
                 If getbuyprod = "Any" And getbuy <= Buycount Then
                     Dim SelectOfferQty As Integer = Convert.ToInt32(getbuy)
-                    Dim orderoffcount As Decimal = getoff
-                    Dim Minval As String = CDec(Buycount / SelectOfferQty).ToString("N0")
-                    Dim i As Integer = Convert.ToInt32(Minval)
+                    Dim offerValue As Decimal = getoff
+                    Dim dealCountText As String = CDec(Buycount / SelectOfferQty).ToString("N0")
+                    Dim i As Integer = Convert.ToInt32(dealCountText)
                     For i1 As Integer = 0 To i - 1
                         Dim FBOffProduct As DataSet
                         FBOffProduct = GetTempOrderOfferRecord("Any")
@@ -607,7 +607,7 @@ Partial Public Class frmEposOfferProduct
                             Dim _Price As Decimal = Convert.ToDecimal(objShowOrder.dgOrderedItem.Rows(dgOffRow).Cells("ColPrice").Value)
                             ' The set meal price is spread evenly over the units, so 12.00 for 3
                             ' items charges 4.00 a unit.
-                            Dim _DiscPrice As Decimal = orderoffcount / SelectOfferQty
+                            Dim _DiscPrice As Decimal = offerValue / SelectOfferQty
                             TotalQty += _Qty
                             If TotalQty <= SelectOfferQty Then
                                 Quanty1 = _Qty
@@ -650,21 +650,21 @@ Partial Public Class frmEposOfferProduct
                     btnMealName.Text = "-No Offers Select-"
                 ElseIf OfferCat = "MM" Then
                     If getbuyprod = "Same" Then
-                        Dim OfferComm As Integer = Buycount Mod Convert.ToInt32(getbuy)
-                        Dim OfferIPr As Integer = Buycount / Convert.ToInt32(getbuy)
+                        Dim remainder As Integer = Buycount Mod Convert.ToInt32(getbuy)
+                        Dim dealCount As Integer = Buycount / Convert.ToInt32(getbuy)
                         Dim OfferPrice As Decimal = getoff
                         ' Whole sets go on this row at the set price. With 3 for 10.00 and
                         ' Buycount 7, that is 2 sets, or 6 items for 20.00, and the remainder of 1
                         ' goes on a new row at list price.
-                        dgViewSelectedItem.Rows(rowIndex).Cells("Qty1").Value = getbuy * OfferIPr
-                        dgViewSelectedItem.Rows(rowIndex).Cells("TotalAmount").Value = OfferPrice * OfferIPr
+                        dgViewSelectedItem.Rows(rowIndex).Cells("Qty1").Value = getbuy * dealCount
+                        dgViewSelectedItem.Rows(rowIndex).Cells("TotalAmount").Value = OfferPrice * dealCount
                         UpdateProduct(rowIndex)
-                        If OfferComm <> 0 Then
+                        If remainder <> 0 Then
                             With dgViewSelectedItem
                                 .RowCount += 1
                                 .Rows(.RowCount - 1).Cells("ProductName").Value = drow("ProdName").ToString()
                                 .Rows(.RowCount - 1).Cells("ItemCode").Value = drow("ProdId")
-                                .Rows(.RowCount - 1).Cells("Qty1").Value = OfferComm
+                                .Rows(.RowCount - 1).Cells("Qty1").Value = remainder
                                 .Rows(.RowCount - 1).Cells("Rate1").Value = drow("Price")
                                 .Rows(.RowCount - 1).Cells("TotalAmount").Value = Convert.ToDecimal(.Rows(.RowCount - 1).Cells("Qty1").Value) * Convert.ToDecimal(.Rows(.RowCount - 1).Cells("Rate1").Value)
                             End With
@@ -696,19 +696,19 @@ Partial Public Class frmEposOfferProduct
             ElseIf OfferCat = "B" Then
                 If getbuyprod = "One" And getbuy <= Buycount Then
                     OffrCount = Convert.ToInt32(getoff)
-                    Dim OfferIPr As Integer = Buycount / Convert.ToInt32(getbuy)
+                    Dim dealCount As Integer = Buycount / Convert.ToInt32(getbuy)
                     If Buycount >= getbuy Then
-                        If OfferIPr > 0 Then
+                        If dealCount > 0 Then
                             UpdateProduct(rowIndex)
                         End If
                         ' Menu.Offers = 1 marks a product that comes with free sides. TooOfferPro
                         ' is set only while that popup is open.
-                        Dim Pdtcode As New SqlClient.SqlCommand("select Offers from Menu where product_code=@ProductCode", Conn)
-                        Pdtcode.Parameters.AddWithValue("@ProductCode", dgViewSelectedItem.Rows(rowIndex).Cells("ItemCode").Value)
+                        Dim cmdOffers As New SqlClient.SqlCommand("select Offers from Menu where product_code=@ProductCode", Conn)
+                        cmdOffers.Parameters.AddWithValue("@ProductCode", dgViewSelectedItem.Rows(rowIndex).Cells("ItemCode").Value)
                         If Conn.State = ConnectionState.Closed Then Conn.Open()
-                        Dim PdtCodeno As Object = Pdtcode.ExecuteScalar
+                        Dim menuOffers As Object = cmdOffers.ExecuteScalar
                         If Conn.State = ConnectionState.Open Then Conn.Close()
-                        If PdtCodeno = 1 Then
+                        If menuOffers = 1 Then
                             TooOfferPro = True
                             frmPopUpMenu.Text = "Select Free Sides"
                             frmPopUpMenu.ShowDialog()
