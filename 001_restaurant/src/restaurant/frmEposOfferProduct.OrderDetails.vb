@@ -47,10 +47,10 @@ Partial Public Class frmEposOfferProduct
         End Try
 	End Sub
 	
-	Sub UpdateOrderItemDetails(ByVal proId As Integer)
+	Sub UpdateOrderItemDetails(ByVal selectedItemId As Integer)
 		Try
             Dim sqlCmd As SqlCommand
-            sqlCmd = New SqlCommand("Update TempOffersSelectedItem set Item=@Item,Mealofferid=" & offerMealId & "  where bill_No=" & GBillNO & " and Id=" & proId, Conn)
+            sqlCmd = New SqlCommand("Update TempOffersSelectedItem set Item=@Item,Mealofferid=" & offerMealId & "  where bill_No=" & GBillNO & " and Id=" & selectedItemId, Conn)
             ' Nothing becomes an empty string because a parameter with no value is not sent and
             ' the command fails.
             sqlCmd.Parameters.AddWithValue("@Item", If(itemString, ""))
@@ -62,11 +62,11 @@ Partial Public Class frmEposOfferProduct
 		Catch ex As Exception
 		End Try
 	End Sub
-	Sub UpdateOrderItemDetails1(ByVal proId As Integer)
+	Sub UpdateOrderItemDetails1(ByVal selectedItemId As Integer)
 		Try
             Dim sqlCmd As SqlCommand
             ' Unlike UpdateOrderDetail, this matches on id alone, not on the bill number.
-            sqlCmd = New SqlCommand("Update TempOffersSelectedItem set qty=" & Quanty1 & ",Amount=" & disProPrice & " ,VatAmt=" & VatAmount & ",Mealofferid=" & offerMealId & " where id=" & proId, Conn)
+            sqlCmd = New SqlCommand("Update TempOffersSelectedItem set qty=" & Quanty1 & ",Amount=" & disProPrice & " ,VatAmt=" & VatAmount & ",Mealofferid=" & offerMealId & " where id=" & selectedItemId, Conn)
 			If Conn.State = ConnectionState.Closed Then Conn.Open()
 			sqlCmd.ExecuteNonQuery()
 			If Conn.State = ConnectionState.Open Then Conn.Close()
@@ -264,10 +264,10 @@ Partial Public Class frmEposOfferProduct
 		End Try
 	End Sub
 	
-	Sub UpdateOrderDetail(ByVal proId As Integer)
+	Sub UpdateOrderDetail(ByVal selectedItemId As Integer)
 		Try
 			Dim sqlCmd As SqlCommand
-            sqlCmd = New SqlCommand("Update TempOffersSelectedItem set  Qty= " & Quanty1 & ",Amount=" & disProPrice & ", VatAmt=" & VatAmount & ",Mealofferid=" & offerMealId & " where bill_No=" & GBillNO & " and Id=" & proId, Conn)
+            sqlCmd = New SqlCommand("Update TempOffersSelectedItem set  Qty= " & Quanty1 & ",Amount=" & disProPrice & ", VatAmt=" & VatAmount & ",Mealofferid=" & offerMealId & " where bill_No=" & GBillNO & " and Id=" & selectedItemId, Conn)
 			If Conn.State = ConnectionState.Closed Then Conn.Open()
 			sqlCmd.ExecuteNonQuery()
 			If Conn.State = ConnectionState.Open Then Conn.Close()

@@ -16,16 +16,16 @@ Partial Public Class frmEposOfferProduct
             If Conn.State = ConnectionState.Open Then
                 Conn.Close()
             End If
-            Dim BuyCount As New SqlClient.SqlCommand("Select buycount from TempOrderOffer where Bill_No=@BillNo and product_code=@ProductCode and OfferId=@OfferId", Conn)
-            BuyCount.Parameters.AddWithValue("@BillNo", TOOOrderId)
-            BuyCount.Parameters.AddWithValue("@ProductCode", TOOProdId)
-            BuyCount.Parameters.AddWithValue("@OfferId", TOOOfferId)
+            Dim cmdBuyCount As New SqlClient.SqlCommand("Select buycount from TempOrderOffer where Bill_No=@BillNo and product_code=@ProductCode and OfferId=@OfferId", Conn)
+            cmdBuyCount.Parameters.AddWithValue("@BillNo", TOOOrderId)
+            cmdBuyCount.Parameters.AddWithValue("@ProductCode", TOOProdId)
+            cmdBuyCount.Parameters.AddWithValue("@OfferId", TOOOfferId)
             If Conn.State = ConnectionState.Closed Then
                 Conn.Open()
             End If
             ' The count is read back from the table after the update. If no row matches, the
             ' scalar is Nothing and this returns 0. Any exception also returns 0.
-            Dim Result As Integer = CInt(BuyCount.ExecuteScalar)
+            Dim Result As Integer = CInt(cmdBuyCount.ExecuteScalar)
             If Conn.State = ConnectionState.Open Then
                 Conn.Close()
             End If
