@@ -81,28 +81,28 @@ Partial Public Class frmEposOfferProduct
                     Catch ex As Exception
                     End Try
                     If ds.Tables(0).Rows(q).Item(1).ToString <> "" Then
-                        Dim mg As String
-                        mg = ds.Tables(0).Rows(q).Item(1).ToString
-                        If mg.Contains("&") Then
-                            Dim mg1() As String
+                        Dim offerName As String
+                        offerName = ds.Tables(0).Rows(q).Item(1).ToString
+                        If offerName.Contains("&") Then
+                            Dim nameParts() As String
                             ' WinForms treats a single "&" in button text as a shortcut-key
                             ' marker, so each one is doubled to show it literally: "Fish & Chips"
                             ' becomes "FISH && CHIPS" and displays as "FISH & CHIPS".
-                            mg1 = mg.Split("&")
-                            Dim business As String = ""
+                            nameParts = offerName.Split("&")
+                            Dim buttonText As String = ""
 
-                            For count As Integer = 0 To mg1.Length - 1
+                            For count As Integer = 0 To nameParts.Length - 1
                                 ' In VB an empty string compares equal to Nothing, so an empty
                                 ' piece here is treated as not yet started.
-                                If business = Nothing Then
-                                    business = mg1(count)
+                                If buttonText = Nothing Then
+                                    buttonText = nameParts(count)
                                 Else
-                                    business = business & "&&" & mg1(count)
+                                    buttonText = buttonText & "&&" & nameParts(count)
                                 End If
                             Next
-                            cmdOffersButton(q).Text = business.ToUpper
+                            cmdOffersButton(q).Text = buttonText.ToUpper
                         Else
-                            cmdOffersButton(q).Text = (mg.ToUpper)
+                            cmdOffersButton(q).Text = (offerName.ToUpper)
                         End If
                     End If
                     ' These arrays run parallel to cmdOffersButton, all indexed by q.

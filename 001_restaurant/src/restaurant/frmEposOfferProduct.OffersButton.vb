@@ -92,33 +92,33 @@ Partial Public Class frmEposOfferProduct
                 cmdProductButton(i).ForeColor = Color.Black
 
                 If prdds.Tables(0).Rows(i).Item(3).ToString = "" Then
-                    Dim conv As String
+                    Dim nameText As String
 
-                    conv = prdds.Tables(0).Rows(i).Item(1).ToString
+                    nameText = prdds.Tables(0).Rows(i).Item(1).ToString
                     ' Doubling each "&" makes the button show it literally instead of as a
                     ' mnemonic underline, e.g. "Fish & Chips" becomes "Fish && Chips".
-                    If conv.Contains("&") Then
-                        Dim nC() As String
-                        nC = conv.Split("&")
-                        Dim tString As String = ""
-                        For k1 As Integer = 0 To nC.Length - 1
-                            If tString = Nothing Then
-                                tString = nC(k1)
+                    If nameText.Contains("&") Then
+                        Dim nameParts() As String
+                        nameParts = nameText.Split("&")
+                        Dim buttonText As String = ""
+                        For k1 As Integer = 0 To nameParts.Length - 1
+                            If buttonText = Nothing Then
+                                buttonText = nameParts(k1)
                             Else
-                                tString = tString & "&&" & nC(k1)
+                                buttonText = buttonText & "&&" & nameParts(k1)
                             End If
                         Next
-                        cmdProductButton(i).Text = tString
+                        cmdProductButton(i).Text = buttonText
                     Else
-                        cmdProductButton(i).Text = conv
+                        cmdProductButton(i).Text = nameText
                     End If
                 Else
                     cmdProductButton(i).BackgroundImageLayout = ImageLayout.Stretch
                     ' An image file under the startup folder's images directory replaces the text
                     ' label.
-                    Dim lstr As Bitmap = LoadImageFile(Application.StartupPath & "\images\" & prdds.Tables(0).Rows(i).Item(3).ToString)
+                    Dim productImage As Bitmap = LoadImageFile(Application.StartupPath & "\images\" & prdds.Tables(0).Rows(i).Item(3).ToString)
 
-                    cmdProductButton(i).BackgroundImage = lstr
+                    cmdProductButton(i).BackgroundImage = productImage
                 End If
                 cmdProductButton(i).BackColor = bColor
                 If prdds.Tables(0).Rows(i).Item(4).ToString <> "" Then
