@@ -7,8 +7,8 @@ Partial Public Class frmNewOrderPayment
 
     ' One button per card type (CardManagement "Details"); a click adds that card's amount box.
     Public Sub AddCardName()
-        Dim seAttend As New Settings()
-        Dim dsView As DataSet = seAttend.CardManagement("Details", 0, "", 0)
+        Dim ObjSettings As New Settings()
+        Dim dsView As DataSet = ObjSettings.CardManagement("Details", 0, "", 0)
         FlowCard.Controls.Clear()
         ReDim CardButton(Math.Max(dsView.Tables(0).Rows.Count - 1, 0))
         For i As Integer = 0 To dsView.Tables(0).Rows.Count - 1

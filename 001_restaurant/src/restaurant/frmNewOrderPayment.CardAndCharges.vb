@@ -128,9 +128,9 @@ Partial Public Class frmNewOrderPayment
 
     Public Sub txtCardAmount_Leave(sender As Object, e As EventArgs)
         Try
-            Dim Itemremove As New TextBox
-            Itemremove = sender
-            If txtCardAmount(Itemremove.Tag).Text = "" Then
+            Dim cardAmountBox As New TextBox
+            cardAmountBox = sender
+            If txtCardAmount(cardAmountBox.Tag).Text = "" Then
                 Exit Sub
             End If
         Catch ex As Exception

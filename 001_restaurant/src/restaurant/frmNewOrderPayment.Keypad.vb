@@ -34,12 +34,12 @@ Partial Public Class frmNewOrderPayment
         Try
             ' After a quick-amount button, the next key starts a fresh amount instead of adding
             ' digits to the quick amount.
-            If IsPayBoolean = True Then
-                IsPayBoolean = False
+            If IsQuickAmount = True Then
+                IsQuickAmount = False
                 txtPayAmount.Text = ""
             End If
 
-            GTotal = FormatNumber(Val(lblAmountDue.Text), 2, TriState.True, TriState.UseDefault, TriState.False)
+            AmountDue = FormatNumber(Val(lblAmountDue.Text), 2, TriState.True, TriState.UseDefault, TriState.False)
 
             Dim b As Button = CType(sender, Button)
             ' Key presses build the amount as text, and Val reads it, so pressing 1, 2, . and 5
@@ -77,7 +77,7 @@ Partial Public Class frmNewOrderPayment
             ' Quick amounts replace the tendered value rather than add to it. The buffer is
             ' cleared so later keypad digits start over.
             btnval = ""
-            IsPayBoolean = True
+            IsQuickAmount = True
             Dim b As Button = CType(sender, Button)
             If GPayType = "Cash" Then
 

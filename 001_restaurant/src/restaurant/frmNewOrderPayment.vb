@@ -89,8 +89,8 @@ Partial Public Class frmNewOrderPayment
     ''' <summary>
     ''' Starts at 0 until a total is assigned.
     ''' </summary>
-    Dim GTotal As Decimal
-    Private IsPayBoolean As Boolean
+    Dim AmountDue As Decimal
+    Private IsQuickAmount As Boolean
     Private focusedbox As System.Windows.Forms.TextBox
     ''' <summary>
     ''' Card mode starts off for every new form.
