@@ -79,7 +79,7 @@ Public Class frmEmployeeList
         End Try
     End Sub
 
-    Private Sub dgJobTitles_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgEmployee.CellDoubleClick
+    Private Sub dgEmployee_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgEmployee.CellDoubleClick
         Try
             If e.RowIndex < 0 Then Exit Sub
             frmEmployeeDetails.lblEId.Text = dgEmployee.Rows(e.RowIndex).Cells(0).Value.ToString

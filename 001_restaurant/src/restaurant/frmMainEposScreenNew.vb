@@ -489,7 +489,7 @@ Partial Public Class frmMainEposScreenNew
     ''' Runs on every change, so the password is checked after each character and a login happens as
     ''' soon as the text matches. Clearing the box re-enters this handler with empty text.
     ''' </summary>
-    Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtpassword.TextChanged
+    Private Sub txtpassword_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtpassword.TextChanged
 
         Dim EmployeeClock As New DataSet
         ' GDallsKey keeps the raw entry for the employee lookup below.

@@ -33,7 +33,7 @@ Public Class frmMealDeal
     End Sub
 
 
-    Private Sub dgMealDeal_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DgDeals.SelectionChanged
+    Private Sub DgDeals_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DgDeals.SelectionChanged
         Try
             ' Set before the row check, so even a selection change with no single row selected
             ' counts as an update.
