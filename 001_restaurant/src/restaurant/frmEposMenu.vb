@@ -176,20 +176,20 @@ Partial Public Class frmEposMenu
                 Dim Qty As Integer = Val(txtQty.Text)
                 Dim id As Object = (dgViewSelectedItem.Rows(dgViewSelectedItem.SelectedRows(0).Index).Cells(5).Value)
                 Dim Item As Object = (dgViewSelectedItem.Rows(dgViewSelectedItem.SelectedRows(0).Index).Cells(4).Value)
-                Dim txtPr As Object = Convert.ToDecimal(txtPrice.Text)
+                Dim price As Object = Convert.ToDecimal(txtPrice.Text)
                 Dim tax_total As Object
 
 
                 Dim totalAmount As Object
 
                 If dgViewSelectedItem.Rows(dgViewSelectedItem.SelectedRows(0).Index).Cells(6).Value = True Then
-                    Dim tt = (CDec(GTax) / 100) + 1
+                    Dim vatDivisor = (CDec(GTax) / 100) + 1
 
-                    totalAmount = txtPr / tt
+                    totalAmount = price / vatDivisor
                     ' This is the tax in one unit's price at rate GTax, as the line was added with:
                     ' price − price / (GTax/100 + 1). Example: price 12.00 at GTax 20 gives 2.00.
                     ' SelectionTotal later multiplies it by the quantity.
-                    tax_total = Math.Round(txtPr - totalAmount, 2)
+                    tax_total = Math.Round(price - totalAmount, 2)
 
                 Else
                     tax_total = 0
@@ -198,7 +198,7 @@ Partial Public Class frmEposMenu
 
                 ' The quantity and tax are saved before the stock update. If the stock update
                 ' returns False, the grid row below is left unchanged.
-                ObjEpos.UpdateQty(id, Qty, "UpdateQty", txtPr, tax_total)
+                ObjEpos.UpdateQty(id, Qty, "UpdateQty", price, tax_total)
 
                 MinusOrPlus = "-"
                 If UpdateStocksMinus(Item, 1) = False Then : Exit Sub : End If
@@ -231,22 +231,22 @@ Partial Public Class frmEposMenu
                 Dim Qty As Integer = Val(txtQty.Text)
                 Dim id As Object = (dgViewSelectedItem.Rows(dgViewSelectedItem.SelectedRows(0).Index).Cells(5).Value)
                 Dim Item As Object = (dgViewSelectedItem.Rows(dgViewSelectedItem.SelectedRows(0).Index).Cells(4).Value)
-                Dim txtPr As Object = Convert.ToDecimal(txtPrice.Text)
+                Dim price As Object = Convert.ToDecimal(txtPrice.Text)
                 Dim tax_total As Object
 
                 Dim totalAmount As Object
 
                 If dgViewSelectedItem.Rows(dgViewSelectedItem.SelectedRows(0).Index).Cells(6).Value = True Then
-                    Dim tt = (CDec(GTax) / 100) + 1
+                    Dim vatDivisor = (CDec(GTax) / 100) + 1
 
-                    totalAmount = txtPr / tt
-                    tax_total = Math.Round(txtPr - totalAmount, 2)
+                    totalAmount = price / vatDivisor
+                    tax_total = Math.Round(price - totalAmount, 2)
 
                 Else
                     tax_total = 0
                 End If
 
-                ObjEpos.UpdateQty(id, Qty, "UpdateQty", txtPr, tax_total)
+                ObjEpos.UpdateQty(id, Qty, "UpdateQty", price, tax_total)
 
                 MinusOrPlus = "+"
 
