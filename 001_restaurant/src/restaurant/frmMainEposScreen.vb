@@ -293,21 +293,21 @@ Partial Public Class frmMainEposScreen
     Private Function writeRecord(ByVal [record] As CallerIdClass.CIDRecord)
 
         'Local Veriables
-        Dim instr As Integer
+        Dim direction As Integer
         Dim edittxtline As String
         Dim bHasAddr As Boolean
         'Init
-        instr = 0
+        direction = 0
         edittxtline = [record].Name.Replace("'", "&#39;")
         bHasAddr = False
-        If [record].IsInbound Then instr = 1
+        If [record].IsInbound Then direction = 1
         Try
 
         Catch ex As Exception
             ModConn.Message("Could not open database file" & vbCr + ex.Message)
         End Try
         ' CDec parses the line number from its text form, so a non-numeric Line throws here.
-        objEpos.AddCallerId("InsertCallId", FormatDateTime(ModConn.GReportDate, DateFormat.GeneralDate), [record].Phone.Replace("-", ""), CStr(instr), CDec([record].Line.ToString))
+        objEpos.AddCallerId("InsertCallId", FormatDateTime(ModConn.GReportDate, DateFormat.GeneralDate), [record].Phone.Replace("-", ""), CStr(direction), CDec([record].Line.ToString))
         Return bHasAddr
     End Function
 
@@ -604,10 +604,10 @@ Partial Public Class frmMainEposScreen
         ' GClockExit tells the clock-out form that the exit path started it. The lookup expects at
         ' least one row for the current staff code.
         If ModConn.GClockin = True Then
-            Dim dstechk As New DataSet()
-            dstechk = objEpos.GetEmployeePassword(ModConn.GStaffcode, ModConn.GDallsKey, "Epos")
+            Dim dsEmployee As New DataSet()
+            dsEmployee = objEpos.GetEmployeePassword(ModConn.GStaffcode, ModConn.GDallsKey, "Epos")
 
-            Dim objstatus = dstechk.Tables(0).Rows(0)("Status")
+            Dim objstatus = dsEmployee.Tables(0).Rows(0)("Status")
             If objstatus = 1 Then
                 ModConn.GClockExit = True
                 frmloginClockinout.Text = "Clock out"

@@ -348,8 +348,8 @@ Partial Public Class frmMainEposScreenNew
                 Dim btnstatus(Printerframe.Tables(0).Rows.Count - 1) As Boolean
                 Dim txtvalcount(Printerframe.Tables(0).Rows.Count - 1) As Integer
                 For itemcount As Integer = 0 To ds1.Tables(0).Rows.Count - 1
-                    Dim onname As String = ""
-                    Dim forstr8 As String = ""
+                    Dim itemLine As String = ""
+                    Dim nameLength As String = ""
                     Dim namearr1 As Object
                     Dim itmname As String = ds1.Tables(0).Rows(itemcount)("Item").ToString().Trim()
                     ' The limit of 12 keeps any words past the eleventh joined in the last
@@ -362,58 +362,58 @@ Partial Public Class frmMainEposScreenNew
                     If namearr.Length = 13 Then
                         Dim strParts() As String = {namearr(0), " ", namearr(1), " ", namearr(2), vbCrLf, namearr(3), " ", namearr(4), vbCrLf, namearr(5), " ", namearr(6), " ", namearr(7), vbCrLf, namearr(8), " ", namearr(9), " ", namearr(10), vbCrLf, namearr(11), " ", namearr(12)}
                         namearr1 = String.Concat(strParts)
-                        forstr8 = namearr1.Length
+                        nameLength = namearr1.Length
                     ElseIf namearr.Length = 12 Then
                         Dim strParts() As String = {namearr(0), " ", namearr(1), " ", namearr(2), vbCrLf, namearr(3), " ", namearr(4), vbCrLf, namearr(5), " ", namearr(6), " ", namearr(7), vbCrLf, namearr(8), " ", namearr(9), " ", namearr(10), vbCrLf, namearr(11)}
                         namearr1 = String.Concat(strParts)
-                        forstr8 = namearr1.Length
+                        nameLength = namearr1.Length
                     ElseIf namearr.Length = 11 Then
                         Dim strParts() As String = {namearr(0), " ", namearr(1), " ", namearr(2), vbCrLf, namearr(3), " ", namearr(4), vbCrLf, namearr(5), " ", namearr(6), " ", namearr(7), vbCrLf, namearr(8), " ", namearr(9), vbCrLf, namearr(10)}
                         namearr1 = String.Concat(strParts)
-                        forstr8 = namearr1.Length
+                        nameLength = namearr1.Length
                     ElseIf namearr.Length = 10 Then
                         Dim strParts() As String = {namearr(0), " ", namearr(1), " ", namearr(2), vbCrLf, namearr(3), " ", namearr(4), vbCrLf, namearr(5), " ", namearr(6), " ", namearr(7), vbCrLf, namearr(8), " ", namearr(9)}
                         namearr1 = String.Concat(strParts)
-                        forstr8 = namearr1.Length
+                        nameLength = namearr1.Length
                     ElseIf namearr.Length = 9 Then
                         Dim strParts() As String = {namearr(0), " ", namearr(1), " ", namearr(2), vbCrLf, namearr(3), " ", namearr(4), vbCrLf, namearr(5), " ", namearr(6), " ", namearr(7), vbCrLf, namearr(8)}
                         namearr1 = String.Concat(strParts)
-                        forstr8 = namearr1.Length
+                        nameLength = namearr1.Length
                     ElseIf namearr.Length = 8 Then
                         Dim strParts() As String = {namearr(0), " ", namearr(1), " ", namearr(2), vbCrLf, namearr(3), " ", namearr(4), vbCrLf, namearr(5), " ", namearr(6), vbCrLf, namearr(7)}
                         namearr1 = String.Concat(strParts)
-                        forstr8 = namearr1.Length
+                        nameLength = namearr1.Length
                     ElseIf namearr.Length = 7 Then
                         Dim strParts() As String = {namearr(0), " ", namearr(1), " ", namearr(2), vbCrLf, namearr(3), " ", namearr(4), vbCrLf, namearr(5), " ", namearr(6)}
                         namearr1 = String.Concat(strParts)
-                        forstr8 = namearr1.Length
+                        nameLength = namearr1.Length
                     ElseIf namearr.Length = 6 Then
                         Dim strParts() As String = {namearr(0), " ", namearr(1), " ", namearr(2), vbCrLf, namearr(3), " ", namearr(4), vbCrLf, namearr(5)}
                         namearr1 = String.Concat(strParts)
-                        forstr8 = namearr1.Length
+                        nameLength = namearr1.Length
                     ElseIf namearr.Length = 5 Then
                         Dim strParts() As String = {namearr(0), " ", namearr(1), " ", namearr(2), vbCrLf, namearr(3), " ", namearr(4)}
                         namearr1 = String.Concat(strParts)
-                        forstr8 = namearr1.Length
+                        nameLength = namearr1.Length
                     ElseIf namearr.Length = 4 Then
                         Dim strParts() As String = {namearr(0), " ", namearr(1), " ", namearr(2), vbCrLf, namearr(3)}
                         namearr1 = String.Concat(strParts)
-                        forstr8 = namearr1.Length
+                        nameLength = namearr1.Length
                     ElseIf namearr.Length = 3 Then
                         Dim strParts() As String = {namearr(0), " ", namearr(1), " ", namearr(2)}
                         namearr1 = String.Concat(strParts)
-                        forstr8 = namearr1.Length
+                        nameLength = namearr1.Length
                     ElseIf namearr.Length = 2 Then
                         namearr1 = (namearr(0) & " " & namearr(1))
-                        forstr8 = namearr1.Length
+                        nameLength = namearr1.Length
                     Else
                         namearr1 = namearr(0)
-                        forstr8 = namearr1.Length
+                        nameLength = namearr1.Length
                     End If
-                    If forstr8 > "28" Then
-                        onname = ds1.Tables(0).Rows(itemcount)("Qty").ToString() + " X " & namearr1
+                    If nameLength > "28" Then
+                        itemLine = ds1.Tables(0).Rows(itemcount)("Qty").ToString() + " X " & namearr1
                     Else
-                        onname = ds1.Tables(0).Rows(itemcount)("Qty").ToString() + " X " & namearr1
+                        itemLine = ds1.Tables(0).Rows(itemcount)("Qty").ToString() + " X " & namearr1
                     End If
                     ' PrinterId is a comma-separated list. The loop starts at 1, so the first
                     ' entry is skipped: ",2,3" sends the item to printers 2 and 3.
@@ -426,7 +426,7 @@ Partial Public Class frmMainEposScreenNew
                             ' other items carry on.
                             Dim x As Object = Array.IndexOf(PrinterId, printNumber)
                             txtvalcount(x) = txtvalcount(x) + 1
-                            itemarray(x) += onname & vbCrLf
+                            itemarray(x) += itemLine & vbCrLf
                             btnstatus(x) = True
                             ' The dotted rule separates items on the ticket. It lines up because
                             ' the page font is Courier New.
