@@ -10,7 +10,7 @@ Public Class frmEposScreenMgmt
     ''' <summary>
     ''' Holds category names, index-aligned with CateId and chkCategory items.
     ''' </summary>
-    Dim CategoryId As New ArrayList
+    Dim CategoryNames As New ArrayList
     Dim IsUpdate As Boolean
     Private Sub cmdNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNew.Click
         Call Cleardata()
@@ -41,7 +41,7 @@ Public Class frmEposScreenMgmt
 
     End Sub
     ''' <summary>
-    ''' Rebuilds CateId, CategoryId and the checkbox items together so their indices stay aligned.
+    ''' Rebuilds CateId, CategoryNames and the checkbox items together so their indices stay aligned.
     ''' Only categories with a non-zero Parent_id are offered.
     ''' </summary>
     Sub CategoryName()
@@ -51,11 +51,11 @@ Public Class frmEposScreenMgmt
             Dim ds As New DataSet
             da.Fill(ds)
             CateId.Clear()
-            CategoryId.Clear()
+            CategoryNames.Clear()
             chkCategory.Items.Clear()
             For i = 0 To ds.Tables(0).Rows.Count - 1
                 CateId.Add(ds.Tables(0).Rows(i)("Id").ToString)
-                CategoryId.Add(ds.Tables(0).Rows(i)("Catg_Name").ToString)
+                CategoryNames.Add(ds.Tables(0).Rows(i)("Catg_Name").ToString)
                 chkCategory.Items.Add(ds.Tables(0).Rows(i)("Catg_Name").ToString)
             Next
 
@@ -69,8 +69,8 @@ Public Class frmEposScreenMgmt
     ''' and 9 gives "4,9". One child row per ticked category follows, ranked 1, 2, 3 in list order.
     ''' </summary>
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
-        Dim CatenameId As Object
-        Dim CatId As Object
+        Dim TickedIds As Object
+        Dim TickedNames As Object
         Try
             If txtScreenName.Text = "" Then
                 Message(" please Enter the Screen Name")
@@ -82,12 +82,12 @@ Public Class frmEposScreenMgmt
             For Each i As Object In chkCategory.CheckedIndices
                 ' The first ticked item starts the list and later items are appended after a
                 ' comma.
-                If CatenameId = Nothing Then
-                    CatenameId = CateId(i)
-                    CatId = CategoryId(i)
+                If TickedIds = Nothing Then
+                    TickedIds = CateId(i)
+                    TickedNames = CategoryNames(i)
                 Else
-                    CatenameId = CatenameId & "," & CateId(i)
-                    CatId = CatId & "," & CategoryId(i)
+                    TickedIds = TickedIds & "," & CateId(i)
+                    TickedNames = TickedNames & "," & CategoryNames(i)
                 End If
 
             Next
@@ -103,7 +103,7 @@ Public Class frmEposScreenMgmt
                 cmd.Parameters.AddWithValue("@ScreenName", txtScreenName.Text)
                 ' Appending "" turns Nothing into an empty string when no category is ticked, so a
                 ' value is always supplied.
-                cmd.Parameters.AddWithValue("@Category", CatenameId & "")
+                cmd.Parameters.AddWithValue("@Category", TickedIds & "")
                 cmd.Parameters.AddWithValue("@ScreenId", txtScreenId.Text)
                 cmd.ExecuteNonQuery()
                 ' All child rows are deleted and rebuilt from the ticks, so any order set with the
@@ -112,16 +112,16 @@ Public Class frmEposScreenMgmt
                 cmd.Parameters.AddWithValue("@ParentId", txtScreenId.Text)
                 cmd.ExecuteNonQuery()
                 For Each i As Object In chkCategory.CheckedIndices
-                    CatenameId = ""
-                    CatId = ""
-                    CatenameId = CateId(i)
-                    CatId = CategoryId(i)
+                    TickedIds = ""
+                    TickedNames = ""
+                    TickedIds = CateId(i)
+                    TickedNames = CategoryNames(i)
                     cmd = New SqlCommand("insert into ScreenManagement(ScreenName,Rank,Category_Id,Parent_id,Category_Name) values(@ScreenName,@Rank,@CategoryId,@ParentId,@CategoryName)", Conn)
                     cmd.Parameters.AddWithValue("@ScreenName", txtScreenName.Text)
                     cmd.Parameters.AddWithValue("@Rank", Ranks)
-                    cmd.Parameters.AddWithValue("@CategoryId", CatenameId)
+                    cmd.Parameters.AddWithValue("@CategoryId", TickedIds)
                     cmd.Parameters.AddWithValue("@ParentId", txtScreenId.Text)
-                    cmd.Parameters.AddWithValue("@CategoryName", CatId)
+                    cmd.Parameters.AddWithValue("@CategoryName", TickedNames)
                     cmd.ExecuteNonQuery()
                     Ranks = Ranks + 1
                 Next
@@ -132,7 +132,7 @@ Public Class frmEposScreenMgmt
 
                 cmd = New SqlCommand("insert into ScreenManagement(ScreenName,Category,Parent_id) values(@ScreenName,@Category,0)", Conn)
                 cmd.Parameters.AddWithValue("@ScreenName", txtScreenName.Text)
-                cmd.Parameters.AddWithValue("@Category", CatenameId & "")
+                cmd.Parameters.AddWithValue("@Category", TickedIds & "")
                 cmd.ExecuteNonQuery()
 
 
@@ -144,16 +144,16 @@ Public Class frmEposScreenMgmt
 
                 Dim NewScreenId As Object = ds.Tables(0).Rows(0)("ScreenId")
                 For Each i As Object In chkCategory.CheckedIndices
-                    CatenameId = ""
-                    CatId = ""
-                    CatenameId = CateId(i)
-                    CatId = CategoryId(i)
+                    TickedIds = ""
+                    TickedNames = ""
+                    TickedIds = CateId(i)
+                    TickedNames = CategoryNames(i)
                     cmd = New SqlCommand("insert into ScreenManagement(ScreenName,Rank,Category_Id,Parent_id,Category_Name) values(@ScreenName,@Rank,@CategoryId,@ParentId,@CategoryName)", Conn)
                     cmd.Parameters.AddWithValue("@ScreenName", txtScreenName.Text)
                     cmd.Parameters.AddWithValue("@Rank", Ranks)
-                    cmd.Parameters.AddWithValue("@CategoryId", CatenameId)
+                    cmd.Parameters.AddWithValue("@CategoryId", TickedIds)
                     cmd.Parameters.AddWithValue("@ParentId", NewScreenId)
-                    cmd.Parameters.AddWithValue("@CategoryName", CatId)
+                    cmd.Parameters.AddWithValue("@CategoryName", TickedNames)
                     cmd.ExecuteNonQuery()
                     Ranks = Ranks + 1
                 Next
