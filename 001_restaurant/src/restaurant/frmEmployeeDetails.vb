@@ -180,16 +180,16 @@ Public Class frmEmployeeDetails
                 If ModConn.Conn.State = ConnectionState.Closed Then
                     ModConn.Conn.Open()
                 End If
-                Dim da5th As New SqlDataAdapter("Select * from Employeedetails where EmpId=@EmpId", Conn)
-                da5th.SelectCommand.Parameters.AddWithValue("@EmpId", txtEmpId.Text)
-                Dim ds5th As New DataSet
-                da5th.Fill(ds5th)
+                Dim daDuplicate As New SqlDataAdapter("Select * from Employeedetails where EmpId=@EmpId", Conn)
+                daDuplicate.SelectCommand.Parameters.AddWithValue("@EmpId", txtEmpId.Text)
+                Dim dsDuplicate As New DataSet
+                daDuplicate.Fill(dsDuplicate)
 
                 If Not Conn.State = ConnectionState.Closed Then
                     Conn.Close()
                 End If
 
-                If ds5th.Tables(0).Rows.Count > 0 Then
+                If dsDuplicate.Tables(0).Rows.Count > 0 Then
                     ModConn.Message("Employee ID already Exits,Please Enter Unique Id")
                     TabControl1.SelectedTab = TabPage1
                     txtEmpId.Focus()
@@ -202,17 +202,17 @@ Public Class frmEmployeeDetails
                 If ModConn.Conn.State = ConnectionState.Closed Then
                     ModConn.Conn.Open()
                 End If
-                Dim da5th As New SqlDataAdapter("Select * from Employeedetails where EmpId=@EmpId and id <>" & Val(lblEId.Text) & "", Conn)
-                da5th.SelectCommand.Parameters.AddWithValue("@EmpId", txtEmpId.Text)
+                Dim daDuplicate As New SqlDataAdapter("Select * from Employeedetails where EmpId=@EmpId and id <>" & Val(lblEId.Text) & "", Conn)
+                daDuplicate.SelectCommand.Parameters.AddWithValue("@EmpId", txtEmpId.Text)
 
-                Dim ds5th As New DataSet
-                da5th.Fill(ds5th)
+                Dim dsDuplicate As New DataSet
+                daDuplicate.Fill(dsDuplicate)
 
                 If Not Conn.State = ConnectionState.Closed Then
                     Conn.Close()
                 End If
 
-                If ds5th.Tables(0).Rows.Count > 0 Then
+                If dsDuplicate.Tables(0).Rows.Count > 0 Then
                     ModConn.Message("Employee ID already Exits,Please Enter Unique Id")
                     TabControl1.SelectedTab = TabPage1
                     txtEmpId.Focus()
@@ -305,16 +305,16 @@ Public Class frmEmployeeDetails
                     ModConn.Conn.Open()
 
                 End If
-                Dim da5th As New SqlDataAdapter("Select * from Employeedetails where DallasKey=@DallasKey", Conn)
-                da5th.SelectCommand.Parameters.AddWithValue("@DallasKey", txtDallasKey.Text)
-                Dim ds5th As New DataSet
-                da5th.Fill(ds5th)
+                Dim daDuplicate As New SqlDataAdapter("Select * from Employeedetails where DallasKey=@DallasKey", Conn)
+                daDuplicate.SelectCommand.Parameters.AddWithValue("@DallasKey", txtDallasKey.Text)
+                Dim dsDuplicate As New DataSet
+                daDuplicate.Fill(dsDuplicate)
 
                 If Not Conn.State = ConnectionState.Closed Then
                     Conn.Close()
                 End If
 
-                If ds5th.Tables(0).Rows.Count > 0 Then
+                If dsDuplicate.Tables(0).Rows.Count > 0 Then
                     ModConn.Message("Employee Passowrd already Exits,Please Enter Unique Password")
                     TabControl1.SelectedTab = TabPage2
                     txtDallasKey.Focus()
@@ -325,17 +325,17 @@ Public Class frmEmployeeDetails
                 If ModConn.Conn.State = ConnectionState.Closed Then
                     ModConn.Conn.Open()
                 End If
-                Dim da5th As New SqlDataAdapter("Select * from Employeedetails where DallasKey=@DallasKey and id <>" & Val(lblEId.Text) & "", Conn)
-                da5th.SelectCommand.Parameters.AddWithValue("@DallasKey", txtDallasKey.Text)
+                Dim daDuplicate As New SqlDataAdapter("Select * from Employeedetails where DallasKey=@DallasKey and id <>" & Val(lblEId.Text) & "", Conn)
+                daDuplicate.SelectCommand.Parameters.AddWithValue("@DallasKey", txtDallasKey.Text)
 
-                Dim ds5th As New DataSet
-                da5th.Fill(ds5th)
+                Dim dsDuplicate As New DataSet
+                daDuplicate.Fill(dsDuplicate)
 
                 If Not Conn.State = ConnectionState.Closed Then
                     Conn.Close()
                 End If
 
-                If ds5th.Tables(0).Rows.Count > 0 Then
+                If dsDuplicate.Tables(0).Rows.Count > 0 Then
                     ModConn.Message("Employee Passowrd already Exits,Please Enter Unique Password")
                     TabControl1.SelectedTab = TabPage2
                     txtDallasKey.Focus()

@@ -7,7 +7,7 @@ Public Class frmImportDataBase
     Dim dgcus As New frmCustomerManagement
 
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
-        Dim rowcount As Boolean
+        Dim rowExists As Boolean
         Try
             Connection()
             Dim cmd As SqlCommand
@@ -42,13 +42,13 @@ Public Class frmImportDataBase
                     Conn.Open()
                     dr = cmd.ExecuteReader(CommandBehavior.CloseConnection)
                     If dr.HasRows Then
-                        rowcount = True
+                        rowExists = True
                     Else
-                        rowcount = False
+                        rowExists = False
                     End If
                     dr.Close()
                     Conn.Close()
-                    If rowcount = True Then
+                    If rowExists = True Then
                         If Conn.State = ConnectionState.Closed Then
                             Conn.Open()
                         End If
@@ -91,13 +91,13 @@ Public Class frmImportDataBase
                     Conn.Open()
                     dr = cmd.ExecuteReader(CommandBehavior.CloseConnection)
                     If dr.HasRows Then
-                        rowcount = True
+                        rowExists = True
                     Else
-                        rowcount = False
+                        rowExists = False
                     End If
                     dr.Close()
                     Conn.Close()
-                    If rowcount = True Then
+                    If rowExists = True Then
                         If Conn.State = ConnectionState.Closed Then
                             Conn.Open()
                         End If

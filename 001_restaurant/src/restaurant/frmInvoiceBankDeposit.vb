@@ -108,7 +108,7 @@ Public Class frmInvoiceBankDeposit
     Sub LoadBankDeposit()
         Dim i, j, k As Object
         Dim mDate As String
-        Dim mStStr As Date
+        Dim mWeekStart As Date
 
         Try
             If Now.DayOfWeek <> DayOfWeek.Sunday Then
@@ -120,16 +120,16 @@ Public Class frmInvoiceBankDeposit
             End If
 
             If GWeekStartDay > GReportDate.DayOfWeek Then
-                mStStr = GReportDate.AddDays(((7 - (GWeekStartDay - GReportDate.DayOfWeek)) * -1))
+                mWeekStart = GReportDate.AddDays(((7 - (GWeekStartDay - GReportDate.DayOfWeek)) * -1))
             ElseIf GWeekStartDay = GReportDate.DayOfWeek Then
-                mStStr = GReportDate.Date
+                mWeekStart = GReportDate.Date
             ElseIf GWeekStartDay < GReportDate.DayOfWeek Then
-                mStStr = GReportDate.AddDays(GWeekStartDay - GReportDate.DayOfWeek)
+                mWeekStart = GReportDate.AddDays(GWeekStartDay - GReportDate.DayOfWeek)
             End If
 
             ' Offset of the week start from GReportDate, zero or negative; j then covers the six
             ' days after it.
-            i = (mStStr.Date - GReportDate.Date).Days
+            i = (mWeekStart.Date - GReportDate.Date).Days
             j = i + 6
 
             Dim DsBankDeposit As DataSet

@@ -194,12 +194,12 @@ Public Class frmInvoiceInputDetails
 
     Private Sub radYes_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radYes.CheckedChanged
         Try
-            Dim ob As Object = 0
+            Dim vatDivisor As Object = 0
             If radYes.Checked = True Then
-                ' GVatAmount is treated as a percentage here: at 20, ob is 1.2, so an amount of
+                ' GVatAmount is treated as a percentage here: at 20, vatDivisor is 1.2, so an amount of
                 ' 120 gives VAT 20.00 and net 100.00 less the discount.
-                ob = GVatAmount / 100 + 1
-                txtVatAmt.Text = FormatNumber(Val(txtIncVat.Text) - (Val(txtIncVat.Text) / ob), 2, TriState.True, TriState.UseDefault, TriState.False)
+                vatDivisor = GVatAmount / 100 + 1
+                txtVatAmt.Text = FormatNumber(Val(txtIncVat.Text) - (Val(txtIncVat.Text) / vatDivisor), 2, TriState.True, TriState.UseDefault, TriState.False)
                 txtNetAmt.Text = FormatNumber(Val(txtIncVat.Text) - Val(txtVatAmt.Text) - Val(txtDiscount.Text), 2, TriState.True, TriState.UseDefault, TriState.False)
             Else
                 txtVatAmt.Text = FormatNumber(Val(txtIncVat.Text), 2, TriState.True, TriState.UseDefault, TriState.False)

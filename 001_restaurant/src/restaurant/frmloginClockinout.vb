@@ -152,7 +152,7 @@ Public Class frmloginClockinout
                         If DsClockinout.Tables(1).Rows.Count <> 0 Then
                             StartTime = DsClockinout.Tables(2).Rows(0).Item(2)
                             EndTime = FormatDateTime(Now, DateFormat.GeneralDate)
-                            Dim diffTotalsec
+                            Dim totalMinutes
                             Dim Hours
 
                             ' A start later than the end is treated as a shift crossing midnight:
@@ -163,23 +163,22 @@ Public Class frmloginClockinout
                                 'getting minute difference + elapsedminute
 
                                 Dim diff = DateDiff(DateInterval.Minute, CDate(StartTime), CDate("23:59"))
-                                ' diffTotalsec starts as Nothing, which += treats as zero; it
-                                ' holds minutes, not seconds.
-                                diffTotalsec += diff + 1
+                                ' totalMinutes starts as Nothing, which += treats as zero.
+                                totalMinutes += diff + 1
 
                                 diff = DateDiff(DateInterval.Minute, CDate("00:00"), CDate(EndTime))
-                                diffTotalsec += diff
+                                totalMinutes += diff
 
                             Else
                                 Dim diff = DateDiff(DateInterval.Minute, StartTime, EndTime)
-                                diffTotalsec += diff
+                                totalMinutes += diff
                             End If
                             'getting hours
-                            Hours = Math.Floor(diffTotalsec / 60)
-                            diffTotalsec = diffTotalsec
+                            Hours = Math.Floor(totalMinutes / 60)
+                            totalMinutes = totalMinutes
                             Dim ClockinTotalminute = DsClockinout.Tables(1).Rows(0).Item(2)
                             Dim Hoursconvertmin = ClockinTotalminute / 60
-                            Dim GethoursMin = diffTotalsec / 60
+                            Dim GethoursMin = totalMinutes / 60
                             Dim ClockOutTotalMin = ClockinTotalminute * GethoursMin
                             Dim ClockOutNetMin = GethoursMin * ClockinTotalminute
 
@@ -187,7 +186,7 @@ Public Class frmloginClockinout
                             ' Worked minutes, whole hours and the product go in as one row; for
                             ' example, 165 minutes gives 2 hours and 2.75 times the clock-in
                             ' value.
-                            ObjClockInout.UpdateEmpStatus("UpdateTotalAmt", txtEmpId.Text, txtPwd.Text, GReportDate, 0, diffTotalsec, Hours, ClockOutNetMin)
+                            ObjClockInout.UpdateEmpStatus("UpdateTotalAmt", txtEmpId.Text, txtPwd.Text, GReportDate, 0, totalMinutes, Hours, ClockOutNetMin)
                             Me.Close()
                             ' With GClockExit set, End stops the application straight away, so the
                             ' main-screen reset below never runs.
