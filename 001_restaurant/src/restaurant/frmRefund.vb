@@ -471,9 +471,9 @@ Public Class frmRefund
             Dim i
             pnlCard.Visible = True
             btnMore.Visible = True
-            Dim seAttend As New Settings()
+            Dim ObjSettings As New Settings()
             Dim dsView As New DataSet()
-            dsView = seAttend.CardManagement("Details", 0, "", 0)
+            dsView = ObjSettings.CardManagement("Details", 0, "", 0)
             FlowCard.Controls.Clear()
             ' ReDim with Count makes one more slot than there are cards. The last slot stays
             ' empty.
