@@ -70,7 +70,7 @@ Public Class CourierCardForm
         sorgula()
     End Sub
 
-    Private Sub frmsbtmasa_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub CourierCardForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         sorgula()
     End Sub
 

@@ -67,7 +67,7 @@ Public Class CustomerForm
     ''' <summary>
     ''' The boxes start empty, so the first load lists all customers.
     ''' </summary>
-    Private Sub frmsbtmasa_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub CustomerForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         sorgula()
     End Sub
 

@@ -24,7 +24,7 @@ Public Class frmlstmusteriliste
         End Try
     End Sub
 
-    Private Sub frmlstmasaliste_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmlstmusteriliste_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         musteridoldur()
     End Sub
 

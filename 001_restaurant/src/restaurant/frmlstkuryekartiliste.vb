@@ -20,7 +20,7 @@ Public Class frmlstkuryekartiliste
 
         End Try
     End Sub
-    Private Sub frmlstmasaliste_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmlstkuryekartiliste_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         kuryedoldur()
 
