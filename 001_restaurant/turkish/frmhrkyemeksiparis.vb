@@ -129,8 +129,8 @@ Public Class frmhrkyemeksiparis
             fis.TableName = "Table"
             ds.Tables.Add(fis)
             Dim rpr As New Report
-            rpr.RegisterData(ds)
             rpr.Load(My.Settings.ReportFolder & "yemeksipariskucuk.frx")
+            rpr.RegisterData(ds)
             rpr.AutoFillDataSet = True
             rpr.Show()
             frmhrkmasasiparis.VeritabanindanResimleriGetir()

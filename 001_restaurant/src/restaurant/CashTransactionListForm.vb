@@ -451,8 +451,8 @@ Public Class frmlstkasaliste
         ' to that name.
         adp.Fill(ds)
         Dim rpr As New FastReport.Report
-        rpr.RegisterData(ds)
         rpr.Load(My.Settings.ReportFolder & "yemeksipariskasaislem.frx")
+        rpr.RegisterData(ds)
         rpr.AutoFillDataSet = True
         rpr.Show()
     End Sub

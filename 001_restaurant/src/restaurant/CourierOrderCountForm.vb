@@ -110,9 +110,9 @@ Public Class rpkuryedurumkurye
             Dim DS As New DataSet
             SD.Fill(DS)
             Dim rprr As New FastReport.Report
-            rprr.RegisterData(DS)
             ' The report layout is loaded from this fixed path and must exist there.
             rprr.Load(My.Settings.ReportFolder & "kuryesiparissayisi.frx")
+            rprr.RegisterData(DS)
             rprr.AutoFillDataSet = True
             rprr.Show()
         Catch ex As Exception

@@ -150,9 +150,9 @@ Public Class rpkasadurum
             da.Fill(ds)
             Dim report As New FastReport.Report
 
-            report.RegisterData(ds)
 
             report.Load(My.Settings.ReportFolder & "yemeksipariskasadurumraporu.frx")
+            report.RegisterData(ds)
 
             report.AutoFillDataSet = True
             report.Show()

@@ -122,8 +122,8 @@ Public Class rpmasadurum
             Dim ds As New DataSet
             da.Fill(ds)
             Dim rpr As New Report
-            rpr.RegisterData(ds)
             rpr.Load(My.Settings.ReportFolder & "masayemeksiparissayisi.frx")
+            rpr.RegisterData(ds)
             rpr.AutoFillDataSet = True
             rpr.Show()
         Catch ex As Exception

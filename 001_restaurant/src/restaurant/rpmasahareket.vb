@@ -132,8 +132,8 @@ Public Class rpmasahareket
             Dim ds As New DataSet
             detay.Fill(ds)
             Dim rapor As New FastReport.Report
-            rapor.RegisterData(ds)
             rapor.Load(My.Settings.ReportFolder & "yemeksipariskucuk.frx")
+            rapor.RegisterData(ds)
             rapor.AutoFillDataSet = True
             rapor.Show()
         Catch ex As Exception
