@@ -410,8 +410,11 @@ select SCOPE_IDENTITY()"
         Dim toplamMiktar As Decimal       ' miktar değerlerini toplamak için
         Dim toplamTutar As Decimal       ' Tutar değerlerini toplamak için
 
-        sql = "SELECT SUM(miktar) AS ToplamMiktar  FROM hrk_siparisdetaykurye WHERE siparisbaslik_id=" & txt_int_siparis_id.Text
-        dt = vtb.oku_tabloya(sql)
+        sql = "SELECT SUM(miktar) AS ToplamMiktar  FROM hrk_siparisdetaykurye WHERE siparisbaslik_id=@siparisbaslik_id"
+        Dim da As New SqlDataAdapter(sql, vtb.CreateConnection())
+        da.SelectCommand.Parameters.Add("@siparisbaslik_id", SqlDbType.Int).Value = txt_int_siparis_id.Text
+        dt = New DataTable
+        da.Fill(dt)
         dr = dt.Rows(0)
         If IsDBNull(dr("ToplamMiktar")) Then
             toplamMiktar = txt_int_toplammiktar.Text
@@ -424,8 +427,10 @@ select SCOPE_IDENTITY()"
         End If
 
 
-        sql = "SELECT SUM(tutar) AS ToplamTutar  FROM hrk_siparisdetaykurye WHERE siparisbaslik_id=" & txt_int_siparis_id.Text
-        dt = vtb.oku_tabloya(sql)
+        sql = "SELECT SUM(tutar) AS ToplamTutar  FROM hrk_siparisdetaykurye WHERE siparisbaslik_id=@siparisbaslik_id"
+        da.SelectCommand.CommandText = sql
+        dt = New DataTable
+        da.Fill(dt)
         dr = dt.Rows(0)
         If IsDBNull(dr("ToplamTutar")) Then
             toplamTutar = txt_mny_toplamtutar.Text
@@ -519,9 +524,11 @@ select SCOPE_IDENTITY()"
 
     Private Sub txt_nva_kurye_id_TextChanged(sender As Object, e As EventArgs) Handles txt_int_kurye_id.TextChanged
         lbluyari.Text = ""
-        sql = "select * from sbt_kurye where kurye_id=" & txt_int_kurye_id.Text & ""
-
-        dt = vtb.oku_tabloya(sql)
+        sql = "select * from sbt_kurye where kurye_id=@kurye_id"
+        Dim da As New SqlDataAdapter(sql, vtb.CreateConnection())
+        da.SelectCommand.Parameters.Add("@kurye_id", SqlDbType.NVarChar).Value = txt_int_kurye_id.Text
+        dt = New DataTable
+        da.Fill(dt)
         If dt.Rows.Count > 0 Then
             dr = dt.Rows(0)
 
@@ -540,9 +547,11 @@ select SCOPE_IDENTITY()"
 
     Private Sub txt_int_musteri_id_TextChanged(sender As Object, e As EventArgs) Handles txt_int_musteri_id.TextChanged
         lbluyari.Text = ""
-        sql = "select * from tbl_musteri where musteri_id=" & txt_int_musteri_id.Text & ""
-
-        dt = vtb.oku_tabloya(sql)
+        sql = "select * from tbl_musteri where musteri_id=@musteri_id"
+        Dim da As New SqlDataAdapter(sql, vtb.CreateConnection())
+        da.SelectCommand.Parameters.Add("@musteri_id", SqlDbType.NVarChar).Value = txt_int_musteri_id.Text
+        dt = New DataTable
+        da.Fill(dt)
         If dt.Rows.Count > 0 Then
             dr = dt.Rows(0)
 
@@ -562,17 +571,20 @@ select SCOPE_IDENTITY()"
 
     Private Sub txt_int_siparis_id_TextChanged(sender As Object, e As EventArgs) Handles txt_int_siparis_id.TextChanged
         lbluyari.Text = ""
-        sql = "set dateformat dmy select * from view_siparisbaslikkurye where siparisbaslik_id=" & txt_int_siparis_id.Text & ""
-
-        dt = vtb.oku_tabloya(sql)
+        sql = "set dateformat dmy select * from view_siparisbaslikkurye where siparisbaslik_id=@siparisbaslik_id"
+        Dim da As New SqlDataAdapter(sql, vtb.CreateConnection())
+        da.SelectCommand.Parameters.Add("@siparisbaslik_id", SqlDbType.Int).Value = txt_int_siparis_id.Text
+        dt = New DataTable
+        da.Fill(dt)
         If dt.Rows.Count > 0 Then
             dr = dt.Rows(0)
             txt_int_toplammiktar.Text = dr("toplammiktar").ToString
             txt_mny_toplamtutar.Text = dr("toplamtutar").ToString
 
-            sql = "Select * from view_siparisdetaykurye where 1=1 And siparisbaslik_id=" & txt_int_siparis_id.Text & ""
-
-            dt = vtb.oku_tabloya(sql)
+            sql = "Select * from view_siparisdetaykurye where 1=1 And siparisbaslik_id=@siparisbaslik_id"
+            da.SelectCommand.CommandText = sql
+            dt = New DataTable
+            da.Fill(dt)
             dgv_tbl_stokhareket.DataSource = dt
 
         End If
@@ -615,8 +627,11 @@ select SCOPE_IDENTITY()"
             Dim toplamMiktar As Decimal
             Dim toplamTutar As Decimal
 
-            sql = "SELECT SUM(miktar) AS ToplamMiktar  FROM hrk_siparisdetaykurye WHERE siparisbaslik_id=" & txt_int_siparis_id.Text
-            dt = vtb.oku_tabloya(sql)
+            sql = "SELECT SUM(miktar) AS ToplamMiktar  FROM hrk_siparisdetaykurye WHERE siparisbaslik_id=@siparisbaslik_id"
+            Dim da As New SqlDataAdapter(sql, vtb.CreateConnection())
+            da.SelectCommand.Parameters.Add("@siparisbaslik_id", SqlDbType.Int).Value = txt_int_siparis_id.Text
+            dt = New DataTable
+            da.Fill(dt)
             dr = dt.Rows(0)
             If IsDBNull(dr("ToplamMiktar")) Then
                 toplamMiktar = txt_int_toplammiktar.Text
@@ -629,8 +644,10 @@ select SCOPE_IDENTITY()"
             End If
 
 
-            sql = "SELECT SUM(tutar) AS ToplamTutar  FROM hrk_siparisdetaykurye WHERE siparisbaslik_id=" & txt_int_siparis_id.Text
-            dt = vtb.oku_tabloya(sql)
+            sql = "SELECT SUM(tutar) AS ToplamTutar  FROM hrk_siparisdetaykurye WHERE siparisbaslik_id=@siparisbaslik_id"
+            da.SelectCommand.CommandText = sql
+            dt = New DataTable
+            da.Fill(dt)
             dr = dt.Rows(0)
             If IsDBNull(dr("ToplamTutar")) Then
                 toplamTutar = txt_mny_toplamtutar.Text
@@ -754,9 +771,12 @@ select SCOPE_IDENTITY()"
         Try
             st = ""
 
-            st = "select siparisdetay_id,siparisbaslik_id,yemek_id,yemekadi,miktar,birimfiyat,tutar  from view_siparisdetaykurye where 1=1 And siparisbaslik_id= " & txt_int_siparis_id.Text & ""
-
-            dgv_tbl_stokhareket.DataSource = vtb.oku_tabloya(st)
+            st = "select siparisdetay_id,siparisbaslik_id,yemek_id,yemekadi,miktar,birimfiyat,tutar  from view_siparisdetaykurye where 1=1 And siparisbaslik_id=@siparisbaslik_id"
+            Dim da As New SqlDataAdapter(st, vtb.CreateConnection())
+            da.SelectCommand.Parameters.Add("@siparisbaslik_id", SqlDbType.Int).Value = txt_int_siparis_id.Text
+            Dim tablo As New DataTable
+            da.Fill(tablo)
+            dgv_tbl_stokhareket.DataSource = tablo
 
 
         Catch ex As Exception
@@ -828,8 +848,11 @@ select SCOPE_IDENTITY()"
                     Dim toplamMiktar As Decimal       ' miktar değerlerini toplamak için
                     Dim toplamTutar As Decimal       ' Tutar değerlerini toplamak için
 
-                    sql = "SELECT SUM(miktar) AS ToplamMiktar  FROM hrk_siparisdetaykurye WHERE siparisbaslik_id=" & txt_int_siparis_id.Text
-                    dt = vtb.oku_tabloya(sql)
+                    sql = "SELECT SUM(miktar) AS ToplamMiktar  FROM hrk_siparisdetaykurye WHERE siparisbaslik_id=@siparisbaslik_id"
+                    Dim da As New SqlDataAdapter(sql, vtb.CreateConnection())
+                    da.SelectCommand.Parameters.Add("@siparisbaslik_id", SqlDbType.Int).Value = txt_int_siparis_id.Text
+                    dt = New DataTable
+                    da.Fill(dt)
                     dr = dt.Rows(0)
                     If IsDBNull(dr("ToplamMiktar")) Then
                         toplamMiktar = txt_int_toplammiktar.Text
@@ -842,8 +865,10 @@ select SCOPE_IDENTITY()"
                     End If
 
 
-                    sql = "SELECT SUM(tutar) AS ToplamTutar  FROM hrk_siparisdetaykurye WHERE siparisbaslik_id=" & txt_int_siparis_id.Text
-                    dt = vtb.oku_tabloya(sql)
+                    sql = "SELECT SUM(tutar) AS ToplamTutar  FROM hrk_siparisdetaykurye WHERE siparisbaslik_id=@siparisbaslik_id"
+                    da.SelectCommand.CommandText = sql
+                    dt = New DataTable
+                    da.Fill(dt)
                     dr = dt.Rows(0)
                     If IsDBNull(dr("ToplamTutar")) Then
                         toplamTutar = txt_mny_toplamtutar.Text
@@ -890,8 +915,11 @@ select SCOPE_IDENTITY()"
                     Dim toplamMiktar As Decimal       ' miktar değerlerini toplamak için
                     Dim toplamTutar As Decimal       ' Tutar değerlerini toplamak için
 
-                    sql = "SELECT SUM(miktar) AS ToplamMiktar  FROM hrk_siparisdetaykurye WHERE siparisbaslik_id=" & txt_int_siparis_id.Text
-                    dt = vtb.oku_tabloya(sql)
+                    sql = "SELECT SUM(miktar) AS ToplamMiktar  FROM hrk_siparisdetaykurye WHERE siparisbaslik_id=@siparisbaslik_id"
+                    Dim da As New SqlDataAdapter(sql, vtb.CreateConnection())
+                    da.SelectCommand.Parameters.Add("@siparisbaslik_id", SqlDbType.Int).Value = txt_int_siparis_id.Text
+                    dt = New DataTable
+                    da.Fill(dt)
                     dr = dt.Rows(0)
                     If IsDBNull(dr("ToplamMiktar")) Then
                         toplamMiktar = txt_int_toplammiktar.Text
@@ -904,8 +932,10 @@ select SCOPE_IDENTITY()"
                     End If
 
 
-                    sql = "SELECT SUM(tutar) AS ToplamTutar  FROM hrk_siparisdetaykurye WHERE siparisbaslik_id=" & txt_int_siparis_id.Text
-                    dt = vtb.oku_tabloya(sql)
+                    sql = "SELECT SUM(tutar) AS ToplamTutar  FROM hrk_siparisdetaykurye WHERE siparisbaslik_id=@siparisbaslik_id"
+                    da.SelectCommand.CommandText = sql
+                    dt = New DataTable
+                    da.Fill(dt)
                     dr = dt.Rows(0)
                     If IsDBNull(dr("ToplamTutar")) Then
                         toplamTutar = txt_mny_toplamtutar.Text
