@@ -51,8 +51,8 @@ Public Class CourierOrderForm
                 Dim ds As New DataSet
                 da.Fill(ds)
                 Dim rpr As New Report
-                rpr.RegisterData(ds)
                 rpr.Load(My.Settings.ReportFolder & "yemeksipariskucukkurye.frx")
+                rpr.RegisterData(ds)
                 rpr.AutoFillDataSet = True
                 rpr.Show()
             Catch ex As Exception
@@ -495,8 +495,8 @@ select SCOPE_IDENTITY()"
             Dim ds As New DataSet
             da.Fill(ds)
             Dim rpr As New Report
-            rpr.RegisterData(ds)
             rpr.Load(My.Settings.ReportFolder & "yemeksipariskucukkurye.frx")
+            rpr.RegisterData(ds)
             rpr.AutoFillDataSet = True
             rpr.Show()
         Catch ex As Exception
@@ -749,8 +749,8 @@ select SCOPE_IDENTITY()"
                 Dim ds As New DataSet
                 da.Fill(ds)
                 Dim rpr As New Report
-                rpr.RegisterData(ds)
                 rpr.Load(My.Settings.ReportFolder & "yemeksipariskucukkurye.frx")
+                rpr.RegisterData(ds)
                 rpr.AutoFillDataSet = True
                 rpr.Show()
             Catch ex As Exception

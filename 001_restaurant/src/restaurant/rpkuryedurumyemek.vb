@@ -122,7 +122,7 @@ Public Class rpkuryedurumyemek
             Dim ds As New DataSet()
             da.Fill(ds)
             Dim rapor As New FastReport.Report
-            ' The data must be registered before Load or Design so the report can bind to the
+            ' The data must be registered before Design so the report can bind to the
             ' query's table.
             rapor.RegisterData(ds)
             rapor.Design(True)
@@ -140,8 +140,8 @@ Public Class rpkuryedurumyemek
             Dim ds As New DataSet()
             da.Fill(ds)
             Dim rapor As New FastReport.Report
-            rapor.RegisterData(ds)
             rapor.Load(My.Settings.ReportFolder & "kuryeyemeksiparissayisi.frx")
+            rapor.RegisterData(ds)
             ' Lets the report fill its registered data itself when it runs.
             rapor.AutoFillDataSet = True
             rapor.Show()
