@@ -100,8 +100,9 @@ Public Class frmlstkuryeislemliste
             sql = "set dateformat dmy select siparisbaslik_id,kurye_id,musteri_id,tarih,saat,siparisno,odemedurumu_id,odemedurumu,toplammiktar,toplamtutar from view_siparisbaslikkurye where 1=1 " + sql + " order by tarih desc,saat desc"
             dt = vtb.oku_tabloya(sql)
             dgv_siparisliste.DataSource = dt
-            ' At this point sql holds the list query, so the filter clause is rebuilt before it is
-            ' appended to the total query.
+            ' At this point sql holds the list query, so it is emptied and the filter clause rebuilt
+            ' before it is appended to the total query.
+            sql = ""
             If txt_nva_siparisno.Text <> "" Then
                 sql = " and siparisno = '" + txt_nva_siparisno.Text.Replace("'", "''") + "'"
             End If
@@ -213,6 +214,7 @@ Public Class frmlstkuryeislemliste
             sql = "set dateformat dmy select siparisbaslik_id,kurye_id,musteri_id,tarih,saat,siparisno,odemedurumu_id,odemedurumu,toplammiktar,toplamtutar from view_siparisbaslikkurye where 1=1 " + sql + " order by tarih desc,saat desc"
             dt = vtb.oku_tabloya(sql)
             dgv_siparisliste.DataSource = dt
+            sql = ""
             If txt_nva_kurye.Text <> "" Then
                 sql = " and concat(kuryeadi,kuryesoyadi) like '" + txt_nva_kurye.Text.Replace(" ", "").Replace("'", "''") + sr + "'"
             End If
@@ -269,6 +271,7 @@ Public Class frmlstkuryeislemliste
             sql = "select  siparisbaslik_id,kurye_id,musteri_id,tarih,saat,siparisno,odemedurumu_id,odemedurumu,toplammiktar,toplamtutar from view_siparisbaslikkurye where 1=1 " + sql + " order by tarih desc,saat desc"
             dt = vtb.oku_tabloya(sql)
             dgv_siparisliste.DataSource = dt
+            sql = ""
 
             If ddl_int_odemedurumu_id.Text <> "" Then
                 sql = " and odemedurumu='" + ddl_int_odemedurumu_id.Text.Replace("'", "''") + "'"
