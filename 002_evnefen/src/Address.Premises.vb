@@ -204,11 +204,11 @@ notadded3:
                                 GoTo notvoid
                             End If
                             If parser2.Length <> parser5.Length Then
-                                For counter3 = 0 To parser2.Length - 1
-                                    If counter1 > parser5.Length - 1 Then
+                                For counter3 = 0 To Math.Max(parser2.Length, parser5.Length) - 1
+                                    If counter3 > parser5.Length - 1 Then
                                         searcher_string = searcher_string & "|" & split_prem(Trim(parser2(counter3)))
-                                    ElseIf counter1 > parser2.Length - 1 Then
-                                        searcher_string = searcher_string & Trim(parser5(counter3)) & "|;"
+                                    ElseIf counter3 > parser2.Length - 1 Then
+                                        searcher_string = searcher_string & Trim(parser5(counter3)) & "||;"
                                     Else
                                         searcher_string = searcher_string & Trim(parser5(counter3)) & "|" & split_prem(Trim(parser2(counter3)))
                                     End If
@@ -238,11 +238,11 @@ notvoid:
                                 GoTo notvoid0
                             End If
                             If parser2.Length <> parser5.Length Then
-                                For counter3 = 0 To parser2.Length - 1
-                                    If counter1 > parser5.Length - 1 Then
+                                For counter3 = 0 To Math.Max(parser2.Length, parser5.Length) - 1
+                                    If counter3 > parser5.Length - 1 Then
                                         searcher_string = searcher_string & "|" & split_prem(Trim(parser2(counter3)))
-                                    ElseIf counter1 > parser2.Length - 1 Then
-                                        searcher_string = searcher_string & Trim(parser5(counter3)) & "|;"
+                                    ElseIf counter3 > parser2.Length - 1 Then
+                                        searcher_string = searcher_string & Trim(parser5(counter3)) & "||;"
                                     Else
                                         searcher_string = searcher_string & Trim(parser5(counter3)) & "|" & split_prem(Trim(parser2(counter3)))
                                     End If
@@ -270,11 +270,11 @@ notvoid0:
                                 GoTo notvoid01
                             End If
                             If parser2.Length <> parser5.Length Then
-                                For counter3 = 0 To parser2.Length - 1
-                                    If counter1 > parser5.Length - 1 Then
+                                For counter3 = 0 To Math.Max(parser2.Length, parser5.Length) - 1
+                                    If counter3 > parser5.Length - 1 Then
                                         searcher_string = searcher_string & "|" & split_prem(Trim(parser2(counter3)))
-                                    ElseIf counter1 > parser2.Length - 1 Then
-                                        searcher_string = searcher_string & Trim(parser5(counter3)) & "|;"
+                                    ElseIf counter3 > parser2.Length - 1 Then
+                                        searcher_string = searcher_string & Trim(parser5(counter3)) & "||;"
                                     Else
                                         searcher_string = searcher_string & Trim(parser5(counter3)) & "|" & split_prem(Trim(parser2(counter3)))
                                     End If
