@@ -329,7 +329,7 @@ Public Class BackOffice
 
     Public Function GetWebsettings() As DataSet
         Dim ds As New DataSet
-        Using SQLCmd As New SqlClient.SqlCommand("GetRestaurantJobTitle", Conn), da As New SqlClient.SqlDataAdapter
+        Using SQLCmd As New SqlClient.SqlCommand("WebOrderSettings", Conn), da As New SqlClient.SqlDataAdapter
             SQLCmd.CommandType = CommandType.StoredProcedure
             OpenConnection()
             SQLCmd.Parameters.Add(New SqlParameter("@GetValue", "Details"))

@@ -550,6 +550,12 @@ Public Class BackOfficeTests
     End Sub
 
     <Fact>
+    Public Sub BackOfficeReadsTheWebSettings()
+        Dim web = OnUi(Function() New BackOffice().GetWebsettings()).Tables(0)
+        Assert.Equal(DbValue("SELECT ServerName FROM WebOrderSettings ORDER BY id"), web.Rows(0)("ServerName"))
+    End Sub
+
+    <Fact>
     Public Sub ADiscountReasonIsAddedAndDeleted()
         Dim count As Integer
         InBackOffice("Management", {"Discount Reason"},
