@@ -5,7 +5,7 @@ Namespace Restaurant
 ''' <summary>
 ''' Each method maps its arguments one-to-one onto a stored procedure and runs it on the shared
 ''' Conn. It opens Conn only if closed and closes it afterwards, so the next call finds it closed.
-''' Database errors reach the caller, except in GetRestaurantMenuProductCode.
+''' Database errors reach the caller.
 ''' </summary>
 Public Class Category
 
@@ -259,15 +259,12 @@ Public Class Category
             Else
                 If Conn.State = ConnectionState.Closed Then Conn.Open()
                 Cmd.ExecuteNonQuery()
-                If Conn.State = ConnectionState.Open Then Conn.Close()
             End If
 
 
-        Catch ex As Exception
-
+        Finally
+            If Conn.State = ConnectionState.Open Then Conn.Close()
         End Try
-        ' Any exception is dropped above, so a failed call also returns an empty or partly filled
-        ' DataSet.
         Return Ds
     End Function
 

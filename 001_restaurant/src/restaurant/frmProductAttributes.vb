@@ -143,7 +143,7 @@ Public Class frmProductAttributes
                 End If
             End If
         Catch ex As Exception
-
+            Message(ex.Message)
         End Try
     End Sub
 
