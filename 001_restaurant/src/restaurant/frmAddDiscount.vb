@@ -6,8 +6,9 @@ Public Class frmAddDiscount
     Dim ObjEpos As New Epos
     Dim IsPreset As Boolean
     ''' <summary>
-    ''' Holds the percent digits keyed so far. It starts as 0, and &amp; turns it into text, so
-    ''' keying 1 then 5 gives "015", which Val reads as 15. Every clearing path sets it back to 0.
+    ''' Holds the keys pressed so far, of the percent or of the amount. It starts as 0, and &amp;
+    ''' turns it into text, so keying 1 then 5 gives "015", which Val reads as 15. Every clearing
+    ''' path sets it back to 0.
     ''' </summary>
     Dim Value
 
@@ -76,9 +77,12 @@ Public Class frmAddDiscount
                 ' Strikeout marks the label of the mode not in use.
                 lblPercentAmt.Font = New Font("Times New Roman", 15.75!, FontStyle.Strikeout, GraphicsUnit.Point, CType(0, Byte))
                 lblDiscountAmt.Font = New Font("Times New Roman", 15.75!, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
-                ' The digit is appended to the whole-number value now shown, e.g. "5.00" then key
-                ' 2 gives "52", shown as 52.00.
-                lblDiscountAmt.Text = Val(lblDiscountAmt.Text) & Val(vbtn.Text)
+                ' The key is appended to the text keyed so far, kept in Value, so 5 then . then 2
+                ' gives "5.2", shown as 5.20. Where a preset or a refusal has changed the amount
+                ' shown, keying goes on from that amount, e.g. preset 10 then key 5 gives 105.00.
+                If Val(Value) <> Val(lblDiscountAmt.Text) Then Value = Val(lblDiscountAmt.Text)
+                Value = Value & vbtn.Text
+                lblDiscountAmt.Text = Val(Value)
                 ' A discount equal to the bill is allowed and brings the total to 0.00. Only a
                 ' larger one is refused.
                 If GTotal < Val(lblDiscountAmt.Text) Then

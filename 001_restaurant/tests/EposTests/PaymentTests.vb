@@ -62,6 +62,32 @@ Public Class PaymentTests
         End Try
     End Sub
 
+    ' In amount mode the point key keeps its place: 1 . 5 gives a 1.50 discount.
+    <Fact>
+    Public Sub DiscountAmountTakesADecimalPoint()
+        Reset()
+        Dim b = NewBill()
+        Dim keyed As String = Nothing, discount As String = Nothing
+        Try
+            Pay(True, Sub(p)
+                          Answer(Of frmAddDiscount)(Sub(d)
+                                                        OrderTests.Tap(d.btn1)
+                                                        OrderTests.Tap(d.btnDot)
+                                                        OrderTests.Tap(d.btn5)
+                                                        keyed = d.lblDiscountAmt.Text
+                                                        OrderTests.Tap(d.btnOk)
+                                                    End Sub)
+                          OrderTests.Tap(p.btnDiscount)
+                          discount = p.lblDiscount.Text
+                          p.Close()
+                      End Sub)
+            Assert.Equal(New String() {"1.50", "1.50"}, New String() {keyed, discount})
+            Assert.Empty(Unanswered)
+        Finally
+            OrderTests.RemoveBill(b)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub CardPaysEarnsPointsAndTooSmallATenderIsRefused()
         Reset()
