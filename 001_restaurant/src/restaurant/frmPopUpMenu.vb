@@ -248,9 +248,9 @@ Public Class frmPopUpMenu
                 frmEposMenu.LoadTempOrderList()
                 frmEposMenu.SelectionTotal()
             Else
-                ' Removal reads cell 5 of the row currently selected in the order grid. With no
-                ' row selected, this throws, and the error is shown through ModConn.Message.
-                ObjEpos.AddUpdateRestaurantSelectedItem(0, frmEposMenu.dgViewSelectedItem.Rows(frmEposMenu.dgViewSelectedItem.SelectedRows(0).Index).Cells(5).Value, GReportDate, " - " & btnCaption.Text, ProductCode, 0, VatPrice, 0, Date.Now, False, GStaffcode, 1, 0, GTillNo, "DeletePop", PopUpId)
+                ' Removal finds the option's line by this bill, its text, product and PopUpId, as
+                ' it was added, whichever row of the order grid is selected.
+                ObjEpos.AddUpdateRestaurantSelectedItem(0, Val(GBillNO), GReportDate, " - " & btnCaption.Text, ProductCode, 0, VatPrice, 0, Date.Now, False, GStaffcode, 1, 0, GTillNo, "DeletePop", PopUpId)
 
                 ' Reached only when the delete call did not throw, so the button turns white only
                 ' after that call.

@@ -186,6 +186,39 @@ Public Class OrderTests
         End Try
     End Sub
 
+    ' An option tapped again is taken off the order, also where the grid's first row, selected after
+    ' the option's reload, is a line already sent to the kitchen.
+    <Fact>
+    Public Sub OptionTappedAgainIsTakenOff()
+        Reset()
+        LogIn()
+        SeedMenu()
+        Dim bill = PendingBill()
+        Dim sent = DbValue("SELECT GREATEST(COALESCE(MAX(Id), 0), (SELECT AUTO_INCREMENT FROM information_schema.TABLES WHERE TABLE_SCHEMA = DATABASE() AND LOWER(TABLE_NAME) = 'tempselecteditem')) + 1000 FROM SelectedItem")
+        Db("INSERT INTO SelectedItem (Id, Bill_No, Bill_Date, Item, Item_Code, Qty, Amount, PrinterId, itemno) VALUES (@p0, @p1, NOW(), 'Test Water', 1, 1, 1, ',1', 1)", sent, bill)
+        Try
+            Answer(Of frmEposMenu)(Sub(f)
+                                       Tap(Btn(f.pnlButtonsCategory, "Test Pizzas"))
+                                       Tap(Btn(f.pnlSubButtons, "Test Classic"))
+                                       Answer(Of frmPopUpMenu)(Sub(p)
+                                                                   Tap(Btn(p.pnlButtons, "Test Size"))
+                                                                   Tap(Btn(p.pnlButtons, "Large"))
+                                                                   Tap(Btn(p.pnlButtons, "Large"))
+                                                                   p.Close()
+                                                               End Sub)
+                                       Tap(Btn(f.pnlProductButton, "Margherita"))
+                                       f.Close()
+                                   End Sub)
+            OnUi(Sub() Global.My.MyProject.Forms.frmEposMenu.ShowDialog())
+            Assert.Equal(0, PendingAnswers())
+            Assert.Equal(New String() {"Margherita"}, Db("SELECT Item FROM TempSelectedItem WHERE Bill_No = @p0", bill).Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString).ToArray())
+            Assert.Empty(Unanswered)
+        Finally
+            RemoveBill(bill)
+            RemoveMenu()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub QuantityAndRemovalChangeTheTotals()
         Reset()
