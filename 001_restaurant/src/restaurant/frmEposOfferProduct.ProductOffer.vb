@@ -278,11 +278,10 @@ Partial Public Class frmEposOfferProduct
                         ' The remainder stays 0 when Buycount does not exceed one deal.
                         remainder = Buycount Mod Convert.ToInt32(getbuy + getoff)
                     End If
-                    ' '/' divides as floating point, and storing into an Integer rounds to nearest
-                    ' with ties to even, not down. With a deal of 3, Buycount 7 gives 2.33 and so
-                    ' 2, and Buycount 8 gives 2.67 and so 3. With a deal of 2, Buycount 5 gives 2
-                    ' and Buycount 7 gives 4.
-                    Dim dealCount As Integer = Buycount / Convert.ToInt32(getbuy + getoff)
+                    ' The remainder is taken off first, so whole deals are counted: with a deal of
+                    ' 3, Buycount 7 and 8 both give 2. Within one deal the division rounds to
+                    ' nearest, so Buycount 2 on a deal of 3 gives 1.
+                    Dim dealCount As Integer = (Buycount - remainder) / Convert.ToInt32(getbuy + getoff)
                     If Buycount >= getbuy And remainder = 0 Then
                         If dealCount > 0 Then
                             If getoffcat = "BG" Then
@@ -651,10 +650,10 @@ Partial Public Class frmEposOfferProduct
                 ElseIf OfferCat = "MM" Then
                     If getbuyprod = "Same" Then
                         Dim remainder As Integer = Buycount Mod Convert.ToInt32(getbuy)
-                        Dim dealCount As Integer = Buycount / Convert.ToInt32(getbuy)
+                        Dim dealCount As Integer = (Buycount - remainder) / Convert.ToInt32(getbuy)
                         Dim OfferPrice As Decimal = getoff
                         ' Whole sets go on this row at the set price. With 3 for 10.00 and
-                        ' Buycount 7, that is 2 sets, or 6 items for 20.00, and the remainder of 1
+                        ' Buycount 8, that is 2 sets, or 6 items for 20.00, and the remainder of 2
                         ' goes on a new row at list price.
                         dgViewSelectedItem.Rows(rowIndex).Cells("Qty1").Value = getbuy * dealCount
                         dgViewSelectedItem.Rows(rowIndex).Cells("TotalAmount").Value = OfferPrice * dealCount

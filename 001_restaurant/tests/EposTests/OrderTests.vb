@@ -219,6 +219,44 @@ Public Class OrderTests
         End Try
     End Sub
 
+    ' Buy same 2 get 1 with eight colas on the offer: two whole deals, and the remainder of 2 makes a
+    ' third, so the row holds 9 colas charged as 6.
+    <Fact>
+    Public Sub BuySameOfferCountsWholeDeals()
+        Reset()
+        LogIn()
+        SeedMenu()
+        Dim bill = PendingBill()
+        Dim offer = DbValue("INSERT INTO Offers (OfferName, BuyProduct, Buy, OfferCategory, Offer, OfferedBy, StartDate, EndDate) VALUES ('Test Buy Same 2 Get 1', 'Same', 2, 'BG', 1, 'Number', NOW() - INTERVAL 1 DAY, NOW() + INTERVAL 1 DAY); SELECT LAST_INSERT_ID()")
+        Db("INSERT INTO OfferProduct (DisId, product_code) SELECT @p0, product_code FROM Menu WHERE Product_Name = 'Cola' AND Categ_id IN (SELECT Id FROM Category WHERE Catg_Name = 'Test Classic')", offer)
+        Dim needOffer = OnUi(Function() ModConn.GNeedOffer)
+        OnUi(Sub() ModConn.GNeedOffer = True)
+        Try
+            Answer(Of frmEposMenu)(Sub(f)
+                                       Answer(Of frmEposOfferProduct)(Sub(o)
+                                                                          Tap(Btn(o.pnlButtonsOffers, "TEST BUY SAME 2 GET 1"))
+                                                                          Tap(Btn(o.pnlProduct, "Cola"))
+                                                                          ' Seven colas are on the offer's list when the eighth is tapped.
+                                                                          Db("UPDATE TempOffersSelectedItem SET Qty = 7 WHERE Bill_No = @p0", bill)
+                                                                          Tap(Btn(o.pnlProduct, "Cola"))
+                                                                          o.Close()
+                                                                      End Sub)
+                                       Tap(f.btnShowOffer)
+                                       f.Close()
+                                   End Sub)
+            OnUi(Sub() Global.My.MyProject.Forms.frmEposMenu.ShowDialog())
+            Assert.Equal(0, PendingAnswers())
+            Dim cola = Db("SELECT SUM(Qty), SUM(Qty * Amount) FROM TempOffersSelectedItem WHERE Bill_No = @p0", bill).Rows(0)
+            Assert.Equal(New Decimal() {9D, 9D}, New Decimal() {cola(0), cola(1)})
+        Finally
+            OnUi(Sub() ModConn.GNeedOffer = needOffer)
+            Db("DELETE FROM OrderOffer WHERE OfferId = @p0", offer)
+            RemoveBill(bill)
+            Db("DELETE FROM OfferProduct WHERE DisId = @p0; DELETE FROM Offers WHERE Id = @p0", offer)
+            RemoveMenu()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub QuantityAndRemovalChangeTheTotals()
         Reset()
