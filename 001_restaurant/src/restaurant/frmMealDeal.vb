@@ -312,15 +312,15 @@ Public Class frmMealDeal
                 AccessType = "Update"
             End If
 
-            ' The name goes through with apostrophes doubled, and VAT goes as 1 or 0. Both Save
-            ' and Update use this one call, told apart by AccessType.
-            objMealDeal.AddUpdateRestaurantMealDeal(txtid.Text, 1, Replace(TxtDealName.Text, "'", "''"), Val(txtMealCount.Text), Val(txtPrice.Text), Val(cmbMain.Text), Val(cmbDesserts.Text), Val(cmbDrinks.Text), Val(cmbStarters.Text), Val(cmbOthers.Text), AccessType, IIf(chkVat.Checked, 1, 0))
+            ' The name goes through as typed, and VAT goes as 1 or 0. Both Save and Update use
+            ' this one call, told apart by AccessType.
+            objMealDeal.AddUpdateRestaurantMealDeal(txtid.Text, 1, TxtDealName.Text, Val(txtMealCount.Text), Val(txtPrice.Text), Val(cmbMain.Text), Val(cmbDesserts.Text), Val(cmbDrinks.Text), Val(cmbStarters.Text), Val(cmbOthers.Text), AccessType, IIf(chkVat.Checked, 1, 0))
             Dim DsMealDeal As DataSet
-            ' Reads the id back by deal name, which here is unquoted because it is a parameter. If
-            ' several deals share the name, the first row is used. If none is found, MealId and
-            ' txtid keep their earlier values.
-            Dim Sqla = New SqlDataAdapter("Select * from MealCategory where DealName=@DealName", Conn)
+            ' Reads the id back by deal name: an update finds its own row (@Id), a new deal the
+            ' newest row of that name, the one just saved, even when older deals share the name.
+            Dim Sqla = New SqlDataAdapter("Select * from MealCategory where DealName=@DealName and (Id=@Id or @Id=0) order by Id desc", Conn)
             Sqla.SelectCommand.Parameters.AddWithValue("@DealName", TxtDealName.Text)
+            Sqla.SelectCommand.Parameters.AddWithValue("@Id", Val(txtid.Text))
             DsMealDeal = New DataSet
             Sqla.Fill(DsMealDeal)
             If DsMealDeal.Tables(0).Rows.Count > 0 Then

@@ -287,6 +287,39 @@ Public Class BackOfficeTests
     End Sub
 
     <Fact>
+    Public Sub TwoMealDealsOfOneNameEachKeepTheirOwnItems()
+        Dim name = "Kid's Deal" & U
+        Dim cat = DbValue("INSERT INTO Category (Catg_Name, Parent_id, CategoryType) VALUES (@p0, 0, 'MAIN'); SELECT LAST_INSERT_ID()", "Cat" & U)
+        Dim subc = DbValue("INSERT INTO Category (Catg_Name, Parent_id) VALUES (@p0, @p1); SELECT LAST_INSERT_ID()", "Sub" & U, cat)
+        Dim messages As New List(Of String)
+        Try
+            InBackOffice("Management", {"Meal Deal"},
+                         Sub()
+                             Answer(Of frmMealDeal)(Sub(f)
+                                                        For Each price As String In New String() {"5", "6"}
+                                                            f.cmdAdd.PerformClick()
+                                                            f.TxtDealName.Text = name
+                                                            f.txtMealCount.Text = "1"
+                                                            f.txtPrice.Text = price
+                                                            f.cmbMain.Text = "1"
+                                                            f.DgDealItems.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells("id").Value) = CInt(subc)).Cells(0).Value = True
+                                                            f.cmdSave.PerformClick()
+                                                        Next
+                                                        f.cmdExit.PerformClick()
+                                                    End Sub)
+                             ReadMessage(messages)
+                             ReadMessage(messages)
+                         End Sub)
+            Dim deals = Db("SELECT d.DealPrice, (SELECT COUNT(*) FROM MealDealItems i WHERE i.MealId = d.Id AND i.CatId = @p1) FROM MealCategory d WHERE d.DealName = @p0 ORDER BY d.Id", name, subc)
+            Assert.Equal({"5.00 1", "6.00 1"}, deals.Rows.Cast(Of DataRow).Select(Function(r) CDec(r(0)).ToString("0.00") & " " & CInt(r(1))).ToArray())
+        Finally
+            Db("DELETE FROM MealDealItems WHERE CatId = @p0", subc)
+            Db("DELETE FROM MealCategory WHERE DealName = @p0", name)
+            Db("DELETE FROM Category WHERE Id IN (@p0, @p1)", cat, subc)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub AnOfferIsCreated()
         InBackOffice("Management", {"Offers"},
                      Sub()
