@@ -213,9 +213,11 @@ Public Class frmloginClockinout
                         Return
                     End If
                 Catch ex As Exception
+                    ModConn.Message(ex.Message)
+                    Return
                 End Try
-                ' This is reached only after a completed clock-out or a swallowed exception,
-                ' because the early Returns above skip it.
+                ' This is reached only after a completed clock-out, because the early Returns
+                ' above skip it.
                 Try
                     frmMainEposScreen.DisableToolsFalse()
                     frmMainEposScreen.Panel4.Enabled = False

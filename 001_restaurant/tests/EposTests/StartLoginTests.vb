@@ -126,6 +126,42 @@ Public Class StartLoginTests
     End Sub
 
     <Fact>
+    Public Sub AClockOutThatFailsSaysSoAndLeavesTheEmployeeClockedIn()
+        Reset()
+        Dim m = Main
+        Dim shown As String = Nothing
+        Db("UPDATE settings SET NeedClockin = 1")
+        Try
+            CallPrivate(m, "frmMainEposScreen_Load", m, EventArgs.Empty)
+            Answer(Of frmloginClockinout)(Sub(f)
+                                              f.txtEmpId.Text = "1001"
+                                              f.txtPwd.Text = "1234"
+                                              f.btnClockin.PerformClick()
+                                          End Sub)
+            Answer(Of frmLoginOption)(Sub(f) f.btnEpos.PerformClick())
+            OnUi(Sub() m.btnClockin.PerformClick())
+            ' The open shift is gone, so the clock-out cannot read when it began.
+            Db("DELETE FROM ClockInOut WHERE EmpId = '1001' AND Status = 1")
+            Answer(Of frmloginClockinout)(Sub(f)
+                                              f.txtEmpId.Text = "1001"
+                                              f.txtPwd.Text = "1234"
+                                              Answer(Of FrmMessageBox)(Sub(b)
+                                                                           shown = b.lblMessage.Text
+                                                                           b.btnOk.PerformClick()
+                                                                       End Sub)
+                                              f.btnClockin.PerformClick()
+                                              f.Close()
+                                          End Sub)
+            OnUi(Sub() m.btnClockout.PerformClick())
+            Assert.True(shown IsNot Nothing AndAlso OnUi(Function() m.btnClockout.Enabled AndAlso m.Panel4.Enabled), "error shown, till still open: " & shown)
+        Finally
+            Db("UPDATE Employeedetails SET Status = 0 WHERE EmpId = '1001'")
+            Db("UPDATE settings SET NeedClockin = 0")
+            CallPrivate(m, "frmMainEposScreen_Load", m, EventArgs.Empty)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub BackOfficeOpensBehindTheManagerPassword()
         Reset()
         Dim m = Main
