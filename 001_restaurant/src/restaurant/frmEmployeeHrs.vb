@@ -264,8 +264,13 @@ Public Class frmEmployeeHrs
                 Dim TestFile As System.IO.FileStream = System.IO.File.OpenWrite(filename)
                 TestFile.Close()
             Catch ex As Exception
-                isFileOpen = False
+                isFileOpen = True
             End Try
+            If isFileOpen Then
+                Message("The export file is open in another program. Please close it and try again.")
+                excelApp.Quit()
+                Exit Sub
+            End If
 
             ' Removes any earlier export before SaveAs writes the file again at the fixed path.
             If System.IO.File.Exists(filename) Then
