@@ -353,8 +353,8 @@ BEGIN
 END //
 
 -- The order lines. CatType picks the work:
---  "TempSelectedItem" adds a line; "DeletePop" removes an attribute line (Bill_No carries the bill or
---  the selected line's id); "UpdateQty" sets a line's quantity, rate and VAT; "UpdateHalf" makes it a
+--  "TempSelectedItem" adds a line; "DeletePop" removes an attribute line of bill Bill_No;
+--  "UpdateQty" sets a line's quantity, rate and VAT; "UpdateHalf" makes it a
 --  half item; "GetTempSelectedId" returns the line if it is not yet sent (RS0), its item code and
 --  meal (RS1, a line outside a meal is its own meal) and the lines of meal Id (RS2);
 --  "DeleteTempSelectedItem" / "DeleteSelectedItem" remove an unsent / sent line with its attribute
@@ -373,10 +373,9 @@ BEGIN
             Income_Date, COALESCE(IsVATAdded, 0), Staffcode, PrinterId, COALESCE(Till, 0), COALESCE(Temp_Id, 0),
             COALESCE(PopupCount, 0), COALESCE(itemno, 0), COALESCE(Half, 0));
   ELSEIF CatType = 'DeletePop' THEN
-    SELECT t.Bill_No INTO vBill FROM TempSelectedItem t WHERE t.Id = Bill_No;
     SELECT MAX(t.Id) INTO vItemNo FROM TempSelectedItem t
      WHERE t.Item = Item AND t.Item_Code = Item_code AND t.PopupCount = COALESCE(PopupCount, 0)
-       AND t.Bill_No IN (Bill_No, COALESCE(vBill, -1));
+       AND t.Bill_No = Bill_No;
     DELETE t FROM TempSelectedItem t WHERE t.Id = vItemNo;
   ELSEIF CatType = 'UpdateQty' THEN
     UPDATE TempSelectedItem t SET t.Qty = Qty, t.Amount = Amount, t.VatAmt = VatAmt WHERE t.Id = Id;
