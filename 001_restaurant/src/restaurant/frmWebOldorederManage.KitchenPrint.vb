@@ -76,9 +76,9 @@ Partial Public Class frmWebOldorederManage
 
                 ' These arrays are indexed by the item's printer position in arrPrinter, not by
                 ' item row.
-                Dim strCopy(dsselected1.Tables(0).Rows.Count - 1) As String
-                Dim blnselected(dsselected1.Tables(0).Rows.Count - 1) As Boolean
-                Dim intCount(dsselected1.Tables(0).Rows.Count - 1) As Integer
+                Dim strCopy(dsprinter.Tables(0).Rows.Count - 1) As String
+                Dim blnselected(dsprinter.Tables(0).Rows.Count - 1) As Boolean
+                Dim intCount(dsprinter.Tables(0).Rows.Count - 1) As Integer
                 Dim strName As String
                 For R1 As Integer = 0 To dsselected1.Tables(0).Rows.Count - 1
                     Dim a As String = ""

@@ -100,6 +100,45 @@ Public Class WebOrderTests
         Assert.Empty(Unanswered)
     End Sub
 
+    ' An order's one item goes to the second kitchen printer (a second row on the same queue), so
+    ' its printer position lies past the order's item count.
+    <Fact>
+    Public Sub AnItemForTheSecondKitchenPrinterIsPrinted()
+        Reset()
+        LogIntoTill()
+        Dim day = CDate(DbValue("SELECT Report_date FROM settings"))
+        Db("DELETE FROM Web_SelectedItem WHERE Bill_No = 9111")
+        Db("DELETE FROM Web_Billing WHERE Bill_No = 9111")
+        Db("INSERT INTO Web_Billing (Bill_No, Bill_Date, OrderType, CusId, Status, Start_Time, OrderTime, Total_Amt) " &
+           "VALUES (9111, @p0, 'Takeaway', 0, 'Pending', @p1, @p1, 9.50)", day, Now)
+        Db("INSERT INTO Web_SelectedItem (Bill_No, Bill_Date, Item, Item_Code, Qty, Amount, PrinterId) VALUES (9111, @p0, 'Lamb Pasanda', 1, 1, 9.50, ',9')", day)
+        Db("DELETE FROM Printers WHERE id = 9")
+        Db("INSERT INTO Printers (id, PrinterName, PrinterLocation) VALUES (9, 'KitchenPrinter1', 'Kitchen')")
+        Dim since = Now
+        Answer(Of frmWebOldorederManage)(Sub(f)
+                                             For Each r As DataGridViewRow In f.dgBillno.Rows
+                                                 If CInt(r.Cells(0).Value) = 9111 Then f.dgBillno.CurrentCell = r.Cells(0)
+                                             Next
+                                             f.btnSendToKitchen.PerformClick()
+                                             f.btnExit.PerformClick()
+                                         End Sub)
+        Db("UPDATE settings SET WebOrder = 1")
+        Try
+            OnUi(Sub()
+                     ModConn.GLoadSettings()
+                     Main.btnWebOrder.PerformClick()
+                 End Sub)
+        Finally
+            Db("DELETE FROM Printers WHERE id = 9")
+            Db("DELETE FROM Web_SelectedItem WHERE Bill_No = 9111")
+            Db("DELETE FROM Web_Billing WHERE Bill_No = 9111")
+            Db("UPDATE settings SET WebOrder = 0")
+            OnUi(Sub() ModConn.GLoadSettings())
+        End Try
+        Assert.Contains("Lamb Pasanda", PrintedText("KitchenPrinter1", since, "Lamb Pasanda"))
+        Assert.Empty(Unanswered)
+    End Sub
+
     <Fact>
     Public Sub CardSettingsAddEditAndDeleteACard()
         Reset()
