@@ -161,7 +161,9 @@ Public Class oldOrder
             If Conn.State = ConnectionState.Closed Then
                 Conn.Open()
             End If
-            cmd.ExecuteNonQuery()
+            Dim adp As New SqlClient.SqlDataAdapter
+            adp.SelectCommand = cmd
+            adp.Fill(ds)
             If Conn.State = ConnectionState.Open Then
                 Conn.Close()
             End If

@@ -101,9 +101,10 @@ Public Class WebOrderTests
     End Sub
 
     ' An order's one item goes to the second kitchen printer (a second row on the same queue), so
-    ' its printer position lies past the order's item count.
+    ' its printer position lies past the order's item count; and the previous orders' item
+    ' lookup (oldOrder.GetSelecteditem) returns a bill's lines.
     <Fact>
-    Public Sub AnItemForTheSecondKitchenPrinterIsPrinted()
+    Public Sub AnItemForTheSecondKitchenPrinterIsPrintedAndABillsItemsAreRead()
         Reset()
         LogIntoTill()
         Dim day = CDate(DbValue("SELECT Report_date FROM settings"))
@@ -136,6 +137,12 @@ Public Class WebOrderTests
             OnUi(Sub() ModConn.GLoadSettings())
         End Try
         Assert.Contains("Lamb Pasanda", PrintedText("KitchenPrinter1", since, "Lamb Pasanda"))
+        Db("DELETE FROM SelectedItem WHERE Bill_No = 9111")
+        Db("INSERT INTO SelectedItem (Bill_No, Bill_Date, Item, Item_Code, Qty, Amount) VALUES (9111, @p0, 'Lamb Pasanda', 1, 2, 9.50)", day)
+        Dim lines = OnUi(Function() New oldOrder().GetSelecteditem(9111, "", "", "GetSelecteditem"))
+        Db("DELETE FROM SelectedItem WHERE Bill_No = 9111")
+        Assert.Equal(1, lines.Tables.Count)
+        Assert.Equal("Lamb Pasanda", lines.Tables(0).Rows(0)("Item"))
         Assert.Empty(Unanswered)
     End Sub
 
