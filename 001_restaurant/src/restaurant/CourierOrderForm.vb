@@ -601,9 +601,11 @@ select SCOPE_IDENTITY()"
 
             Dim bf As Decimal
 
-            Dim sqlsorgu As String = "select * from hrk_siparisdetaykurye  where siparisdetay_id=" & txt_int_stokhareket_id.Text & " "
-
-            dt = vtb.oku_tabloya(sqlsorgu)
+            Dim sqlsorgu As String = "select * from hrk_siparisdetaykurye  where siparisdetay_id=@siparisdetay_id"
+            Dim daDetay As New SqlDataAdapter(sqlsorgu, vtb.CreateConnection())
+            daDetay.SelectCommand.Parameters.Add("@siparisdetay_id", SqlDbType.Int).Value = txt_int_stokhareket_id.Text
+            dt = New DataTable
+            daDetay.Fill(dt)
 
 
             For Each dr In dt.Rows
