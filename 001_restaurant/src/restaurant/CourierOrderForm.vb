@@ -411,10 +411,7 @@ select SCOPE_IDENTITY()"
         Dim toplamTutar As Decimal       ' Tutar değerlerini toplamak için
 
         sql = "SELECT SUM(miktar) AS ToplamMiktar  FROM hrk_siparisdetaykurye WHERE siparisbaslik_id=@siparisbaslik_id"
-        Dim da As New SqlDataAdapter(sql, vtb.CreateConnection())
-        da.SelectCommand.Parameters.Add("@siparisbaslik_id", SqlDbType.Int).Value = txt_int_siparis_id.Text
-        dt = New DataTable
-        da.Fill(dt)
+        dt = vtb.parametreliOku(sql, "@siparisbaslik_id", SqlDbType.Int, txt_int_siparis_id.Text)
         dr = dt.Rows(0)
         If IsDBNull(dr("ToplamMiktar")) Then
             toplamMiktar = txt_int_toplammiktar.Text
@@ -428,9 +425,7 @@ select SCOPE_IDENTITY()"
 
 
         sql = "SELECT SUM(tutar) AS ToplamTutar  FROM hrk_siparisdetaykurye WHERE siparisbaslik_id=@siparisbaslik_id"
-        da.SelectCommand.CommandText = sql
-        dt = New DataTable
-        da.Fill(dt)
+        dt = vtb.parametreliOku(sql, "@siparisbaslik_id", SqlDbType.Int, txt_int_siparis_id.Text)
         dr = dt.Rows(0)
         If IsDBNull(dr("ToplamTutar")) Then
             toplamTutar = txt_mny_toplamtutar.Text
@@ -525,10 +520,8 @@ select SCOPE_IDENTITY()"
     Private Sub txt_nva_kurye_id_TextChanged(sender As Object, e As EventArgs) Handles txt_int_kurye_id.TextChanged
         lbluyari.Text = ""
         sql = "select * from sbt_kurye where kurye_id=@kurye_id"
-        Dim da As New SqlDataAdapter(sql, vtb.CreateConnection())
-        da.SelectCommand.Parameters.Add("@kurye_id", SqlDbType.NVarChar).Value = txt_int_kurye_id.Text
-        dt = New DataTable
-        da.Fill(dt)
+
+        dt = vtb.parametreliOku(sql, "@kurye_id", SqlDbType.NVarChar, txt_int_kurye_id.Text)
         If dt.Rows.Count > 0 Then
             dr = dt.Rows(0)
 
@@ -548,10 +541,8 @@ select SCOPE_IDENTITY()"
     Private Sub txt_int_musteri_id_TextChanged(sender As Object, e As EventArgs) Handles txt_int_musteri_id.TextChanged
         lbluyari.Text = ""
         sql = "select * from tbl_musteri where musteri_id=@musteri_id"
-        Dim da As New SqlDataAdapter(sql, vtb.CreateConnection())
-        da.SelectCommand.Parameters.Add("@musteri_id", SqlDbType.NVarChar).Value = txt_int_musteri_id.Text
-        dt = New DataTable
-        da.Fill(dt)
+
+        dt = vtb.parametreliOku(sql, "@musteri_id", SqlDbType.NVarChar, txt_int_musteri_id.Text)
         If dt.Rows.Count > 0 Then
             dr = dt.Rows(0)
 
@@ -572,19 +563,16 @@ select SCOPE_IDENTITY()"
     Private Sub txt_int_siparis_id_TextChanged(sender As Object, e As EventArgs) Handles txt_int_siparis_id.TextChanged
         lbluyari.Text = ""
         sql = "set dateformat dmy select * from view_siparisbaslikkurye where siparisbaslik_id=@siparisbaslik_id"
-        Dim da As New SqlDataAdapter(sql, vtb.CreateConnection())
-        da.SelectCommand.Parameters.Add("@siparisbaslik_id", SqlDbType.Int).Value = txt_int_siparis_id.Text
-        dt = New DataTable
-        da.Fill(dt)
+
+        dt = vtb.parametreliOku(sql, "@siparisbaslik_id", SqlDbType.Int, txt_int_siparis_id.Text)
         If dt.Rows.Count > 0 Then
             dr = dt.Rows(0)
             txt_int_toplammiktar.Text = dr("toplammiktar").ToString
             txt_mny_toplamtutar.Text = dr("toplamtutar").ToString
 
             sql = "Select * from view_siparisdetaykurye where 1=1 And siparisbaslik_id=@siparisbaslik_id"
-            da.SelectCommand.CommandText = sql
-            dt = New DataTable
-            da.Fill(dt)
+
+            dt = vtb.parametreliOku(sql, "@siparisbaslik_id", SqlDbType.Int, txt_int_siparis_id.Text)
             dgv_tbl_stokhareket.DataSource = dt
 
         End If
@@ -602,10 +590,8 @@ select SCOPE_IDENTITY()"
             Dim bf As Decimal
 
             Dim sqlsorgu As String = "select * from hrk_siparisdetaykurye  where siparisdetay_id=@siparisdetay_id"
-            Dim daDetay As New SqlDataAdapter(sqlsorgu, vtb.CreateConnection())
-            daDetay.SelectCommand.Parameters.Add("@siparisdetay_id", SqlDbType.Int).Value = txt_int_stokhareket_id.Text
-            dt = New DataTable
-            daDetay.Fill(dt)
+
+            dt = vtb.parametreliOku(sqlsorgu, "@siparisdetay_id", SqlDbType.Int, txt_int_stokhareket_id.Text)
 
 
             For Each dr In dt.Rows
@@ -630,10 +616,7 @@ select SCOPE_IDENTITY()"
             Dim toplamTutar As Decimal
 
             sql = "SELECT SUM(miktar) AS ToplamMiktar  FROM hrk_siparisdetaykurye WHERE siparisbaslik_id=@siparisbaslik_id"
-            Dim da As New SqlDataAdapter(sql, vtb.CreateConnection())
-            da.SelectCommand.Parameters.Add("@siparisbaslik_id", SqlDbType.Int).Value = txt_int_siparis_id.Text
-            dt = New DataTable
-            da.Fill(dt)
+            dt = vtb.parametreliOku(sql, "@siparisbaslik_id", SqlDbType.Int, txt_int_siparis_id.Text)
             dr = dt.Rows(0)
             If IsDBNull(dr("ToplamMiktar")) Then
                 toplamMiktar = txt_int_toplammiktar.Text
@@ -647,9 +630,7 @@ select SCOPE_IDENTITY()"
 
 
             sql = "SELECT SUM(tutar) AS ToplamTutar  FROM hrk_siparisdetaykurye WHERE siparisbaslik_id=@siparisbaslik_id"
-            da.SelectCommand.CommandText = sql
-            dt = New DataTable
-            da.Fill(dt)
+            dt = vtb.parametreliOku(sql, "@siparisbaslik_id", SqlDbType.Int, txt_int_siparis_id.Text)
             dr = dt.Rows(0)
             If IsDBNull(dr("ToplamTutar")) Then
                 toplamTutar = txt_mny_toplamtutar.Text
@@ -774,11 +755,8 @@ select SCOPE_IDENTITY()"
             st = ""
 
             st = "select siparisdetay_id,siparisbaslik_id,yemek_id,yemekadi,miktar,birimfiyat,tutar  from view_siparisdetaykurye where 1=1 And siparisbaslik_id=@siparisbaslik_id"
-            Dim da As New SqlDataAdapter(st, vtb.CreateConnection())
-            da.SelectCommand.Parameters.Add("@siparisbaslik_id", SqlDbType.Int).Value = txt_int_siparis_id.Text
-            Dim tablo As New DataTable
-            da.Fill(tablo)
-            dgv_tbl_stokhareket.DataSource = tablo
+
+            dgv_tbl_stokhareket.DataSource = vtb.parametreliOku(st, "@siparisbaslik_id", SqlDbType.Int, txt_int_siparis_id.Text)
 
 
         Catch ex As Exception
@@ -851,10 +829,7 @@ select SCOPE_IDENTITY()"
                     Dim toplamTutar As Decimal       ' Tutar değerlerini toplamak için
 
                     sql = "SELECT SUM(miktar) AS ToplamMiktar  FROM hrk_siparisdetaykurye WHERE siparisbaslik_id=@siparisbaslik_id"
-                    Dim da As New SqlDataAdapter(sql, vtb.CreateConnection())
-                    da.SelectCommand.Parameters.Add("@siparisbaslik_id", SqlDbType.Int).Value = txt_int_siparis_id.Text
-                    dt = New DataTable
-                    da.Fill(dt)
+                    dt = vtb.parametreliOku(sql, "@siparisbaslik_id", SqlDbType.Int, txt_int_siparis_id.Text)
                     dr = dt.Rows(0)
                     If IsDBNull(dr("ToplamMiktar")) Then
                         toplamMiktar = txt_int_toplammiktar.Text
@@ -868,9 +843,7 @@ select SCOPE_IDENTITY()"
 
 
                     sql = "SELECT SUM(tutar) AS ToplamTutar  FROM hrk_siparisdetaykurye WHERE siparisbaslik_id=@siparisbaslik_id"
-                    da.SelectCommand.CommandText = sql
-                    dt = New DataTable
-                    da.Fill(dt)
+                    dt = vtb.parametreliOku(sql, "@siparisbaslik_id", SqlDbType.Int, txt_int_siparis_id.Text)
                     dr = dt.Rows(0)
                     If IsDBNull(dr("ToplamTutar")) Then
                         toplamTutar = txt_mny_toplamtutar.Text
@@ -918,10 +891,7 @@ select SCOPE_IDENTITY()"
                     Dim toplamTutar As Decimal       ' Tutar değerlerini toplamak için
 
                     sql = "SELECT SUM(miktar) AS ToplamMiktar  FROM hrk_siparisdetaykurye WHERE siparisbaslik_id=@siparisbaslik_id"
-                    Dim da As New SqlDataAdapter(sql, vtb.CreateConnection())
-                    da.SelectCommand.Parameters.Add("@siparisbaslik_id", SqlDbType.Int).Value = txt_int_siparis_id.Text
-                    dt = New DataTable
-                    da.Fill(dt)
+                    dt = vtb.parametreliOku(sql, "@siparisbaslik_id", SqlDbType.Int, txt_int_siparis_id.Text)
                     dr = dt.Rows(0)
                     If IsDBNull(dr("ToplamMiktar")) Then
                         toplamMiktar = txt_int_toplammiktar.Text
@@ -935,9 +905,7 @@ select SCOPE_IDENTITY()"
 
 
                     sql = "SELECT SUM(tutar) AS ToplamTutar  FROM hrk_siparisdetaykurye WHERE siparisbaslik_id=@siparisbaslik_id"
-                    da.SelectCommand.CommandText = sql
-                    dt = New DataTable
-                    da.Fill(dt)
+                    dt = vtb.parametreliOku(sql, "@siparisbaslik_id", SqlDbType.Int, txt_int_siparis_id.Text)
                     dr = dt.Rows(0)
                     If IsDBNull(dr("ToplamTutar")) Then
                         toplamTutar = txt_mny_toplamtutar.Text

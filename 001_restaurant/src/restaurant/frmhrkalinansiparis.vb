@@ -85,7 +85,7 @@ select SCOPE_IDENTITY()"
             If Not (dgv_tbl_stokhareket.CurrentRow.Cells("siparisdetay_id").Value Is Nothing Or IsDBNull(dgv_tbl_stokhareket.CurrentRow.Cells("siparisdetay_id").Value)) Then
                 satirno = dgv_tbl_stokhareket.CurrentRow.Cells("siparisdetay_id").Value
                 sql2 = "set dateformat dmy select * from view_siparisdetay where siparisdetay_id=@siparisdetay_id"
-                dt = parametreliOku(sql2, "@siparisdetay_id", SqlDbType.Int, satirno)
+                dt = vtb.parametreliOku(sql2, "@siparisdetay_id", SqlDbType.Int, satirno)
                 dr = dt.Rows(0)
                 For Each satir As DataRow In dt.Rows
                     txt_int_siparisdetay_id.Text = satir("siparisdetay_id").ToString
@@ -102,7 +102,7 @@ select SCOPE_IDENTITY()"
                 sql3 = "set dateformat dmy select * from view_siparisbaslik where siparisbaslik_id=@siparisbaslik_id"
                 ' Setting masa_id here fires its TextChanged handler as well. masano is then set
                 ' from the header view directly.
-                dt = parametreliOku(sql3, "@siparisbaslik_id", SqlDbType.Int, txt_int_siparisbaslik_id.Text)
+                dt = vtb.parametreliOku(sql3, "@siparisbaslik_id", SqlDbType.Int, txt_int_siparisbaslik_id.Text)
                 dr = dt.Rows(0)
                 For Each baslik As DataRow In dt.Rows
                     txt_nva_masa_id.Text = baslik("masa_id")
@@ -143,7 +143,7 @@ select SCOPE_IDENTITY()"
     ''' </summary>
     Function toplammiktarhesapla()
         sql = "SELECT SUM(miktar) AS ToplamMiktar  FROM hrk_siparisdetay WHERE siparisbaslik_id=@siparisbaslik_id"
-        dt = parametreliOku(sql, "@siparisbaslik_id", SqlDbType.Int, txt_int_siparisbaslik_id.Text)
+        dt = vtb.parametreliOku(sql, "@siparisbaslik_id", SqlDbType.Int, txt_int_siparisbaslik_id.Text)
         dr = dt.Rows(0)
         Dim toplammiktar As Decimal
         If IsDBNull(dr("ToplamMiktar")) Then
@@ -158,7 +158,7 @@ select SCOPE_IDENTITY()"
     End Function
     Function toplamtutarhesapla()
         sql = "SELECT SUM(tutar) AS ToplamTutar  FROM hrk_siparisdetay WHERE siparisbaslik_id=@siparisbaslik_id"
-        dt = parametreliOku(sql, "@siparisbaslik_id", SqlDbType.Int, txt_int_siparisbaslik_id.Text)
+        dt = vtb.parametreliOku(sql, "@siparisbaslik_id", SqlDbType.Int, txt_int_siparisbaslik_id.Text)
         dr = dt.Rows(0)
         Dim toplamtutar As Decimal
         If IsDBNull(dr("ToplamTutar")) Then
@@ -205,7 +205,7 @@ select SCOPE_IDENTITY()"
         Dim sql As String
         Try             '' masa kartı okunarak masa başlığı bilgisi getiriliyor.
             sql = "select * from view_masa where masa_id=@masa_id"
-            dt = parametreliOku(sql, "@masa_id", SqlDbType.NVarChar, txt_nva_masa_id.Text)
+            dt = vtb.parametreliOku(sql, "@masa_id", SqlDbType.NVarChar, txt_nva_masa_id.Text)
             dr = dt.Rows(0)
             If dr("masa_id") IsNot Nothing Then
                 For Each dr In dt.Rows
@@ -240,7 +240,7 @@ select SCOPE_IDENTITY()"
         Dim sql As String
         Try
             sql = "select * from view_menu where yemek_id=@yemek_id"
-            dt = parametreliOku(sql, "@yemek_id", SqlDbType.Int, txt_int_yemek_id.Text)
+            dt = vtb.parametreliOku(sql, "@yemek_id", SqlDbType.Int, txt_int_yemek_id.Text)
             dr = dt.Rows(0)
             If dr("yemek_id") IsNot Nothing Then
                 For Each dr In dt.Rows
@@ -321,13 +321,13 @@ select SCOPE_IDENTITY()"
     Private Sub txt_int_siparisbaslik_id_TextChanged(sender As Object, e As EventArgs) Handles txt_int_siparisbaslik_id.TextChanged
         lbluyari.Text = ""
         sql = "set dateformat dmy select * from view_siparisbaslik where siparisbaslik_id=@siparisbaslik_id"
-        dt = parametreliOku(sql, "@siparisbaslik_id", SqlDbType.Int, txt_int_siparisbaslik_id.Text)
+        dt = vtb.parametreliOku(sql, "@siparisbaslik_id", SqlDbType.Int, txt_int_siparisbaslik_id.Text)
         If dt.Rows.Count > 0 Then
             dr = dt.Rows(0)
             txt_int_toplammiktar.Text = dr("toplammiktar").ToString
             txt_mny_toplamtutar.Text = dr("toplamtutar").ToString
             sql = "Select * from view_siparisdetay where 1=1 And siparisbaslik_id=@siparisbaslik_id"
-            dt = parametreliOku(sql, "@siparisbaslik_id", SqlDbType.Int, txt_int_siparisbaslik_id.Text)
+            dt = vtb.parametreliOku(sql, "@siparisbaslik_id", SqlDbType.Int, txt_int_siparisbaslik_id.Text)
             dgv_tbl_stokhareket.DataSource = dt
         End If
     End Sub
@@ -394,24 +394,11 @@ select SCOPE_IDENTITY()"
         Try
             ssql = ""
             ssql = "select siparisdetay_id,siparisbaslik_id,yemek_id,yemekadi,miktar,birimfiyat,tutar  from view_siparisdetay where 1=1 And siparisbaslik_id= @siparisbaslik_id"
-            dgv_tbl_stokhareket.DataSource = parametreliOku(ssql, "@siparisbaslik_id", SqlDbType.Int, txt_int_siparisbaslik_id.Text)
+            dgv_tbl_stokhareket.DataSource = vtb.parametreliOku(ssql, "@siparisbaslik_id", SqlDbType.Int, txt_int_siparisbaslik_id.Text)
         Catch ex As Exception
             lbluyari.Text = ex.Message
         End Try
     End Sub
-    ''' <summary>
-    ''' This helper runs one parameter and one query. Fill opens and closes the connection itself.
-    ''' </summary>
-    Private Function parametreliOku(ByVal sorgu As String, ByVal ad As String, ByVal tip As SqlDbType, ByVal deger As Object) As DataTable
-        Dim tablo As New DataTable
-        Using cmd As New SqlClient.SqlCommand(sorgu, vtb.CreateConnection())
-            cmd.Parameters.Add(ad, tip).Value = deger
-            Using da As New SqlClient.SqlDataAdapter(cmd)
-                da.Fill(tablo)
-            End Using
-        End Using
-        Return tablo
-    End Function
 
 End Class
 End Namespace

@@ -44,6 +44,19 @@ Public Class veritabani
         End Try
         Return tblo
     End Function
+    ''' <summary>
+    ''' This helper runs one parameter and one query. Fill opens and closes the connection itself.
+    ''' </summary>
+    Function parametreliOku(ByVal sorgu As String, ByVal ad As String, ByVal tip As SqlDbType, ByVal deger As Object) As DataTable
+        Dim tablo As New DataTable
+        Using cmd As New SqlClient.SqlCommand(sorgu, CreateConnection())
+            cmd.Parameters.Add(ad, tip).Value = deger
+            Using da As New SqlClient.SqlDataAdapter(cmd)
+                da.Fill(tablo)
+            End Using
+        End Using
+        Return tablo
+    End Function
     Function oku_tabloya1(ByVal komut As String) As DataTable
         Dim tblo As New DataTable
         Dim baglanti As SqlClient.SqlConnection = CreateRemoteConnection()
