@@ -5,6 +5,17 @@ Imports System.Collections.Generic
 ' with both the Admin and the Epos right), owner password 9999.
 Public Class StartLoginTests
 
+    ' Employee 1001 clocks in on the main screen's clock-in button and picks the EPOS.
+    Private Sub ClockIn(ByVal m As frmMainEposScreen)
+        Answer(Of frmloginClockinout)(Sub(f)
+                                          f.txtEmpId.Text = "1001"
+                                          f.txtPwd.Text = "1234"
+                                          f.btnClockin.PerformClick()
+                                      End Sub)
+        Answer(Of frmLoginOption)(Sub(f) f.btnEpos.PerformClick())
+        OnUi(Sub() m.btnClockin.PerformClick())
+    End Sub
+
     Private Sub LogInThroughChooser(ByVal choice As String)
         Answer(Of frmUserLogin)(Sub(f)
                                     f.txtPassword.Text = "1234"
@@ -94,13 +105,7 @@ Public Class StartLoginTests
             CallPrivate(m, "frmMainEposScreen_Load", m, EventArgs.Empty)
             Assert.True(OnUi(Function() m.btnClockin.Visible AndAlso m.btnClockin.Enabled AndAlso Not m.btnLogin.Visible), "clock-in mode " & String.Join("|", Unanswered))
             Dim before = Now.AddMinutes(-1)
-            Answer(Of frmloginClockinout)(Sub(f)
-                                              f.txtEmpId.Text = "1001"
-                                              f.txtPwd.Text = "1234"
-                                              f.btnClockin.PerformClick()
-                                          End Sub)
-            Answer(Of frmLoginOption)(Sub(f) f.btnEpos.PerformClick())
-            OnUi(Sub() m.btnClockin.PerformClick())
+            ClockIn(m)
             Dim shift = Db("SELECT Id, ClockIn, ClockOut, Status FROM ClockInOut WHERE EmpId = '1001' ORDER BY Id DESC")
             Assert.True(CDate(shift.Rows(0)("ClockIn")) >= before, "shift opened " & String.Join("|", Unanswered))
             Assert.True(IsDBNull(shift.Rows(0)("ClockOut")))
@@ -133,13 +138,7 @@ Public Class StartLoginTests
         Db("UPDATE settings SET NeedClockin = 1")
         Try
             CallPrivate(m, "frmMainEposScreen_Load", m, EventArgs.Empty)
-            Answer(Of frmloginClockinout)(Sub(f)
-                                              f.txtEmpId.Text = "1001"
-                                              f.txtPwd.Text = "1234"
-                                              f.btnClockin.PerformClick()
-                                          End Sub)
-            Answer(Of frmLoginOption)(Sub(f) f.btnEpos.PerformClick())
-            OnUi(Sub() m.btnClockin.PerformClick())
+            ClockIn(m)
             ' The open shift is gone, so the clock-out cannot read when it began.
             Db("DELETE FROM ClockInOut WHERE EmpId = '1001' AND Status = 1")
             Answer(Of frmloginClockinout)(Sub(f)

@@ -74,16 +74,7 @@ Public Class WebOrderTests
                                             Next
                                             f.txtOk.PerformClick()
                                         End Sub)
-        Db("UPDATE settings SET WebOrder = 1")
-        Try
-            OnUi(Sub()
-                     ModConn.GLoadSettings()
-                     Main.btnWebOrder.PerformClick()
-                 End Sub)
-        Finally
-            Db("UPDATE settings SET WebOrder = 0")
-            OnUi(Sub() ModConn.GLoadSettings())
-        End Try
+        OpenWebOrders()
         Assert.True(PendingAnswers() = 0, "not opened; closed unanswered: " & String.Join("; ", Unanswered) & "; listed " & String.Join(",", listed))
         Assert.Equal(New Integer() {9101, 9102}, listed.FindAll(Function(b) b > 9100).ToArray())
         Assert.Equal("Successfully Updated!!!!", saved)
@@ -123,18 +114,12 @@ Public Class WebOrderTests
                                              f.btnSendToKitchen.PerformClick()
                                              f.btnExit.PerformClick()
                                          End Sub)
-        Db("UPDATE settings SET WebOrder = 1")
         Try
-            OnUi(Sub()
-                     ModConn.GLoadSettings()
-                     Main.btnWebOrder.PerformClick()
-                 End Sub)
+            OpenWebOrders()
         Finally
             Db("DELETE FROM Printers WHERE id = 9")
             Db("DELETE FROM Web_SelectedItem WHERE Bill_No = 9111")
             Db("DELETE FROM Web_Billing WHERE Bill_No = 9111")
-            Db("UPDATE settings SET WebOrder = 0")
-            OnUi(Sub() ModConn.GLoadSettings())
         End Try
         Assert.Contains("Lamb Pasanda", PrintedText("KitchenPrinter1", since, "Lamb Pasanda"))
         Db("DELETE FROM SelectedItem WHERE Bill_No = 9111")
@@ -176,6 +161,21 @@ Public Class WebOrderTests
     End Sub
 
     ' Selects the card named name in the list (Nothing when it is not there).
+    ' Opens the web order screen from the main screen with the WebOrder setting on, and turns it off
+    ' again.
+    Private Sub OpenWebOrders()
+        Db("UPDATE settings SET WebOrder = 1")
+        Try
+            OnUi(Sub()
+                     ModConn.GLoadSettings()
+                     Main.btnWebOrder.PerformClick()
+                 End Sub)
+        Finally
+            Db("UPDATE settings SET WebOrder = 0")
+            OnUi(Sub() ModConn.GLoadSettings())
+        End Try
+    End Sub
+
     Private Function CardRow(ByVal f As FrmCardSettings, ByVal name As String) As String
         For Each r As DataGridViewRow In f.DgCardNames.Rows
             If r.Cells("CardName").Value & "" = name Then
