@@ -1012,7 +1012,10 @@ select SCOPE_IDENTITY()"
 
     Private Sub MüşteriBilgisiGetir(numara As String)
         ' 📌 Telefon numarasını text kutusuna yaz
+        ' The box's TextChanged runs this look-up itself, so it is detached while the number is written.
+        RemoveHandler txt_nva_telefonu.TextChanged, AddressOf txt_nva_telefonu_TextChanged
         txt_nva_telefonu.Text = numara
+        AddHandler txt_nva_telefonu.TextChanged, AddressOf txt_nva_telefonu_TextChanged
 
         ' 📌 UI'ı zorla yenile
         Me.Refresh()
@@ -1049,7 +1052,9 @@ select SCOPE_IDENTITY()"
             End Using
         Catch ex As Exception
             MessageBox.Show("Veritabanı hatası: " & ex.Message)
+            RemoveHandler txt_nva_telefonu.TextChanged, AddressOf txt_nva_telefonu_TextChanged
             txt_nva_telefonu.Text = "HATA: " & numara
+            AddHandler txt_nva_telefonu.TextChanged, AddressOf txt_nva_telefonu_TextChanged
         End Try
     End Sub
 

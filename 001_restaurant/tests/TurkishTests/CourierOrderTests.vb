@@ -61,4 +61,20 @@ Public Class CourierOrderTests
         Dim bakiyeler = DirectCast(Program.Open(Of rpkasadurum)().dgv_view_stokhareket.DataSource, DataTable)
         Assert.Equal(bakiye + 52.5D, bakiyeler.Select("kasaadi='Merkez Kasa'")(0)("bakiye"))
     End Sub
+
+    <Fact>
+    Public Sub AnIncomingCallLooksTheCallerUpOnce()
+        Dim ana = Program.Login()
+        Dim ek = Now.ToString("HHmmssf")
+        Dim telefon = KuryeVeMusteri(ek)
+        Dim siparis As CourierOrderForm = Nothing
+        Program.Ui(Sub()
+                       ana.KuryeSiparişToolStripMenuItem.PerformClick()
+                       siparis = Program.Open(Of CourierOrderForm)()
+                   End Sub)
+        ' The number arrives as the caller-ID unit hands it to the form.
+        Dim mesajlar = Program.Ui(Sub() GetType(CourierOrderForm).GetMethod("ArayanNumaraGeldi", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(siparis, {telefon}))
+        Assert.Equal({"Gelen numara: " & telefon}, mesajlar.ToArray())
+        Assert.Equal("Musteri" & ek, siparis.txt_nva_adi.Text)
+    End Sub
 End Class
