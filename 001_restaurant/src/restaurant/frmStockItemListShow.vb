@@ -154,7 +154,7 @@ Public Class frmStockItemListShow
                 cmbLocation.Focus()
                 Exit Sub
             End If
-            If cmbVolumeBoxList.Text = "" Then
+            If UBound(cmbVolumeBoxList.Text.Split(" ")) < 1 Then
                 Message("Please select the Volume/ Box")
                 cmbVolumeBoxList.Focus()
                 Exit Sub
@@ -230,10 +230,11 @@ Public Class frmStockItemListShow
             ' 2. txtCurrStk is read-only and only holds recomputed totals.
             objStock.udpateStockItems(cmbLocation.Text, CType(txtCurrStk.Text, Integer), CType(txtMinStk.Text, Integer), CType(txtDefStk.Text, Integer), Val(cmbIngredients.SelectedValue))
             objStock.AddUpdateRestaurantStockItems(Val(lblSId.Text), Val(cmbIngredients.SelectedValue), cmbVolumeBoxList.Text, Val(split(0)), split(1), Val(split(UBound(split, 1))), Val(txtNoBox.Text), Val(txtNoPieces.Text), Val(txtNoLoQua.Text), Val(txtStockSerUnit.Text))
-            ' The form closes only when both calls return. Any exception keeps it open without a
-            ' message.
+            ' The form closes only when both calls return. Any exception keeps it open and shows
+            ' its message.
             Me.Close()
         Catch ex As Exception
+            Message(ex.Message)
         End Try
     End Sub
 

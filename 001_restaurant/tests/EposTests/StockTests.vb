@@ -538,4 +538,31 @@ Public Class StockTests
         Assert.Equal(123.45D, CDec(shown))
         Assert.Equal(0, CInt(DbValue("SELECT COUNT(*) FROM BankDeposit WHERE Dates = @p0 AND Amount = 123.45", d)))
     End Sub
+
+    <Fact>
+    Public Sub StockHoldingWithAOneWordPackIsRefusedAndWritesNothing()
+        Reset()
+        Dim supplierId As Integer
+        Dim itemId = MakeSuppliedItem(supplierId)
+        Dim seen As New List(Of String)
+        FromBackOffice("Supplier", "Stock Management", Sub()
+            [On](Of frmStockManagement)(Sub(f)
+                                              f.cmbIngredients.SelectedValue = itemId
+                                              f.btnAdd.PerformClick()
+                                              f.btnExit.PerformClick()
+                                          End Sub)
+            [On](Of frmStockItemListShow)(Sub(d)
+                                                d.cmbLocation.SelectedIndex = 0
+                                                ' A pack typed into the pack box, not picked from its list.
+                                                d.cmbVolumeBoxList.Text = "Box"
+                                                d.txtNoBox.Text = "2"
+                                                d.txtMinStk.Text = "8000"
+                                                d.btnSave.PerformClick()
+                                                d.btnExit.PerformClick()
+                                            End Sub)
+            Ok(seen)
+        End Sub)
+        Assert.Equal({"Please select the Volume/ Box"}, seen.ToArray())
+        Assert.Equal(0, CInt(DbValue("SELECT MinimumStock FROM stockitems WHERE id = @p0", itemId)))
+    End Sub
 End Class
