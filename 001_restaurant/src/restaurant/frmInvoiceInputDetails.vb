@@ -160,10 +160,10 @@ Public Class frmInvoiceInputDetails
             ' on.
             ObjInvoiceInput.AddUpdateRestaurantInvoiceInput(Val(lblInId.Text), cmbSupplierName.Text, txtInvoiceNo.Text, dtpInvoiceDate.Value, FormatNumber(txtDiscount.Text, 2, TriState.True, TriState.UseDefault, TriState.False), FormatNumber(txtIncVat.Text, 2, TriState.True, TriState.UseDefault, TriState.False), FormatNumber(txtVatAmt.Text, 2, TriState.True, TriState.UseDefault, TriState.False), FormatNumber(txtNetAmt.Text, 2, TriState.True, TriState.UseDefault, TriState.False), IIf(radYes.Checked = True, 1, 0), cmbPaidThrough.Text, IIf(radPaid.Checked = True, 1, 0), cmbSupplierName.SelectedValue)
             ' The form closes only if the save call returns; an exception keeps it open and shows
-            ' nothing.
+            ' its message.
             Me.Close()
         Catch ex As Exception
-
+            Message(ex.Message)
         End Try
     End Sub
 

@@ -565,4 +565,29 @@ Public Class StockTests
         Assert.Equal({"Please select the Volume/ Box"}, seen.ToArray())
         Assert.Equal(0, CInt(DbValue("SELECT MinimumStock FROM stockitems WHERE id = @p0", itemId)))
     End Sub
+
+    <Fact>
+    Public Sub AnInvoiceNumberTooLongToStoreIsReportedAndNotSaved()
+        Reset()
+        OnUi(Sub() supplier.addupdatesupplier(0, tag, "ZZZ " & tag, "4 Quay", "", "", "", "0123", "", "", "", "", "", "", "Cash", "", "", ""))
+        Dim sid = CInt(DbValue("SELECT ID FROM Supplierdetails WHERE SupplierId = @p0", tag))
+        Dim seen As New List(Of String)
+        FromBackOffice("Payment", "Supplier Invoice Details", Sub()
+            [On](Of frmInvoiceInput)(Sub(f)
+                                           f.btnNew.PerformClick()
+                                           f.btnAbort.PerformClick()
+                                       End Sub)
+            [On](Of frmInvoiceInputDetails)(Sub(d)
+                                                  d.cmbSupplierName.SelectedValue = sid
+                                                  d.txtInvoiceNo.Text = "4400012345"
+                                                  d.txtIncVat.Text = "120"
+                                                  d.cmbPaidThrough.Text = "Bank"
+                                                  d.btnSave.PerformClick()
+                                                  d.btnAbort.PerformClick()
+                                              End Sub)
+            Ok(seen)
+        End Sub)
+        Assert.Single(seen)
+        Assert.Equal(0, CInt(DbValue("SELECT COUNT(*) FROM InvoiceInput WHERE Supplier = @p0", "ZZZ " & tag)))
+    End Sub
 End Class
