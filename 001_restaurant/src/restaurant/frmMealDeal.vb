@@ -343,7 +343,7 @@ Public Class frmMealDeal
 
             LoadDealList()
         Catch ex As Exception
-
+            ModConn.Message(ex.Message)
         End Try
     End Sub
 
