@@ -64,7 +64,7 @@ Public Class frmAddUpddateKitchenExtras
             End If
             Me.Close()
         Catch ex As Exception
-
+            Message(ex.Message)
         End Try
     End Sub
 
