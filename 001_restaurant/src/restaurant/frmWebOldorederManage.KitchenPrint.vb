@@ -15,7 +15,7 @@ Partial Public Class frmWebOldorederManage
 
     ''' <summary>
     ''' Builds one ticket per kitchen printer and prints only those printers that got at least one
-    ''' item. Any exception ends the method without a message, and tickets already sent stay
+    ''' item. Any exception ends the method with its message, and tickets already sent stay
     ''' printed.
     ''' </summary>
     Public Sub KitchenPrintnew(ByVal WebBillNo As Integer)
@@ -235,7 +235,7 @@ Partial Public Class frmWebOldorederManage
 
             End If
         Catch ex As Exception
-
+            Message(ex.Message)
         End Try
 
     End Sub

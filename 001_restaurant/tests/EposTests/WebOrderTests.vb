@@ -186,4 +186,40 @@ Public Class WebOrderTests
         Next
         Return Nothing
     End Function
+
+    ' A web order whose kitchen printer is defined under a name that is not installed: sending it to
+    ' the kitchen says that it was not printed.
+    <Fact>
+    Public Sub AKitchenTicketThatCannotBePrintedSaysSo()
+        Reset()
+        LogIntoTill()
+        Dim day = CDate(DbValue("SELECT Report_date FROM settings"))
+        Db("DELETE FROM Web_SelectedItem WHERE Bill_No = 9121")
+        Db("DELETE FROM Web_Billing WHERE Bill_No = 9121")
+        Db("INSERT INTO Web_Billing (Bill_No, Bill_Date, OrderType, CusId, Status, Start_Time, OrderTime, Total_Amt) " &
+           "VALUES (9121, @p0, 'Takeaway', 0, 'Pending', @p1, @p1, 9.50)", day, Now)
+        Db("INSERT INTO Web_SelectedItem (Bill_No, Bill_Date, Item, Item_Code, Qty, Amount, PrinterId) VALUES (9121, @p0, 'Lamb Pasanda', 1, 1, 9.50, ',19')", day)
+        Db("DELETE FROM Printers WHERE id = 19")
+        Db("INSERT INTO Printers (id, PrinterName, PrinterLocation) VALUES (19, 'NoSuchKitchenPrinter', 'Kitchen')")
+        Dim said As String = Nothing
+        Answer(Of frmWebOldorederManage)(Sub(f)
+                                             For Each r As DataGridViewRow In f.dgBillno.Rows
+                                                 If CInt(r.Cells(0).Value) = 9121 Then f.dgBillno.CurrentCell = r.Cells(0)
+                                             Next
+                                             Answer(Of FrmMessageBox)(Sub(m)
+                                                                          said = m.lblMessage.Text
+                                                                          m.btnOk.PerformClick()
+                                                                      End Sub)
+                                             f.btnSendToKitchen.PerformClick()
+                                             f.btnExit.PerformClick()
+                                         End Sub)
+        Try
+            OpenWebOrders()
+        Finally
+            Db("DELETE FROM Printers WHERE id = 19")
+            Db("DELETE FROM Web_SelectedItem WHERE Bill_No = 9121")
+            Db("DELETE FROM Web_Billing WHERE Bill_No = 9121")
+        End Try
+        Assert.False(String.IsNullOrEmpty(said), "no message")
+    End Sub
 End Class
