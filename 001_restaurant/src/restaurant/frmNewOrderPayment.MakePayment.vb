@@ -100,7 +100,8 @@ Partial Public Class frmNewOrderPayment
                             End If
 
                         Catch ex As Exception
-
+                            Message(ex.Message)
+                            Return
                         End Try
                     End If
 

@@ -376,4 +376,40 @@ Public Class PaymentTests
             OnUi(Sub() ModConn.GCusId = 0)
         End Try
     End Sub
+
+    ' With chip and pin on, a card terminal folder that is not there stops the card payment with
+    ' its error: the bill is not marked paid.
+    <Fact>
+    Public Sub ACardTerminalFileThatCannotBeWrittenLeavesTheBillUnpaid()
+        Reset()
+        Db("DELETE FROM Cards WHERE CardName = 'TestVisa'")
+        Db("INSERT INTO Cards (CardName, `Rank`) VALUES ('TestVisa', 0)")
+        Dim b = NewBill()
+        Dim said As String = Nothing
+        OnUi(Sub()
+                 ModConn.IsChipIn = True
+                 ModConn.GFilepath = "/no/such/terminal/"
+             End Sub)
+        Try
+            Pay(False, Sub(p)
+                           OrderTests.Tap(p.FlowCard.Controls.Cast(Of Control).First(Function(c) c.Text = "TESTVISA"))
+                           OrderTests.Tap(p.btnexactAmount)
+                           Answer(Of FrmMessageBox)(Sub(m)
+                                                        said = ModConn.GMessage
+                                                        m.Close()
+                                                    End Sub)
+                           OrderTests.Tap(p.btnMakePayment)
+                           If p.Visible Then p.Close()
+                       End Sub)
+            Assert.NotNull(said)
+            Assert.Equal("Pending", Bill(b)("Status"))
+        Finally
+            OrderTests.RemoveBill(b)
+            Db("DELETE FROM Cards WHERE CardName = 'TestVisa'")
+            OnUi(Sub()
+                     ModConn.GLoadSettings()
+                     ModConn.GManagerPassword()
+                 End Sub)
+        End Try
+    End Sub
 End Class
