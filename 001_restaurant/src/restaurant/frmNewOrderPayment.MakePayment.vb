@@ -160,6 +160,7 @@ Partial Public Class frmNewOrderPayment
             End If
 
         Catch ex As Exception
+            Message(ex.Message)
         End Try
     End Sub
 
