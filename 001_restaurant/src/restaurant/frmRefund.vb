@@ -199,6 +199,7 @@ Public Class frmRefund
             If Conn.State = ConnectionState.Open Then
                 Conn.Close()
             End If
+            Message(ex.Message)
         End Try
     End Sub
 
@@ -379,7 +380,7 @@ Public Class frmRefund
                 Message("Please select the Refund Item ")
             End If
         Catch ex As Exception
-
+            Message(ex.Message)
         End Try
     End Sub
 
