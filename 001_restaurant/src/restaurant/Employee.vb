@@ -51,10 +51,8 @@ Public Class Employee
         cmd.Parameters.Add("@AccountName", SqlDbType.NVarChar).Value = AccountName
         cmd.Parameters.Add("@BankAccNo", SqlDbType.NVarChar).Value = BankAccNo
         cmd.Parameters.Add("@BranchDetails", SqlDbType.NVarChar).Value = BranchDetails
-        ' ContractedHours is text but is sent as Int, so it must hold a whole number such as "40".
-        ' A value like "37.5" fails conversion when the command runs, and the save throws to the
-        ' caller.
-        cmd.Parameters.Add("@ContractedHours", SqlDbType.Int).Value = ContractedHours
+        ' ContractedHours is text sent as Decimal, so half hours such as "37.5" are kept.
+        cmd.Parameters.Add("@ContractedHours", SqlDbType.Decimal).Value = ContractedHours
         cmd.Parameters.Add("@DayPerWeek", SqlDbType.Int).Value = DayPerWeek
         cmd.Parameters.Add("@RateOfPay", SqlDbType.Decimal).Value = RateOfPay
         cmd.Parameters.Add("@JobId", SqlDbType.Int).Value = JobId

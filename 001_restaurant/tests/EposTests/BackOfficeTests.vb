@@ -103,11 +103,10 @@ Public Class BackOfficeTests
 
     <Fact>
     Public Sub AdminAddsAnEmployeeWhoCanThenLogIn()
-        ' Contracted hours of 37.5 can't be stored (a whole number is kept): the save says so, not lost silently.
-        Dim refused As New List(Of String)
-        AddEmployee("H" & U, "6" & U, refused, "37.5")
-        Assert.Single(refused)
-        Assert.Equal(0, CInt(DbValue("SELECT COUNT(*) FROM Employeedetails WHERE EmpId = @p0", "H" & U)))
+        ' Contracted hours of 37.5 (half hours) are saved as typed.
+        AddEmployee("H" & U, "6" & U, Nothing, "37.5")
+        Assert.Equal(37.5D, CDec(DbValue("SELECT ContractedHours FROM Employeedetails WHERE EmpId = @p0", "H" & U)))
+        Db("DELETE FROM Employeedetails WHERE EmpId = @p0", "H" & U)
         AddEmployee("E" & U, "7" & U, Nothing)
         Dim m = Main
         Answer(Of frmUserLogin)(Sub(f)
