@@ -384,7 +384,7 @@ Public Class frmEmployeeDetails
                                                            txtAddress.Text, txtTown.Text, _
                                                            txtCountry.Text, txtPostCode.Text, _
                                                            txtTelNo.Text, txtMobNo.Text, IIf(optMale.Checked = True, "M", "F"), _
-                                                           Format(dtDob.Value, "yyyy/MM/dd"), Val(txtTaxCode.Text), Val(TxtTaxAmount.Text), Val(txtInsuranceNo.Text), txtAccountName.Text, txtAccountNo.Text, txtBranchDetails.Text, _
+                                                           Format(dtDob.Value, "yyyy/MM/dd"), txtTaxCode.Text, Val(TxtTaxAmount.Text), txtInsuranceNo.Text, txtAccountName.Text, txtAccountNo.Text, txtBranchDetails.Text, _
                                                            Val(txtContractedHours.Text), Val(cmbDaysPerWeek.Text), Val(txtRateofPay.Text), Val(cmbJobTitle.SelectedValue), cmbJobTitle.Text, _
                                                            txtDallasKey.Text, Format(dtStartDate.Value, "yyyy/MM/dd"), rtxtNotes.Text.Replace("'", "''"), cmbStatus.SelectedIndex, _
                                                            txtlogo.Text, txtlogo.Text)

@@ -42,7 +42,7 @@ Public Class BackOfficeTests
     End Sub
 
     ' Employee Management -> Add: an employee with the seeded Manager title and PIN `key`.
-    Private Sub AddEmployee(ByVal empId As String, ByVal key As String, ByVal refused As List(Of String), Optional ByVal hours As String = "")
+    Private Sub AddEmployee(ByVal empId As String, ByVal key As String, ByVal refused As List(Of String), Optional ByVal hours As String = "", Optional ByVal more As Action(Of frmEmployeeDetails) = Nothing)
         InBackOffice("Employee", {"Employee Management"},
                      Sub()
                          Answer(Of frmEmployeeList)(Sub(f)
@@ -61,6 +61,7 @@ Public Class BackOfficeTests
                                                            f.txtRateofPay.Text = "9.50"
                                                            f.cmbDaysPerWeek.Text = "5"
                                                            f.txtContractedHours.Text = hours
+                                                           If more IsNot Nothing Then more(f)
                                                            f.btnSave.PerformClick()
                                                        End Sub)
                          If refused IsNot Nothing Then
@@ -748,6 +749,17 @@ Public Class BackOfficeTests
         Assert.Equal(3, added)
         Assert.Equal({names(2), names(0)}, kept)
         Assert.Equal(kept, listed.OrderBy(Function(n) n).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub ATaxCodeAndInsuranceNumberAreSavedAsTyped()
+        AddEmployee("T" & U, "5" & U, Nothing, "", Sub(f)
+                                                        f.txtTaxCode.Text = "1257L"
+                                                        f.txtInsuranceNo.Text = "QQ123456C"
+                                                    End Sub)
+        Dim saved = Db("SELECT TaxCode, InsuranceNo FROM Employeedetails WHERE EmpId = @p0", "T" & U)
+        Db("DELETE FROM Employeedetails WHERE EmpId = @p0", "T" & U)
+        Assert.Equal({"1257L", "QQ123456C"}, {CStr(saved.Rows(0)(0)), CStr(saved.Rows(0)(1))})
     End Sub
 
 End Class
