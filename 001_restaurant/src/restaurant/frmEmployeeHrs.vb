@@ -68,9 +68,8 @@ Public Class frmEmployeeHrs
     ''' </summary>
     Private Sub btnView_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnView.Click
         Try
-            ' Week and month ranges come from GReportDate, while the day and year views use the
-            ' picker's date.
-            ReportDate = GReportDate
+            ' Every view's range comes from the picker's date.
+            ReportDate = dtpValue.Value
 
             Dim arrweek(6) As String
             Dim arrMon(0) As String
@@ -95,11 +94,11 @@ Public Class frmEmployeeHrs
 
 
             ' get month 
-            Dim Days As Integer = System.DateTime.DaysInMonth(GReportDate.Year, GReportDate.Month)
+            Dim Days As Integer = System.DateTime.DaysInMonth(ReportDate.Year, ReportDate.Month)
             Dim startmonth As Date = New Date(ReportDate.Year, ReportDate.Month, 1)
 
-            ' Sized to the number of days in GReportDate's month, so arrMon(Days - 1) is the last
-            ' day of the range.
+            ' Sized to the number of days in the picked month, so arrMon(Days - 1) is the last day
+            ' of the range.
             ReDim arrMon(Days - 1)
 
             For i = 0 To Days - 1

@@ -762,4 +762,27 @@ Public Class BackOfficeTests
         Assert.Equal({"1257L", "QQ123456C"}, {CStr(saved.Rows(0)(0)), CStr(saved.Rows(0)(1))})
     End Sub
 
+    <Fact>
+    Public Sub TheMonthViewShowsThePickedMonth()
+        Dim day As New Date(2001, 2, 3)
+        Db("INSERT INTO ClockInOut (EmpId, ClockDate, ClockIn, ClockOut, Status) VALUES ('1001', @p0, @p0, @p0, 0), ('1001', @p1, @p1, @p1, 0)", day, day.AddMonths(1).AddDays(-1))
+        Dim rows As Integer
+        Try
+            InBackOffice("Employee", {"Hours Calculator"},
+                         Sub()
+                             Answer(Of frmEmployeeHrs)(Sub(f)
+                                                           f.cmbEmpname.SelectedValue = "1001"
+                                                           f.radMon.Checked = True
+                                                           f.dtpValue.Value = day
+                                                           f.btnView.PerformClick()
+                                                           rows = f.dgView.Rows.Count
+                                                           f.btnClose.PerformClick()
+                                                       End Sub)
+                         End Sub)
+        Finally
+            Db("DELETE FROM ClockInOut WHERE EmpId = '1001' AND ClockDate IN (@p0, @p1)", day, day.AddMonths(1).AddDays(-1))
+        End Try
+        Assert.Equal(1, rows)
+    End Sub
+
 End Class
