@@ -25,7 +25,7 @@ Public Class ClockInOut
                 da.Fill(Ds)
             End Using
         Catch ex As Exception
-
+            Throw
         Finally
             If Conn.State <> ConnectionState.Closed Then Conn.Close()
             If Cmd IsNot Nothing Then Cmd.Dispose()
