@@ -36,10 +36,9 @@ Public Class TableReservation
             End If
             Dim da As New SqlDataAdapter
             da.SelectCommand = cmd
-            ' Any failure is caught, and the DataSet comes back empty or partly filled.
             da.Fill(DS)
         Catch ex As Exception
-
+            Throw
         Finally
             If Conn.State = ConnectionState.Open Then
                 Conn.Close()

@@ -40,7 +40,7 @@ Public Class frmReserveManage
                         Me.BindingContext(dgView.DataSource).RemoveAt(e.RowIndex)
 
                     Catch ex As Exception
-
+                        Message(ex.Message)
                     End Try
                 End If
 
