@@ -158,7 +158,7 @@ Module ModConn
                 My.Settings.Save()
             End If
         Catch ex As Exception
-
+            Message(ex.Message)
         End Try
 
     End Sub
