@@ -393,10 +393,10 @@ Partial Public Class frmEposOfferProduct
                                         ProdAmount = Quanty1 * _DiscPrice
                                     End If
                                 Else
-                                    ' Otherwise the first unit stays at full price and only the
-                                    ' second is discounted; passes past 2 change nothing. At 10.00
-                                    ' and 50 percent, ProdAmount is 10.00 + 5.00 = 15.00, and with
-                                    ' Quanty1 2 the unit price is 7.50.
+                                    ' Otherwise the row's first unit stays at full price and its
+                                    ' other units are discounted. At 10.00 and 50 percent, Quanty1 2
+                                    ' gives 10.00 + 5.00 = 15.00, a unit price of 7.50, and Quanty1 1
+                                    ' gives 10.00.
                                     Dim firstUnitPrice As Object
 
                                     For iqty As Integer = 1 To SelectOfferQty
@@ -410,7 +410,7 @@ Partial Public Class frmEposOfferProduct
                                             ProdAmount = _DiscPrice
                                         End If
                                     Next
-                                    ProdAmount = _DiscPrice + firstUnitPrice
+                                    ProdAmount = _DiscPrice * (Quanty1 - 1) + firstUnitPrice
                                     disProPrice = ProdAmount / Quanty1
                                 End If
                             Else

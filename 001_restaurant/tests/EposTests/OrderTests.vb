@@ -459,4 +459,47 @@ Public Class OrderTests
             RemoveBill(bill)
         End Try
     End Sub
+
+    ' Buy any 3 save 50% on two colas and a Margherita, both lines ticked: the cola line keeps its
+    ' first unit at full price, and the one-unit Margherita line is charged 12.00, not 12.00 + 6.00.
+    <Fact>
+    Public Sub PercentOfferChargesAOneItemLineForOneItem()
+        Reset()
+        LogIn()
+        SeedMenu()
+        Dim bill = PendingBill()
+        Dim offer = DbValue("INSERT INTO Offers (OfferName, BuyProduct, Buy, OfferCategory, Offer, OfferedBy, StartDate, EndDate) VALUES ('Test Buy Any 3 Save 50%', 'Any', 3, 'D', 50, '%', NOW() - INTERVAL 1 DAY, NOW() + INTERVAL 1 DAY); SELECT LAST_INSERT_ID()")
+        Db("INSERT INTO OfferProduct (DisId, product_code) SELECT @p0, product_code FROM Menu WHERE Categ_id IN (SELECT Id FROM Category WHERE Catg_Name = 'Test Classic')", offer)
+        Dim needOffer = OnUi(Function() ModConn.GNeedOffer)
+        OnUi(Sub() ModConn.GNeedOffer = True)
+        Try
+            Answer(Of frmEposMenu)(Sub(f)
+                                       Answer(Of frmEposOfferProduct)(Sub(o)
+                                                                          Tap(Btn(o.pnlButtonsOffers, "TEST BUY ANY 3 SAVE 50%"))
+                                                                          Tap(Btn(o.pnlProduct, "Cola"))
+                                                                          Tap(Btn(o.pnlProduct, "Cola"))
+                                                                          Answer(Of frmShowOrderOfferProd)(Sub(c)
+                                                                                                               For Each r As DataGridViewRow In c.dgOrderedItem.Rows
+                                                                                                                   r.Cells("ColSelect").Value = True
+                                                                                                               Next
+                                                                                                               Tap(c.btnOk)
+                                                                                                           End Sub)
+                                                                          Tap(Btn(o.pnlProduct, "Margherita"))
+                                                                          o.Close()
+                                                                      End Sub)
+                                       Tap(f.btnShowOffer)
+                                       f.Close()
+                                   End Sub)
+            OnUi(Sub() Global.My.MyProject.Forms.frmEposMenu.ShowDialog())
+            Assert.Equal(0, PendingAnswers())
+            Dim pizza = Db("SELECT SUM(Qty), SUM(Qty * Amount) FROM TempOffersSelectedItem WHERE Bill_No = @p0 AND Item LIKE 'Margherita%'", bill).Rows(0)
+            Assert.Equal(New Decimal() {1D, 12D}, New Decimal() {pizza(0), pizza(1)})
+        Finally
+            OnUi(Sub() ModConn.GNeedOffer = needOffer)
+            Db("DELETE FROM OrderOffer WHERE OfferId = @p0", offer)
+            RemoveBill(bill)
+            Db("DELETE FROM OfferProduct WHERE DisId = @p0; DELETE FROM Offers WHERE Id = @p0", offer)
+            RemoveMenu()
+        End Try
+    End Sub
 End Class
