@@ -416,14 +416,14 @@ Partial Public Class frmEposOfferProduct
                             Else
                                 ' Fixed-amount discount. When the selection has exactly
                                 ' SelectOfferQty rows, the amount is shared evenly, so 3.00 over 3
-                                ' rows takes 1.00 from each. Otherwise the whole amount comes off
-                                ' this row and disProPrice is per unit.
+                                ' rows takes 1.00 from each. Otherwise each unit of this row takes
+                                ' its share, so a row of 2 takes 2.00, and disProPrice is per unit.
                                 If objShowOrder.SelectedRows.Count = SelectOfferQty Then
                                     _DiscPrice = offerValue / SelectOfferQty
                                     ProdAmount = (Quanty1 * ProdPrice1) - _DiscPrice
                                     disProPrice = ProdAmount
                                 Else
-                                    ProdAmount = (Quanty1 * ProdPrice1) - (offerValue)
+                                    ProdAmount = (Quanty1 * ProdPrice1) - (offerValue / SelectOfferQty * Quanty1)
                                     disProPrice = ProdAmount / Quanty1
                                 End If
 

@@ -464,18 +464,33 @@ Public Class OrderTests
     ' first unit at full price, and the one-unit Margherita line is charged 12.00, not 12.00 + 6.00.
     <Fact>
     Public Sub PercentOfferChargesAOneItemLineForOneItem()
+        Dim pizza = BuyAnyThreeOffer("Test Buy Any 3 Save 50%", 50, "%").Select("Item LIKE 'Margherita%'")
+        Assert.Equal(New Decimal() {1D, 12D}, New Decimal() {CDec(pizza(0)("Qty")), CDec(pizza(0)("Qty")) * CDec(pizza(0)("Amount"))})
+    End Sub
+
+    ' Buy any 3 save 3.00 on two colas (3.00) and a Margherita (12.00), both lines ticked: 3.00 comes
+    ' off once, shared by the units, not once from each line.
+    <Fact>
+    Public Sub AmountOfferTakesItsSavingOnce()
+        Dim lines = BuyAnyThreeOffer("Test Buy Any 3 Save 3", 3, "Amount")
+        Assert.Equal(12D, lines.Rows.Cast(Of DataRow).Sum(Function(r) CDec(r("Qty")) * CDec(r("Amount"))))
+    End Sub
+
+    ' Taps Cola, Cola and Margherita on a new buy-any-3 discount offer, ticks both lines in the offer's
+    ' chooser, and gives back the offer lines of the bill (Item, Qty, Amount).
+    Private Shared Function BuyAnyThreeOffer(ByVal name As String, ByVal offerValue As Decimal, ByVal offeredBy As String) As DataTable
         Reset()
         LogIn()
         SeedMenu()
         Dim bill = PendingBill()
-        Dim offer = DbValue("INSERT INTO Offers (OfferName, BuyProduct, Buy, OfferCategory, Offer, OfferedBy, StartDate, EndDate) VALUES ('Test Buy Any 3 Save 50%', 'Any', 3, 'D', 50, '%', NOW() - INTERVAL 1 DAY, NOW() + INTERVAL 1 DAY); SELECT LAST_INSERT_ID()")
+        Dim offer = DbValue("INSERT INTO Offers (OfferName, BuyProduct, Buy, OfferCategory, Offer, OfferedBy, StartDate, EndDate) VALUES (@p0, 'Any', 3, 'D', @p1, @p2, NOW() - INTERVAL 1 DAY, NOW() + INTERVAL 1 DAY); SELECT LAST_INSERT_ID()", name, offerValue, offeredBy)
         Db("INSERT INTO OfferProduct (DisId, product_code) SELECT @p0, product_code FROM Menu WHERE Categ_id IN (SELECT Id FROM Category WHERE Catg_Name = 'Test Classic')", offer)
         Dim needOffer = OnUi(Function() ModConn.GNeedOffer)
         OnUi(Sub() ModConn.GNeedOffer = True)
         Try
             Answer(Of frmEposMenu)(Sub(f)
                                        Answer(Of frmEposOfferProduct)(Sub(o)
-                                                                          Tap(Btn(o.pnlButtonsOffers, "TEST BUY ANY 3 SAVE 50%"))
+                                                                          Tap(Btn(o.pnlButtonsOffers, name.ToUpper))
                                                                           Tap(Btn(o.pnlProduct, "Cola"))
                                                                           Tap(Btn(o.pnlProduct, "Cola"))
                                                                           Answer(Of frmShowOrderOfferProd)(Sub(c)
@@ -492,8 +507,7 @@ Public Class OrderTests
                                    End Sub)
             OnUi(Sub() Global.My.MyProject.Forms.frmEposMenu.ShowDialog())
             Assert.Equal(0, PendingAnswers())
-            Dim pizza = Db("SELECT SUM(Qty), SUM(Qty * Amount) FROM TempOffersSelectedItem WHERE Bill_No = @p0 AND Item LIKE 'Margherita%'", bill).Rows(0)
-            Assert.Equal(New Decimal() {1D, 12D}, New Decimal() {pizza(0), pizza(1)})
+            Return Db("SELECT Item, Qty, Amount FROM TempOffersSelectedItem WHERE Bill_No = @p0", bill)
         Finally
             OnUi(Sub() ModConn.GNeedOffer = needOffer)
             Db("DELETE FROM OrderOffer WHERE OfferId = @p0", offer)
@@ -501,5 +515,5 @@ Public Class OrderTests
             Db("DELETE FROM OfferProduct WHERE DisId = @p0; DELETE FROM Offers WHERE Id = @p0", offer)
             RemoveMenu()
         End Try
-    End Sub
+    End Function
 End Class
