@@ -223,38 +223,14 @@ Public Class OrderTests
     ' third, so the row holds 9 colas charged as 6.
     <Fact>
     Public Sub BuySameOfferCountsWholeDeals()
-        Reset()
-        LogIn()
-        SeedMenu()
-        Dim bill = PendingBill()
-        Dim offer = DbValue("INSERT INTO Offers (OfferName, BuyProduct, Buy, OfferCategory, Offer, OfferedBy, StartDate, EndDate) VALUES ('Test Buy Same 2 Get 1', 'Same', 2, 'BG', 1, 'Number', NOW() - INTERVAL 1 DAY, NOW() + INTERVAL 1 DAY); SELECT LAST_INSERT_ID()")
-        Db("INSERT INTO OfferProduct (DisId, product_code) SELECT @p0, product_code FROM Menu WHERE Product_Name = 'Cola' AND Categ_id IN (SELECT Id FROM Category WHERE Catg_Name = 'Test Classic')", offer)
-        Dim needOffer = OnUi(Function() ModConn.GNeedOffer)
-        OnUi(Sub() ModConn.GNeedOffer = True)
-        Try
-            Answer(Of frmEposMenu)(Sub(f)
-                                       Answer(Of frmEposOfferProduct)(Sub(o)
-                                                                          Tap(Btn(o.pnlButtonsOffers, "TEST BUY SAME 2 GET 1"))
-                                                                          Tap(Btn(o.pnlProduct, "Cola"))
-                                                                          ' Seven colas are on the offer's list when the eighth is tapped.
-                                                                          Db("UPDATE TempOffersSelectedItem SET Qty = 7 WHERE Bill_No = @p0", bill)
-                                                                          Tap(Btn(o.pnlProduct, "Cola"))
-                                                                          o.Close()
-                                                                      End Sub)
-                                       Tap(f.btnShowOffer)
-                                       f.Close()
-                                   End Sub)
-            OnUi(Sub() Global.My.MyProject.Forms.frmEposMenu.ShowDialog())
-            Assert.Equal(0, PendingAnswers())
-            Dim cola = Db("SELECT SUM(Qty), SUM(Qty * Amount) FROM TempOffersSelectedItem WHERE Bill_No = @p0", bill).Rows(0)
-            Assert.Equal(New Decimal() {9D, 9D}, New Decimal() {cola(0), cola(1)})
-        Finally
-            OnUi(Sub() ModConn.GNeedOffer = needOffer)
-            Db("DELETE FROM OrderOffer WHERE OfferId = @p0", offer)
-            RemoveBill(bill)
-            Db("DELETE FROM OfferProduct WHERE DisId = @p0; DELETE FROM Offers WHERE Id = @p0", offer)
-            RemoveMenu()
-        End Try
+        Dim lines = OfferLines("Test Buy Same 2 Get 1", "Same", 2, "BG", 1, "Number", "Cola",
+                               Sub(o, bill)
+                                   Tap(Btn(o.pnlProduct, "Cola"))
+                                   ' Seven colas are on the offer's list when the eighth is tapped.
+                                   Db("UPDATE TempOffersSelectedItem SET Qty = 7 WHERE Bill_No = @p0", bill)
+                                   Tap(Btn(o.pnlProduct, "Cola"))
+                               End Sub).Rows.Cast(Of DataRow)
+        Assert.Equal(New Decimal() {9D, 9D}, New Decimal() {lines.Sum(Function(r) CDec(r("Qty"))), lines.Sum(Function(r) CDec(r("Qty")) * CDec(r("Amount")))})
     End Sub
 
     <Fact>
@@ -479,27 +455,37 @@ Public Class OrderTests
     ' Taps Cola, Cola and Margherita on a new buy-any-3 discount offer, ticks both lines in the offer's
     ' chooser, and gives back the offer lines of the bill (Item, Qty, Amount).
     Private Shared Function BuyAnyThreeOffer(ByVal name As String, ByVal offerValue As Decimal, ByVal offeredBy As String) As DataTable
+        Return OfferLines(name, "Any", 3, "D", offerValue, offeredBy, "",
+                          Sub(o, bill)
+                              Tap(Btn(o.pnlProduct, "Cola"))
+                              Tap(Btn(o.pnlProduct, "Cola"))
+                              Answer(Of frmShowOrderOfferProd)(Sub(c)
+                                                                   For Each r As DataGridViewRow In c.dgOrderedItem.Rows
+                                                                       r.Cells("ColSelect").Value = True
+                                                                   Next
+                                                                   Tap(c.btnOk)
+                                                               End Sub)
+                              Tap(Btn(o.pnlProduct, "Margherita"))
+                          End Sub)
+    End Function
+
+    ' Makes a live offer on the Test Classic menu (on one product where product is given), turns the
+    ' offer option on, opens the offer from the till's Show Offers, runs taps on it (with the bill
+    ' number), and gives back the offer lines of the bill (Item, Qty, Amount).
+    Private Shared Function OfferLines(ByVal name As String, ByVal buyProduct As String, ByVal buy As Integer, ByVal category As String, ByVal offerValue As Decimal, ByVal offeredBy As String, ByVal product As String, ByVal taps As Action(Of frmEposOfferProduct, Integer)) As DataTable
         Reset()
         LogIn()
         SeedMenu()
         Dim bill = PendingBill()
-        Dim offer = DbValue("INSERT INTO Offers (OfferName, BuyProduct, Buy, OfferCategory, Offer, OfferedBy, StartDate, EndDate) VALUES (@p0, 'Any', 3, 'D', @p1, @p2, NOW() - INTERVAL 1 DAY, NOW() + INTERVAL 1 DAY); SELECT LAST_INSERT_ID()", name, offerValue, offeredBy)
-        Db("INSERT INTO OfferProduct (DisId, product_code) SELECT @p0, product_code FROM Menu WHERE Categ_id IN (SELECT Id FROM Category WHERE Catg_Name = 'Test Classic')", offer)
+        Dim offer = DbValue("INSERT INTO Offers (OfferName, BuyProduct, Buy, OfferCategory, Offer, OfferedBy, StartDate, EndDate) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, NOW() - INTERVAL 1 DAY, NOW() + INTERVAL 1 DAY); SELECT LAST_INSERT_ID()", name, buyProduct, buy, category, offerValue, offeredBy)
+        Db("INSERT INTO OfferProduct (DisId, product_code) SELECT @p0, product_code FROM Menu WHERE (@p1 = '' OR Product_Name = @p1) AND Categ_id IN (SELECT Id FROM Category WHERE Catg_Name = 'Test Classic')", offer, product)
         Dim needOffer = OnUi(Function() ModConn.GNeedOffer)
         OnUi(Sub() ModConn.GNeedOffer = True)
         Try
             Answer(Of frmEposMenu)(Sub(f)
                                        Answer(Of frmEposOfferProduct)(Sub(o)
                                                                           Tap(Btn(o.pnlButtonsOffers, name.ToUpper))
-                                                                          Tap(Btn(o.pnlProduct, "Cola"))
-                                                                          Tap(Btn(o.pnlProduct, "Cola"))
-                                                                          Answer(Of frmShowOrderOfferProd)(Sub(c)
-                                                                                                               For Each r As DataGridViewRow In c.dgOrderedItem.Rows
-                                                                                                                   r.Cells("ColSelect").Value = True
-                                                                                                               Next
-                                                                                                               Tap(c.btnOk)
-                                                                                                           End Sub)
-                                                                          Tap(Btn(o.pnlProduct, "Margherita"))
+                                                                          taps(o, bill)
                                                                           o.Close()
                                                                       End Sub)
                                        Tap(f.btnShowOffer)
