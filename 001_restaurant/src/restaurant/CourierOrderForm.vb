@@ -414,7 +414,7 @@ select SCOPE_IDENTITY()"
         dt = vtb.parametreliOku(sql, "@siparisbaslik_id", SqlDbType.Int, txt_int_siparis_id.Text)
         dr = dt.Rows(0)
         If IsDBNull(dr("ToplamMiktar")) Then
-            toplamMiktar = txt_int_toplammiktar.Text
+            toplamMiktar = 0
         Else
 
             For Each dr In dt.Rows
@@ -428,7 +428,7 @@ select SCOPE_IDENTITY()"
         dt = vtb.parametreliOku(sql, "@siparisbaslik_id", SqlDbType.Int, txt_int_siparis_id.Text)
         dr = dt.Rows(0)
         If IsDBNull(dr("ToplamTutar")) Then
-            toplamTutar = txt_mny_toplamtutar.Text
+            toplamTutar = 0
         Else
 
             For Each dr In dt.Rows

@@ -77,4 +77,25 @@ Public Class CourierOrderTests
         Assert.Equal({"Gelen numara: " & telefon}, mesajlar.ToArray())
         Assert.Equal("Musteri" & ek, siparis.txt_nva_adi.Text)
     End Sub
+
+    <Fact>
+    Public Sub RemovingTheLastLineLeavesTheOrderAtZero()
+        Dim ana = Program.Login()
+        Dim yemek = Program.Yemekler()
+        Dim ek = Now.ToString("HHmmssf")
+        Dim telefon = KuryeVeMusteri(ek)
+        Dim kurye = Program.Sql("select kurye_id from sbt_kurye where kuryekod='K" & ek & "'").Rows(0)(0)
+        Dim siparis As CourierOrderForm = Nothing
+        Program.Ui(Sub()
+                       ana.KuryeSiparişToolStripMenuItem.PerformClick()
+                       siparis = Program.Open(Of CourierOrderForm)()
+                       siparis.txt_nva_telefonu.Text = telefon
+                       siparis.txt_int_kurye_id.Text = kurye
+                       Program.Kutucuk(siparis, yemek(0))
+                       siparis.btnstokcikar.PerformClick()
+                   End Sub)
+        Dim id = siparis.txt_int_siparis_id.Text
+        Program.Ui(Sub() siparis.Close())
+        Assert.Equal(0D, CDec(Program.Sql("select toplamtutar from hrk_siparisbaslikkurye where siparisbaslik_id=" & id).Rows(0)(0)))
+    End Sub
 End Class
