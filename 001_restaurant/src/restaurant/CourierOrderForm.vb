@@ -695,6 +695,7 @@ select SCOPE_IDENTITY()"
 
             Catch ex As Exception
                 lbluyari.Text = ex.Message
+                Exit Sub
             End Try
 
             Try
