@@ -43,7 +43,7 @@ Public Class CourierOrderForm
     Private Sub btnfaturaguncelle_Click(sender As Object, e As EventArgs) Handles btnfaturaguncelle.Click
 
         If verikontrol() Then
-            siparisbaslikkaydet()
+            If Not siparisbaslikkaydet() Then Exit Sub
 
             Try
                 Dim sorgu As String = sorgula()
@@ -255,7 +255,7 @@ Public Class CourierOrderForm
             lbluyari.Text = ex.Message
         End Try
     End Sub
-    Public Sub siparisbaslikkaydet()
+    Public Function siparisbaslikkaydet() As Boolean
         Try
             If txt_int_siparis_id.Text = -1 Then
 
@@ -300,10 +300,11 @@ select SCOPE_IDENTITY()"
                 commandobag.Connection.Close()
 
             End If
+            siparisbaslikkaydet = True
         Catch ex As Exception
             lbluyari.Text = ex.Message
         End Try
-    End Sub
+    End Function
 
     Public Sub listebilgileriniaktar()
 
@@ -795,7 +796,7 @@ select SCOPE_IDENTITY()"
 
 
             End Try
-            siparisbaslikkaydet()
+            If Not siparisbaslikkaydet() Then Exit Sub
 
             Try
 
