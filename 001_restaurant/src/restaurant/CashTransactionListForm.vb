@@ -418,30 +418,35 @@ Public Class frmlstkasaliste
     ''' matches the grid.
     ''' </summary>
     Private Sub btnara_Click(sender As Object, e As EventArgs) Handles btnara.Click
-        sql = ""
-        Dim prm As New Dictionary(Of String, Object)
-        prm.Add("@cariadi", txt_nva_cariadi.Text & Str)
-        prm.Add("@kasaislemturu", ddl_int_kasaislemturu_id.Text)
-        prm.Add("@tarih1", StartDateMask.Text)
-        prm.Add("@tarih2", EndDateMask.Text)
+        Try
+            lbluyari.Text = ""
+            sql = ""
+            Dim prm As New Dictionary(Of String, Object)
+            prm.Add("@cariadi", txt_nva_cariadi.Text & Str)
+            prm.Add("@kasaislemturu", ddl_int_kasaislemturu_id.Text)
+            prm.Add("@tarih1", StartDateMask.Text)
+            prm.Add("@tarih2", EndDateMask.Text)
 
-        If txt_nva_cariadi.Text <> "" Then sql = sql & " and cariadi like @cariadi"
-        If ddl_int_kasaislemturu_id.Text <> "" Then sql = sql & " and kasaislemturu=@kasaislemturu"
-        If ddl_int_kasa_id.Text <> "" Then
-            prm.Add("@kasa_id", ddl_int_kasa_id.SelectedValue.ToString)
-            sql = sql & " and kasa_id= @kasa_id"
-        End If
-        If StartDateMask.Text <> "  .  ." And EndDateMask.Text = "  .  ." Then sql = sql & " and makbuztarihi=@tarih1 "
-        If StartDateMask.Text = "  .  ." And EndDateMask.Text <> "  .  ." Then sql = sql & " and makbuztarihi  between '01.01.1900' and  @tarih2 "
-        If StartDateMask.Text = "  .  ." And EndDateMask.Text = "  .  ." Then sql = sql & " and 1=1 "
-        If StartDateMask.Text <> "  .  ." And EndDateMask.Text <> "  .  ." Then sql = sql & " and makbuztarihi>=@tarih1 and makbuztarihi<=@tarih2"
-        Dim sqlliste As String = "set dateformat dmy select kasahareket_id,makbuztarihi,makbuzsaati,makbuzno,kasaislemturu,kasaislemturu_id,kasaadi,kasa_id,cari_id,cariadi,tutar,aciklama  from view_kasahareket where 1=1  " & sql & " order by makbuztarihi desc,makbuzsaati desc"
-        dt = parametreli_oku(sqlliste, prm)
-        dgv_tbl_kasaislem.DataSource = dt
-        sql = "set dateformat dmy select sum(tutar) as toplamtutar from view_kasahareket where 1=1 " & sql
-        dr = parametreli_oku(sql, prm).Rows(0)
-        ' When nothing matches, SUM is NULL and the label keeps its previous value.
-        If Not IsDBNull(dr("toplamtutar")) Then lbltoplamtutar.Text = dr("toplamtutar")
+            If txt_nva_cariadi.Text <> "" Then sql = sql & " and cariadi like @cariadi"
+            If ddl_int_kasaislemturu_id.Text <> "" Then sql = sql & " and kasaislemturu=@kasaislemturu"
+            If ddl_int_kasa_id.Text <> "" Then
+                prm.Add("@kasa_id", ddl_int_kasa_id.SelectedValue.ToString)
+                sql = sql & " and kasa_id= @kasa_id"
+            End If
+            If StartDateMask.Text <> "  .  ." And EndDateMask.Text = "  .  ." Then sql = sql & " and makbuztarihi=@tarih1 "
+            If StartDateMask.Text = "  .  ." And EndDateMask.Text <> "  .  ." Then sql = sql & " and makbuztarihi  between '01.01.1900' and  @tarih2 "
+            If StartDateMask.Text = "  .  ." And EndDateMask.Text = "  .  ." Then sql = sql & " and 1=1 "
+            If StartDateMask.Text <> "  .  ." And EndDateMask.Text <> "  .  ." Then sql = sql & " and makbuztarihi>=@tarih1 and makbuztarihi<=@tarih2"
+            Dim sqlliste As String = "set dateformat dmy select kasahareket_id,makbuztarihi,makbuzsaati,makbuzno,kasaislemturu,kasaislemturu_id,kasaadi,kasa_id,cari_id,cariadi,tutar,aciklama  from view_kasahareket where 1=1  " & sql & " order by makbuztarihi desc,makbuzsaati desc"
+            dt = parametreli_oku(sqlliste, prm)
+            dgv_tbl_kasaislem.DataSource = dt
+            sql = "set dateformat dmy select sum(tutar) as toplamtutar from view_kasahareket where 1=1 " & sql
+            dr = parametreli_oku(sql, prm).Rows(0)
+            ' When nothing matches, SUM is NULL and the label keeps its previous value.
+            If Not IsDBNull(dr("toplamtutar")) Then lbltoplamtutar.Text = dr("toplamtutar")
+        Catch ex As Exception
+            lbluyari.Text = ex.Message
+        End Try
     End Sub
 
     Private Sub btnrapor_Click(sender As Object, e As EventArgs) Handles btnrapor.Click

@@ -60,4 +60,19 @@ Public Class CashTests
             Program.Sql("delete from hrk_kasahareket where aciklama='" & ek & "'")
         End Try
     End Sub
+
+    <Fact>
+    Public Sub AraWithAKasaTypedThatIsNotInTheListShowsTheErrorAndTheProgramStaysUp()
+        Dim ana = Program.Login()
+        Program.Ui(Sub() ana.KasaListeToolStripMenuItem.PerformClick())
+        Dim liste = Program.Open(Of frmlstkasaliste)()
+        Program.Ui(Sub()
+                       ' As the box stands once a name that is no register is typed into it.
+                       liste.ddl_int_kasa_id.SelectedIndex = -1
+                       liste.ddl_int_kasa_id.Text = "Yok Kasa"
+                       liste.btnara.PerformClick()
+                   End Sub)
+        Assert.NotEqual("", liste.lbluyari.Text)
+        Program.Ui(Sub() liste.Close())
+    End Sub
 End Class
