@@ -63,9 +63,13 @@ Public Class rpkasadurum
 
 
     Private Sub btnara_Click(sender As Object, e As EventArgs) Handles btnara.Click
-        dt = vtb.oku_tabloya(sorgula)
+        Try
+            dt = vtb.oku_tabloya(sorgula)
 
-        dgv_view_stokhareket.DataSource = dt
+            dgv_view_stokhareket.DataSource = dt
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
     Sub tasarla()
 
