@@ -5,7 +5,6 @@ Namespace Restaurant
 ''' </summary>
 Public Class Supplier
     Public Sub addupdatesupplier(ByVal id As Integer, ByVal supplierid As String, ByVal suppliername As String, ByVal Address As String, ByVal Town As String, ByVal Country As String, ByVal PostCode As String, ByVal TelNo As String, ByVal MobNo As String, ByVal FaxNo As String, ByVal BankName As String, ByVal AccountHolderName As String, ByVal BankAccountNo As String, ByVal BranchDetails As String, ByVal PaymentMethod As String, ByVal Notes As String, ByVal EmailAddress As String, ByVal Website As String)
-        ' Errors are caught and dropped, so the caller cannot tell whether the supplier was saved.
         Try
             Dim cm As New SqlClient.SqlCommand
             cm.Connection = Conn
@@ -13,7 +12,7 @@ Public Class Supplier
             cm.CommandText = "AddUpdateSupplier"
             ' A Nothing string leaves that parameter's value null, and SqlClient does not send it.
             ' The procedure then fails on the missing parameter unless it declares a default, and
-            ' the catch below hides that failure.
+            ' the catch below passes that failure on to the caller.
             cm.Parameters.Add(New SqlClient.SqlParameter("@id", id))
             cm.Parameters.Add(New SqlClient.SqlParameter("@SupplierId", supplierid))
             cm.Parameters.Add(New SqlClient.SqlParameter("@SupplierName", suppliername))
@@ -42,7 +41,7 @@ Public Class Supplier
                 Conn.Close()
             End If
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
     ''' <summary>
@@ -73,8 +72,8 @@ Public Class Supplier
         Return ds
     End Function
     ''' <summary>
-    ''' There is no Try here, so a database error reaches the caller. The add and update methods in
-    ''' this class do not let errors through in that way.
+    ''' There is no Try here, so a database error reaches the caller. The supplier product and
+    ''' purchase order writes in this class do not let errors through in that way.
     ''' </summary>
     Public Sub DeleteSupplier(ByVal id As Integer)
         Dim cm As New SqlClient.SqlCommand
