@@ -72,8 +72,8 @@ Public Class Supplier
         Return ds
     End Function
     ''' <summary>
-    ''' There is no Try here, so a database error reaches the caller. The supplier product and
-    ''' purchase order writes in this class do not let errors through in that way.
+    ''' There is no Try here, so a database error reaches the caller. The purchase order write
+    ''' in this class does not let errors through in that way.
     ''' </summary>
     Public Sub DeleteSupplier(ByVal id As Integer)
         Dim cm As New SqlClient.SqlCommand
@@ -116,7 +116,7 @@ Public Class Supplier
                 Conn.Close()
             End If
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
     ''' <summary>
