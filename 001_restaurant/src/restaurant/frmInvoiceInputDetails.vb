@@ -44,8 +44,8 @@ Public Class frmInvoiceInputDetails
             Type = frmInvoiceInput.cmbPaymentType.Text
             Dim ds As New DataSet
             ds = ObjInvoiceInput.GetRestaurantInvoiceInputDetails(Val(lblInId.Text), Type)
-            ' This assumes at least one row; with none, the exception is swallowed and the fields
-            ' keep whatever they held.
+            ' This assumes at least one row; with none, the error is shown and the fields keep
+            ' whatever they held.
             txtIncVat.Text = ds.Tables(0).Rows(0)("IncVat")
             txtInvoiceNo.Text = ds.Tables(0).Rows(0)("InvNo")
             txtNetAmt.Text = ds.Tables(0).Rows(0)("NetVat")
@@ -68,7 +68,7 @@ Public Class frmInvoiceInputDetails
             End If
 
         Catch ex As Exception
-
+            Message(ex.Message)
         End Try
     End Sub
 

@@ -590,4 +590,23 @@ Public Class StockTests
         Assert.Single(seen)
         Assert.Equal(0, CInt(DbValue("SELECT COUNT(*) FROM InvoiceInput WHERE Supplier = @p0", "ZZZ " & tag)))
     End Sub
+
+    <Fact>
+    Public Sub AnInvoiceDeletedAtAnotherTillIsReportedWhenOpened()
+        Reset()
+        Db("INSERT INTO InvoiceInput (InvNo, InvDate, IncVat, NetVat, PaidThrough, Supplier) VALUES (4402, @p0, 50, 50, 'Cash', @p1)", Today, "ZZZ " & tag)
+        Dim seen As New List(Of String)
+        FromBackOffice("Payment", "Supplier Invoice Details", Sub()
+            [On](Of frmInvoiceInput)(Sub(f)
+                                           f.dgInvoice.CurrentCell = RowWith(f.dgInvoice, "Supplier", "ZZZ " & tag).Cells("InvNo")
+                                           ' Another till deletes the invoice while this list shows it.
+                                           Db("DELETE FROM InvoiceInput WHERE Supplier = @p0", "ZZZ " & tag)
+                                           OrderTests.Tap(f.btnSave)
+                                           f.btnAbort.PerformClick()
+                                       End Sub)
+            Ok(seen)
+            [On](Of frmInvoiceInputDetails)(Sub(d) d.btnAbort.PerformClick())
+        End Sub)
+        Assert.Single(seen)
+    End Sub
 End Class
