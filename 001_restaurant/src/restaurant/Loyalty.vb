@@ -2,8 +2,8 @@ Imports System.Data.SqlClient
 
 Namespace Restaurant
 ''' <summary>
-''' Loyalty scheme and points access. Unlike the other methods, loyalty, AddUpdateloyalty and
-''' DeleteLoyalty let their errors reach the caller.
+''' Loyalty scheme and points access. Unlike GetLoyalityUsed, the other methods let their errors
+''' reach the caller.
 ''' </summary>
 Public Class Loyalty
     Public Function loyalty(ByVal id As Integer) As DataSet
@@ -97,6 +97,10 @@ Public Class Loyalty
                 Conn.Close()
             End If
         Catch ex As Exception
+            If Conn.State = ConnectionState.Open Then
+                Conn.Close()
+            End If
+            Throw
         End Try
     End Sub
     Public Function GetLoyalityUsed(ByVal Value As String, ByVal Cusid As Integer, ByVal EarnAmt As Decimal)

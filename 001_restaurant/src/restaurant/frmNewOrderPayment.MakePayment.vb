@@ -30,7 +30,7 @@ Partial Public Class frmNewOrderPayment
                             LoyaltyPointAdd(amount)
                         End If
                     Catch ex As Exception
-
+                        Message(ex.Message)
                     End Try
                     Me.Close()
                     frmCompleteOrder.lblAmtTender.Text = lblAmountTender.Text
@@ -123,7 +123,7 @@ Partial Public Class frmNewOrderPayment
                         End If
 
                     Catch ex As Exception
-
+                        Message(ex.Message)
                     End Try
 
                     Me.Close()
@@ -222,7 +222,7 @@ Partial Public Class frmNewOrderPayment
             End If
 
         Catch ex As Exception
-
+            Message(ex.Message)
         End Try
     End Sub
     Private Sub AddOrUpdateLOyaltyPOint(ByVal id As Integer, ByVal CusId As Integer, ByVal AddedDate As Date, ByVal Scheme As String, ByVal SchemAmt As Decimal, ByVal Point As Integer, ByVal onePoint As Integer)
