@@ -324,9 +324,9 @@ skiponstuff:
                 If numstring = "" Then
                     ' Entries with no digits share key "3000" and sort by their remaining text.
                     foundlist(counter1) = "3000" & parser4(0) & "|" & parser4(1) & "|" & parser4(2)
-                ElseIf Val(parser4(2)) < 10 Then
+                ElseIf Val(numstring) < 10 Then
                     foundlist(counter1) = "300" & numstring & parser4(0) & "|" & parser4(1) & "|" & parser4(2)
-                ElseIf Val(parser4(2)) < 100 Then
+                ElseIf Val(numstring) < 100 Then
                     foundlist(counter1) = "30" & numstring & parser4(0) & "|" & parser4(1) & "|" & parser4(2)
                 Else
                     foundlist(counter1) = "3" & numstring & parser4(0) & "|" & parser4(1) & "|" & parser4(2)
