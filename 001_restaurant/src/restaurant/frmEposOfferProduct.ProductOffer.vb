@@ -495,10 +495,10 @@ Partial Public Class frmEposOfferProduct
                                 Quanty1 = SelectOfferQty - (TotalQty - _Qty)
                             End If
                             ProdPrice1 = _Price
-                            ' dgOffRow is the row's index in the dialog grid, not its place in the
-                            ' selection, so every row except the grid's first is discounted. Only
-                            ' a percentage rate changes the price here.
-                            If dgOffRow >= 1 Then 'discont is applied only on second product
+                            ' j is the row's place in the selection: the first ticked row stays at
+                            ' full price and the ones after it are discounted. Only a percentage
+                            ' rate changes the price here.
+                            If j >= 1 Then 'discont is applied only on second product
                                 If OfferedBy = "%" Then
                                     _DiscPrice = ProdPrice1 - ((ProdPrice1 / 100) * offerValue)
                                     ProdAmount = Quanty1 * _DiscPrice

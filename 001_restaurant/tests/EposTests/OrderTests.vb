@@ -452,6 +452,30 @@ Public Class OrderTests
         Assert.Equal(12D, lines.Rows.Cast(Of DataRow).Sum(Function(r) CDec(r("Qty")) * CDec(r("Amount"))))
     End Sub
 
+    ' Buy any 2 save 50% on last items on a Cola, a Margherita and a garlic bread (3.00) line, the
+    ' last two ticked: the first ticked line (the Margherita) stays at 12.00, and only the garlic
+    ' bread after it is discounted, to 1.50.
+    <Fact>
+    Public Sub LastItemsOfferDiscountsOnlyTheLaterTickedLine()
+        Dim lines = OfferLines("Test Buy Any 2 Save 50% Last", "Second", 2, "D", 50, "%", "",
+                               Sub(o, bill)
+                                   Db("INSERT INTO Menu (Categ_id, Product_Name, Cost_Price, IsVATAdded, PrinterId) SELECT Id, 'Garlic bread', 3.00, 1, ',1' FROM Category WHERE Catg_Name = 'Test Classic'")
+                                   Db("INSERT INTO OfferProduct (DisId, product_code) SELECT o.Id, m.product_code FROM Offers o, Menu m WHERE o.OfferName = 'Test Buy Any 2 Save 50% Last' AND m.Product_Name = 'Garlic bread'")
+                                   Tap(Btn(o.pnlButtonsOffers, "TEST BUY ANY 2 SAVE 50% LAST"))
+                                   Tap(Btn(o.pnlProduct, "Cola"))
+                                   Answer(Of frmShowOrderOfferProd)(Sub(c) Tap(c.btnCancel))
+                                   Tap(Btn(o.pnlProduct, "Margherita"))
+                                   Answer(Of frmShowOrderOfferProd)(Sub(c)
+                                                                        c.dgOrderedItem.Rows(1).Cells("ColSelect").Value = True
+                                                                        c.dgOrderedItem.Rows(2).Cells("ColSelect").Value = True
+                                                                        Tap(c.btnOk)
+                                                                    End Sub)
+                                   Answer(Of frmShowOrderOfferProd)(Sub(c) Tap(c.btnCancel))
+                                   Tap(Btn(o.pnlProduct, "Garlic bread"))
+                               End Sub)
+        Assert.Equal(New Decimal() {1.5D, 12D, 1.5D}, lines.Rows.Cast(Of DataRow).Select(Function(r) CDec(r("Amount"))).ToArray())
+    End Sub
+
     ' Taps Cola, Cola and Margherita on a new buy-any-3 discount offer, ticks both lines in the offer's
     ' chooser, and gives back the offer lines of the bill (Item, Qty, Amount).
     Private Shared Function BuyAnyThreeOffer(ByVal name As String, ByVal offerValue As Decimal, ByVal offeredBy As String) As DataTable
