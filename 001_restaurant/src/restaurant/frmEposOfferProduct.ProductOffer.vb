@@ -315,10 +315,10 @@ Partial Public Class frmEposOfferProduct
                         Else
                             With dgViewSelectedItem
                                 .RowCount += 1
-                                .Rows(.RowCount - 1).Cells("ProductName").Value = drow("ProdName").ToString()
-                                .Rows(.RowCount - 1).Cells("ItemCode").Value = drow("ProdId")
+                                .Rows(.RowCount - 1).Cells("ProductName").Value = drow("Product_Name").ToString()
+                                .Rows(.RowCount - 1).Cells("ItemCode").Value = drow("product_code")
                                 .Rows(.RowCount - 1).Cells("Qty1").Value = remainder
-                                .Rows(.RowCount - 1).Cells("Rate1").Value = drow("Price")
+                                .Rows(.RowCount - 1).Cells("Rate1").Value = drow("Cost_Price")
                                 .Rows(.RowCount - 1).Cells("TotalAmount").Value = .Rows(.RowCount - 1).Cells("Qty1").Value * .Rows(.RowCount - 1).Cells("Rate1").Value
                             End With
                             AddProduct()
@@ -661,10 +661,10 @@ Partial Public Class frmEposOfferProduct
                         If remainder <> 0 Then
                             With dgViewSelectedItem
                                 .RowCount += 1
-                                .Rows(.RowCount - 1).Cells("ProductName").Value = drow("ProdName").ToString()
-                                .Rows(.RowCount - 1).Cells("ItemCode").Value = drow("ProdId")
+                                .Rows(.RowCount - 1).Cells("ProductName").Value = drow("Product_Name").ToString()
+                                .Rows(.RowCount - 1).Cells("ItemCode").Value = drow("product_code")
                                 .Rows(.RowCount - 1).Cells("Qty1").Value = remainder
-                                .Rows(.RowCount - 1).Cells("Rate1").Value = drow("Price")
+                                .Rows(.RowCount - 1).Cells("Rate1").Value = drow("Cost_Price")
                                 .Rows(.RowCount - 1).Cells("TotalAmount").Value = Convert.ToDecimal(.Rows(.RowCount - 1).Cells("Qty1").Value) * Convert.ToDecimal(.Rows(.RowCount - 1).Cells("Rate1").Value)
                             End With
                             AddProduct()

@@ -233,6 +233,19 @@ Public Class OrderTests
         Assert.Equal(New Decimal() {9D, 9D}, New Decimal() {lines.Sum(Function(r) CDec(r("Qty"))), lines.Sum(Function(r) CDec(r("Qty")) * CDec(r("Amount")))})
     End Sub
 
+    ' Buy same 2 get 1 with seven colas on the offer: two whole deals, 6 colas charged as 4, and the
+    ' seventh on a line of its own at 1.50.
+    <Fact>
+    Public Sub BuySameOfferPutsTheRemainderOnALineOfItsOwn()
+        Dim lines = OfferLines("Test Buy Same 2 Get 1", "Same", 2, "BG", 1, "Number", "Cola",
+                               Sub(o, bill)
+                                   Tap(Btn(o.pnlProduct, "Cola"))
+                                   Db("UPDATE TempOffersSelectedItem SET Qty = 6 WHERE Bill_No = @p0", bill)
+                                   Tap(Btn(o.pnlProduct, "Cola"))
+                               End Sub).Rows.Cast(Of DataRow)
+        Assert.Equal(New Decimal() {6D, 6D, 1D, 1.5D}, lines.SelectMany(Function(r) {CDec(r("Qty")), CDec(r("Qty")) * CDec(r("Amount"))}).ToArray())
+    End Sub
+
     <Fact>
     Public Sub QuantityAndRemovalChangeTheTotals()
         Reset()
