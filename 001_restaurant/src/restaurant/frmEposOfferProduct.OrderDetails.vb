@@ -119,9 +119,9 @@ Partial Public Class frmEposOfferProduct
                 If dgViewSelectedItem.Rows(dgViewSelectedItem.RowCount - 1).Cells("VatAmt").Value = "0.00" Then
                     VatAmount = 0
                 Else
-                    ' Here VAT is taken from the line total, not the unit price, e.g. total 24.00
-                    ' with GTax 20 gives 4.00.
-                    VatAmount = ProdAmount - (ProdAmount / (1 + (GTax / 100)))
+                    ' VAT of one unit, as the line's Amount is its unit rate, e.g. rate 12.00
+                    ' with GTax 20 gives 2.00.
+                    VatAmount = ProdPrice1 - (ProdPrice1 / (1 + (GTax / 100)))
                 End If
 
                 dgViewSelectedItem.Rows(dgViewSelectedItem.RowCount - 1).Cells("Id").Value = AddOrderDetail()

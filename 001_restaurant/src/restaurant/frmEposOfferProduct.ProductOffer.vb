@@ -319,6 +319,7 @@ Partial Public Class frmEposOfferProduct
                                 .Rows(.RowCount - 1).Cells("ItemCode").Value = drow("product_code")
                                 .Rows(.RowCount - 1).Cells("Qty1").Value = remainder
                                 .Rows(.RowCount - 1).Cells("Rate1").Value = drow("Cost_Price")
+                                .Rows(.RowCount - 1).Cells("VatAmt").Value = .Rows(rowIndex).Cells("VatAmt").Value
                                 .Rows(.RowCount - 1).Cells("TotalAmount").Value = .Rows(.RowCount - 1).Cells("Qty1").Value * .Rows(.RowCount - 1).Cells("Rate1").Value
                             End With
                             AddProduct()
@@ -665,6 +666,7 @@ Partial Public Class frmEposOfferProduct
                                 .Rows(.RowCount - 1).Cells("ItemCode").Value = drow("product_code")
                                 .Rows(.RowCount - 1).Cells("Qty1").Value = remainder
                                 .Rows(.RowCount - 1).Cells("Rate1").Value = drow("Cost_Price")
+                                .Rows(.RowCount - 1).Cells("VatAmt").Value = .Rows(rowIndex).Cells("VatAmt").Value
                                 .Rows(.RowCount - 1).Cells("TotalAmount").Value = Convert.ToDecimal(.Rows(.RowCount - 1).Cells("Qty1").Value) * Convert.ToDecimal(.Rows(.RowCount - 1).Cells("Rate1").Value)
                             End With
                             AddProduct()

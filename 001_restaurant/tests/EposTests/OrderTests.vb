@@ -233,8 +233,8 @@ Public Class OrderTests
         Assert.Equal(New Decimal() {9D, 9D}, New Decimal() {lines.Sum(Function(r) CDec(r("Qty"))), lines.Sum(Function(r) CDec(r("Qty")) * CDec(r("Amount")))})
     End Sub
 
-    ' Buy same 2 get 1 with seven colas on the offer: two whole deals, 6 colas charged as 4, and the
-    ' seventh on a line of its own at 1.50.
+    ' Buy same 2 get 1 with seven colas (no VAT in them) on the offer: two whole deals, 6 colas charged
+    ' as 4, and the seventh on a line of its own at 1.50, none of them with VAT.
     <Fact>
     Public Sub BuySameOfferPutsTheRemainderOnALineOfItsOwn()
         Dim lines = OfferLines("Test Buy Same 2 Get 1", "Same", 2, "BG", 1, "Number", "Cola",
@@ -243,7 +243,7 @@ Public Class OrderTests
                                    Db("UPDATE TempOffersSelectedItem SET Qty = 6 WHERE Bill_No = @p0", bill)
                                    Tap(Btn(o.pnlProduct, "Cola"))
                                End Sub).Rows.Cast(Of DataRow)
-        Assert.Equal(New Decimal() {6D, 6D, 1D, 1.5D}, lines.SelectMany(Function(r) {CDec(r("Qty")), CDec(r("Qty")) * CDec(r("Amount"))}).ToArray())
+        Assert.Equal(New Decimal() {6D, 6D, 0D, 1D, 1.5D, 0D}, lines.SelectMany(Function(r) {CDec(r("Qty")), CDec(r("Qty")) * CDec(r("Amount")), CDec(r("VatAmt"))}).ToArray())
     End Sub
 
     <Fact>
@@ -490,7 +490,7 @@ Public Class OrderTests
     End Sub
 
     ' Taps Cola, Cola and Margherita on a new buy-any-3 discount offer, ticks both lines in the offer's
-    ' chooser, and gives back the offer lines of the bill (Item, Qty, Amount).
+    ' chooser, and gives back the offer lines of the bill (Item, Qty, Amount, VatAmt).
     Private Shared Function BuyAnyThreeOffer(ByVal name As String, ByVal offerValue As Decimal, ByVal offeredBy As String) As DataTable
         Return OfferLines(name, "Any", 3, "D", offerValue, offeredBy, "",
                           Sub(o, bill)
@@ -508,7 +508,7 @@ Public Class OrderTests
 
     ' Makes a live offer on the Test Classic menu (on one product where product is given), turns the
     ' offer option on, opens the offer from the till's Show Offers, runs taps on it (with the bill
-    ' number), and gives back the offer lines of the bill (Item, Qty, Amount).
+    ' number), and gives back the offer lines of the bill (Item, Qty, Amount, VatAmt).
     Private Shared Function OfferLines(ByVal name As String, ByVal buyProduct As String, ByVal buy As Integer, ByVal category As String, ByVal offerValue As Decimal, ByVal offeredBy As String, ByVal product As String, ByVal taps As Action(Of frmEposOfferProduct, Integer)) As DataTable
         Reset()
         LogIn()
@@ -530,7 +530,7 @@ Public Class OrderTests
                                    End Sub)
             OnUi(Sub() Global.My.MyProject.Forms.frmEposMenu.ShowDialog())
             Assert.Equal(0, PendingAnswers())
-            Return Db("SELECT Item, Qty, Amount FROM TempOffersSelectedItem WHERE Bill_No = @p0", bill)
+            Return Db("SELECT Item, Qty, Amount, VatAmt FROM TempOffersSelectedItem WHERE Bill_No = @p0", bill)
         Finally
             OnUi(Sub() ModConn.GNeedOffer = needOffer)
             Db("DELETE FROM OrderOffer WHERE OfferId = @p0", offer)
