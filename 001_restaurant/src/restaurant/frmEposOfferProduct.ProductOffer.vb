@@ -678,13 +678,14 @@ Partial Public Class frmEposOfferProduct
                         AddOrderOffer()
                         dgViewSelectedItem.Rows(rowIndex).Cells("ProductName").Value += OOComment
                         itemString = dgViewSelectedItem.Rows(rowIndex).Cells("ProductName").Value
-                        ' VAT is taken from the grid's last row, which is the remainder row when
-                        ' one was added.
-                        Dim lastRowTotal As Object = dgViewSelectedItem.Rows(dgViewSelectedItem.RowCount - 1).Cells("TotalAmount").Value
-                        If dgViewSelectedItem.Rows(dgViewSelectedItem.RowCount - 1).Cells("VatAmt").Value = "0.00" Then
+                        ' This row's count and the VAT of one unit at its set price (disProPrice,
+                        ' from UpdateProduct) are written again below. AddProduct has left the
+                        ' remainder row's count in Quanty1, so the count is read back from this row.
+                        Quanty1 = dgViewSelectedItem.Rows(rowIndex).Cells("Qty1").Value
+                        If dgViewSelectedItem.Rows(rowIndex).Cells("VatAmt").Value = "0.00" Then
                             VatAmount = Decimal.Zero
                         Else
-                            VatAmount = lastRowTotal - (lastRowTotal / ((GTax / 100) + 1))
+                            VatAmount = disProPrice - (disProPrice / ((GTax / 100) + 1))
                         End If
                         UpdateOrderItemDetails1(OOOrderDetId)
                         UpdateOrderItemDetails(OOOrderDetId)

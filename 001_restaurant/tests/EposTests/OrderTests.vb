@@ -489,6 +489,20 @@ Public Class OrderTests
         Assert.Equal(New Decimal() {1.5D, 12D, 1.5D}, lines.Rows.Cast(Of DataRow).Select(Function(r) CDec(r("Amount"))).ToArray())
     End Sub
 
+    ' Buy same 3 for 27.00 on Margherita (12.00, VAT in it), with four on the offer's list when the
+    ' fifth is tapped: the deal line keeps 3 at 9.00 with 1.50 VAT each, and the other two go on a
+    ' line of their own at 12.00 with 2.00 VAT each.
+    <Fact>
+    Public Sub SetMealWithARemainderKeepsTheVatOfEachLine()
+        Dim lines = OfferLines("Test Buy Same 3 For 27", "Same", 3, "MM", 27, "Amount", "Margherita",
+                               Sub(o, bill)
+                                   Tap(Btn(o.pnlProduct, "Margherita"))
+                                   Db("UPDATE TempOffersSelectedItem SET Qty = 4 WHERE Bill_No = @p0", bill)
+                                   Tap(Btn(o.pnlProduct, "Margherita"))
+                               End Sub)
+        Assert.Equal(New Decimal() {3D, 9D, 1.5D, 2D, 12D, 2D}, lines.Rows.Cast(Of DataRow).SelectMany(Function(r) {CDec(r("Qty")), CDec(r("Amount")), CDec(r("VatAmt"))}).ToArray())
+    End Sub
+
     ' Taps Cola, Cola and Margherita on a new buy-any-3 discount offer, ticks both lines in the offer's
     ' chooser, and gives back the offer lines of the bill (Item, Qty, Amount, VatAmt).
     Private Shared Function BuyAnyThreeOffer(ByVal name As String, ByVal offerValue As Decimal, ByVal offeredBy As String) As DataTable
