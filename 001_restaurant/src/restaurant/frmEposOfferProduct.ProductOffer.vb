@@ -566,8 +566,8 @@ Partial Public Class frmEposOfferProduct
                                 If dgViewSelectedItem.Rows(dgViewSelectedItem.RowCount - 1).Cells("VatAmt").Value = "0.00" Then
                                     VatAmount = Decimal.Zero
                                 Else
-                                    ' VAT here is taken on the line total, not on the unit price.
-                                    VatAmount = ProdAmount - (ProdAmount / ((GTax / 100) + 1))
+                                    ' VAT of one unit, as the line's Amount is its unit rate.
+                                    VatAmount = disProPrice - (disProPrice / ((GTax / 100) + 1))
                                 End If
 
                                 UpdateOrderItemDetails1(firstId)

@@ -489,6 +489,19 @@ Public Class OrderTests
         Assert.Equal(New Decimal() {1.5D, 12D, 1.5D}, lines.Rows.Cast(Of DataRow).Select(Function(r) CDec(r("Amount"))).ToArray())
     End Sub
 
+    ' Buy same 3 save 50% on last items with three Margheritas (12.00, VAT in it) tapped: two stay at
+    ' 12.00 with 2.00 VAT each, and the third is 6.00 with 1.00 VAT.
+    <Fact>
+    Public Sub SameItemPercentOfferKeepsTheVatOfOneUnit()
+        Dim lines = OfferLines("Test Buy Same 3 Save 50%", "Same", 3, "D", 50, "%", "Margherita",
+                               Sub(o, bill)
+                                   For i = 1 To 3
+                                       Tap(Btn(o.pnlProduct, "Margherita"))
+                                   Next
+                               End Sub)
+        Assert.Equal(New Decimal() {2D, 12D, 2D, 1D, 6D, 1D}, lines.Rows.Cast(Of DataRow).SelectMany(Function(r) {CDec(r("Qty")), CDec(r("Amount")), CDec(r("VatAmt"))}).ToArray())
+    End Sub
+
     ' Buy same 3 for 27.00 on Margherita (12.00, VAT in it), with four on the offer's list when the
     ' fifth is tapped: the deal line keeps 3 at 9.00 with 1.50 VAT each, and the other two go on a
     ' line of their own at 12.00 with 2.00 VAT each.
