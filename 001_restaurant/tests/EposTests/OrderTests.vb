@@ -223,13 +223,8 @@ Public Class OrderTests
     ' third, so the row holds 9 colas charged as 6.
     <Fact>
     Public Sub BuySameOfferCountsWholeDeals()
-        Dim lines = OfferLines("Test Buy Same 2 Get 1", "Same", 2, "BG", 1, "Number", "Cola",
-                               Sub(o, bill)
-                                   Tap(Btn(o.pnlProduct, "Cola"))
-                                   ' Seven colas are on the offer's list when the eighth is tapped.
-                                   Db("UPDATE TempOffersSelectedItem SET Qty = 7 WHERE Bill_No = @p0", bill)
-                                   Tap(Btn(o.pnlProduct, "Cola"))
-                               End Sub).Rows.Cast(Of DataRow)
+        ' Seven colas are on the offer's list when the eighth is tapped.
+        Dim lines = OfferLines("Test Buy Same 2 Get 1", "Same", 2, "BG", 1, "Number", "Cola", TapOntoStoredCount("Cola", 7)).Rows.Cast(Of DataRow)
         Assert.Equal(New Decimal() {9D, 9D}, New Decimal() {lines.Sum(Function(r) CDec(r("Qty"))), lines.Sum(Function(r) CDec(r("Qty")) * CDec(r("Amount")))})
     End Sub
 
@@ -237,12 +232,7 @@ Public Class OrderTests
     ' as 4, and the seventh on a line of its own at 1.50, none of them with VAT.
     <Fact>
     Public Sub BuySameOfferPutsTheRemainderOnALineOfItsOwn()
-        Dim lines = OfferLines("Test Buy Same 2 Get 1", "Same", 2, "BG", 1, "Number", "Cola",
-                               Sub(o, bill)
-                                   Tap(Btn(o.pnlProduct, "Cola"))
-                                   Db("UPDATE TempOffersSelectedItem SET Qty = 6 WHERE Bill_No = @p0", bill)
-                                   Tap(Btn(o.pnlProduct, "Cola"))
-                               End Sub).Rows.Cast(Of DataRow)
+        Dim lines = OfferLines("Test Buy Same 2 Get 1", "Same", 2, "BG", 1, "Number", "Cola", TapOntoStoredCount("Cola", 6)).Rows.Cast(Of DataRow)
         Assert.Equal(New Decimal() {6D, 6D, 0D, 1D, 1.5D, 0D}, lines.SelectMany(Function(r) {CDec(r("Qty")), CDec(r("Qty")) * CDec(r("Amount")), CDec(r("VatAmt"))}).ToArray())
     End Sub
 
@@ -507,14 +497,19 @@ Public Class OrderTests
     ' line of their own at 12.00 with 2.00 VAT each.
     <Fact>
     Public Sub SetMealWithARemainderKeepsTheVatOfEachLine()
-        Dim lines = OfferLines("Test Buy Same 3 For 27", "Same", 3, "MM", 27, "Amount", "Margherita",
-                               Sub(o, bill)
-                                   Tap(Btn(o.pnlProduct, "Margherita"))
-                                   Db("UPDATE TempOffersSelectedItem SET Qty = 4 WHERE Bill_No = @p0", bill)
-                                   Tap(Btn(o.pnlProduct, "Margherita"))
-                               End Sub)
+        Dim lines = OfferLines("Test Buy Same 3 For 27", "Same", 3, "MM", 27, "Amount", "Margherita", TapOntoStoredCount("Margherita", 4))
         Assert.Equal(New Decimal() {3D, 9D, 1.5D, 2D, 12D, 2D}, lines.Rows.Cast(Of DataRow).SelectMany(Function(r) {CDec(r("Qty")), CDec(r("Amount")), CDec(r("VatAmt"))}).ToArray())
     End Sub
+
+    ' Taps the product onto the offer's list, sets the list's count of it to count, and taps it once
+    ' more, so the offer meets count + 1 of it.
+    Private Shared Function TapOntoStoredCount(ByVal product As String, ByVal count As Integer) As Action(Of frmEposOfferProduct, Integer)
+        Return Sub(o, bill)
+                   Tap(Btn(o.pnlProduct, product))
+                   Db("UPDATE TempOffersSelectedItem SET Qty = @p1 WHERE Bill_No = @p0", bill, count)
+                   Tap(Btn(o.pnlProduct, product))
+               End Sub
+    End Function
 
     ' Taps Cola, Cola and Margherita on a new buy-any-3 discount offer, ticks both lines in the offer's
     ' chooser, and gives back the offer lines of the bill (Item, Qty, Amount, VatAmt).
